@@ -1,0 +1,246 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Navigation
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Tile
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraNavBar
+Imports DevExpress.XtraReports.UI
+Imports System.IO
+Public Class Receipt
+    Sub refresh()
+        ' The settings string carries no provider, and the DevExpress SqlDataSource picks its
+        ' database driver from the XpoProvider key, so the prefix is needed for the connection to
+        ' open.
+        SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
+        ' The parameter must be set before Fill, or the filter "[Receipt.Company Code] =
+        ' ?Parameter1" runs with the value stored at design time. Index 0 is the only query and
+        ' its only parameter, so reordering either in the designer breaks this.
+        SqlDataSource1.Queries(0).Parameters(0).Value = _CompanyCode
+        SqlDataSource1.Fill()
+    End Sub
+    ''' <summary>
+    ''' Returns False when CheckRow fails, otherwise the focused id, which is also stored in
+    ''' EditRecordID. Callers must tell False apart from an id.
+    ''' </summary>
+    Public Function checkrowreductionandgeteditrecordid()
+        If GridControl1.MainView Is GridView1 Then
+            If CheckRow(GridView1) = False Then
+                Return False
+            Else
+                EditRecordID = GetRowValue(GridView1, colid)
+                Return EditRecordID
+            End If
+        Else
+            If CheckRow(TileView1) = False Then
+                Return False
+            Else
+                EditRecordID = GetRowValue(TileView1, colid)
+                Return EditRecordID
+            End If
+        End If
+
+    End Function
+    Dim Report As Receipt_Report
+    Public Function Reporting(Mode As Reporting)
+        Dim reportTask = Task.Run(
+        Sub()
+            ' Task.Run only defers the work: everything below runs back on the UI thread through
+            ' Invoke. The function returns before any report is built and hands back no value.
+            Me.Invoke(Sub()
+                          Dim EditRecord As Integer = 0
+                          Try
+                              ' The cast throws when the card view is the main view, so the Catch
+                              ' reads the same "id" from the TileView instead.
+                              EditRecord = CType(GridControl1.MainView, GridView).GetFocusedRowCellValue("id")
+                          Catch ex As Exception
+                              EditRecord = CType(GridControl1.MainView, TileView).GetFocusedRowCellValue("id")
+                          End Try
+                          Dim Report As XtraReport = Nothing
+                          ' A value of 0 means no receipt is focused, so no report is loaded.
+                          If EditRecord > 0 Then
+                              WaitStart()
+                              ' Text messages need only the receipt id, so Report stays Nothing
+                              ' for SMS.
+                              If Mode <> Mode.SMS Then
+
+                                  ' The relative path resolves against the current working
+                                  ' directory. The filter keeps one receipt, e.g. id 42 gives
+                                  ' "id=42".
+                                  Report = XtraReport.FromFile("Report\Receipt_Report.repx", True)
+                                  Report.FilterString = "id=" & EditRecord.ToString
+                              End If
+                              Select Case Mode
+                                  Case Mode.PRINT
+                                      Dim pdftool = New ReportPrintTool(Report)
+                                      ' The wait indicator is stopped before the print dialog,
+                                      ' which blocks until the user closes it.
+                                      WaitStop()
+                                      pdftool.Print()
+                                  Case Mode.PRINTSHOW
+                                      Dim pdftool = New ReportPrintTool(Report)
+                                      WaitStop()
+                                      pdftool.ShowPreviewDialog()
+                                  Case Mode.MAIL_RECEIPT
+                                      Dim ms = New MemoryStream()
+                                      Report.ExportToPdf(ms)
+                                      ' The stream is rewound so the notify form reads the PDF
+                                      ' from its first byte.
+                                      ms.Seek(0, SeekOrigin.Begin)
+                                      Child(New frmReceiptNotify(EditRecord, NotifyMode.Email, ms), False)
+                                  Case Mode.SMS
+                                      Child(New frmReceiptNotify(EditRecord, NotifyMode.SMS, Nothing), False)
+                                  Case Mode.CSV
+                                      Dim B = SaveFile(Mode.CSV.ToString, Now.ToShortDateString & Mode.CSV.ToString)
+                                      Report.ExportToCsv(B)
+                                      alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                          Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
+                                      End If
+                                  Case Mode.IMAGE
+                                      Dim B = SaveFile(Mode.IMAGE.ToString, Now.ToShortDateString & Mode.IMAGE.ToString)
+                                      Report.ExportToImage(B)
+                                      alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                          Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
+                                      End If
+                                  Case Mode.PDF
+                                      Dim B = SaveFile(Mode.PDF.ToString, Now.ToShortDateString & Mode.PDF.ToString)
+                                      Report.ExportToPdf(B)
+                                      alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+
+                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                          Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
+                                      End If
+
+                                  Case Mode.WEBPAGE
+                                      Dim B = SaveFile(Mode.WEBPAGE.ToString, Now.ToShortDateString & Mode.WEBPAGE.ToString)
+                                      Report.ExportToHtml(B)
+                                      alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+                                      If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
+                                          Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
+                                      End If
+                              End Select
+                          Else
+                              Msg("Please select one row after do action")
+                          End If
+                      End Sub)
+        End Sub)
+    End Function
+    Private Sub ApplyingNavBars()
+
+        Dim _Group As NavBarGroup = NavBarControl1.Groups.Add()
+        _Group.Caption = "Group"
+        _Group.LargeImage = SharedImageCollection1.ImageSource.Images("GroupLevel.png")
+        Dim _GroupUP As NavBarGroup = NavBarControl1.Groups.Add()
+        _GroupUP.Caption = "Sort (A-Z)"
+        _GroupUP.LargeImage = SharedImageCollection1.ImageSource.Images("SortUp.png")
+        Dim _GroupDown As NavBarGroup = NavBarControl1.Groups.Add()
+        _GroupDown.Caption = "Sort (Z-A)"
+        _GroupDown.LargeImage = SharedImageCollection1.ImageSource.Images("SortDown.png")
+
+
+        ' Each column becomes one nav item linked into all three groups. DateTime columns get a
+        ' clock icon.
+        For Each _Column As GridColumn In GridView1.Columns
+            Dim _Item As NavBarItem = NavBarControl1.Items.Add()
+            _Item.Caption = _Column.FieldName
+            If _Column.ColumnType.ToString = "System.DateTime" Then
+                _Item.SmallImage = SharedImageCollection1.ImageSource.Images("Time_16x16")
+
+            End If
+
+            Select Case _Column.FieldName.ToLower
+                ' The id column gets no sort or group link.
+                Case "id", "Company Code"
+                Case Else
+                    _GroupUP.ItemLinks.Add(_Item)
+                    _GroupDown.ItemLinks.Add(_Item)
+                    _Group.ItemLinks.Add(_Item)
+            End Select
+        Next
+        NavBarControl1.Groups.Add(_Group)
+        NavBarControl1.Groups.Add(_GroupUP)
+        NavBarControl1.Groups.Add(_GroupDown)
+    End Sub
+    Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
+
+        HideAllHeader()
+        Dim _action = Task.Run(
+        Sub()
+            Me.Invoke(Sub()
+                          Dim PageCategory = New DevExpress.XtraBars.Ribbon.RibbonPageCategory(CategoryCaptionAndName(0))
+                          Dim Page = New DevExpress.XtraBars.Ribbon.RibbonPage(CategoryCaptionAndName(0))
+                          ' Set the page category and page names.
+                          PageCategory.Name = CategoryCaptionAndName(1)
+                          Page.Name = PageCategory.Name
+
+                          ' Set the page category color.
+                          PageCategory.Color = CategoryColor
+                          ' Show the ribbon page category.
+                          PageCategory.ShowCaption = True
+                          ' Set the ribbon page captions.
+                          Page.Text = PageCaptionAndName(0)
+                          ' Name the ribbon pages.
+                          Page.Name = PageCaptionAndName(1)
+                          Startup.RibbonControl1.SelectedPage = Page
+                          Startup.RibbonControl1.PageCategories.Add(PageCategory)
+                      End Sub)
+        End Sub)
+    End Sub
+    Public Sub EditRecord(ByVal action As Mode)
+        If CheckRow(TileView1) Then
+            ' EditRecordID changes only when CheckRow passes; otherwise it keeps its previous
+            ' value.
+            EditRecordID = GetRowValue(TileView1, colid)
+
+        End If
+
+    End Sub
+    Sub NewRecord()
+
+
+    End Sub
+    Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
+        CreateOwnPage(New String() {"Payment", "ctrpayment"}, Color.FromArgb(222, 178, 109), New String() {"Receipt", "pagereceipt"})
+        refresh()
+        ' The control starts in card mode, matching the designer's selected "Card" item and
+        ' TileView1 as the main view.
+        NavBarControl1.Visible = False
+        ApplyingNavBars()
+        SplitContainerControl1.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel1
+        StopAnimation()
+    End Sub
+
+    Private Sub TileView1_RowCountChanged(sender As Object, e As EventArgs) Handles TileView1.RowCountChanged
+        ' Only the tile view's row count is shown, and only when that count changes.
+        Startup.BarStaticItem1.Caption = "Total <B>" + TileView1.RowCount.ToString + "</b>"
+
+    End Sub
+
+    Private Sub GridControl1_Click(sender As Object, e As EventArgs) Handles GridControl1.Click
+
+    End Sub
+    Private Sub OfficeNavigationBar1_ItemClick(sender As Object, e As NavigationBarItemEventArgs) Handles OfficeNavigationBar1.ItemClick
+        ' StartTransition captures the current look, so every view change must happen before
+        ' EndTransition.
+        TransitionManager1.StartTransition(Me)
+        Dim i As Integer = SplitContainerControl1.Panel2.Width
+        ' Matching is done on the item text, so renaming "Card" breaks the switch.
+        If e.Item.Text = "Card" Then
+            NavBarControl1.Visible = False
+            SplitContainerControl1.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel1
+            GridControl1.MainView = TileView1
+        Else
+            SplitContainerControl1.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Both
+            GridControl1.MainView = GridView1
+            NavBarControl1.Visible = True
+            ' Grouping by Payment Method is applied again on every switch to list mode. The column
+            ' is found by its field name.
+            GridView1.Columns("Payment Method").GroupIndex = 0
+        End If
+        TransitionManager1.EndTransition()
+    End Sub
+
+End Class

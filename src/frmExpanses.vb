@@ -1,0 +1,186 @@
+Imports DevExpress.XtraBars
+Imports System.IO
+Imports DevExpress.XtraBars.Ribbon
+Imports DevExpress.XtraReports.UI
+
+''' <summary>
+''' Lists the company's expenses as tiles grouped by Date and acts on the focused tile.
+''' </summary>
+Public Class frmExpanses
+    Sub New()
+        InitializeComponent()
+        ' Runs after InitializeComponent because SqlDataSource1 is created there.
+        refresh()
+    End Sub
+    Private Sub refresh()
+        Dim constring As String = "XpoProvider=MSSqlServer;"
+        ' The provider prefix tells DataAccess which database to use; the settings string must
+        ' hold only the rest of the connection string.
+        Me.SqlDataSource1.Connection.ConnectionString = constring & My.Settings.MitaTixConnectionString
+        ' The query's only parameter fills the Company Code filter, replacing the value saved in
+        ' the designer.
+        Me.SqlDataSource1.Queries(0).Parameters(0).Value = _CompanyCode
+        ' The binding source reads the "tblExpenses" member, which is the name of this query.
+        Me.SqlDataSource1.Fill()
+    End Sub
+    Private Sub LoadMenu()
+
+    End Sub
+    Function Reporting(ByVal Mode As MitaTix.Reporting)
+        ' The work is posted straight back to the UI thread, so grid reads, dialogs and exports
+        ' all run there.
+        Task.Run(Sub()
+                     Me.Invoke(Sub()
+
+                                   Dim id As Integer = 0
+                                   Try
+                                       ' MainView is the TileView set in the designer, so this
+                                       ' GridView cast throws and the catch reads the id from the
+                                       ' TileView instead.
+                                       id = CType(Me.GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetFocusedRowCellValue("id")
+                                   Catch ex As Exception
+                                       id = CType(Me.GridControl1.MainView, DevExpress.XtraGrid.Views.Tile.TileView).GetFocusedRowCellValue("id")
+                                   End Try
+                                   ' With no focused tile the cell value is Nothing, which
+                                   ' converts to 0, so the user is asked to select a row.
+                                   If id > 0 Then
+                                       Dim report As XtraReport
+                                       WaitStart()
+                                       ' SMS needs no report, so report stays Nothing on that path
+                                       ' and only the SMS case runs with it.
+                                       If Mode <> MitaTix.Reporting.SMS Then
+                                           report = XtraReport.FromFile("Report\rptExpenses.repx", True)
+                                           ' Limits the voucher to the one focused expense.
+                                           report.FilterString = "id=" & id.ToString
+                                       End If
+
+                                       Select Case Mode
+                                           Case MitaTix.Reporting.Print
+                                               Dim printTool As ReportPrintTool = New ReportPrintTool(report)
+                                               ' The wait indicator is closed before the print
+                                               ' dialog or preview opens.
+                                               WaitStop()
+                                               printTool.Print()
+                                           Case MitaTix.Reporting.PRINTPREVIEW
+                                               Dim printTool As ReportPrintTool = New ReportPrintTool(report)
+                                               WaitStop()
+                                               printTool.ShowPreviewDialog()
+                                           Case MitaTix.Reporting.EMAIL
+                                               Dim ms As New MemoryStream
+                                               report.ExportToPdf(ms)
+                                               ' The stream is rewound so the notify form reads the
+                                               ' PDF from its first byte.
+                                               ms.Seek(0, SeekOrigin.Begin)
+                                               Child(New frmExprensesNotify(id, NotifyMode.Email, ms), False)
+                                           Case MitaTix.Reporting.SMS
+                                               Child(New frmExprensesNotify(id, NotifyMode.SMS, Nothing), False)
+
+                                           Case MitaTix.Reporting.CSV
+
+                                               ' The default file name is the short date followed
+                                               ' by the mode name.
+                                               Dim savepath = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToShortDateString & MitaTix.Reporting.CSV.ToString)
+                                               report.ExportToCsv(savepath)
+                                               alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                                                   Process.Start(Path.GetDirectoryName(savepath), System.IO.Path.GetFileName(savepath))
+                                               End If
+                                           Case MitaTix.Reporting.IMAGE
+
+                                               Dim savepath = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.IMAGE.ToString)
+                                               report.ExportToImage(savepath)
+                                               alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                                                   Process.Start(Path.GetDirectoryName(savepath), System.IO.Path.GetFileName(savepath))
+                                               End If
+
+                                           Case MitaTix.Reporting.PDF
+
+                                               Dim savepath = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToShortDateString & MitaTix.Reporting.PDF.ToString)
+                                               report.ExportToPdf(savepath)
+                                               alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                                                   Process.Start(Path.GetDirectoryName(savepath), System.IO.Path.GetFileName(savepath))
+                                               End If
+
+                                           Case MitaTix.Reporting.WEBPAGE
+
+                                               Dim savepath = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.WEBPAGE.ToString)
+                                               report.ExportToHtml(savepath)
+                                               alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
+
+                                               If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
+                                                   Process.Start(Path.GetDirectoryName(savepath), System.IO.Path.GetFileName(savepath))
+                                               End If
+                                       End Select
+
+                                   Else
+
+
+                                       Msg("Please select one row after do action")
+
+                                   End If
+
+                               End Sub)
+                 End Sub)
+
+
+
+
+    End Function
+    ''' <summary>
+    ''' Index 0 of each array is the caption and index 1 the name. The category is looked up by
+    ''' caption and reused if found, and a new page is then added and selected.
+    ''' </summary>
+    Sub CreateOwnPage(CategoryCaptionAndName() As String, CategoryColor As Color, PageCaptionAndName() As String)
+        HideAllHeader()
+        Task.Run(Sub()
+
+                     If Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)) Is Nothing Then
+                         Dim ribbonPageCategory1 As New RibbonPageCategory
+                         Dim RibbonPage1 As New RibbonPage
+                         ribbonPageCategory1.Color = CategoryColor
+                         ribbonPageCategory1.Name = CategoryCaptionAndName(1)
+                         ribbonPageCategory1.Text = CategoryCaptionAndName(0)
+
+                         ' Ribbon changes are passed to the UI thread because this body runs on a
+                         ' worker thread.
+                         Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(ribbonPageCategory1))
+                         RibbonPage1.Text = PageCaptionAndName(0)
+                         RibbonPage1.Name = PageCaptionAndName(1)
+                         ribbonPageCategory1.Pages.Add(RibbonPage1)
+                         Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
+                     Else
+                         Dim RibbonPage1 As New RibbonPage
+                         RibbonPage1.Text = PageCaptionAndName(0)
+                         RibbonPage1.Name = PageCaptionAndName(1)
+                         Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)).Pages.Add(RibbonPage1)
+                         Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
+                     End If
+
+                 End Sub)
+
+    End Sub
+    Private Sub Expanses_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.CreateOwnPage({"Payroll", "rcExprenses"}, Color.FromArgb(208, 120, 141), {"Expenses", "page_expenses"})
+        StopAnimation()
+    End Sub
+    Private Sub BtnCategoryGroupclick(sender As Object, e As ItemClickEventArgs)
+        Child(New frmGroup_Category, False)
+    End Sub
+
+    Private Sub LabelControl1_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub GridControl1_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub GridControl1_Click_1(sender As Object, e As EventArgs) Handles GridControl1.Click
+
+    End Sub
+End Class
