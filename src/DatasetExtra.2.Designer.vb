@@ -15,7 +15,7 @@ Partial Public Class DatasetExtra
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddStaffRow(ByVal row As StaffRow)
+        Public Overloads Sub AddStaffRow(ByVal row As StaffRow)
             Me.Rows.Add(row)
         End Sub
         
@@ -307,7 +307,7 @@ Partial Public Class DatasetExtra
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddMaster_CategoryRow(ByVal row As Master_CategoryRow)
+        Public Overloads Sub AddMaster_CategoryRow(ByVal row As Master_CategoryRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Builds everything and runs the tests (under Mono, on a virtual display when none is set).
+set -euo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  xvfb=$!
+  trap 'kill $xvfb 2>/dev/null || true' EXIT
+  export DISPLAY=:97
+  sleep 1
+fi
+dotnet build src/MitaTix.vbproj -nologo -v q
+dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo
