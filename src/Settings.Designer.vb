@@ -1,13 +1,13 @@
 Option Strict On
 Option Explicit On
 
-
+Namespace My
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "11.0.0.0"), _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-Friend NotInheritable Class Settings
+Partial Friend NotInheritable Class MySettings
     Inherits Global.System.Configuration.ApplicationSettingsBase
 
-    Private Shared defaultInstance As Settings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New Settings), Settings)
+    Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
 #Region "My.Settings Auto-Save Functionality"
 #If _MyType = "WindowsForms" Then
@@ -24,7 +24,7 @@ Friend NotInheritable Class Settings
 #End If
 #End Region
 
-    Public Shared ReadOnly Property [Default]() As Settings
+    Public Shared ReadOnly Property [Default]() As MySettings
         Get
 
 #If _MyType = "WindowsForms" Then
@@ -149,16 +149,15 @@ Friend NotInheritable Class Settings
     End Property
 End Class
 
-Namespace My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Module MySettingsProperty
         
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As Global.MitaTix.Settings
+        Friend ReadOnly Property Settings() As Global.MitaTix.My.MySettings
             Get
-                Return Global.MitaTix.Settings.Default
+                Return Global.MitaTix.My.MySettings.Default
             End Get
         End Property
     End Module
