@@ -532,3 +532,119 @@ Public Class tblinventoryledger
         End If
     End Sub
 End Class
+
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.Item")>  _
+Public Class Itemslinqtable
+    Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
+    
+    Private _id As Integer
+    
+    Private _Company_Code As System.Nullable(Of Integer)
+    
+    Public Event PropertyChanging As System.ComponentModel.PropertyChangingEventHandler Implements System.ComponentModel.INotifyPropertyChanging.PropertyChanging
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Private Shared emptyChangingEventArgs As System.ComponentModel.PropertyChangingEventArgs = New System.ComponentModel.PropertyChangingEventArgs(String.Empty)
+    
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_id", AutoSync:=Global.System.Data.Linq.Mapping.AutoSync.OnInsert, DbType:="Int NOT NULL IDENTITY", IsPrimaryKey:=true, IsDbGenerated:=true)>  _
+    Public Property id() As Integer
+        Get
+            Return Me._id
+        End Get
+        Set
+            If ((Me._id = value)  _
+                        = false) Then
+                Me.SendPropertyChanging
+                Me._id = value
+                Me.SendPropertyChanged("id")
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="[Company Code]", Storage:="_Company_Code", DbType:="Int")>  _
+    Public Property Company_Code() As System.Nullable(Of Integer)
+        Get
+            Return Me._Company_Code
+        End Get
+        Set
+            If (Me._Company_Code.Equals(value) = false) Then
+                Me.SendPropertyChanging
+                Me._Company_Code = value
+                Me.SendPropertyChanged("Company_Code")
+            End If
+        End Set
+    End Property
+    
+    Protected Overridable Sub SendPropertyChanging()
+        If ((Me.PropertyChangingEvent Is Nothing)  _
+                    = false) Then
+            RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
+        End If
+    End Sub
+    
+    Protected Overridable Sub SendPropertyChanged(ByVal propertyName As [String])
+        If ((Me.PropertyChangedEvent Is Nothing)  _
+                    = false) Then
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
+
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.MasterSettings")>  _
+Public Class MasterSetting
+    Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
+    
+    Private _id As Integer
+    
+    Private _ProductVerson As String
+    
+    Public Event PropertyChanging As System.ComponentModel.PropertyChangingEventHandler Implements System.ComponentModel.INotifyPropertyChanging.PropertyChanging
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Private Shared emptyChangingEventArgs As System.ComponentModel.PropertyChangingEventArgs = New System.ComponentModel.PropertyChangingEventArgs(String.Empty)
+    
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_id", DbType:="Int NOT NULL", IsPrimaryKey:=true)>  _
+    Public Property id() As Integer
+        Get
+            Return Me._id
+        End Get
+        Set
+            If ((Me._id = value)  _
+                        = false) Then
+                Me.SendPropertyChanging
+                Me._id = value
+                Me.SendPropertyChanged("id")
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_ProductVerson", DbType:="VarChar(50)")>  _
+    Public Property ProductVerson() As String
+        Get
+            Return Me._ProductVerson
+        End Get
+        Set
+            If (String.Equals(Me._ProductVerson, value) = false) Then
+                Me.SendPropertyChanging
+                Me._ProductVerson = value
+                Me.SendPropertyChanged("ProductVerson")
+            End If
+        End Set
+    End Property
+    
+    Protected Overridable Sub SendPropertyChanging()
+        If ((Me.PropertyChangingEvent Is Nothing)  _
+                    = false) Then
+            RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
+        End If
+    End Sub
+    
+    Protected Overridable Sub SendPropertyChanged(ByVal propertyName As [String])
+        If ((Me.PropertyChangedEvent Is Nothing)  _
+                    = false) Then
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End If
+    End Sub
+End Class
