@@ -1,5 +1,6 @@
 #!/usr/bin/env bash
-# Builds everything and runs the tests (under Mono, on a virtual display when none is set).
+# Builds everything and runs the tests (under Mono, on a virtual display when none is set). The tests
+# start the SQL Server stand-in (stubs/SqlServer) themselves.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -11,4 +12,5 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
 fi
 dotnet build src/MitaTix.vbproj -nologo -v q
+dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo
