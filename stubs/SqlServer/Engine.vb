@@ -130,8 +130,8 @@ Friend Class Engine
     End Property
 
     ' Connection reset from the client's pool: what the last user left open is rolled back.
-    Sub Reset()
-        If InTran Then Exec("ROLLBACK")
+    Sub Reset(rollback As Boolean)
+        If rollback AndAlso InTran Then Exec("ROLLBACK")
         NoCount = False
     End Sub
 
@@ -192,8 +192,12 @@ Friend Class Engine
             Return r
         ElseIf f.Is("CREATE") AndAlso st(1).Is("TABLE") Then
             sql = TSql.CreateTable(st)
+            Exec(sql)
+            DateTriggers(st(2 + If(st(3).Text = ".", 2, 0)).Name)
+            Return r
         ElseIf f.Is("ALTER") AndAlso st(1).Is("TABLE") Then
             Alter(st, sql)
+            DateTriggers(st(2 + If(st(3).Text = ".", 2, 0)).Name)
             Return r
         Else
             sql = TSql.Rewrite(st)
@@ -248,6 +252,29 @@ Friend Class Engine
         Else
             AlterColumn(st(2 + If(a > 3, 2, 0)).Name, TSql.ColumnDef(st.Skip(a + 2).ToList()), sql)
         End If
+    End Sub
+
+    ' Dates are stored in one form however they arrive (literal, date or datetime parameter):
+    ' date columns as yyyy-MM-dd, datetime columns as yyyy-MM-dd HH:mm:ss.fff.
+    Private Sub DateTriggers(table As String)
+        Dim sets As New List(Of String)
+        Using c = db.CreateCommand()
+            c.CommandText = "SELECT name, type FROM pragma_table_info(@a0)"
+            c.Parameters.AddWithValue("@a0", table)
+            Using rd = c.ExecuteReader()
+                While rd.Read()
+                    Dim k = KindOf(rd.GetString(1)), col = "[" & rd.GetString(0) & "]"
+                    If k = "d"c OrElse k = "t"c Then sets.Add(col & " = CASE WHEN typeof(" & col & ") = 'text' THEN COALESCE(" &
+                        If(k = "d"c, "date(" & col & ")", "strftime('%Y-%m-%d %H:%M:%f', " & col & ")") & ", " & col & ") ELSE " & col & " END")
+                End While
+            End Using
+        End Using
+        For Each ev In {"INSERT", "UPDATE"}
+            Dim name = "[" & table & " dates " & ev & "]"
+            Exec("DROP TRIGGER IF EXISTS " & name)
+            If sets.Count > 0 Then Exec("CREATE TRIGGER " & name & " AFTER " & ev & " ON [" & table & "] BEGIN UPDATE [" & table & "] SET " &
+                                        String.Join(", ", sets) & " WHERE rowid = new.rowid; END")
+        Next
     End Sub
 
     ' SQLite has no ALTER COLUMN: the table is rebuilt with the one column definition changed.

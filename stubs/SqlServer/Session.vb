@@ -23,7 +23,7 @@ Friend Class Session
             Do
                 Dim type, status As Byte, msg = Receive(type, status)
                 If msg Is Nothing Then Exit Do
-                If (status And &H18) <> 0 AndAlso eng IsNot Nothing Then eng.Reset()
+                If (status And &H18) <> 0 AndAlso eng IsNot Nothing Then eng.Reset((status And &H8) <> 0)   ' &H10: reset, keep the transaction
                 Select Case type
                     Case &H12 : Prelogin()
                     Case &H10 : Login(msg)
