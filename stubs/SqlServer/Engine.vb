@@ -172,8 +172,8 @@ Friend Class Engine
             Dim sql As String = Nothing
             Try
                 emit(Run(st, params, sql))
-            Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is SqlError OrElse TypeOf ex Is ArgumentException
-                Dim msg = If(TypeOf ex Is SqliteException, CType(ex, SqliteException).Message.Replace("SQLite Error ", "SQLite error "), ex.Message)
+            Catch ex As Exception
+                Dim msg = ex.Message.Replace("SQLite Error ", "SQLite error ")
                 Console.Error.WriteLine("error: " & msg & vbLf & "  statement: " & String.Join(" ", st.Select(Function(t) t.Text)) &
                                         If(sql Is Nothing, "", vbLf & "  as SQLite: " & sql))
                 Throw New SqlError(msg)

@@ -36,6 +36,8 @@ Friend Class Session
             Loop
         Catch ex As IOException
         Catch ex As SocketException
+        Catch ex As Exception
+            Console.Error.WriteLine("error: connection closed after " & ex.ToString())
         Finally
             eng?.Dispose()
             client.Close()
