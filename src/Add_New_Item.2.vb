@@ -426,9 +426,9 @@ Partial Public Class Add_New_Item
         If (TypeTextEdit.SelectedIndex = 0) Then
             ' Images load from a path relative to the working directory, and a missing file throws
             ' here.
-            TypeTextEdit.Properties.ContextImage = New Bitmap("Images\G.png")
+            TypeTextEdit.Properties.ContextImage = New Bitmap("Images/G.png")
         ElseIf (TypeTextEdit.SelectedIndex = 1) Then
-            TypeTextEdit.Properties.ContextImage = New Bitmap("Images\S.png")
+            TypeTextEdit.Properties.ContextImage = New Bitmap("Images/S.png")
         End If
     End Sub
     Private Sub ExpireDateDateEdit_MouseEnter(sender As Object, e As EventArgs) Handles ExpireDateDateEdit.MouseEnter

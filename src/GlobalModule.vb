@@ -466,7 +466,7 @@ Sample State (India)"
         cas.FormDisplaySpeed = DevExpress.XtraBars.Alerter.AlertFormDisplaySpeed.Moderate
         cas.AppearanceCaption.ForeColor = appcolor
         cas.FormShowingEffect = DevExpress.XtraBars.Alerter.AlertFormShowingEffect.FadeIn
-        cas.Show(frm, t, vbNewLine & i & vbNewLine, True, New Bitmap("Images\SharingOpenMailFolder.png"))
+        cas.Show(frm, t, vbNewLine & i & vbNewLine, True, New Bitmap("Images/SharingOpenMailFolder.png"))
     End Sub
     Public Function DecryptString(ByVal Message As String, ByVal passphrase As String) As String
         Dim results As Byte()
@@ -555,7 +555,7 @@ Sample State (India)"
         End If
         Startup.AdornerUIManager1.EndUpdate()
         If playsound = True Then
-            My.Computer.Audio.Play("Agore\message_alert.wav", AudioPlayMode.Background)
+            My.Computer.Audio.Play("Agore/message_alert.wav", AudioPlayMode.Background)
         End If
 
     End Sub
@@ -601,7 +601,7 @@ Sample State (India)"
     End Sub
     Private Sub DrawForGround(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomDrawEventArgs)
         Dim toppos As New Point(e.Bounds.Width / 2 - (92 / 2), e.Bounds.Height / 2 - (23 / 2))
-        e.Graphics.DrawImage(New Bitmap("Images\0.png"), toppos)
+        e.Graphics.DrawImage(New Bitmap("Images/0.png"), toppos)
 
     End Sub
     Private Sub OwnerMouseLeave()

@@ -70,7 +70,7 @@ Public Class Sale_InvoiceWindow
         btnNew.Caption = "New"
         ' The image path is relative to the process's current directory. A missing file makes the
         ' Bitmap constructor throw ArgumentException.
-        btnNew.LargeGlyph = New Bitmap("Images\Add_32x32.png")
+        btnNew.LargeGlyph = New Bitmap("Images/Add_32x32.png")
         ' NewRecord takes no parameters, so VB relaxed delegate conversion lets it handle
         ' ItemClick.
         AddHandler btnNew.ItemClick, AddressOf NewRecord
@@ -82,7 +82,7 @@ Public Class Sale_InvoiceWindow
         Dim btnRemove As New DevExpress.XtraBars.BarButtonItem
         btnRemove.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnRemove.Caption = "Remove"
-        btnRemove.LargeGlyph = New Bitmap("Images\Delete_32x32.png")
+        btnRemove.LargeGlyph = New Bitmap("Images/Delete_32x32.png")
         ' Delete goes through the same invoice form as edit, opened in DeleteRow mode.
         AddHandler btnRemove.ItemClick, Sub()
                                             If CheckRow(GridView1) Then
@@ -98,7 +98,7 @@ Public Class Sale_InvoiceWindow
         Dim btnEdit As New DevExpress.XtraBars.BarButtonItem
         btnEdit.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnEdit.Caption = "Edit"
-        btnEdit.LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+        btnEdit.LargeGlyph = New Bitmap("Images/Edit_32x32.png")
         AddHandler btnEdit.ItemClick, Sub()
                                           If CheckRow(GridView1) Then
                                               EditRecordID = GetRowValue(GridView1, Me.colid)
@@ -122,7 +122,7 @@ Public Class Sale_InvoiceWindow
 
         Dim bntInvoice1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         bntInvoice1.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        bntInvoice1.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        bntInvoice1.Glyph = New Bitmap("Images/PrintListRange (2).png")
         AddHandler bntInvoice1.ItemClick, Sub()
                                               ' Prints the invoice list grid itself, not the
                                               ' invoice report.
@@ -130,7 +130,7 @@ Public Class Sale_InvoiceWindow
                                           End Sub
 
         Dim bntInvoice4 As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        bntInvoice4.Glyph = New Bitmap("Images\SaveHollow.png")
+        bntInvoice4.Glyph = New Bitmap("Images/SaveHollow.png")
 
         Dim bntPDF As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         bntPDF.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
@@ -143,7 +143,7 @@ Public Class Sale_InvoiceWindow
         Dim btnReporting As New DevExpress.XtraBars.BarButtonItem
         btnReporting.Caption = "Report"
         btnReporting.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        btnReporting.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+        btnReporting.LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png")
         btnReporting.ButtonStyle = BarButtonStyle.DropDown
         btnReporting.ActAsDropDown = False
         ' Previews the list grid, not the per-invoice report.
@@ -155,11 +155,11 @@ Public Class Sale_InvoiceWindow
 
         Dim btnReport1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         btnReport1.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        btnReport1.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        btnReport1.Glyph = New Bitmap("Images/PrintListRange (2).png")
 
 
         Dim btnReport3 As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        btnReport3.Glyph = New Bitmap("Images\SaveHollow.png")
+        btnReport3.Glyph = New Bitmap("Images/SaveHollow.png")
 
         Dim btnPdf As New DevExpress.XtraBars.BarButtonItem
         btnPdf.Caption = "PDF"
@@ -179,7 +179,7 @@ Public Class Sale_InvoiceWindow
         Dim btnRefresh As New DevExpress.XtraBars.BarButtonItem
         btnRefresh.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnRefresh.Caption = "Refresh"
-        btnRefresh.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+        btnRefresh.LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
 
         Dim RefreshGroup As New RibbonPageGroup("Refresh")
         RefreshGroup.ShowCaptionButton = False
@@ -190,7 +190,7 @@ Public Class Sale_InvoiceWindow
         Dim btnFilter As BarSubItem = New BarSubItem()
         btnFilter.Caption = "Filter"
         btnFilter.Id = Startup.RibbonControl1.Manager.GetNewItemId
-        btnFilter.LargeGlyph = New Bitmap("Images\Filter_32x32.png")
+        btnFilter.LargeGlyph = New Bitmap("Images/Filter_32x32.png")
 
         Dim btnFilter1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Date")
         btnFilter1.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
@@ -251,7 +251,7 @@ Public Class Sale_InvoiceWindow
         Dim btnCustomSMS As New DevExpress.XtraBars.BarButtonItem
         btnCustomSMS.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnCustomSMS.Caption = "Send" & vbCrLf & "Message"
-        btnCustomSMS.LargeGlyph = New Bitmap("Images\custom mail 2.png")
+        btnCustomSMS.LargeGlyph = New Bitmap("Images/custom mail 2.png")
         AddHandler btnCustomSMS.ItemClick, Sub()
                                                Reporting(MitaTix.Reporting.SMS)
                                            End Sub
@@ -259,20 +259,20 @@ Public Class Sale_InvoiceWindow
         Dim btnEmail As DevExpress.XtraBars.BarSubItem = New DevExpress.XtraBars.BarSubItem()
         btnEmail.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnEmail.Caption = "Mail"
-        btnEmail.LargeGlyph = New Bitmap("Images\CheckNames.png")
+        btnEmail.LargeGlyph = New Bitmap("Images/CheckNames.png")
 
         ' The caption uses DevExpress HTML tags, which render only because AllowHtmlText is set on
         ' the next line.
         Dim btnOnlyReceipt As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Only Receipt</size><br><color=gray>Send only report/receipt to business")
         btnOnlyReceipt.AllowHtmlText = DevExpress.Utils.DefaultBoolean.[True]
-        btnOnlyReceipt.Glyph = New Bitmap("Images\MailMergeStartEnvelopes.png")
+        btnOnlyReceipt.Glyph = New Bitmap("Images/MailMergeStartEnvelopes.png")
         AddHandler btnOnlyReceipt.ItemClick, Sub()
                                                  Reporting(MitaTix.Reporting.MAIL_RECEIPT)
                                              End Sub
 
         Dim btnReceiptWithMessage As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Receipt With Message</size><br><color=gray>Send receipt and mail merge message")
         btnReceiptWithMessage.AllowHtmlText = DevExpress.Utils.DefaultBoolean.[True]
-        btnReceiptWithMessage.Glyph = New Bitmap("Images\MailMergeStartLabels.png")
+        btnReceiptWithMessage.Glyph = New Bitmap("Images/MailMergeStartLabels.png")
         AddHandler btnReceiptWithMessage.ItemClick, Sub()
                                                         Reporting(MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
                                                     End Sub

@@ -94,9 +94,9 @@ Public Class Select_Company
                     ' Images\<char>.bmp relative to the current directory. An empty name or a
                     ' missing file throws and falls back to 0-9.bmp. The 45x43 image is centred,
                     ' e.g. X=10, Width=71 gives 10+35.5-22=23.5, which CInt rounds to 24.
-                    e.Graphics.DrawImage(New Bitmap("Images\" & AdvBandedGridView1.GetRowCellDisplayText(e.RowHandle, colCompanyName).ToString().Substring(0, 1) & ".bmp"), New Rectangle((CInt(e.Bounds.X + (e.Bounds.Width / 2) - 22)), (CInt(e.Bounds.Y + (e.Bounds.Height / 2) - 21)), 45, 43))
+                    e.Graphics.DrawImage(New Bitmap("Images/" & AdvBandedGridView1.GetRowCellDisplayText(e.RowHandle, colCompanyName).ToString().Substring(0, 1) & ".bmp"), New Rectangle((CInt(e.Bounds.X + (e.Bounds.Width / 2) - 22)), (CInt(e.Bounds.Y + (e.Bounds.Height / 2) - 21)), 45, 43))
                 Catch ex As Exception
-                    e.Graphics.DrawImage(New Bitmap("Images\0-9.bmp"), New Rectangle((CInt(e.Bounds.X + (e.Bounds.Width / 2) - 22)), (CInt(e.Bounds.Y + (e.Bounds.Height / 2) - 21)), 45, 43))
+                    e.Graphics.DrawImage(New Bitmap("Images/0-9.bmp"), New Rectangle((CInt(e.Bounds.X + (e.Bounds.Width / 2) - 22)), (CInt(e.Bounds.Y + (e.Bounds.Height / 2) - 21)), 45, 43))
                 End Try
                 ' Custom drawing only happens when Logo is DBNull; otherwise the grid draws the
                 ' stored value.

@@ -16,7 +16,7 @@ Partial Public Class Startup
     ''' the instance constructor.
     ''' </summary>
     Shared Sub New()
-        SplashScreenManager.ShowImage(New Bitmap("images\splash.png"), True)
+        SplashScreenManager.ShowImage(New Bitmap("images/splash.png"), True)
         DevExpress.XtraEditors.WindowsFormsSettings.ScrollUIMode = DevExpress.XtraEditors.ScrollUIMode.Touch
         DevExpress.UserSkins.BonusSkins.Register()
         DevExpress.Skins.SkinManager.EnableFormSkins()
@@ -215,7 +215,7 @@ Partial Public Class Startup
 
         settings.Style = FlyoutStyle.MessageBox
         ' The sound plays in the background so the flyout opens without waiting for it.
-        My.Computer.Audio.Play("agore\alert.wav", AudioPlayMode.Background)
+        My.Computer.Audio.Play("agore/alert.wav", AudioPlayMode.Background)
         FlyoutDialog.Show(Me, DeniedPermissionAdmin, settings)
     End Sub
     Private Sub BarButtonItem39_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem39.ItemClick

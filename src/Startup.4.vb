@@ -13,24 +13,24 @@ Partial Public Class Startup
         Dim invoiceMenu As New PopupMenu(RibbonControl1.Manager)
         Dim itemMenu, customerMenu, purchaseMenu As PopupMenu
         Dim newInvoiceItem As BarButtonItem
-        newInvoiceItem = New BarButtonItem(RibbonControl1.Manager, "New Invoice") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")}
+        newInvoiceItem = New BarButtonItem(RibbonControl1.Manager, "New Invoice") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images/NewPageAtSectionEnd.png")}
         invoiceMenu.ItemLinks.Add(newInvoiceItem)
         AddHandler newInvoiceItem.ItemClick, Sub() Child(New New_Sale_Invoice(Mode.NewRow), False)
         BarButtonItem133.DropDownControl = invoiceMenu
 
         itemMenu = New PopupMenu(RibbonControl1.Manager)
-        serviceItem = New BarButtonItem(RibbonControl1.Manager, "Service") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images\S.png")}
+        serviceItem = New BarButtonItem(RibbonControl1.Manager, "Service") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images/S.png")}
         ' The second argument is 1 for Service and 0 for Good, so keep each value paired with its
         ' caption.
         AddHandler serviceItem.ItemClick, Sub() Child(New Add_New_Item(Mode.NewRow, 1), False)
-        goodItem = New BarButtonItem(RibbonControl1.Manager, "Good") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images\G.png")}
+        goodItem = New BarButtonItem(RibbonControl1.Manager, "Good") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images/G.png")}
         itemMenu.ItemLinks.Add(serviceItem)
         itemMenu.ItemLinks.Add(goodItem)
         AddHandler goodItem.ItemClick, Sub() Child(New Add_New_Item(Mode.NewRow, 0), False)
         BarButtonItem99.DropDownControl = itemMenu
 
         purchaseMenu = New PopupMenu(RibbonControl1.Manager)
-        newPurchaseItem = New BarButtonItem(RibbonControl1.Manager, "New Purchase") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images\NewPageAtSectionEnd.png")}
+        newPurchaseItem = New BarButtonItem(RibbonControl1.Manager, "New Purchase") With {.Id = RibbonControl1.Manager.GetNewItemId(), .Glyph = New Bitmap("Images/NewPageAtSectionEnd.png")}
         purchaseMenu.ItemLinks.AddRange(New BarButtonItem() {newPurchaseItem})
         ' Purchase is the only menu entry that passes True to Child.
         AddHandler newPurchaseItem.ItemClick, Sub() Child(New New_Purchase_Invoice(Mode.NewRow), True)

@@ -100,7 +100,7 @@ Public Class frmBank_Balance
             ' .../-" otherwise, so only credit tiles get the icon and blue styling. Debit tiles
             ' keep the template look.
             If TileView1.GetRowCellValue(e.RowHandle, GridColumn1).ToString.Contains("Credit") = True Then
-                e.Item.Elements(0).Image = New Bitmap("Images\bb.png")
+                e.Item.Elements(0).Image = New Bitmap("Images/bb.png")
                 ' Elements(0) is the bank name. The leading spaces leave room for the image
                 ' aligned MiddleLeft.
                 e.Item.Elements(0).Text = "        " & TileView1.GetRowCellDisplayText(e.RowHandle, colbank).ToString
@@ -179,22 +179,22 @@ Public Class frmBank_Balance
                     ' The 32x32 icon is centred in the cell: with a 64-pixel-wide type band it
                     ' starts at X + 32 - 16 = X + 16. Types not listed here leave Handled false,
                     ' so the plain text is drawn over the filled background.
-                    e.Graphics.DrawImage(New Bitmap("Images\Receipt.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/Receipt.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 ElseIf txt = "Opening..." Then
-                    e.Graphics.DrawImage(New Bitmap("Images\TimeInsert.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/TimeInsert.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 ElseIf txt = "Sale" Then
-                    e.Graphics.DrawImage(New Bitmap("Images\sale.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/sale.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 ElseIf txt = "Adjust" Then
-                    e.Graphics.DrawImage(New Bitmap("Images\GroupBackgroundRemovalMode.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/GroupBackgroundRemovalMode.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 ElseIf txt = "Expenses" Then
-                    e.Graphics.DrawImage(New Bitmap("Images\GroupControlsGallery.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/GroupControlsGallery.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 ElseIf txt = "Credit (Payment)" Then
-                    e.Graphics.DrawImage(New Bitmap("Images\GroupWorkflowSummaryActions.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
+                    e.Graphics.DrawImage(New Bitmap("Images/GroupWorkflowSummaryActions.png"), New Rectangle(e.Bounds.X + (e.Bounds.Width / 2) - 16, e.Bounds.Y + (e.Bounds.Height / 2) - 16, 32, 32))
                     e.Handled = True
                 End If
 

@@ -70,15 +70,15 @@ Public Class frmBank_Balance_xox
                      Dim BtCheckReportOption1 As BarButtonItem = New BarButtonItem With {
 .Caption = "Report",
 .Id = Startup.RibbonControl1.Manager.GetNewItemId,
-.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png"),
+.LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png"),
 .ButtonStyle = BarButtonStyle.DropDown,
 .ActAsDropDown = False
 }
                      ' The Report button's drop-down holds Quick Print and an Export To submenu
                      ' with PDF.
                      Dim checkPrintContext As PopupMenu = New PopupMenu(Startup.RibbonControl1.Manager)
-                     Dim checkPrintargetDesign As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Glyph = New Bitmap("Images\PrintListRange (2).png")}
-                     Dim checkExportReportTarget As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To") With {.Glyph = New Bitmap("Images\SaveHollow.png")}
+                     Dim checkPrintargetDesign As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Glyph = New Bitmap("Images/PrintListRange (2).png")}
+                     Dim checkExportReportTarget As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To") With {.Glyph = New Bitmap("Images/SaveHollow.png")}
                      Dim checkExportReportTargetPDF As BarButtonItem = New BarButtonItem With {.Caption = "PDF", .Id = Startup.RibbonControl1.Manager.GetNewItemId, .AllowStubGlyph = DefaultBoolean.True}
                      checkExportReportTarget.AddItems(New BarButtonItem() {checkExportReportTargetPDF})
                      checkPrintContext.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {checkPrintargetDesign, checkExportReportTarget})
@@ -89,14 +89,14 @@ Public Class frmBank_Balance_xox
 
 
                      'Refresh of Grid Components: 
-                     Dim BarButtonCheckReportRefresh As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")}
+                     Dim BarButtonCheckReportRefresh As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")}
                      Dim GroupRefresh As RibbonPageGroup = New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                      GroupRefresh.ItemLinks.AddRange(New BarItem() {BarButtonCheckReportRefresh})
 
                      Dim AddNewBtGroupFilter As BarSubItem = New BarSubItem With {
                          .Caption = "Filter",
                          .Id = Startup.RibbonControl1.Manager.GetNewItemId,
-                         .LargeGlyph = New Bitmap("Images\Filter_32x32.png")}
+                         .LargeGlyph = New Bitmap("Images/Filter_32x32.png")}
                      Dim BtDateFilter As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Date") With {
 .AllowStubGlyph = DefaultBoolean.True,
 .Id = Startup.RibbonControl1.Manager.GetNewItemId

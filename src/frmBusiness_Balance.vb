@@ -42,7 +42,7 @@ Public Class frmBusiness_Balance
         ' ids.
         bar1.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar1.Caption = "New"
-        bar1.LargeGlyph = New Bitmap("Images\MarkAllPagesAsRead.png")
+        bar1.LargeGlyph = New Bitmap("Images/MarkAllPagesAsRead.png")
         ' After the ledger form opens, the business list is refilled for the current company so
         ' that balances shown are reloaded. Remove and Adjust do the same.
         AddHandler bar1.ItemClick, Sub()
@@ -59,7 +59,7 @@ Public Class frmBusiness_Balance
         Dim bar2 As New BarButtonItem()
         bar2.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar2.Caption = "Remove"
-        bar2.LargeGlyph = New Bitmap("Images\Delete_32x32.png")
+        bar2.LargeGlyph = New Bitmap("Images/Delete_32x32.png")
         AddHandler bar2.ItemClick, Sub()
                                        deleterec()
                                        SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.MySettings.Default.MitaTixConnectionString
@@ -73,7 +73,7 @@ Public Class frmBusiness_Balance
         Dim bar4 As New BarButtonItem
         bar4.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar4.Caption = "Adjust"
-        bar4.LargeGlyph = New Bitmap("Images\Convert_32x32.png")
+        bar4.LargeGlyph = New Bitmap("Images/Convert_32x32.png")
         AddHandler bar4.ItemClick, Sub()
                                        adjust()
                                        SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.MySettings.Default.MitaTixConnectionString
@@ -89,10 +89,10 @@ Public Class frmBusiness_Balance
         Dim PopupMenubarchangedirection As New PopupMenu(Startup.RibbonControl1.Manager)
         Dim barQuickPrint As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         barQuickPrint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        barQuickPrint.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        barQuickPrint.Glyph = New Bitmap("Images/PrintListRange (2).png")
         AddHandler barQuickPrint.ItemClick, Sub() GridView1.Print()
         Dim barexportto As New DevExpress.XtraBars.BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        barexportto.Glyph = New Bitmap("Images\SaveHollow.png")
+        barexportto.Glyph = New Bitmap("Images/SaveHollow.png")
         Dim SubPDF As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         SubPDF.AllowStubGlyph = False
         SubPDF.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -106,12 +106,12 @@ Public Class frmBusiness_Balance
         Dim bar5 As New BarButtonItem
         bar5.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar5.Caption = "Refresh"
-        bar5.LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+        bar5.LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
         Dim GroupaactionA5 As New RibbonPageGroup("Refresh")
         GroupaactionA5.ShowCaptionButton = False
         GroupaactionA5.AllowTextClipping = False
         GroupaactionA5.ItemLinks.AddRange({bar5})
-        Dim subFilter As New BarSubItem With {.Caption = "Filter", .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .LargeGlyph = New Bitmap("Images\Filter_32x32.png")}
+        Dim subFilter As New BarSubItem With {.Caption = "Filter", .Id = Startup.RibbonControl1.Manager.GetNewItemId(), .LargeGlyph = New Bitmap("Images/Filter_32x32.png")}
         Dim SubDate As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Date")
         SubDate.AllowStubGlyph = False
         SubDate.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -156,19 +156,19 @@ Public Class frmBusiness_Balance
         Dim bar14 As New BarButtonItem()
         bar14.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar14.Caption = "Send" + vbCrLf + "Message"
-        bar14.LargeGlyph = New Bitmap("Images\custom mail 2.png")
+        bar14.LargeGlyph = New Bitmap("Images/custom mail 2.png")
         AddHandler bar14.ItemClick, Sub() Me.Reporting(MitaTix.Reporting.SMS)
         subMail = New DevExpress.XtraBars.BarSubItem
         subMail.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         subMail.Caption = "Mail"
-        subMail.LargeGlyph = New Bitmap("Images\CheckNames.png")
+        subMail.LargeGlyph = New Bitmap("Images/CheckNames.png")
         Dim barreceiptmail As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Only Receipt</size><br><color=gray>Send only report/receipt to business")
         barreceiptmail.AllowHtmlText = False
-        barreceiptmail.Glyph = New Bitmap("Images\MailMergeStartEnvelopes.png")
+        barreceiptmail.Glyph = New Bitmap("Images/MailMergeStartEnvelopes.png")
         AddHandler barreceiptmail.ItemClick, Sub() Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT)
         Dim barreceiptmailandmessage As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Receipt With Message</size><br><color=gray>Send receipt and mail merge message")
         barreceiptmailandmessage.AllowHtmlText = False
-        barreceiptmailandmessage.Glyph = New Bitmap("Images\MailMergeStartLabels.png")
+        barreceiptmailandmessage.Glyph = New Bitmap("Images/MailMergeStartLabels.png")
         AddHandler barreceiptmailandmessage.ItemClick, Sub() Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)
 
         barreceiptmail.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap

@@ -68,7 +68,7 @@ Public Class frmGSTR_3_B
             Exit Sub
         End If
         ' Relative image and sound paths resolve against the current working directory.
-        PictureEdit1.Image = Image.FromFile("Images\GSTR_3_B\" & Report & ".gif")
+        PictureEdit1.Image = Image.FromFile("Images/GSTR_3_B/" & Report & ".gif")
         ' Each inner task only posts work with BeginInvoke, so Wait returns once the work is
         ' queued, not once it has run. The UI thread runs posted delegates in order, so the
         ' progress steps and both Fill calls still happen one after another, on the UI thread.
@@ -115,11 +115,11 @@ Public Class frmGSTR_3_B
                                             otherTask.Wait()
                                             Me.BeginInvoke(New MethodInvoker(Sub()
                                                                                  Try
-                                                                                     PictureEdit1.Image = Image.FromFile("Images\ok\ok.gif")
+                                                                                     PictureEdit1.Image = Image.FromFile("Images/ok/ok.gif")
                                                                                      ProgressBarControl1.EditValue = 100
                                                                                      SimpleButton1.Enabled = True
                                                                                      SimpleButton1.Text = "OK"
-                                                                                     My.Computer.Audio.Play("Agore\complete.wav", AudioPlayMode.Background)
+                                                                                     My.Computer.Audio.Play("Agore/complete.wav", AudioPlayMode.Background)
                                                                                  Catch ex As Exception
                                                                                  End Try
                                                                              End Sub))

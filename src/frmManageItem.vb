@@ -107,7 +107,7 @@ Public Class frmManageItem
             .Caption = "New Item"
             ' Glyph files are loaded by a path relative to the working directory. A missing file
             ' makes the Bitmap constructor throw and stops the page from being built.
-            .LargeGlyph = New Bitmap("Images\Version_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Version_32x32.png")
         End With
         AddHandler NewItem.ItemClick, (AddressOf NewItem_ItemClick)
         GroupNew.ItemLinks.AddRange({NewItem})
@@ -119,7 +119,7 @@ Public Class frmManageItem
         With DeleteItem
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Caption = "Remove"
-            .LargeGlyph = New Bitmap("Images\Delete_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Delete_32x32.png")
         End With
         AddHandler DeleteItem.ItemClick, (AddressOf DeleteItem_ItemClick)
         GroupDelete.ItemLinks.AddRange({DeleteItem})
@@ -129,7 +129,7 @@ Public Class frmManageItem
         Dim ListItem As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With ListItem
             .Caption = "Refresh"
-            .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+            .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
         End With
         AddHandler ListItem.ItemClick, (AddressOf ListItem_ItemClick)
         GroupList.ItemLinks.Add(ListItem)
@@ -149,14 +149,14 @@ Public Class frmManageItem
         Dim ActionEdit As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With ActionEdit
             .Caption = "Edit"
-            .LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Edit_32x32.png")
         End With
         AddHandler ActionEdit.ItemClick, (AddressOf ActionEdit_ItemClick)
 
         Dim GroupAdvance As RibbonPageGroup = New RibbonPageGroup("Advance") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         Dim BarSubItem23 As BarSubItem = New BarSubItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With BarSubItem23
-            .LargeGlyph = New Bitmap("Images\Filter_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Filter_32x32.png")
             .Caption = "Filter"
         End With
         Dim SubFilterDate As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Date") With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
@@ -165,21 +165,21 @@ Public Class frmManageItem
         Dim FilterClear As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With FilterClear
             .Caption = "Clear"
-            .Glyph = New Bitmap("Images\SlicerClearFilter.png")
+            .Glyph = New Bitmap("Images/SlicerClearFilter.png")
         End With
         AddHandler FilterClear.ItemClick, (AddressOf FilterClear_ItemClick)
 
         Dim FilterRemoveGroup As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With FilterRemoveGroup
             .Caption = "Remove Group"
-            .Glyph = New Bitmap("Images\FilterReapply.png")
+            .Glyph = New Bitmap("Images/FilterReapply.png")
         End With
         AddHandler FilterRemoveGroup.ItemClick, (AddressOf FilterRemoveGroup_ItemClick)
 
         Dim CustomFilter As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With CustomFilter
             .Caption = "Custom Filter"
-            .Glyph = New Bitmap("Images\AdvancedFilterDialog.png")
+            .Glyph = New Bitmap("Images/AdvancedFilterDialog.png")
         End With
         AddHandler CustomFilter.ItemClick, (AddressOf CustomFilter_ItemClick)
         GroupAdvance.ItemLinks.AddRange({BarSubItem23, FilterClear, FilterRemoveGroup, CustomFilter})
@@ -242,7 +242,7 @@ Public Class frmManageItem
         Dim PopUp As New PopupMenu(Startup.RibbonControl1.Manager)
         Dim QuickPrint As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print") With {.Id = Startup.RibbonControl1.Manager.GetNewItemId}
         With QuickPrint
-            .Glyph = New Bitmap("Images\PrintListRange (2).png")
+            .Glyph = New Bitmap("Images/PrintListRange (2).png")
         End With
         AddHandler QuickPrint.ItemClick, Sub()
                                              GridView1.Print()
@@ -251,7 +251,7 @@ Public Class frmManageItem
 
         Dim ExportToItems As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
         With ExportToItems
-            .Glyph = New Bitmap("Images\SaveHollow.png")
+            .Glyph = New Bitmap("Images/SaveHollow.png")
         End With
         Dim ExportToPDF As BarButtonItem = New BarButtonItem(Startup.RibbonControl1.Manager, "PDF") With {.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True, .Id = Startup.RibbonControl1.Manager.GetNewItemId}
         AddHandler ExportToPDF.ItemClick, Sub()
@@ -304,7 +304,7 @@ Public Class frmManageItem
         With ReportItems
             .Id = Startup.RibbonControl1.Manager.GetNewItemId
             .Caption = "Report"
-            .LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+            .LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png")
             .ButtonStyle = BarButtonStyle.DropDown
             ' With ActAsDropDown off, clicking the button body opens print preview. Only the arrow
             ' opens the popup with Quick Print and the exports.
@@ -371,7 +371,7 @@ Public Class frmManageItem
                 ' The icon file is named after the first character of Type. For example, Type
                 ' "Goods" loads Images\G.png. An empty Type or a missing file throws, and the
                 ' catch below leaves the cell drawn without an icon.
-                TryCast(cellInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images\" + GridView1.GetRowCellValue(e.RowHandle, colType).ToString.Substring(0, 1) + ".png")
+                TryCast(cellInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images/" + GridView1.GetRowCellValue(e.RowHandle, colType).ToString.Substring(0, 1) + ".png")
             Catch ex As Exception
 
             Finally

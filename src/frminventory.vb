@@ -59,7 +59,7 @@ Public Class frminventory
             .Caption = "New" & vbCrLf & "Inventory"
             ' The glyph paths are relative, so they resolve against the process working directory.
             ' A missing file throws while the page is being built.
-            .LargeGlyph = New Bitmap("Images\new.png")
+            .LargeGlyph = New Bitmap("Images/new.png")
         End With
         AddHandler NewHome_InventoryButton.ItemClick, AddressOf NewHome_InventoryButton_ItemClick
         NewHomeGroup.ItemLinks.AddRange(New BarItem() {NewHome_InventoryButton})
@@ -75,7 +75,7 @@ Public Class frminventory
         With DelHome_AssetButton
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Remove"
-            .LargeGlyph = New Bitmap("Images\Delete_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Delete_32x32.png")
         End With
         AddHandler DelHome_AssetButton.ItemClick, AddressOf DelHome_AssetButton_ItemClick
         delGroup.ItemLinks.AddRange(New BarItem() {DelHome_AssetButton})
@@ -91,7 +91,7 @@ Public Class frminventory
         With EditHome_CustomerButton
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Adjust"
-            .LargeGlyph = New Bitmap("Images\Convert_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Convert_32x32.png")
         End With
         AddHandler EditHome_CustomerButton.ItemClick, AddressOf EditHome_CustomerButton_ItemClick
         custGroup.ItemLinks.AddRange(New BarItem() {EditHome_CustomerButton})
@@ -107,7 +107,7 @@ Public Class frminventory
         With editVendorsBtn
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Edit" & vbCrLf & "Attenstion"
-            .LargeGlyph = New Bitmap("Images\Edit_32x32.png")
+            .LargeGlyph = New Bitmap("Images/Edit_32x32.png")
         End With
         AddHandler editVendorsBtn.ItemClick, AddressOf EditVendorsButton_ItemClick
 
@@ -122,32 +122,32 @@ Public Class frminventory
         With refreshBtn
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Refresh"
-            .LargeGlyph = New Bitmap("Images\RefreshMeetingDetails.png")
+            .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
         End With
         AddHandler refreshBtn.ItemClick, AddressOf AdapterAddnew_ItemClick
         Dim Clear As New BarButtonItem()
         With Clear
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Clear"
-            .Glyph = New Bitmap("Images\SlicerClearFilter.png")
+            .Glyph = New Bitmap("Images/SlicerClearFilter.png")
         End With
         Dim Reapply As New BarButtonItem()
         With Reapply
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Reapply"
-            .Glyph = New Bitmap("Images\FilterReapply.png")
+            .Glyph = New Bitmap("Images/FilterReapply.png")
         End With
         Dim custom_filter As New BarButtonItem()
         With custom_filter
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Custom Filter"
-            .Glyph = New Bitmap("Images\AdvancedFilterDialog.png")
+            .Glyph = New Bitmap("Images/AdvancedFilterDialog.png")
         End With
         adapterGroup.ItemLinks.AddRange(New BarItem() {refreshBtn, Clear, Reapply, custom_filter})
         Dim Report As New BarButtonItem()
         Report.Caption = "Report"
         Report.Id = Startup.RibbonControl1.Manager.GetNewItemId()
-        Report.LargeGlyph = New Bitmap("Images\CreateReportInDesignView.png")
+        Report.LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png")
         ' Because ActAsDropDown is False, clicking the button body runs Report_ItemClick, while
         ' the arrow opens pmgeneral.
         Report.ButtonStyle = BarButtonStyle.DropDown
@@ -158,9 +158,9 @@ Public Class frminventory
         Dim btnGeneralQuickPrint As New BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         btnGeneralQuickPrint.Id = Startup.RibbonControl1.Manager.GetNewItemId()
 
-        btnGeneralQuickPrint.Glyph = New Bitmap("Images\PrintListRange (2).png")
+        btnGeneralQuickPrint.Glyph = New Bitmap("Images/PrintListRange (2).png")
         Dim ExportTo As New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
-        ExportTo.Glyph = New Bitmap("Images\SaveHollow.png")
+        ExportTo.Glyph = New Bitmap("Images/SaveHollow.png")
         Dim BtnRepExportToPDF As New BarButtonItem()
         BtnRepExportToPDF.Caption = "PDF"
         BtnRepExportToPDF.Id = Startup.RibbonControl1.Manager.GetNewItemId()
@@ -227,21 +227,21 @@ Public Class frminventory
         With email_invoice
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Send" & vbCrLf & "Message"
-            .LargeGlyph = New Bitmap("Images\custom mail 2.png")
+            .LargeGlyph = New Bitmap("Images/custom mail 2.png")
         End With
         Dim attachButton As New BarSubItem()
         With attachButton
             .Id = Startup.RibbonControl1.Manager.GetNewItemId()
             .Caption = "Mail"
-            .LargeGlyph = New Bitmap("Images\CheckNames.png")
+            .LargeGlyph = New Bitmap("Images/CheckNames.png")
         End With
         ' The size and color tags render only because AllowHtmlText is set to True below.
         Dim attachReceiptButton As New BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Only Receipt</size><br><color=gray>Send only report/receipt to business")
         attachReceiptButton.AllowHtmlText = DevExpress.Utils.DefaultBoolean.True
-        attachReceiptButton.Glyph = New Bitmap("Images\MailMergeStartEnvelopes.png")
+        attachReceiptButton.Glyph = New Bitmap("Images/MailMergeStartEnvelopes.png")
         attachReceiptButton.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
         Dim attachAllandButton As New BarButtonItem(Startup.RibbonControl1.Manager, "<size=13>Receipt With Message</size><br><color=gray>Send receipt and mail merge message")
-        attachAllandButton.Glyph = New Bitmap("Images\MailMergeStartLabels.png")
+        attachAllandButton.Glyph = New Bitmap("Images/MailMergeStartLabels.png")
         attachAllandButton.AllowHtmlText = DevExpress.Utils.DefaultBoolean.True
         attachAllandButton.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
 
@@ -280,9 +280,9 @@ Public Class frminventory
             If TileView1.GetRowCellValue(e.RowHandle, colCreditDebit) <= 0 Then
                 e.Item.Elements(3).Appearance.Normal.ForeColor = Color.FromArgb(255, 146, 108)
                 e.Item.Elements(1).Appearance.Normal.ForeColor = Color.OrangeRed
-                e.Item.Elements(3).Image = New Bitmap("Images\QuickStepTemplateFlagAndMove.png")
+                e.Item.Elements(3).Image = New Bitmap("Images/QuickStepTemplateFlagAndMove.png")
             ElseIf TileView1.GetRowCellValue(e.RowHandle, colCreditDebit) > 0 Then
-                e.Item.Elements(3).Image = New Bitmap("Images\FlagNextWeek.png")
+                e.Item.Elements(3).Image = New Bitmap("Images/FlagNextWeek.png")
                 e.Item.Elements(3).Appearance.Normal.ForeColor = Color.FromArgb(121, 169, 153)
                 e.Item.Elements(1).Appearance.Normal.ForeColor = Color.FromArgb(106, 106, 106)
             End If
@@ -295,7 +295,7 @@ Public Class frminventory
                 e.Item.Elements(3).Appearance.Normal.ForeColor = Color.Gray
                 e.Item.Elements(3).Text = "Empty"
                 e.Item.Elements(1).Appearance.Normal.ForeColor = Color.FromArgb(178, 178, 178)
-                e.Item.Elements(3).Image = New Bitmap("Images\FlagThisWeek.png")
+                e.Item.Elements(3).Image = New Bitmap("Images/FlagThisWeek.png")
             End If
         Catch ex As Exception
 
@@ -312,9 +312,9 @@ Public Class frminventory
             ' The icon uses the same Available <= 0 threshold as GridColumn1's UnboundExpression,
             ' so the icon and the status text agree. Change both together.
             If GridView1.GetRowCellValue(e.RowHandle, colAvailable) <= 0 Then
-                TryCast(cInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images\Delete.png")
+                TryCast(cInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images/Delete.png")
             Else
-                TryCast(cInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images\Apply_16x16.png")
+                TryCast(cInfo.ViewInfo, DevExpress.XtraEditors.ViewInfo.TextEditViewInfo).ContextImage = New Bitmap("Images/Apply_16x16.png")
             End If
         End If
     End Sub

@@ -10,6 +10,6 @@ Public Class frmtile
 
     Private Sub frmtile_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Path is relative to the working directory; a missing file throws inside Load.
-        PictureEdit3.Image = Image.FromFile("Images\sk\sk.gif")
+        PictureEdit3.Image = Image.FromFile("Images/sk/sk.gif")
     End Sub
 End Class
