@@ -11,7 +11,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property SelectedTabIndex As Integer
         Public Property Style As BackstageViewStyle
-
         Public Property SelectedTab As BackstageViewTabItem
         Public ReadOnly Property Items As New DXCollection(Of BackstageViewItemBase)
 
@@ -95,7 +94,6 @@ Namespace DevExpress.XtraBars.Alerter
         Public Property ShowCloseButton As Boolean
         Public Property ShowPinButton As Boolean
         Public Property ShowToolTips As Boolean
-
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
 
         Public Sub Show(owner As Form, caption As String, text As String, allowHotTrack As Boolean, image As Image)

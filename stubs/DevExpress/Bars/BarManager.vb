@@ -45,7 +45,6 @@ Namespace DevExpress.XtraBars
         Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle
         Public Property Text As String
-
         Public ReadOnly Property LinksPersistInfo As New DXCollection(Of LinkPersistInfo)
         Public ReadOnly Property OptionsBar As New BarOptions
     End Class
@@ -174,7 +173,6 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Shadows Property BorderStyle As XtraEditors.Controls.BorderStyles
-
         Public Property Manager As BarManager
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

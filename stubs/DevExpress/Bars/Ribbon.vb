@@ -16,12 +16,11 @@ Namespace DevExpress.XtraBars.Ribbon
         Inherits Control
         Implements ISupportInitialize
 
+        Private fTotalPageCategory As RibbonPageCategory
+
         Public Property ColorScheme As RibbonControlColorScheme
         Public Property RibbonStyle As RibbonControlStyle
         Public Property ShowApplicationButton As DefaultBoolean
-
-        Private fTotalPageCategory As RibbonPageCategory
-
         Public Property ApplicationButtonDropDownControl As Object
         Public Property ApplicationCaption As String = ""
         Public Property ApplicationDocumentCaption As String = ""
@@ -94,6 +93,8 @@ Namespace DevExpress.XtraBars.Ribbon
     Partial Public Class RibbonPageCategory
         Inherits Component
 
+        Private fCollection As DXCollection(Of RibbonPageCategory)
+
         Public Sub New()
         End Sub
 
@@ -110,9 +111,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property AutoStretchPageHeaders As Boolean
         Public Property Color As Color
         Public Property ShowCaption As Boolean
-
-        Private fCollection As DXCollection(Of RibbonPageCategory)
-
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Text As String = ""
@@ -146,7 +144,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property AllowTextClipping As Boolean
         Public Property ShowCaptionButton As Boolean
-
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Enabled As Boolean = True
@@ -178,7 +175,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property AutoExpand As Boolean
         Public Property ItemAutoSize As RadialMenuItemAutoSize
         Public Property MenuRadius As Integer
-
         Public Property Glyph As Image
         Public Property Ribbon As RibbonControl
     End Class

@@ -12,7 +12,6 @@ Namespace DevExpress.XtraCharts
         Public Property AnimationStartMode As ChartAnimationMode
         Public Property CrosshairEnabled As DefaultBoolean
         Public Property PaletteName As String
-
         Public Property Diagram As XYDiagram
         Public ReadOnly Property BorderOptions As New ChartBorderOptions
         Public ReadOnly Property Legend As New ChartLegend
@@ -89,7 +88,6 @@ Namespace DevExpress.XtraCharts
         End Sub
 
         Public Property ColorSerializable As String
-
         Public ReadOnly Property Argument As Object
         Public ReadOnly Property Values As Object()
     End Class
@@ -117,7 +115,6 @@ Namespace DevExpress.XtraCharts
         Inherits SeriesViewBase
 
         Public Property ColorEach As Boolean
-
         Public Property Animation As Object
         Public ReadOnly Property FillStyle As New FillStyle
     End Class
@@ -144,7 +141,6 @@ Namespace DevExpress.XtraCharts
         Public Property LineVisibility As DefaultBoolean
         Public Property Position As PieSeriesLabelPosition
         Public Property TextPattern As String
-
         Public ReadOnly Property Border As New ChartBorderOptions
         Public ReadOnly Property FillStyle As New FillStyle
     End Class
@@ -161,7 +157,6 @@ Namespace DevExpress.XtraCharts
         Implements ISupportInitialize
 
         Public Property Rotated As Boolean
-
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
         Public ReadOnly Property DefaultPane As New XYDiagramPane

@@ -5,7 +5,6 @@ Namespace DevExpress.Utils
 
     Partial Public Class AppearanceObject
         Public Shared Property DefaultFont As Font = SystemFonts.DefaultFont
-
         Public Property BackColor As Color
         Public Property BorderColor As Color
         Public Property Font As Font

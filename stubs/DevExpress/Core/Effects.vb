@@ -8,7 +8,6 @@ Namespace DevExpress.Utils.Animation
 
         Public Property FrameInterval As Integer
         Public Property ShowWaitingIndicator As Boolean
-
         Public ReadOnly Property Transitions As New DXCollection(Of Transition)
 
         Public Sub StartTransition(control As Control)
@@ -25,7 +24,6 @@ Namespace DevExpress.Utils.Animation
         Public Property ShowWaitingIndicator As DefaultBoolean
         Public Property TransitionType As BaseTransition
         Public Property WaitingAnimatorType As WaitingAnimatorType
-
         Public ReadOnly Property BarWaitingIndicatorProperties As New WaitingIndicatorProperties
         Public ReadOnly Property LineWaitingIndicatorProperties As New WaitingIndicatorProperties
         Public ReadOnly Property RingWaitingIndicatorProperties As New WaitingIndicatorProperties
@@ -158,7 +156,6 @@ Namespace DevExpress.Utils.VisualEffects
         End Sub
 
         Public Property Owner As Control
-
         Public ReadOnly Property Elements As New DXCollection(Of AdornerElement)
 
         Public Event QueryGuideFlyoutControl As QueryGuideFlyoutControlEventHandler
@@ -186,7 +183,6 @@ Namespace DevExpress.Utils.VisualEffects
         Inherits AdornerElement
 
         Public Property Visible As Boolean
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property Properties As New BadgeProperties
     End Class
@@ -212,7 +208,6 @@ Namespace DevExpress.Utils.VisualEffects
         End Sub
 
         Public Property Control As Control
-
         Public ReadOnly Property SelectedElement As Guide
     End Class
 

@@ -32,7 +32,6 @@ Namespace DevExpress.Utils
         Public Property ShowShadow As Boolean
         Public Property ToolTipStyle As ToolTipStyle
         Public Property ToolTipType As ToolTipType
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceTitle As New AppearanceObject
 

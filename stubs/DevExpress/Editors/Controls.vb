@@ -13,7 +13,6 @@ Namespace DevExpress.XtraEditors
         Public Property AutoSizeMode As LabelAutoSizeMode
         Public Shadows Property BorderStyle As Controls.BorderStyles
         Public Property ImageAlignToText As ImageAlignToText
-
         Public Property StyleController As Object
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
@@ -33,7 +32,6 @@ Namespace DevExpress.XtraEditors
         Public Property ImageLocation As ImageLocation
         Public Property ImageToTextAlignment As ImageAlignToText
         Public Property ImageToTextIndent As Integer
-
         Public Property StyleController As Object
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
@@ -58,7 +56,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineOrientation As Orientation
         Public Property LineStyle As System.Drawing.Drawing2D.DashStyle
         Public Property LineThickness As Integer
-
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -80,7 +77,6 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
 
         Public Shadows Property BorderStyle As Controls.BorderStyles
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
 
@@ -113,7 +109,6 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Property BorderStyle As Controls.BorderStyles
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceFocused As New AppearanceObject
 
@@ -134,7 +129,6 @@ Namespace DevExpress.XtraEditors
         Public Property HtmlImages As Object
         Public Property IncrementalSearch As Boolean
         Public Property ShowFocusRect As Boolean
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property ContextButtonOptions As New ContextButtonOptions
         Public ReadOnly Property ContextButtons As New DXCollection(Of SimpleContextButton)
@@ -259,7 +253,6 @@ Namespace DevExpress.XtraWaitForm
         Public Property ShowCaption As Boolean
         Public Property ShowDescription As Boolean
         Public Property WaitAnimationType As Utils.Animation.WaitingAnimatorType
-
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 

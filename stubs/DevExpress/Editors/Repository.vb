@@ -35,7 +35,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property PasswordChar As Char
         Public Property UseSystemPasswordChar As Boolean
-
         Public Property ContextImage As Image
         Public ReadOnly Property Mask As New XtraEditors.Mask.MaskProperties
     End Class
@@ -49,7 +48,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property ButtonsStyle As Controls.BorderStyles
         Public Property TextEditStyle As Controls.TextEditStyles
-
         Public ReadOnly Property Buttons As New DXCollection(Of Controls.EditorButton)
 
         Public Event ButtonClick As Controls.ButtonPressedEventHandler
@@ -132,7 +130,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ImmediatePopup As Boolean
         Public Property KeyMember As String
         Public Property UseReadOnlyAppearance As Boolean
-
         Public Property View As XtraGrid.Views.Grid.GridView
         Public ReadOnly Property RepositoryItems As New DXCollection(Of RepositoryItem)
     End Class
@@ -181,7 +178,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
 
         Public Property ItemsLayout As RadioGroupItemsLayout
-
         Public ReadOnly Property Items As New DXCollection(Of Controls.RadioGroupItem)
     End Class
 

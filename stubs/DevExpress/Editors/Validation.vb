@@ -7,13 +7,13 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
         Inherits Component
         Implements ISupportInitialize
 
+        Private ReadOnly rules As New Dictionary(Of Control, ValidationRuleBase)
+
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
 
         Public Property ValidationMode As ValidationMode
-
-        Private ReadOnly rules As New Dictionary(Of Control, ValidationRuleBase)
 
         Public Sub SetValidationRule(control As Control, rule As ValidationRuleBase)
             rules(control) = rule
@@ -40,7 +40,6 @@ Namespace DevExpress.XtraEditors.DXErrorProvider
         Inherits ValidationRuleBase
 
         Public Property ConditionOperator As ConditionOperator
-
         Public Property Value1 As Object
         Public Property Value2 As Object
     End Class

@@ -15,7 +15,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property MaxWidth As Integer
         Public Property MinWidth As Integer
         Public Property ToolTip As String
-
         Public Property Name As String = ""
         Public Property Caption As String = ""
         Public Property FieldName As String = ""
@@ -114,7 +113,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
 
         Public Property VisibleIndex As Integer
         Public Property Width As Integer
-
         Public Property Name As String = ""
         Public Property Caption As String = ""
         Public Property Visible As Boolean = True

@@ -47,7 +47,6 @@ Namespace DevExpress.XtraEditors
         Public Property CategoryName As String
         Public Property Name As String
         Public Property ValueType As FormatConditionValueType
-
         Public ReadOnly Property Icons As New DXCollection(Of FormatConditionIconSetIcon)
     End Class
 

@@ -10,7 +10,6 @@ Namespace DevExpress.XtraGrid.Views.Tile
 
         Public Property FocusBorderColor As Color
         Public Property ViewCaption As String
-
         Public ReadOnly Property Appearance As New TileViewAppearances
         Public ReadOnly Property ColumnSet As New TileViewColumnSet
         Public ReadOnly Property ContextButtonOptions As New ContextButtonOptions
@@ -49,7 +48,6 @@ Namespace DevExpress.XtraGrid.Views.Tile
         Public Property TextLocation As Point
         Public Property TextVisible As Boolean
         Public Property Width As Integer
-
         Public Property Column As XtraGrid.Columns.TileViewColumn
         Public Property Image As Image
         Public ReadOnly Property Appearance As New StateAppearances

@@ -107,7 +107,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property PreviewFieldName As String
         Public Property RowHeight As Integer
         Public Property ViewCaptionHeight As Integer
-
         Public ReadOnly Property Appearance As New GridViewAppearances
         Public ReadOnly Property FormatRules As New DXCollection(Of GridFormatRule)
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior

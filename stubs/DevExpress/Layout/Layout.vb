@@ -51,7 +51,6 @@ Namespace DevExpress.XtraLayout
         Public Property ExpandButtonVisible As Boolean
         Public Property Expanded As Boolean
         Public Property GroupBordersVisible As Boolean
-
         Public ReadOnly Property Items As New DXCollection(Of BaseLayoutItem)
         Public ReadOnly Property OptionsItemText As New OptionsItemText
     End Class
@@ -70,7 +69,6 @@ Namespace DevExpress.XtraLayout
         Public Property StartNewLine As Boolean
         Public Property TextAlignMode As TextAlignModeItem
         Public Property TextToControlDistance As Integer
-
         Public Property Control As Control
         ' Part 1: Enabled set from code enables or disables the item's control
         Public Property Enabled As Boolean = True
@@ -88,7 +86,6 @@ Namespace DevExpress.XtraLayout
 
         Public Property SelectedTabPage As LayoutControlGroup
         Public Property SelectedTabPageIndex As Integer
-
         Public ReadOnly Property TabPages As New DXCollection(Of LayoutControlGroup)
     End Class
 
@@ -137,7 +134,6 @@ Namespace DevExpress.XtraDataLayout
         Inherits XtraLayout.LayoutControl
 
         Public Property DataSource As Object
-
         Public ReadOnly Property HiddenItems As New DXCollection(Of XtraLayout.BaseLayoutItem)
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm
     End Class

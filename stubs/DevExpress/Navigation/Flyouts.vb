@@ -66,7 +66,6 @@ Namespace DevExpress.Utils
         Implements ISupportInitialize
 
         Public Shadows Property BorderStyle As XtraEditors.Controls.BorderStyles
-
         Public Property FlyoutPanel As FlyoutPanel
         Public ReadOnly Property Appearance As New AppearanceObject
 
@@ -133,7 +132,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
     Partial Public Class FlyoutAction
         Public Property Caption As String
         Public Property Description As String
-
         Public ReadOnly Property Commands As New DXCollection(Of FlyoutCommand)
     End Class
 
@@ -145,7 +143,6 @@ Namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
     Partial Public Class FlyoutProperties
         Public Property ButtonSize As Size
         Public Property Style As FlyoutStyle
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property AppearanceDescription As New AppearanceObject

@@ -58,7 +58,6 @@ Namespace DevExpress.XtraNavBar
         Public Property Expanded As Boolean
         Public Property LargeImage As Image
         Public Property Name As String
-
         Public ReadOnly Property ItemLinks As New NavBarItemLinkCollection
     End Class
 

@@ -24,7 +24,6 @@ Namespace DevExpress.XtraBars.Navigation
         Inherits NavigationPageBase
 
         Public Property ItemShowMode As ItemShowMode
-
         Public ReadOnly Property Properties As New NavigationPageProperties
     End Class
 
@@ -45,7 +44,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property AllowTransitionAnimation As DefaultBoolean
         Public Property RegularSize As Size
         Public Property TransitionType As Utils.Animation.Transitions
-
         Public ReadOnly Property PageProperties As New NavigationPageProperties
         Public ReadOnly Property Pages As New DXCollection(Of NavigationPageBase)
         Public ReadOnly Property TransitionAnimationProperties As New TransitionAnimationProperties
@@ -67,7 +65,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property AllowTransitionAnimation As DefaultBoolean
         Public Property RegularSize As Size
         Public Property TransitionType As Utils.Animation.Transitions
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceButton As New StateAppearances
         Public ReadOnly Property Pages As New DXCollection(Of NavigationPageBase)
@@ -170,7 +167,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property Name As String
         Public Property Style As ElementStyle
         Public Property Text As String
-
         Public ReadOnly Property Elements As New DXCollection(Of AccordionControlElement)
 
         Public Event Click As EventHandler

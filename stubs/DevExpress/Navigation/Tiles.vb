@@ -34,7 +34,6 @@ Namespace DevExpress.XtraEditors
         Public Property Name As String
         Public Property Tag As String
         Public Property Text As String
-
         Public ReadOnly Property Items As New DXCollection(Of TileItem)
     End Class
 
@@ -47,7 +46,6 @@ Namespace DevExpress.XtraEditors
         Public Property Id As Integer
         Public Property ItemSize As TileItemSize
         Public Property Name As String
-
         Public ReadOnly Property AppearanceItem As New StateAppearances
         Public ReadOnly Property Elements As New DXCollection(Of TileItemElement)
         Public ReadOnly Property Frames As New DXCollection(Of TileItemFrame)
@@ -60,7 +58,6 @@ Namespace DevExpress.XtraEditors
         Public Property ImageToTextAlignment As TileControlImageToTextAlignment
         Public Property Text As String
         Public Property TextAlignment As TileItemContentAlignment
-
         Public Property Image As Image
         Public ReadOnly Property Appearance As New StateAppearances
     End Class
@@ -68,7 +65,6 @@ Namespace DevExpress.XtraEditors
     Partial Public Class TileItemFrame
         Public Property Animation As TileItemContentAnimationType
         Public Property Interval As Integer
-
         Public Property Image As Image
         Public Property BackgroundImage As Image
         Public ReadOnly Property Appearance As New AppearanceObject

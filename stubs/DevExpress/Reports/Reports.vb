@@ -15,7 +15,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property PaperKind As System.Drawing.Printing.PaperKind
         Public Property ScriptLanguage As ScriptLanguage
         Public Property Version As String
-
         Public Property DataMember As String = ""
         Public Property DataSource As Object
         Public Property FilterString As String = ""
@@ -64,11 +63,11 @@ Namespace DevExpress.XtraReports.UI
     Partial Public Class ReportPrintTool
         Implements IDisposable
 
+        Private ReadOnly report As XtraReport
+
         Public Sub New(report As XtraReport)
             Me.report = report
         End Sub
-
-        Private ReadOnly report As XtraReport
 
         Public Sub Print()
             ' Part 4: print the report's pages on the default printer

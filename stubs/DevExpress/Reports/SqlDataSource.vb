@@ -14,7 +14,6 @@ Namespace DevExpress.DataAccess.Sql
 
         Public Property ConnectionName As String
         Public Property ResultSchemaSerializable As String
-
         Public Property Name As String = ""
         Public ReadOnly Property Connection As New SqlDataConnection
         Public ReadOnly Property Queries As New DXCollection(Of SqlQuery)
@@ -40,7 +39,6 @@ Namespace DevExpress.DataAccess.Sql
         Public Property FilterString As String
         Public Property GroupFilterString As String
         Public Property MetaSerializable As String
-
         Public ReadOnly Property Columns As New DXCollection(Of Column)
         Public ReadOnly Property Groups As New DXCollection(Of Group)
         Public ReadOnly Property Relations As New DXCollection(Of Join)
@@ -51,7 +49,6 @@ Namespace DevExpress.DataAccess.Sql
         Public Property Name As String
         Public Property [Type] As Type
         Public Property ValueInfo As String
-
         Public Property Value As Object
     End Class
 
@@ -62,7 +59,6 @@ Namespace DevExpress.DataAccess.Sql
 
     Partial Public Class Column
         Public Property [Alias] As String
-
         Public Property Expression As SqlExpression
     End Class
 
@@ -98,7 +94,6 @@ Namespace DevExpress.DataAccess.Sql
         Public Property Nested As Table
         Public Property Parent As Table
         Public Property [Type] As Xpo.DB.JoinType
-
         Public ReadOnly Property KeyColumns As New DXCollection(Of RelationColumnInfo)
     End Class
 
