@@ -18,8 +18,7 @@ Partial Public Class New_Sale_Invoice
         Return CODE
     End Function
 
-    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-
-
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+        Msg(BarButtonItem2.Tag)
     End Sub
 End Class

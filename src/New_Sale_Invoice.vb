@@ -38,9 +38,8 @@ Partial Public Class New_Sale_Invoice
     ''' </summary>
     Dim OldValue As Double
     ''' <summary>
-    ''' Holds Nothing until a list is assigned, so any code that adds to it or loops over it first
-    ''' has to allow for Nothing.
+    ''' The saved lines removed while editing, so that saving returns their stock.
     ''' </summary>
-    Dim iDeletedDictionary As IList(Of DeletedList)
+    Dim iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)
 
 End Class
