@@ -16,7 +16,30 @@ Namespace DevExpress.Utils
         Public ReadOnly Property TextOptions As New TextOptions
 
         Public Sub DrawString(cache As Drawing.GraphicsCache, text As String, bounds As Rectangle)
-            ' Part 1: draw the text in bounds with this appearance's font, colour and alignment
+            Dim flags = TextFormatFlags.EndEllipsis Or If(TextOptions.WordWrap = WordWrap.Wrap, TextFormatFlags.WordBreak, TextFormatFlags.SingleLine)
+            If TextOptions.HAlignment = HorzAlignment.Center Then flags = flags Or TextFormatFlags.HorizontalCenter
+            If TextOptions.HAlignment = HorzAlignment.Far Then flags = flags Or TextFormatFlags.Right
+            If TextOptions.VAlignment = VertAlignment.Center OrElse TextOptions.VAlignment = VertAlignment.Default Then flags = flags Or TextFormatFlags.VerticalCenter
+            If TextOptions.VAlignment = VertAlignment.Bottom Then flags = flags Or TextFormatFlags.Bottom
+            TextRenderer.DrawText(cache.Graphics, text, If(Font, DefaultFont), bounds, If(ForeColor.IsEmpty, SystemColors.ControlText, ForeColor), flags)
+        End Sub
+
+        ' Gives a control the font, colours and horizontal text alignment this appearance sets (its Options.Use*).
+        Friend Sub ApplyTo(control As Control)
+            If Options.UseFont AndAlso Font IsNot Nothing Then control.Font = Font
+            If Options.UseForeColor AndAlso Not ForeColor.IsEmpty Then control.ForeColor = ForeColor
+            If Options.UseBackColor AndAlso Not BackColor.IsEmpty Then
+                Try
+                    control.BackColor = BackColor
+                Catch ex As ArgumentException ' a transparent colour on a control that can't take one
+                End Try
+            End If
+            If Not Options.UseTextOptions OrElse TextOptions.HAlignment = HorzAlignment.Default Then Return
+            Dim align = If(TextOptions.HAlignment = HorzAlignment.Far, HorizontalAlignment.Right, If(TextOptions.HAlignment = HorzAlignment.Center, HorizontalAlignment.Center, HorizontalAlignment.Left))
+            If TypeOf control Is TextBox Then CType(control, TextBox).TextAlign = align
+            If TypeOf control Is Label Then
+                CType(control, Label).TextAlign = If(align = HorizontalAlignment.Right, ContentAlignment.MiddleRight, If(align = HorizontalAlignment.Center, ContentAlignment.MiddleCenter, ContentAlignment.MiddleLeft))
+            End If
         End Sub
 
         Public Sub FillRectangle(cache As Drawing.GraphicsCache, bounds As Rectangle)

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms suite (not DevExpress code): only what MitaTix uses.
-' Part 1 (core): transitions, behaviors and adorners; they accept their setup and show no animation.
+' Part 1 (core): transitions, behaviors and adorners; they accept their setup and show no animation or badge.
 
 Namespace DevExpress.Utils.Animation
 
@@ -164,7 +164,7 @@ Namespace DevExpress.Utils.VisualEffects
         End Sub
 
         Public Sub EndUpdate()
-            ' Part 1: draw the visible badges over their target elements
+            ' The stand-in draws no badges.
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -16,6 +16,11 @@ Namespace DevExpress.XtraEditors
         Public Property StyleController As Object
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+        End Sub
     End Class
 
     Partial Public Class HyperlinkLabelControl
@@ -36,16 +41,55 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+            If ImageToTextAlignment = ImageAlignToText.TopCenter Then TextImageRelation = TextImageRelation.ImageAboveText
+            If ImageToTextAlignment = ImageAlignToText.LeftCenter OrElse ImageToTextAlignment = ImageAlignToText.LeftTop Then TextImageRelation = TextImageRelation.ImageBeforeText
+            If ImageToTextAlignment = ImageAlignToText.RightCenter Then TextImageRelation = TextImageRelation.TextBeforeImage
+        End Sub
     End Class
 
+    ''' <summary>A button with a drop-down arrow at its right: a click there shows DropDownControl (a popup menu or
+    ''' container with ShowPopup(Point)), elsewhere it is a click of the button.</summary>
     Partial Public Class DropDownButton
         Inherits SimpleButton
+
+        Private Const ArrowWidth As Integer = 16
+        Private downOnArrow As Boolean
 
         Public Property DropDownArrowStyle As DropDownArrowStyle
         Public Property DropDownControl As Object
         Public Property MenuManager As Object
+
+        Private ReadOnly Property HasArrow As Boolean
+            Get
+                Return DropDownControl IsNot Nothing AndAlso DropDownArrowStyle <> DropDownArrowStyle.Hide
+            End Get
+        End Property
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            downOnArrow = HasArrow AndAlso e.X >= Width - ArrowWidth
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If Not downOnArrow Then MyBase.OnClick(e) : Return
+            downOnArrow = False
+            Dim show = DropDownControl.GetType().GetMethod("ShowPopup", {GetType(Point)})
+            If show IsNot Nothing Then show.Invoke(DropDownControl, {PointToScreen(New Point(0, Height))})
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Not HasArrow Then Return
+            Dim x = Width - ArrowWidth \ 2, y = Height \ 2
+            e.Graphics.FillPolygon(SystemBrushes.ControlText, {New Point(x - 4, y - 2), New Point(x + 4, y - 2), New Point(x, y + 2)})
+        End Sub
     End Class
 
+    ''' <summary>A line across the control (LineColor, LineThickness, LineOrientation) inside its Padding.</summary>
     Partial Public Class SeparatorControl
         Inherits Control
         Implements ISupportInitialize
@@ -55,8 +99,20 @@ Namespace DevExpress.XtraEditors
         Public Property LineColor As Color
         Public Property LineOrientation As Orientation
         Public Property LineStyle As System.Drawing.Drawing2D.DashStyle
-        Public Property LineThickness As Integer
+        Public Property LineThickness As Integer = 1
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim area = New Rectangle(Padding.Left, Padding.Top, Width - Padding.Horizontal, Height - Padding.Vertical)
+            Using pen As New Pen(If(LineColor.IsEmpty, SystemColors.ControlDark, LineColor), Math.Max(LineThickness, 1)) With {.DashStyle = LineStyle}
+                If LineOrientation = Orientation.Horizontal Then
+                    e.Graphics.DrawLine(pen, area.Left, area.Top + area.Height \ 2, area.Right, area.Top + area.Height \ 2)
+                Else
+                    e.Graphics.DrawLine(pen, area.Left + area.Width \ 2, area.Top, area.Left + area.Width \ 2, area.Bottom)
+                End If
+            End Using
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -76,9 +132,29 @@ Namespace DevExpress.XtraEditors
         Inherits Panel
         Implements ISupportInitialize
 
+        Private fBorderStyle As Controls.BorderStyles
+
+        Public Sub New()
+            MyBase.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        End Sub
+
         Public Shadows Property BorderStyle As Controls.BorderStyles
+            Get
+                Return fBorderStyle
+            End Get
+            Set(value As Controls.BorderStyles)
+                fBorderStyle = value
+                MyBase.BorderStyle = If(value = XtraEditors.Controls.BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
+
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -87,17 +163,43 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>Two panels side by side (Horizontal) or one above the other; SplitterPosition is the size of the fixed
+    ''' panel (Panel1 unless FixedPanel is Panel2); PanelVisibility shows both or one.</summary>
     Partial Public Class SplitContainerControl
         Inherits SplitContainer
 
+        Private fPanelVisibility As SplitPanelVisibility
+
         Public Shadows Property FixedPanel As SplitFixedPanel
-        Public Property Horizontal As Boolean
-        Public Property PanelVisibility As SplitPanelVisibility
+        Public Property Horizontal As Boolean = True
         Public Property SplitterPosition As Integer
+
+        Public Property PanelVisibility As SplitPanelVisibility
+            Get
+                Return fPanelVisibility
+            End Get
+            Set(value As SplitPanelVisibility)
+                fPanelVisibility = value
+                Panel2Collapsed = value = SplitPanelVisibility.Panel1
+            End Set
+        End Property
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Orientation = If(Horizontal, Orientation.Vertical, Orientation.Horizontal)
+            If FixedPanel = SplitFixedPanel.Panel2 Then MyBase.FixedPanel = System.Windows.Forms.FixedPanel.Panel2
+            Dim total = If(Horizontal, Width, Height) - SplitterWidth
+            Dim first = If(FixedPanel = SplitFixedPanel.Panel2, total - SplitterPosition, SplitterPosition)
+            If SplitterPosition > 0 AndAlso first > Panel1MinSize AndAlso first < total - Panel2MinSize Then SplitterDistance = first
+        End Sub
     End Class
 
     Partial Public Class XtraScrollableControl
         Inherits Panel
+
+        Public Sub New()
+            AutoScroll = True
+        End Sub
     End Class
 
     Partial Public Class StyleController
@@ -119,9 +221,13 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>A list box; with ContextButtons each item shows a button at its right whose click selects the item and
+    ''' raises ContextButtonClick.</summary>
     Partial Public Class ListBoxControl
         Inherits ListBox
         Implements ISupportInitialize
+
+        Private Const ContextWidth As Integer = 20
 
         Public Property AllowHtmlDraw As DefaultBoolean
         Public Shadows Property BorderStyle As Controls.BorderStyles
@@ -135,6 +241,34 @@ Namespace DevExpress.XtraEditors
 
         Public Event ContextButtonClick As ContextItemClickEventHandler
 
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
+            If ContextButtons.Count > 0 Then DrawMode = DrawMode.OwnerDrawFixed
+        End Sub
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            MyBase.OnDrawItem(e)
+            If e.Index < 0 Then Return
+            e.DrawBackground()
+            TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            Dim button = New Rectangle(e.Bounds.Right - ContextWidth, e.Bounds.Top, ContextWidth, e.Bounds.Height)
+            Dim glyph = ContextButtons(0).Glyph
+            If glyph IsNot Nothing Then
+                e.Graphics.DrawImage(glyph, button.Left + (button.Width - glyph.Width) \ 2, button.Top + (button.Height - glyph.Height) \ 2)
+            Else
+                TextRenderer.DrawText(e.Graphics, "x", e.Font, button, e.ForeColor)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            Dim index = IndexFromPoint(e.Location)
+            If ContextButtons.Count = 0 OrElse index < 0 OrElse e.X < ClientSize.Width - ContextWidth Then Return
+            SelectedIndex = index
+            RaiseEvent ContextButtonClick(Me, New ContextItemClickEventArgs())
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -142,9 +276,56 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>A checked list of CheckedListBoxItem; an item's CheckState is its check in the box.</summary>
     Partial Public Class CheckedListBoxControl
         Inherits CheckedListBox
         Implements ISupportInitialize
+
+        Public Sub New()
+            Items = New CheckedItems(Me)
+            CheckOnClick = True
+        End Sub
+
+        Public Shadows ReadOnly Property Items As CheckedItems
+
+        Protected Overrides Sub OnItemCheck(e As ItemCheckEventArgs)
+            MyBase.OnItemCheck(e)
+            Items(e.Index).TakeCheckState(e.NewValue)
+        End Sub
+
+        ''' <summary>The items, also listed in the box.</summary>
+        Partial Public Class CheckedItems
+            Inherits DXCollection(Of Controls.CheckedListBoxItem)
+
+            Private ReadOnly box As CheckedListBoxControl
+
+            Friend Sub New(box As CheckedListBoxControl)
+                Me.box = box
+            End Sub
+
+            Protected Overrides Sub InsertItem(index As Integer, item As Controls.CheckedListBoxItem)
+                MyBase.InsertItem(index, item)
+                box.BaseItems.Insert(index, item)
+                item.Owner = box
+                box.SetItemCheckState(index, item.CheckState)
+            End Sub
+
+            Protected Overrides Sub RemoveItem(index As Integer)
+                box.BaseItems.RemoveAt(index)
+                MyBase.RemoveItem(index)
+            End Sub
+
+            Protected Overrides Sub ClearItems()
+                box.BaseItems.Clear()
+                MyBase.ClearItems()
+            End Sub
+        End Class
+
+        Private ReadOnly Property BaseItems As CheckedListBox.ObjectCollection
+            Get
+                Return MyBase.Items
+            End Get
+        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -245,15 +426,31 @@ End Namespace
 
 Namespace DevExpress.XtraWaitForm
 
+    ''' <summary>A wait indicator: its caption and description over a moving bar.</summary>
     Partial Public Class ProgressPanel
         Inherits Control
 
+        Private ReadOnly bar As New ProgressBar With {.Style = ProgressBarStyle.Marquee, .Dock = DockStyle.Bottom, .Height = 10}
+
+        Public Sub New()
+            Controls.Add(bar)
+        End Sub
+
         Public Property BarAnimationElementThickness As Integer
+        Public Property Caption As String = "Please Wait"
+        Public Property Description As String = "Loading ..."
         Public Property LineAnimationElementHeight As Integer
-        Public Property ShowCaption As Boolean
-        Public Property ShowDescription As Boolean
+        Public Property ShowCaption As Boolean = True
+        Public Property ShowDescription As Boolean = True
         Public Property WaitAnimationType As Utils.Animation.WaitingAnimatorType
         Public ReadOnly Property Appearance As New AppearanceObject
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim lines = {If(ShowCaption, Caption, ""), If(ShowDescription, Description, "")}.Where(Function(line) line <> "")
+            TextRenderer.DrawText(e.Graphics, String.Join(vbCrLf, lines), Font, New Rectangle(0, 0, Width, Height - bar.Height), ForeColor,
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
 End Namespace

@@ -60,16 +60,37 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
 
+    ''' <summary>An item of a CheckedListBoxControl; its CheckState is the box's check of it.</summary>
     Partial Public Class CheckedListBoxItem
+        Private fCheckState As CheckState
+        Friend Owner As CheckedListBox
+
         Public Sub New(value As Object, description As String, checkState As CheckState)
             Me.Value = value
             Me.Description = description
-            Me.CheckState = checkState
+            fCheckState = checkState
         End Sub
 
         Public Property Value As Object
         Public Property Description As String
+
         Public Property CheckState As CheckState
+            Get
+                Return fCheckState
+            End Get
+            Set(value As CheckState)
+                fCheckState = value
+                If Owner IsNot Nothing Then Owner.SetItemCheckState(Owner.Items.IndexOf(Me), value)
+            End Set
+        End Property
+
+        Friend Sub TakeCheckState(value As CheckState)
+            fCheckState = value
+        End Sub
+
+        Public Overrides Function ToString() As String
+            Return If(Description, Convert.ToString(Value))
+        End Function
     End Class
 
     Partial Public Class ImageComboBoxItem
