@@ -394,7 +394,7 @@ Sample State (India)"
         WaitStop()
     End Sub
 
-    Public Sub GridMajorProperty(view As GridView, alowgroupselect As Boolean, Design As GridDesign, Optional EventsOnOrOff As Boolean = True)
+    Public Sub GridMajorProperty(view As GridView, Optional alowgroupselect As Boolean = True, Optional Design As GridDesign = GridDesign.Simple, Optional EventsOnOrOff As Boolean = True)
 
         view.OptionsFind.ShowClearButton = False
         view.OptionsFind.ShowCloseButton = False

@@ -75,7 +75,7 @@ Partial Public Class New_Purchase_Invoice
 
             c.Caption = c.FieldName.ToString.Replace("_", ".")
         Next
-        AddHandler GridControl1.Leave, AddressOf Me.ek
+        AddHandler GridControl1.Leave, AddressOf Me.LeaveOrEditvalueEvent
 
 
         RepositoryItemSearchLookUpEdit1.View.Columns.AddField("Item").Visible = False

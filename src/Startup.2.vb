@@ -72,9 +72,9 @@ Partial Public Class Startup
         GlobalModule.Child(New New_Business(Mode.NewRow, 1), False)
     End Sub
     Private Sub Startup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' km runs on a thread-pool thread, so anything it does to controls must be marshalled back
-        ' to the UI thread.
-        Task.Run(AddressOf km)
+        ' BuildDropDownMenus runs on a thread-pool thread, so anything it does to controls must be
+        ' marshalled back to the UI thread.
+        Task.Run(AddressOf BuildDropDownMenus)
 
     End Sub
     Private Sub Startup_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
@@ -142,12 +142,12 @@ Partial Public Class Startup
             Me.Visible = True
             showprogress()
             ItemAttension()
-            Task.Run(AddressOf ky)
+            Task.Run(AddressOf RunAutoBackup)
         End If
 
     End Sub
     Sub ItemAttension()
-        Task.Run(AddressOf lb)
+        Task.Run(AddressOf CreateDefaultLedgers)
 
     End Sub
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick

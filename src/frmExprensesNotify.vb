@@ -118,7 +118,7 @@ Public Class frmExprensesNotify
                 Mail.Subject = "Balance Statement: " + GetRowValue(GridView1, colBusinessName)
                 Dim data As New System.Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") & ".pdf", "application/pdf")
                 Mail.Attachments.Add(data)
-                Dim exporter As New RichEditMailMessageExporter(richcontrol, Mail)
+                Dim exporter As New Send_Email.RichEditMailMessageExporter(richcontrol, Mail)
                 exporter.Export()
                 Dim Client As New System.Net.Mail.SmtpClient(_EmailHost)
                 Client.Port = 587

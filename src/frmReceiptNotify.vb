@@ -118,7 +118,7 @@ Public Class frmReceiptNotify
             MailMessage.Attachments.Add(attachment)
 
             ' Puts the filled document into the message body. The attachment is already added.
-            Dim r As RichEditMailMessageExporter = New RichEditMailMessageExporter(richcontrol, MailMessage)
+            Dim r As Send_Email.RichEditMailMessageExporter = New Send_Email.RichEditMailMessageExporter(richcontrol, MailMessage)
             r.Export()
 
             Dim smtp As Net.Mail.SmtpClient

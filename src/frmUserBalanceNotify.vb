@@ -189,7 +189,7 @@ Public Class frmUserBalanceNotify
 
             m30.Attachments.Add(pdfAttachment)
 
-            Dim rich As New RichEditMailMessageExporter(richcontrol, m30)
+            Dim rich As New Send_Email.RichEditMailMessageExporter(richcontrol, m30)
             rich.Export()
             Dim mailSmtp As New System.Net.Mail.SmtpClient(_EmailHost)
 

@@ -64,7 +64,6 @@ Public Class frm_Purchase_Invoice
                                     .Tag = CategoryCaptionAndName(1),
                                     .Text = CategoryCaptionAndName(0)
                                 }
-                                Child(Me)
                                 Dim NewPage As New DevExpress.XtraBars.Ribbon.RibbonPage With {
                                         .Tag = PageCaptionAndName(1),
                                         .Text = PageCaptionAndName(0)
@@ -80,7 +79,6 @@ Public Class frm_Purchase_Invoice
                                 CategoryReference.Pages.Add(NewPage)
                                 .PageCategories.Add(CategoryReference)
                                 .SelectedPage = NewPage
-                                Child(Me)
                             End If
                         End With
                     End Sub)

@@ -122,7 +122,7 @@ Public Class frmsaleinvoicenotify
             Dim attachment = New System.Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
             message.Attachments.Add(attachment)
 
-            Dim documentExporter As New RichEditMailMessageExporter(richcontrol, message)
+            Dim documentExporter As New Send_Email.RichEditMailMessageExporter(richcontrol, message)
             documentExporter.Export()
 
             Dim client As New System.Net.Mail.SmtpClient(GlobalModule._EmailHost)
