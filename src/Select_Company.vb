@@ -15,6 +15,9 @@ Public Class Select_Company
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        FillCompanies()
+    End Sub
+    Sub FillCompanies()
         ' The table must be filled before the id filter is applied. ClearBeforeFill is True, so a
         ' refill replaces the rows instead of appending.
         Me.CompanyTableAdapter1.Fill(Me.MitaTixDataSet1.Company)
@@ -34,8 +37,9 @@ Public Class Select_Company
     End Sub
     Private Sub HyperlinkLabelControl1_Click(sender As Object, e As EventArgs) Handles HyperlinkLabelControl1.Click
         Child(New NewCompany(Mode.NewRow), False)
-        ' Refill after the child form returns, so a company added there shows up in the list.
-        Me.CompanyTableAdapter1.Fill(Me.MitaTixDataSet1.Company)
+        ' Refill after the child form returns, so a company added there (and allowed for this user)
+        ' shows up in the list.
+        FillCompanies()
     End Sub
 
     Private Sub Select_Company_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,0 +1,19 @@
+''' <summary>
+''' The program's options (Backstage "Options"): whether the header shows the POS button, the
+''' registry value "posatmenuright" that RunAutoBackup reads at start.
+''' </summary>
+Public Class OptionsMenu
+    Private Sub OptionsMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        CheckEdit1.Checked = getreg(_ProductName, "posatmenuright") = "True"
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        setreg(_ProductName, "posatmenuright", CheckEdit1.Checked.ToString)
+        Startup.BarButtonItem177.Visibility = If(CheckEdit1.Checked, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        Me.Close()
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+        Me.Close()
+    End Sub
+End Class
