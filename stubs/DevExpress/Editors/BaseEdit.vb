@@ -296,10 +296,20 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Function NewButton(button As Controls.EditorButton) As Button
-            Dim part As New Button With {.Dock = If(button.IsLeft, DockStyle.Left, DockStyle.Right), .Width = If(button.Width > 0, button.Width, 22),
-                .Enabled = button.Enabled, .TabStop = False, .Image = button.Image, .Text = button.Caption, .Tag = button}
-            If part.Text = "" AndAlso part.Image Is Nothing Then part.Text = ButtonGlyph(button.Kind)
+            Dim part = GlyphButton(If(button.Caption = "" AndAlso button.Image Is Nothing, ButtonGlyph(button.Kind), button.Caption))
+            part.Dock = If(button.IsLeft, DockStyle.Left, DockStyle.Right)
+            part.Width = If(button.Width > 0, button.Width, 22)
+            part.Enabled = button.Enabled
+            part.Image = button.Image
+            part.Tag = button
             AddHandler part.Click, Sub() PerformButtonClick(button)
+            Return part
+        End Function
+
+        ' A small button showing its text itself (a button's own text needs more room than an editor's height).
+        Friend Shared Function GlyphButton(text As String) As Button
+            Dim part As New Button With {.TabStop = False, .Text = text}
+            AddHandler part.Paint, Sub(s, e) If part.Image Is Nothing Then TextRenderer.DrawText(e.Graphics, part.Text, part.Font, part.ClientRectangle, part.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             Return part
         End Function
 
@@ -368,9 +378,9 @@ Namespace DevExpress.XtraEditors
             ClosePopup()
             Dim content = CreatePopupContent()
             If content Is Nothing Then Return
-            popup = New Form With {.FormBorderStyle = FormBorderStyle.FixedToolWindow, .ControlBox = False, .ShowInTaskbar = False,
-                .StartPosition = FormStartPosition.Manual, .KeyPreview = True, .Text = "", .Tag = Me}
-            popup.ClientSize = New Size(Math.Max(Width, content.Width), content.Height)
+            popup = New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
+                .KeyPreview = True, .Padding = New Padding(1), .BackColor = SystemColors.ControlDark, .Tag = Me}
+            popup.ClientSize = New Size(Math.Max(Width, content.Width) + 2, content.Height + 2)
             content.Dock = DockStyle.Fill
             popup.Controls.Add(content)
             Dim below = PointToScreen(New Point(0, Height))
@@ -489,8 +499,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub AddSideControls()
             MyBase.AddSideControls()
             Dim spinner As New Panel With {.Dock = DockStyle.Right, .Width = 18}
-            Dim up As New Button With {.Text = "+", .Dock = DockStyle.Top, .TabStop = False}
-            Dim down As New Button With {.Text = "-", .Dock = DockStyle.Fill, .TabStop = False}
+            Dim up = GlyphButton("+")
+            Dim down = GlyphButton("-")
+            up.Dock = DockStyle.Top
+            down.Dock = DockStyle.Fill
             AddHandler spinner.Resize, Sub() up.Height = spinner.Height \ 2
             AddHandler up.Click, Sub() Spin(1)
             AddHandler down.Click, Sub() Spin(-1)

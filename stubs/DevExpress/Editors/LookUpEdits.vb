@@ -59,6 +59,7 @@ Namespace DevExpress.XtraEditors
                            Next
                        End Sub
             fill()
+            panel.Height = Math.Min(300, finder.Height + If(list.ColumnHeadersVisible, list.ColumnHeadersHeight, 0) + list.RowTemplate.Height * Math.Max(list.Rows.Count, 3) + 4)
             AddHandler finder.TextChanged, Sub() fill()
             AddHandler finder.KeyDown, Sub(s, e)
                                            If e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Up Then
