@@ -1,19 +1,33 @@
 ' Stand-in for the DevExpress WinForms suite (not DevExpress code): only what MitaTix uses.
 ' Part 4 (rich edit): the rich text editor with its document API (templates, text, images, HTML export).
 
+Imports System.IO
+
 Namespace DevExpress.XtraRichEdit
 
+    ''' <summary>A RichTextBox with the document API the program calls (the notify forms call it late-bound).</summary>
     Partial Public Class RichEditControl
         Inherits RichTextBox
 
+        Public Sub New()
+            Document = New API.Native.Document(Me)
+        End Sub
+
         Public Property ActiveViewType As RichEditViewType
         Public Property ShowCaretInReadOnly As Boolean = True
-        Public ReadOnly Property Document As New API.Native.Document
+        Public ReadOnly Property Document As API.Native.Document
 
         Public Event BeforeExport As BeforeExportEventHandler
 
+        Friend Sub OnBeforeExport(e As BeforeExportEventArgs)
+            RaiseEvent BeforeExport(Me, e)
+        End Sub
+
+        ''' <summary>Loads an .rtf file (a file that is not RTF as plain text); the path may use '\'.</summary>
         Public Sub LoadDocument(fileName As String)
-            ' Part 4: load the .rtf file into the editor
+            Dim content = File.ReadAllText(fileName.Replace("\"c, Path.DirectorySeparatorChar))
+            Document.Pictures.Clear()
+            If content.StartsWith("{\rtf") Then Rtf = content Else Text = content
         End Sub
     End Class
 
@@ -37,53 +51,122 @@ End Namespace
 
 Namespace DevExpress.XtraRichEdit.API.Native
 
-    ''' <summary>The document API of a RichEditControl (the notify forms call it late-bound, so the names must stay).</summary>
+    ''' <summary>The document of a RichEditControl: its text (an image stands in it as U+FFFC, the images kept
+    ''' in their order), positions, edits, and its HTML.</summary>
     Partial Public Class Document
-        Public ReadOnly Property Images As New DocumentImageCollection
+        Friend Const ImageMark As Char = ChrW(&HFFFC)
+        Private ReadOnly editor As RichEditControl
+        Friend ReadOnly Pictures As New List(Of Image)
 
-        ' Part 4: the document of the editor: its text, its whole range, the caret, and the edits below
+        Friend Sub New(editor As RichEditControl)
+            Me.editor = editor
+            Images = New DocumentImageCollection(Me)
+        End Sub
+
+        Public ReadOnly Property Images As DocumentImageCollection
+
         Public Property CaretPosition As DocumentPosition
+            Get
+                Return New DocumentPosition(editor.SelectionStart)
+            End Get
+            Set(value As DocumentPosition)
+                editor.Select(value.Offset, 0)
+            End Set
+        End Property
 
         Public ReadOnly Property Range As DocumentRange
             Get
-                ' Part 4: the range of the whole document
-                Return New DocumentRange()
+                Return New DocumentRange(New DocumentPosition(0), New DocumentPosition(editor.TextLength))
             End Get
         End Property
 
         Public ReadOnly Property Text As String
             Get
-                ' Part 4: the document's plain text
-                Return ""
+                Return editor.Text
             End Get
         End Property
 
         Public Sub InsertText(position As DocumentPosition, text As String)
-            ' Part 4: insert the text at the position
+            editor.Select(position.Offset, 0)
+            editor.SelectedText = text
         End Sub
 
+        ''' <summary>Replaces each occurrence (only where it stands as a whole word when the options say so) and
+        ''' returns how many it replaced.</summary>
         Public Function ReplaceAll(find As String, replaceWith As String, options As SearchOptions) As Integer
-            ' Part 4: replace each occurrence (whole words when options say so) and return how many
-            Return 0
+            If String.IsNullOrEmpty(find) Then Return 0
+            Dim text = editor.Text, count = 0
+            Dim at = text.LastIndexOf(find, StringComparison.OrdinalIgnoreCase)
+            While at >= 0
+                Dim before = at = 0 OrElse Not Char.IsLetterOrDigit(text(at - 1))
+                Dim after = at + find.Length >= text.Length OrElse Not Char.IsLetterOrDigit(text(at + find.Length))
+                If (options And SearchOptions.WholeWord) = 0 OrElse (before AndAlso after) Then
+                    editor.Select(at, find.Length)
+                    editor.SelectedText = replaceWith
+                    count += 1
+                End If
+                at = If(at = 0, -1, text.LastIndexOf(find, at - 1, StringComparison.OrdinalIgnoreCase))
+            End While
+            Return count
         End Function
 
+        ''' <summary>The range as HTML (BeforeExport may set the encoding); each image is an &lt;img&gt; whose
+        ''' address the provider gives.</summary>
         Public Function GetHtmlText(range As DocumentRange, provider As Office.Services.IUriProvider) As String
-            ' Part 4: the range as HTML, its images named through the provider
-            Return ""
+            Dim options As New Export.HtmlDocumentExporterOptions()
+            editor.OnBeforeExport(New BeforeExportEventArgs(options))
+            Dim s As New Text.StringBuilder()
+            s.AppendFormat("<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset={0}""></head>", options.Encoding.WebName)
+            s.AppendFormat("<body><div style=""font-family:'{0}';font-size:{1}pt"">", editor.Font.Name, editor.Font.SizeInPoints.ToString(Globalization.CultureInfo.InvariantCulture))
+            Dim text = editor.Text, image = editor.Text.Substring(0, range.Start.Offset).Count(Function(c) c = ImageMark)
+            For i = range.Start.Offset To Math.Min(range.End.Offset, text.Length) - 1
+                Select Case text(i)
+                    Case ImageMark
+                        s.AppendFormat("<img src=""{0}"">", provider.CreateImageUri("", New Office.Utils.OfficeImage(Pictures(image)), ""))
+                        image += 1
+                    Case ControlChars.Lf : s.Append("<br>")
+                    Case ControlChars.Cr
+                    Case Else : s.Append(Net.WebUtility.HtmlEncode(text(i).ToString()))
+                End Select
+            Next
+            s.Append("</div></body></html>")
+            Return s.ToString()
         End Function
+
+        Friend Sub InsertImage(position As DocumentPosition, image As Image)
+            Pictures.Insert(editor.Text.Substring(0, position.Offset).Count(Function(c) c = ImageMark), image)
+            InsertText(position, ImageMark)
+        End Sub
     End Class
 
     Partial Public Class DocumentRange
-        Public Property [End] As DocumentPosition
+        Friend Sub New(start As DocumentPosition, [end] As DocumentPosition)
+            Me.Start = start
+            Me.End = [end]
+        End Sub
+
+        Friend ReadOnly Property Start As DocumentPosition
+        Public ReadOnly Property [End] As DocumentPosition
     End Class
 
+    ''' <summary>A place in the document: the number of characters before it.</summary>
     Partial Public Class DocumentPosition
-        ' Part 4: a place in the document
+        Friend Sub New(offset As Integer)
+            Me.Offset = offset
+        End Sub
+
+        Friend ReadOnly Property Offset As Integer
     End Class
 
     Partial Public Class DocumentImageCollection
+        Private ReadOnly document As Document
+
+        Friend Sub New(document As Document)
+            Me.document = document
+        End Sub
+
         Public Sub Insert(position As DocumentPosition, image As Image)
-            ' Part 4: insert the image at the position
+            document.InsertImage(position, image)
         End Sub
     End Class
 
@@ -98,7 +181,7 @@ End Namespace
 Namespace DevExpress.XtraRichEdit.Export
 
     Partial Public Class HtmlDocumentExporterOptions
-        Public Property Encoding As System.Text.Encoding
+        Public Property Encoding As System.Text.Encoding = System.Text.Encoding.UTF8
     End Class
 
 End Namespace
@@ -115,7 +198,16 @@ End Namespace
 
 Namespace DevExpress.Office.Utils
 
+    ''' <summary>An image of a document, as the HTML export hands it to an IUriProvider.</summary>
     Partial Public Class OfficeImage
+        Private ReadOnly image As Image
+
+        Friend Sub New(image As Image)
+            Me.image = image
+            RawFormat = If(image.RawFormat.Equals(Imaging.ImageFormat.Png), OfficeImageFormat.Png,
+                        If(image.RawFormat.Equals(Imaging.ImageFormat.Jpeg), OfficeImageFormat.Exif, OfficeImageFormat.MemoryBmp))
+        End Sub
+
         Public Property RawFormat As OfficeImageFormat
 
         Public Shared Function GetContentType(format As OfficeImageFormat) As String
@@ -127,8 +219,10 @@ Namespace DevExpress.Office.Utils
         End Function
 
         Public Function GetImageBytes(format As OfficeImageFormat) As Byte()
-            ' Part 4: the image encoded in the format
-            Return New Byte() {}
+            Using ms As New IO.MemoryStream()
+                image.Save(ms, If(format = OfficeImageFormat.Png, Imaging.ImageFormat.Png, If(format = OfficeImageFormat.Exif, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Bmp)))
+                Return ms.ToArray()
+            End Using
         End Function
     End Class
 
