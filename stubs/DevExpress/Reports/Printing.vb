@@ -272,7 +272,7 @@ Namespace DevExpress.XtraPrinting
             If Table IsNot Nothing Then Return Table
             Dim r As New List(Of String())
             For Each page In Pages
-                For Each line In page.Where(Function(b) Not String.IsNullOrEmpty(b.Text)).GroupBy(Function(b) Math.Round(b.Bounds.Top)).OrderBy(Function(x) x.Key)
+                For Each line In page.Where(Function(b) b.Text IsNot Nothing).GroupBy(Function(b) Math.Round(b.Bounds.Top)).OrderBy(Function(x) x.Key)
                     r.Add(line.OrderBy(Function(b) b.Bounds.Left).Select(Function(b) b.Text).ToArray())
                 Next
             Next
