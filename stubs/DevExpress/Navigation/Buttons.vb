@@ -2,6 +2,7 @@
 ' Part 3 (buttons): button panels and the buttons of panels, flyouts and page headers.
 
 Imports DevExpress.Utils
+Imports DevExpress.XtraBars
 
 Namespace DevExpress.XtraEditors.ButtonPanel
 
@@ -52,21 +53,41 @@ Namespace DevExpress.XtraBars.Docking2010
             Properties.Visible = visible
             Properties.Enabled = enabled
             Properties.Tag = tag
+            Me.UseCaption = useCaption
         End Sub
+
+        Friend ReadOnly UseCaption As Boolean
     End Class
 
+    ''' <summary>A button per element of Buttons (its caption, or its tool tip when the caption is not shown);
+    ''' a click raises ButtonClick with the button.</summary>
     Partial Public Class WindowsUIButtonPanel
         Inherits FlowLayoutPanel
+
+        Public Sub New()
+            Dim builder As New Deferred(Me, AddressOf Build, False)
+        End Sub
 
         Public Property ButtonBackgroundImages As Object
         Public Property ButtonInterval As Integer
         Public Property ContentAlignment As ContentAlignment
         Public Property WrapButtons As Boolean
-
-        ' Part 3: the panel shows Buttons and raises ButtonClick with the button clicked
         Public ReadOnly Property Buttons As New DXCollection(Of XtraEditors.ButtonPanel.IBaseButton)
 
         Public Event ButtonClick As ButtonEventHandler
+
+        Private Sub Build()
+            Deferred.DisposeChildren(Me)
+            For Each button In Buttons
+                Dim properties = button.Properties
+                Dim shown = TryCast(button, WindowsUIButton)
+                Dim view As New Button With {.Image = properties.Image, .Tag = properties.Tag, .Enabled = properties.Enabled,
+                                             .Visible = properties.Visible, .AutoSize = True, .TextImageRelation = TextImageRelation.ImageBeforeText,
+                                             .Text = If(shown Is Nothing OrElse shown.UseCaption, properties.Caption, properties.ToolTip)}
+                AddHandler view.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonEventArgs(button))
+                Controls.Add(view)
+            Next
+        End Sub
     End Class
 
     Partial Public Class ButtonEventArgs
