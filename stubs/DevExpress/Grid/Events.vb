@@ -63,40 +63,117 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Partial Public Class FocusedColumnChangedEventArgs
         Inherits EventArgs
+
+        Public Sub New(prevFocusedColumn As XtraGrid.Columns.GridColumn, focusedColumn As XtraGrid.Columns.GridColumn)
+            Me.PrevFocusedColumn = prevFocusedColumn
+            Me.FocusedColumn = focusedColumn
+        End Sub
+
+        Public ReadOnly Property PrevFocusedColumn As XtraGrid.Columns.GridColumn
+        Public ReadOnly Property FocusedColumn As XtraGrid.Columns.GridColumn
     End Class
 
     Public Delegate Sub FocusedColumnChangedEventHandler(sender As Object, e As FocusedColumnChangedEventArgs)
 
     Partial Public Class RowAllowEventArgs
         Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, allow As Boolean)
+            Me.RowHandle = rowHandle
+            Me.Allow = allow
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public Property Allow As Boolean
     End Class
 
     Public Delegate Sub RowAllowEventHandler(sender As Object, e As RowAllowEventArgs)
 
     Partial Public Class RowObjectEventArgs
         Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, row As Object)
+            Me.RowHandle = rowHandle
+            Me.Row = row
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Row As Object
     End Class
 
     Public Delegate Sub RowObjectEventHandler(sender As Object, e As RowObjectEventArgs)
+
+    Partial Public Class CellValueChangedEventArgs
+        Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, column As XtraGrid.Columns.GridColumn, value As Object)
+            Me.RowHandle = rowHandle
+            Me.Column = column
+            Me.Value = value
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As XtraGrid.Columns.GridColumn
+        Public ReadOnly Property Value As Object
+    End Class
+
+    Public Delegate Sub CellValueChangedEventHandler(sender As Object, e As CellValueChangedEventArgs)
+
+    ''' <summary>An unbound column's value is read (IsGetData: set Value) or written (IsSetData: store Value).</summary>
+    Partial Public Class CustomColumnDataEventArgs
+        Inherits EventArgs
+
+        Public Sub New(column As XtraGrid.Columns.GridColumn, listSourceRowIndex As Integer, row As Object, value As Object, isGetData As Boolean)
+            Me.Column = column
+            Me.ListSourceRowIndex = listSourceRowIndex
+            Me.Row = row
+            Me.Value = value
+            Me.IsGetData = isGetData
+        End Sub
+
+        Public ReadOnly Property Column As XtraGrid.Columns.GridColumn
+        Public ReadOnly Property ListSourceRowIndex As Integer
+        Public ReadOnly Property Row As Object
+        Public Property Value As Object
+        Public ReadOnly Property IsGetData As Boolean
+
+        Public ReadOnly Property IsSetData As Boolean
+            Get
+                Return Not IsGetData
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub CustomColumnDataEventHandler(sender As Object, e As CustomColumnDataEventArgs)
 
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid
 
     Partial Public Class RowCellClickEventArgs
-        Inherits EventArgs
+        Inherits MouseEventArgs
 
-        Public Sub New(column As XtraGrid.Columns.GridColumn)
+        Public Sub New(rowHandle As Integer, column As XtraGrid.Columns.GridColumn, e As MouseEventArgs)
+            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            Me.RowHandle = rowHandle
             Me.Column = column
         End Sub
 
+        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As XtraGrid.Columns.GridColumn
     End Class
 
     Public Delegate Sub RowCellClickEventHandler(sender As Object, e As RowCellClickEventArgs)
 
     Partial Public Class RowClickEventArgs
-        Inherits EventArgs
+        Inherits MouseEventArgs
+
+        Public Sub New(rowHandle As Integer, e As MouseEventArgs)
+            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            Me.RowHandle = rowHandle
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
     End Class
 
     Public Delegate Sub RowClickEventHandler(sender As Object, e As RowClickEventArgs)
@@ -119,6 +196,12 @@ Namespace DevExpress.XtraGrid.Views.Tile
 
     Partial Public Class TileViewItemClickEventArgs
         Inherits EventArgs
+
+        Public Sub New(item As TileViewItem)
+            Me.Item = item
+        End Sub
+
+        Public ReadOnly Property Item As TileViewItem
     End Class
 
     Public Delegate Sub TileViewItemClickEventHandler(sender As Object, e As TileViewItemClickEventArgs)
@@ -143,6 +226,14 @@ Namespace DevExpress.Data
 
     Partial Public Class RowDeletedEventArgs
         Inherits EventArgs
+
+        Public Sub New(rowHandle As Integer, row As Object)
+            Me.RowHandle = rowHandle
+            Me.Row = row
+        End Sub
+
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Row As Object
     End Class
 
     Public Delegate Sub RowDeletedEventHandler(sender As Object, e As RowDeletedEventArgs)

@@ -10,6 +10,30 @@ Namespace DevExpress.XtraGrid
         Public Property Column As Columns.GridColumn
         Public Property ColumnApplyTo As Columns.GridColumn
         Public Property Rule As XtraEditors.FormatConditionRuleBase
+
+        ''' <summary>Whether the rule colours the row's cell: an expression rule whose expression holds for the row, or a
+        ''' date-occurring rule whose column's date falls on one of its days (data bars and icon sets colour nothing).</summary>
+        Friend Function Applies(view As Views.Base.ColumnView, rowHandle As Integer) As Boolean
+            Dim expression = TryCast(Rule, XtraEditors.FormatConditionRuleExpression)
+            If expression IsNot Nothing AndAlso expression.Expression <> "" Then
+                Return CriteriaNode.Parse(expression.Expression).IsTrue(Function(f) view.GetRowCellValue(rowHandle, f))
+            End If
+            Dim occurring = TryCast(Rule, XtraEditors.FormatConditionRuleDateOccuring)
+            If occurring IsNot Nothing AndAlso Column IsNot Nothing Then
+                Dim value = view.GetRowCellValue(rowHandle, Column)
+                If Not TypeOf value Is Date Then Return False
+                Dim day = CDate(value).Date
+                Return ((occurring.DateType And XtraEditors.FilterDateType.Today) <> 0 AndAlso day = Date.Today) OrElse
+                       ((occurring.DateType And XtraEditors.FilterDateType.Yesterday) <> 0 AndAlso day = Date.Today.AddDays(-1))
+            End If
+            Return False
+        End Function
+
+        ''' <summary>The colour the rule gives: its appearance's, else its predefined one's ("Red Text").</summary>
+        Friend Function ForeColor() As Color
+            If Rule.Appearance.Options.UseForeColor Then Return Rule.Appearance.ForeColor
+            Return If(Rule.PredefinedName.StartsWith("Red"), Color.Red, Color.Empty)
+        End Function
     End Class
 
 End Namespace

@@ -1,7 +1,8 @@
 ' Stand-in for the DevExpress WinForms suite (not DevExpress code): only what MitaTix uses.
-' Part 2 (grid): the grid views (row data, focus, editing, filtering, output) and their option objects.
+' Part 2 (grid): the grid views (row data, focus, editing, filtering) and their option objects.
 
 Imports DevExpress.Utils
+Imports DevExpress.XtraGrid.Columns
 
 Namespace DevExpress.XtraGrid.Views.Base
 
@@ -9,60 +10,153 @@ Namespace DevExpress.XtraGrid.Views.Base
         Inherits Component
         Implements ISupportInitialize
 
+        Private fGridControl As GridControl
+
         Public Property Name As String = ""
-        Public Property GridControl As GridControl
         Public Property BorderStyle As XtraEditors.Controls.BorderStyles
+
+        Public Property GridControl As GridControl
+            Get
+                Return fGridControl
+            End Get
+            Set(value As GridControl)
+                fGridControl = value
+                If value IsNot Nothing AndAlso value.MainView Is Me Then value.ShowView()
+            End Set
+        End Property
 
         Public Event DoubleClick As EventHandler
         Public Event MouseDown As MouseEventHandler
 
-        Public Sub EndUpdate()
-            ' Part 2: show the view's rows again after changes made in code
+        Friend Sub RaiseDoubleClick(e As EventArgs)
+            RaiseEvent DoubleClick(Me, e)
         End Sub
 
+        Friend Sub RaiseMouseDown(e As MouseEventArgs)
+            RaiseEvent MouseDown(Me, e)
+        End Sub
+
+        ' Shows the view's rows again after changes made in code.
+        Public Sub EndUpdate()
+            LayoutChanged()
+        End Sub
+
+        ''' <summary>The control that shows the view inside its grid (made once).</summary>
+        Friend Overridable Function ViewControl() As Control
+            Return Nothing
+        End Function
+
+        ''' <summary>Repaints the rows (values or focus changed).</summary>
+        Friend Overridable Sub RefreshView()
+        End Sub
+
+        ''' <summary>Columns or options that shape the view changed.</summary>
+        Friend Overridable Sub LayoutChanged()
+            RefreshView()
+        End Sub
+
+        ' True once the designer's setup is done (EndInit); while it runs (from BeginInit) the view is not laid out.
+        Friend Property Initialized As Boolean
+        Friend Property Initializing As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
+            Initialized = True
+            TryCast(Me, ColumnView)?.PopulateColumns()
+            LayoutChanged()
         End Sub
     End Class
 
     Partial Public Class ColumnView
         Inherits BaseView
 
-        Public ReadOnly Property Columns As New XtraGrid.Columns.GridColumnCollection
-        Public ReadOnly Property SortInfo As New DXCollection(Of XtraGrid.Columns.GridColumnSortInfo)
+        Public Sub New()
+            Columns = New GridColumnCollection(Me)
+            SortInfo = New GridColumnSortInfoCollection(Me)
+        End Sub
 
-        ' Part 2: ActiveFilterString (DevExpress criteria syntax, e.g. [Field] = 'x') filters the rows the view shows
-        Public Property ActiveFilterString As String = ""
+        Public ReadOnly Property Columns As GridColumnCollection
+        Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
 
-        ' Part 2: the handle (index among the shown rows) of the focused row; setting it moves the focus and raises FocusedRowChanged
+        ' The filter in DevExpress criteria syntax (e.g. [Field] = 'x'), the columns' filters included; the rows shown are
+        ' those it accepts. Setting it replaces every column filter.
+        Public Property ActiveFilterString As String
+            Get
+                Return GetFilterString()
+            End Get
+            Set(value As String)
+                SetFilterString(value)
+            End Set
+        End Property
+
+        ' The handle (index among the data rows shown) of the focused row; setting it moves the focus (posting the row
+        ' left) and raises FocusedRowChanged.
         Public Property FocusedRowHandle As Integer
+            Get
+                List()
+                Return fFocused
+            End Get
+            Set(value As Integer)
+                MoveFocus(value)
+            End Set
+        End Property
 
+        ' The number of data rows shown (filtered; the new item row not counted).
         Public ReadOnly Property DataRowCount As Integer
             Get
-                ' Part 2: the number of data rows the view shows
-                Return 0
+                List()
+                Return fRows.Count
             End Get
         End Property
 
+        ' The number of rows shown: data rows and group rows.
         Public ReadOnly Property RowCount As Integer
             Get
-                ' Part 2: the number of rows the view shows, the new item row included
-                Return 0
+                List()
+                Return fRows.Count + fGroups.Count
             End Get
         End Property
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event RowCountChanged As EventHandler
         Public Event RowUpdated As RowObjectEventHandler
+        Public Event RowDeleted As Data.RowDeletedEventHandler
+        Public Event BeforeLeaveRow As RowAllowEventHandler
+        Public Event CellValueChanged As CellValueChangedEventHandler
+        Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
 
-        Public Function GetDataRow(rowHandle As Integer) As System.Data.DataRow
-            ' Part 2: the DataRow behind the row (Nothing when the row is not a DataRow)
-            Return Nothing
+        Friend Overridable Sub RaiseFocusedRowChanged(oldHandle As Integer, newHandle As Integer)
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(oldHandle, newHandle))
+        End Sub
+
+        Private Function AllowLeaveRow(handle As Integer) As Boolean
+            If handle = GridControl.InvalidRowHandle OrElse (GetRow(handle) Is Nothing AndAlso handle <> GridControl.NewItemRowHandle) Then Return True
+            Dim e As New RowAllowEventArgs(handle, True)
+            RaiseEvent BeforeLeaveRow(Me, e)
+            Return e.Allow
         End Function
 
-        Public Function GetFocusedRowCellValue(column As XtraGrid.Columns.GridColumn) As Object
+        Private Function RaiseUnboundData(column As GridColumn, item As Object, value As Object, isGet As Boolean) As Object
+            Dim e As New CustomColumnDataEventArgs(column, If(fList Is Nothing, -1, fList.IndexOf(item)), item, value, isGet)
+            RaiseEvent CustomUnboundColumnData(Me, e)
+            Return e.Value
+        End Function
+
+        Public Function GetDataRow(rowHandle As Integer) As System.Data.DataRow
+            Dim item = GetRow(rowHandle)
+            If TypeOf item Is DataRowView Then Return CType(item, DataRowView).Row
+            Return TryCast(item, System.Data.DataRow)
+        End Function
+
+        Public Function GetFocusedDataRow() As System.Data.DataRow
+            Return GetDataRow(FocusedRowHandle)
+        End Function
+
+        Public Function GetFocusedRowCellValue(column As GridColumn) As Object
             Return GetRowCellValue(FocusedRowHandle, column)
         End Function
 
@@ -70,26 +164,160 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(FocusedRowHandle, fieldName)
         End Function
 
-        Public Function GetRowCellValue(rowHandle As Integer, column As XtraGrid.Columns.GridColumn) As Object
+        Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
+            If column Is Nothing Then Return Nothing
             Return GetRowCellValue(rowHandle, column.FieldName)
         End Function
 
+        ' The value of the field in the row (a group row gives its group's value; Nothing outside the rows).
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
-            ' Part 2: the value of the field in the row (Nothing for a handle outside the rows)
-            Return Nothing
+            Dim group = GetGroupRow(rowHandle)
+            If group IsNot Nothing Then Return If(String.Equals(group.Column.FieldName, fieldName, StringComparison.OrdinalIgnoreCase), group.Value, Nothing)
+            Return GetValue(GetRow(rowHandle), fieldName)
         End Function
 
-        Public Function GetRowCellDisplayText(rowHandle As Integer, column As XtraGrid.Columns.GridColumn) As String
-            ' Part 2: the cell's value as the column shows it (DisplayFormat, lookup display member)
-            Return ""
+        ' The cell's value as the column shows it (DisplayFormat, lookup display member).
+        Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
+            If column Is Nothing Then Return ""
+            If GetRow(rowHandle) Is Nothing AndAlso GetGroupRow(rowHandle) Is Nothing Then Return ""
+            Return FormatCell(column, GetRowCellValue(rowHandle, column))
         End Function
 
-        Public Sub DeleteSelectedRows()
-            ' Part 2: delete the selected rows (the focused row when nothing else is selected) from the data source
+        ' Writes the value into the row's field (the new item row starts a new row) and raises CellValueChanged.
+        Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
+            If column IsNot Nothing Then SetRowCellValue(rowHandle, column.FieldName, value)
         End Sub
 
-        Public Sub ShowFilterEditor(column As XtraGrid.Columns.GridColumn)
-            ' Part 2: let the user edit ActiveFilterString, starting from the column
+        Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
+            List()
+            If rowHandle = GridControl.NewItemRowHandle AndAlso fNewItem Is Nothing Then StartNewRow()
+            Dim item = GetRow(rowHandle)
+            If item Is Nothing Then Return
+            Dim column = Columns(fieldName)
+            SetValue(item, If(column, New GridColumn With {.FieldName = fieldName}), value)
+            If rowHandle = fFocused Then fModified = True
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+            RefreshView()
+        End Sub
+
+        ' Adds a new row to the data source and focuses it (handle GridControl.NewItemRowHandle until it is posted).
+        Public Sub AddNewRow()
+            List()
+            If Not AllowLeaveRow(fFocused) Then Return
+            CloseEditor()
+            PostRow()
+            Dim old = fFocused
+            StartNewRow()
+            If fNewItem Is Nothing Then Return
+            SetFocused(GridControl.NewItemRowHandle)
+            fSelection.Clear()
+            RefreshView()
+            RaiseFocusedRowChanged(old, fFocused)
+        End Sub
+
+        ' Posts the focused row: a new row joins the rows; an edited row raises RowUpdated.
+        Public Sub UpdateCurrentRow()
+            List()
+            CloseEditor()
+            PostRow()
+        End Sub
+
+        ' Deletes the row from the data source and raises RowDeleted (the new item row drops the row being added).
+        Public Sub DeleteRow(rowHandle As Integer)
+            List()
+            If rowHandle = GridControl.NewItemRowHandle Then
+                CancelNewRow()
+                Return
+            End If
+            Dim item = GetRow(rowHandle)
+            If item IsNot Nothing Then RemoveRow(item, rowHandle)
+        End Sub
+
+        ' Deletes the selected rows (the focused row when no other is selected) from the data source.
+        Public Sub DeleteSelectedRows()
+            List()
+            If fList Is Nothing Then Return
+            Dim items As New List(Of Object)
+            For h = 0 To fRows.Count - 1
+                If fSelection.Contains(RowKey(fList(fRows(h)))) Then items.Add(fList(fRows(h)))
+            Next
+            If items.Count = 0 Then
+                If fFocused = GridControl.NewItemRowHandle Then CancelNewRow()
+                If GetRow(fFocused) IsNot Nothing Then items.Add(GetRow(fFocused))
+            End If
+            For Each item In items
+                RemoveRow(item, IndexOfKey(RowKey(item)))
+            Next
+        End Sub
+
+        Public Sub MoveLast()
+            FocusedRowHandle = DataRowCount - 1
+        End Sub
+
+        Public Sub ClearColumnsFilter()
+            fFilter.Clear()
+            Rebuild()
+        End Sub
+
+        Public Sub ClearSorting()
+            For Each column In Columns.Where(Function(c) c.SortOrder <> Data.ColumnSortOrder.None)
+                column.SortOrder = Data.ColumnSortOrder.None
+            Next
+        End Sub
+
+        Public Sub ClearGrouping()
+            For Each column In Columns.Where(Function(c) c.GroupIndex >= 0)
+                column.GroupIndex = -1
+            Next
+        End Sub
+
+        ' Writes the open cell editor's value into its cell.
+        Public Overridable Sub PostEditor()
+        End Sub
+
+        ' Posts the open cell editor's value and closes it.
+        Public Overridable Sub CloseEditor()
+        End Sub
+
+        ' Lets the user edit ActiveFilterString (in a modal form), starting from the column's filter.
+        Public Sub ShowFilterEditor(column As GridColumn)
+            Using form As New FilterEditorForm(Me, column)
+                form.ShowDialog(If(GridControl?.FindForm(), Nothing))
+            End Using
+        End Sub
+
+        Friend Sub SortChanged()
+            Rebuild()
+            LayoutChanged()
+        End Sub
+
+        Private Sub CancelNewRow()
+            If fNewItem Is Nothing Then Return
+            fModified = False
+            PostRow()
+        End Sub
+
+        ''' <summary>The row handle of the first row whose field equals the value (InvalidRowHandle when none).</summary>
+        Friend Function LocateByValue(fieldName As String, value As Object) As Integer
+            For h = 0 To DataRowCount - 1
+                If CriteriaNode.CompareValues(GetRowCellValue(h, fieldName), value) = 0 Then Return h
+            Next
+            Return GridControl.InvalidRowHandle
+        End Function
+
+        ' The rows selected (the focused row when no other was).
+        Friend Function IsRowSelected(rowHandle As Integer) As Boolean
+            Dim item = GetRow(rowHandle)
+            Return item IsNot Nothing AndAlso fSelection.Contains(RowKey(item))
+        End Function
+
+        Friend Sub SelectRows(rowHandles As IEnumerable(Of Integer))
+            fSelection.Clear()
+            For Each h In rowHandles
+                Dim item = GetRow(h)
+                If item IsNot Nothing Then fSelection.Add(RowKey(item))
+            Next
+            RefreshView()
         End Sub
     End Class
 
@@ -99,6 +327,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Partial Public Class GridView
         Inherits Base.ColumnView
+
+        Private fFocusedColumn As GridColumn
 
         Public Property FixedLineWidth As Integer
         Public Property FocusRectStyle As DrawFocusRectStyle
@@ -117,99 +347,101 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection
         Public ReadOnly Property OptionsView As New GridOptionsView
 
-        ' Part 2: the focused column; setting it moves the focus and raises FocusedColumnChanged
-        Public Property FocusedColumn As XtraGrid.Columns.GridColumn
-
-        Public ReadOnly Property VisibleColumns As List(Of XtraGrid.Columns.GridColumn)
+        ' The focused column; setting it closes the open cell editor (posting its value) and raises FocusedColumnChanged.
+        Public Property FocusedColumn As GridColumn
             Get
-                Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+                Return fFocusedColumn
+            End Get
+            Set(value As GridColumn)
+                If value Is fFocusedColumn Then Return
+                CloseEditor()
+                Dim old = fFocusedColumn
+                fFocusedColumn = value
+                RefreshView()
+                RaiseEvent FocusedColumnChanged(Me, New Base.FocusedColumnChangedEventArgs(old, value))
+            End Set
+        End Property
+
+        Public ReadOnly Property VisibleColumns As List(Of GridColumn)
+            Get
+                Return ShownColumns()
             End Get
         End Property
 
-        Public Event BeforeLeaveRow As Base.RowAllowEventHandler
         Public Event CustomDrawCell As Base.RowCellCustomDrawEventHandler
         Public Event CustomDrawEmptyForeground As Base.CustomDrawEventHandler
         Public Event FocusedColumnChanged As Base.FocusedColumnChangedEventHandler
         Public Event RowCellClick As RowCellClickEventHandler
         Public Event RowClick As RowClickEventHandler
-        Public Event RowDeleted As Data.RowDeletedEventHandler
         Public Event ShowingPopupEditForm As ShowingPopupEditFormEventHandler
 
-        Public Function CalcHitInfo(point As Point) As ViewInfo.GridHitInfo
-            ' Part 2: what of the view lies under the point (client coordinates of the grid control)
-            Return New ViewInfo.GridHitInfo()
+        Protected Overrides Function AutoPopulate() As Boolean
+            Return OptionsBehavior.AutoPopulateColumns
         End Function
 
-        Public Function GetFocusedRowCellDisplayText(column As XtraGrid.Columns.GridColumn) As String
+        Friend Overrides Function GroupedColumns() As List(Of GridColumn)
+            Return Columns.Where(Function(c) c.GroupIndex >= 0).OrderBy(Function(c) c.GroupIndex).ToList()
+        End Function
+
+        ' The visible columns in the order shown: left-fixed ones first, right-fixed ones last; grouped columns are
+        ' shown only with ShowGroupedColumns.
+        Friend Overrides Function ShownColumns() As List(Of GridColumn)
+            Return MyBase.ShownColumns().Where(Function(c) c.GroupIndex < 0 OrElse OptionsView.ShowGroupedColumns).
+                OrderBy(Function(c) If(c.Fixed = FixedStyle.Left, 0, If(c.Fixed = FixedStyle.Right, 2, 1))).ToList()
+        End Function
+
+        Friend Sub RaiseCustomDrawCell(e As Base.RowCellCustomDrawEventArgs)
+            RaiseEvent CustomDrawCell(Me, e)
+        End Sub
+
+        Friend Sub RaiseCustomDrawEmptyForeground(e As Base.CustomDrawEventArgs)
+            RaiseEvent CustomDrawEmptyForeground(Me, e)
+        End Sub
+
+        Friend Sub RaiseRowClick(rowHandle As Integer, column As GridColumn, e As MouseEventArgs)
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(rowHandle, column, e))
+            RaiseEvent RowClick(Me, New RowClickEventArgs(rowHandle, e))
+        End Sub
+
+        ' What of the view lies under the point (client coordinates of the grid control).
+        Public Function CalcHitInfo(point As Point) As ViewInfo.GridHitInfo
+            Return HitTest(point)
+        End Function
+
+        Public Function GetFocusedRowCellDisplayText(column As GridColumn) As String
             Return GetRowCellDisplayText(FocusedRowHandle, column)
         End Function
 
-        Public Sub SetFocusedRowCellValue(column As XtraGrid.Columns.GridColumn, value As Object)
+        Public Sub SetFocusedRowCellValue(column As GridColumn, value As Object)
             SetRowCellValue(FocusedRowHandle, column, value)
         End Sub
 
         Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
-            SetRowCellValue(FocusedRowHandle, Columns(fieldName), value)
+            SetRowCellValue(FocusedRowHandle, fieldName, value)
         End Sub
 
-        Public Sub SetRowCellValue(rowHandle As Integer, column As XtraGrid.Columns.GridColumn, value As Object)
-            ' Part 2: write the value into the row's field
-        End Sub
-
-        Public Sub AddNewRow()
-            ' Part 2: add a new row to the data source and focus it
-        End Sub
-
-        Public Sub DeleteRow(rowHandle As Integer)
-            ' Part 2: delete the row from the data source and raise RowDeleted
-        End Sub
-
-        Public Sub UpdateCurrentRow()
-            ' Part 2: end the edit of the focused row, post it to the data source and raise RowUpdated
-        End Sub
-
+        ' Selects every row (DeleteSelectedRows then deletes them all).
         Public Sub SelectAll()
-            ' Part 2: select every row
+            SelectRows(Enumerable.Range(0, DataRowCount))
         End Sub
 
+        ' Opens the focused cell's editor (its column's ColumnEdit) when the grid is on screen.
         Public Sub ShowEditor()
-            ' Part 2: open the focused cell's editor (its column's ColumnEdit)
+            OpenEditor()
         End Sub
 
+        ' Edits the focused row (or the row being added) in a modal form of the visible columns; raises
+        ' ShowingPopupEditForm first. Update posts the row, Cancel drops a new row.
         Public Sub ShowEditForm()
-            ' Part 2: edit the focused row in a form of its columns (raises ShowingPopupEditForm)
+            Using form As New EditForm(Me)
+                RaiseEvent ShowingPopupEditForm(Me, New ShowingPopupEditFormEventArgs(form))
+                form.ShowDialog(If(GridControl?.FindForm(), Nothing))
+            End Using
         End Sub
 
+        ' Sizes each visible column to its content.
         Public Sub BestFitColumns(Optional fast As Boolean = False)
-            ' Part 2: size each visible column to its content
-        End Sub
-
-        Public Sub Print()
-            ' Part 2: print the rows the view shows
-        End Sub
-
-        Public Sub ShowPrintPreview()
-            ' Part 2: preview the printout of the rows the view shows
-        End Sub
-
-        Public Sub ShowRibbonPrintPreview()
-            ShowPrintPreview()
-        End Sub
-
-        Public Sub ExportToCsv(filePath As String)
-            ' Part 2: write the rows the view shows to the file as CSV
-        End Sub
-
-        Public Sub ExportToHtml(filePath As String)
-            ' Part 2: write the rows the view shows to the file as an HTML table
-        End Sub
-
-        Public Sub ExportToPdf(filePath As String)
-            ' Part 2: write the rows the view shows to the file as PDF
-        End Sub
-
-        Public Sub ExportToText(filePath As String)
-            ' Part 2: write the rows the view shows to the file as tab-separated text
+            FitColumns()
         End Sub
     End Class
 
