@@ -75,17 +75,11 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>The data rows the report prints: BeforePrint runs first (handlers set query parameters there).</summary>
         Friend Function DataRows() As List(Of DataRowView)
-            Dim table As DataTable = Nothing
+            Dim table = TryCast(DataSource, DataTable)
             Dim sql = TryCast(DataSource, DataAccess.Sql.SqlDataSource)
             If sql IsNot Nothing AndAlso sql.Queries.Count > 0 Then
                 sql.Fill()
                 table = sql.Result(If(DataMember = "", sql.Queries(0).Name, DataMember))
-            ElseIf TypeOf DataSource Is DataSet Then
-                table = CType(DataSource, DataSet).Tables(DataMember)
-            ElseIf TypeOf DataSource Is DataView Then
-                table = CType(DataSource, DataView).ToTable()
-            Else
-                table = TryCast(DataSource, DataTable)
             End If
             If table Is Nothing Then Return Nothing
             Return New DataView(table) With {.RowFilter = FilterString}.Cast(Of DataRowView)().ToList()
@@ -176,7 +170,7 @@ Namespace DevExpress.XtraReports.UI
 
         Sub Finish()
             For Each p In pageInfos
-                p.Item1.Text = String.Format(If(String.IsNullOrEmpty(p.Item2.Format), If(p.Item2.PageInfo = XtraPrinting.PageInfo.Number, "{0}", "{0} / {1}"), p.Item2.Format), p.Item3, doc.Pages.Count)
+                p.Item1.Text = String.Format(If(String.IsNullOrEmpty(p.Item2.Format), "{0} / {1}", p.Item2.Format), p.Item3, doc.Pages.Count)
             Next
         End Sub
     End Class
@@ -556,7 +550,6 @@ Namespace DevExpress.XtraPrinting
 
     Public Enum PageInfo
         DateTime
-        Number
         NumberOfTotal
     End Enum
 
