@@ -221,14 +221,13 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Function CreateInner() As Control
             Dim box As New ComboBox With {.DropDownStyle = If(Properties.TextEditStyle = XtraEditors.Controls.TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)}
-            AddHandler box.DropDown, Sub() FillItems(box)
+            AddHandler Properties.Items.Changed, Sub() FillItems(box)
             AddHandler box.SelectedIndexChanged, Sub() If Not Showing AndAlso box.SelectedIndex >= 0 Then EditValue = Properties.ItemValue(Properties.Items(box.SelectedIndex))
             AddHandler box.TextChanged, Sub() If Not Showing AndAlso box.DropDownStyle = ComboBoxStyle.DropDown AndAlso box.SelectedIndex < 0 Then OnUserText(box.Text)
             Return box
         End Function
 
         Private Sub FillItems(box As ComboBox)
-            If box.Items.Count = Properties.Items.Count Then Return
             Dim was = Showing
             Showing = True
             box.Items.Clear()
@@ -239,7 +238,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub UpdateInner()
             Dim box = CType(Inner, ComboBox)
-            FillItems(box)
+            If box.Items.Count <> Properties.Items.Count Then FillItems(box)
             box.SelectedIndex = If(SelectedIndex < box.Items.Count, SelectedIndex, -1)
             If box.SelectedIndex < 0 AndAlso box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = Text
         End Sub

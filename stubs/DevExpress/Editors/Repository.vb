@@ -139,7 +139,7 @@ Namespace DevExpress.XtraEditors.Repository
     Partial Public Class RepositoryItemComboBox
         Inherits RepositoryItemPopupBase
 
-        Public ReadOnly Property Items As New DXCollection(Of Object)
+        Public ReadOnly Property Items As New ComboBoxItemCollection
 
         Protected Friend Overrides Function NewEditor() As BaseEdit
             Return New ComboBoxEdit()
@@ -165,6 +165,33 @@ Namespace DevExpress.XtraEditors.Repository
             Dim index = IndexOfValue(editValue)
             Return If(index >= 0, ItemText(Items(index)), MyBase.GetDisplayText(editValue))
         End Function
+    End Class
+
+    ''' <summary>A combo box's items; Changed tells its editors to list them again.</summary>
+    Partial Public Class ComboBoxItemCollection
+        Inherits DXCollection(Of Object)
+
+        Friend Event Changed As EventHandler
+
+        Protected Overrides Sub InsertItem(index As Integer, item As Object)
+            MyBase.InsertItem(index, item)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As Object)
+            MyBase.SetItem(index, item)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
     End Class
 
     Partial Public Class RepositoryItemImageComboBox

@@ -244,7 +244,8 @@ Namespace DevExpress.XtraLayout
         Private tabs As TabControl
         Private fSelectedIndex As Integer
 
-        Public ReadOnly Property TabPages As New DXCollection(Of LayoutControlGroup)
+        ' The designer adds the pages as an array of BaseLayoutItem.
+        Public ReadOnly Property TabPages As New DXCollection(Of BaseLayoutItem)
 
         Public Property SelectedTabPageIndex As Integer
             Get
@@ -259,7 +260,7 @@ Namespace DevExpress.XtraLayout
         Public Property SelectedTabPage As LayoutControlGroup
             Get
                 Dim index = SelectedTabPageIndex
-                Return If(index >= 0 AndAlso index < TabPages.Count, TabPages(index), Nothing)
+                Return If(index >= 0 AndAlso index < TabPages.Count, TryCast(TabPages(index), LayoutControlGroup), Nothing)
             End Get
             Set(value As LayoutControlGroup)
                 SelectedTabPageIndex = TabPages.IndexOf(value)
@@ -270,7 +271,7 @@ Namespace DevExpress.XtraLayout
             MyBase.Place(layout, container, origin)
             tabs = New TabControl With {.Bounds = Bounds(origin)}
             container.Controls.Add(tabs)
-            For Each page In TabPages
+            For Each page In TabPages.OfType(Of LayoutControlGroup)()
                 Dim tab As New TabPage(page.Text)
                 tabs.TabPages.Add(tab)
                 page.PlaceItems(layout, tab, New Point(Math.Max(0, (tabs.DisplayRectangle.Width - page.Size.Width) \ 2), 2))
