@@ -26,9 +26,10 @@ Partial Public Class New_Sale_Invoice
         End Select
     End Sub
     ''' <summary>
-    ''' The footer sum of the column: its first summary item.
+    ''' The footer sum of the column (its first summary item) as a Double, which the ledger's
+    ''' Credit and Debit take; a sum may come as a Decimal.
     ''' </summary>
-    Function GetTotal(col As DevExpress.XtraGrid.Columns.GridColumn) As Object
-        Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
+    Function GetTotal(col As DevExpress.XtraGrid.Columns.GridColumn) As Double
+        Return Convert.ToDouble(CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
     End Function
 End Class

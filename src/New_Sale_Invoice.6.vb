@@ -43,7 +43,17 @@ Partial Public Class New_Sale_Invoice
         End Try
     End Function
 
+    ''' <summary>
+    ''' The customer (TextEdit2's value as text) the form was last set for; Nothing before the first.
+    ''' </summary>
+    Dim shownCustomer As String
+
     Private Sub TextEdit2_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit2.EditValueChanged
+        ' The same customer again, e.g. its id read back from the invoice row as text, changes
+        ' nothing.
+        Dim customer = Convert.ToString(TextEdit2.EditValue)
+        If shownCustomer IsNot Nothing AndAlso customer = shownCustomer Then Return
+        shownCustomer = customer
         ' Each button keeps the customer's value in Tag and is enabled only when it is not empty.
         BarButtonItem3.Tag = LookUpColumn(sender, "Role")
         BarButtonItem3.Enabled = BarButtonItem3.Tag <> ""
@@ -218,9 +228,10 @@ Partial Public Class New_Sale_Invoice
     Private Sub WindowsUIButtonPanel1_ButtonClick(sender As Object, e As ButtonEventArgs) Handles WindowsUIButtonPanel1.ButtonClick
         ' Here the buttons' captions are empty; "new" and "delete" sit in their Tag.
         If e.Button.Properties.Tag = "new" Then
-            GridView1.AddNewRow()
-            GridView1.FocusedRowHandle = GridView1.FocusedRowHandle
+            ' The item column is focused first: a column change recalculates and posts the focused
+            ' line, which would post the new line empty.
             GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+            GridView1.AddNewRow()
             GridView1.ShowEditor()
         Else
             RemoveFocusedLine()
