@@ -5,11 +5,6 @@ Namespace DevExpress.Utils
 
     Partial Public Class SuperToolTip
         Public ReadOnly Property Items As New DXCollection(Of BaseToolTipItem)
-
-        ' The tooltip's text: its items' texts, one a line (what a plain WinForms tooltip can show).
-        Friend Function GetText() As String
-            Return String.Join(vbCrLf, Items.OfType(Of ToolTipItem).Select(Function(item) item.Text).Where(Function(text) text <> ""))
-        End Function
     End Class
 
     Partial Public Class BaseToolTipItem
@@ -41,13 +36,6 @@ Namespace DevExpress.Utils
         Public ReadOnly Property AppearanceTitle As New AppearanceObject
 
         Public Event BeforeShow As ToolTipControllerShowEventHandler
-
-        ' Asks the program (BeforeShow) whether the tooltip of the object (e.g. a bar item link) may show.
-        Friend Function MayShow(selectedObject As Object) As Boolean
-            Dim e As New ToolTipControllerShowEventArgs(selectedObject)
-            RaiseEvent BeforeShow(Me, e)
-            Return e.Show
-        End Function
     End Class
 
     Partial Public Class ToolTipControllerShowEventArgs

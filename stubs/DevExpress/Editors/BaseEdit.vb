@@ -638,8 +638,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             ContextMenuStrip = New ContextMenuStrip()
-            ContextMenuStrip.Items.Add("Load...", Nothing, AddressOf LoadPicture)
-            ContextMenuStrip.Items.Add("Clear", Nothing, Sub() EditValue = Nothing)
+            ContextMenuStrip.Items.AddRange(MenuItems())
         End Sub
 
         Public Shadows ReadOnly Property Properties As Repository.RepositoryItemPictureEdit
@@ -674,9 +673,15 @@ Namespace DevExpress.XtraEditors
         ' The picture menu (the program shows it on a left click, found by this name).
         Friend ReadOnly Property Menu As Utils.Menu.DXPopupMenu
             Get
-                Return New Utils.Menu.DXPopupMenu()
+                Dim popup As New Utils.Menu.DXPopupMenu()
+                popup.Items.AddRange(MenuItems())
+                Return popup
             End Get
         End Property
+
+        Private Function MenuItems() As ToolStripItem()
+            Return {New ToolStripMenuItem("Load...", Nothing, AddressOf LoadPicture), New ToolStripMenuItem("Clear", Nothing, Sub() EditValue = Nothing)}
+        End Function
 
         Private Sub LoadPicture(sender As Object, e As EventArgs)
             Using dialog As New OpenFileDialog With {.Filter = "Pictures|*.png;*.jpg;*.jpeg;*.bmp;*.gif|All files|*.*"}

@@ -72,7 +72,7 @@ Namespace DevExpress.XtraEditors
                            If row Is Nothing Then Return
                            ClosePopup()
                            EditValue = Properties.ValueOf(row.Tag)
-                           If key IsNot Nothing Then OnKeyDown(key)
+                           If key IsNot Nothing Then OnKeyDown(key) Else OnRowClicked()
                        End Sub
             AddHandler list.CellClick, Sub(s, e) If e.RowIndex >= 0 Then pick(list.Rows(e.RowIndex), Nothing)
             Dim enter = Sub(s As Object, e As KeyEventArgs)
@@ -90,6 +90,10 @@ Namespace DevExpress.XtraEditors
                                              End Sub
             Return panel
         End Function
+
+        ' After a row is picked with the mouse (a grid lookup raises its view's RowClick).
+        Protected Overridable Sub OnRowClicked()
+        End Sub
     End Class
 
     Partial Public Class LookUpEdit
@@ -142,6 +146,10 @@ Namespace DevExpress.XtraEditors
             Properties.FocusViewRow(EditValue)
             MyBase.OnEditValueChanged(e)
         End Sub
+
+        Protected Overrides Sub OnRowClicked()
+            Properties.RaiseViewRowClick()
+        End Sub
     End Class
 
     Partial Public Class SearchLookUpEdit
@@ -160,6 +168,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnEditValueChanged(e As EventArgs)
             Properties.FocusViewRow(EditValue)
             MyBase.OnEditValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnRowClicked()
+            Properties.RaiseViewRowClick()
         End Sub
     End Class
 

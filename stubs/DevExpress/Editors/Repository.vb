@@ -355,6 +355,10 @@ Namespace DevExpress.XtraEditors.Repository
                 If BaseEdit.SameValue(View.GetRowCellValue(handle, ValueMember), value) Then View.FocusedRowHandle = handle : Return
             Next
         End Sub
+
+        Friend Sub RaiseViewRowClick()
+            If View IsNot Nothing Then View.RaiseRowClick(View.FocusedRowHandle, Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        End Sub
     End Class
 
     Partial Public Class RepositoryItemSearchLookUpEdit
