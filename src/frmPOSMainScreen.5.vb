@@ -1,4 +1,6 @@
 Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Tile
 Imports DevExpress.XtraBars.Docking2010.Customization
 Imports DevExpress.XtraBars.Docking2010.Views.WindowsUI
@@ -213,5 +215,51 @@ Partial Public Class frmPOSMainScreen
         Catch ex As Exception
             ErrorMessage(ex)
         End Try
+    End Sub
+
+    Private Sub frmPOSMainScreen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The amount columns are summed: GetTotal, rr and save read these totals.
+        For Each c As GridColumn In {colTotalDiscount, colTaxableValues, colCGSTAmt_, colSGSTAmt_, colIGSTAmt_, colCESSAmt_, colTotalAmt_}
+            c.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+        Next
+        ' The print choice RadioGroup1 saved ("0", "1" or "2"); nothing before the first choice.
+        Dim printChoice As String = getreg(_ProductName, "regposwiprint")
+        If printChoice <> "" Then RadioGroup1.SelectedIndex = Val(printChoice)
+        ' The barcode box has the focus when the screen shows.
+        Me.ActiveControl = TextEdit2
+        ' Its Tick opens the first invoice and stops the timer.
+        Timer1.Start()
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        ' A counter customer is an Individual (B2C).
+        Dim customer As New New_Business(Mode.NewRow, 1)
+        Child(customer, False)
+        Me.BusinessTableAdapter.Fill(Me.MitaTixDataSet.Business, _CompanyCode)
+        ' A saved customer has its database id; one not saved keeps the negative id of a new row.
+        Dim id = GetCurrentRowValueViaBinding(customer.BusinessBindingSource, "id")
+        If Val(id) > 0 Then LookUpEdit1.EditValue = id
+    End Sub
+
+    Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "Role", CustomerValue("Role"))
+        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "GST Tin", CustomerValue("GST Tin"))
+        ' The lines already on the sale take the GST of the customer's state.
+        For r = 0 To GridView5.DataRowCount - 1
+            RateLine(r)
+        Next
+        GridView5.UpdateCurrentRow()
+        rr()
+    End Sub
+
+    Private Sub GridView5_FocusedColumnChanged(sender As Object, e As FocusedColumnChangedEventArgs) Handles GridView5.FocusedColumnChanged
+        ' Leaving a cell (a rate typed in, or the quantity and discount dialogs' focus moves)
+        ' recalculates the line.
+        CalculateLine(GridView5.FocusedRowHandle)
+        rr()
+    End Sub
+
+    Private Sub GridView5_RowCountChanged(sender As Object, e As EventArgs) Handles GridView5.RowCountChanged
+        rr()
     End Sub
 End Class
