@@ -136,7 +136,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Dim strip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False}
             BarItemLink.Fill(strip.Items, Deferred.Snapshot(group.ItemLinks), False, True)
             Dim caption As New Label With {.Text = group.Text, .Dock = DockStyle.Bottom, .Height = 18, .TextAlign = ContentAlignment.MiddleCenter}
-            Dim box As New Panel With {.Height = Math.Max(60, fGroups.ClientSize.Height - 8), .Enabled = group.Enabled, .BorderStyle = BorderStyle.FixedSingle}
+            Dim box As New Panel With {.Height = Math.Max(60, fGroups.ClientSize.Height - SystemInformation.HorizontalScrollBarHeight - 6), .Enabled = group.Enabled, .BorderStyle = BorderStyle.FixedSingle}
             box.Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(group.Text, caption.Font).Width + 30) + 4
             box.Controls.Add(strip)
             box.Controls.Add(caption)
