@@ -23,6 +23,7 @@ Partial Class SMS_WorkShop
         Me.ListBoxControl1 = New DevExpress.XtraEditors.ListBoxControl()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.ListBoxControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -65,11 +66,21 @@ Partial Class SMS_WorkShop
         Me.SimpleButton1.TabIndex = 3
         Me.SimpleButton1.Text = "Save"
         '
+        'SimpleButton2
+        '
+        Me.SimpleButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.SimpleButton2.Location = New System.Drawing.Point(12, 346)
+        Me.SimpleButton2.Name = "SimpleButton2"
+        Me.SimpleButton2.Size = New System.Drawing.Size(75, 23)
+        Me.SimpleButton2.TabIndex = 4
+        Me.SimpleButton2.Text = "Insert"
+        '
         'SMS_WorkShop
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(584, 381)
+        Me.Controls.Add(Me.SimpleButton2)
         Me.Controls.Add(Me.SimpleButton1)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.ListBoxControl1)
@@ -85,4 +96,5 @@ Partial Class SMS_WorkShop
     Friend WithEvents ListBoxControl1 As DevExpress.XtraEditors.ListBoxControl
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Edits an SMS template: the notify form of the title loads SMS\&lt;title&gt;.rtf and replaces
-''' each [Field] tag with that field's value. A double click on a field inserts its tag.
+''' each [Field] tag with that field's value. A double click on a field (or Insert) puts its tag at the cursor.
 ''' </summary>
 Public Class SMS_WorkShop
     Protected Title As String
@@ -28,7 +28,7 @@ Public Class SMS_WorkShop
         If File.Exists(TemplateFile) Then RichTextBox1.LoadFile(TemplateFile)
     End Sub
 
-    Private Sub ListBoxControl1_DoubleClick(sender As Object, e As EventArgs) Handles ListBoxControl1.DoubleClick
+    Private Sub ListBoxControl1_DoubleClick(sender As Object, e As EventArgs) Handles ListBoxControl1.DoubleClick, SimpleButton2.Click
         If ListBoxControl1.SelectedItem Is Nothing Then Exit Sub
         RichTextBox1.SelectedText = "[" & ListBoxControl1.SelectedItem.ToString & "]"
         RichTextBox1.Focus()
