@@ -379,12 +379,11 @@ Partial Class Select_Company
         'HyperlinkLabelControl1
         '
         Me.HyperlinkLabelControl1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.HyperlinkLabelControl1.Location = New System.Drawing.Point(129, 45)
+        Me.HyperlinkLabelControl1.Location = New System.Drawing.Point(180, 43)
         Me.HyperlinkLabelControl1.Name = "HyperlinkLabelControl1"
         Me.HyperlinkLabelControl1.Size = New System.Drawing.Size(104, 13)
         Me.HyperlinkLabelControl1.TabIndex = 1
         Me.HyperlinkLabelControl1.Text = "Create new Company"
-        Me.HyperlinkLabelControl1.Visible = False
         '
         'SimpleButton1
         '
