@@ -4,13 +4,17 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# The tests get a HOME of their own, so the registry Mono keeps there (the trial licence among it) starts new.
+home=$(mktemp -d)
+trap 'rm -rf "$home"' EXIT
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   xvfb=$!
-  trap 'kill $xvfb 2>/dev/null || true' EXIT
+  trap 'kill $xvfb 2>/dev/null || true; rm -rf "$home"' EXIT
   export DISPLAY=:97
   sleep 1
 fi
 dotnet build src/MitaTix.vbproj -nologo -v q
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
-dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo
+dotnet build tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo -v q
+dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo --no-build -e HOME="$home"

@@ -1,0 +1,64 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' Answers the modal dialogs the code under test opens, as a user would. A WinForms timer runs inside
+''' the dialogs' own message loops and hands each open form to the test's answer, topmost first; the
+''' answer acts on the form it knows and returns True. Clicks are posted (Press), so a dialog that a
+''' click opens is answered too. After the time limit every form is closed and TimedOut is set.
+''' </summary>
+Public Class DialogAnswers
+    Implements IDisposable
+
+    ReadOnly timer As New Timer With {.Interval = 150}
+    ReadOnly deadline As Date
+    Public TimedOut As Boolean
+
+    Public Sub New(answer As Func(Of Form, Boolean), Optional seconds As Integer = 90)
+        deadline = Now.AddSeconds(seconds)
+        AddHandler timer.Tick, Sub()
+                                   Dim forms = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Reverse().ToList()
+                                   If Now > deadline Then
+                                       TimedOut = True
+                                       timer.Stop()
+                                       forms.ForEach(Sub(f) f.Close())
+                                       Return
+                                   End If
+                                   For Each f In forms
+                                       If answer(f) Then Exit For
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>The control of that type inside the form (or control), at any depth.</summary>
+    Public Shared Function Find(Of T As Control)(root As Control) As T
+        For Each c As Control In root.Controls
+            If TypeOf c Is T Then Return CType(c, T)
+            Dim inner = Find(Of T)(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Clicks the button (or the form's button with that text) once the current tick is over.</summary>
+    Public Shared Sub Press(button As Button)
+        button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
+    End Sub
+
+    Public Shared Sub Press(form As Form, text As String)
+        Press(AllControls(form).OfType(Of Button)().First(Function(b) b.Text = text))
+    End Sub
+
+    Private Shared Iterator Function AllControls(root As Control) As IEnumerable(Of Control)
+        For Each c As Control In root.Controls
+            Yield c
+            For Each inner In AllControls(c)
+                Yield inner
+            Next
+        Next
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+    End Sub
+End Class
