@@ -107,6 +107,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler fTable.CellPainting, AddressOf OnCellPainting
             AddHandler fTable.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler fTable.SelectionChanged, AddressOf OnSelectionChanged
+            AddHandler fTable.CellMouseDown, AddressOf OnCellMouseDown
             AddHandler fTable.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler fTable.DoubleClick, Sub(s, e) fView.RaiseDoubleClick(e)
             AddHandler fTable.MouseDown, Sub(s, e) fView.RaiseMouseDown(e)
@@ -129,6 +130,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>The table's columns again (visible columns, captions, widths, fixed columns).</summary>
         Public Sub RebuildColumns()
+            If IsDisposed Then Return
             CloseEditor(False)
             fUpdating = True
             Try
@@ -147,7 +149,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     End If
                     cell.HeaderText = column.GetCaption()
                     cell.SortMode = DataGridViewColumnSortMode.NotSortable
-                    If column.Width > 0 Then cell.Width = column.Width
+                    If column.Width > 0 Then
+                        cell.Width = column.Width
+                        cell.FillWeight = column.Width
+                    End If
                     fTable.Columns.Add(cell)
                 Next
                 For Each column In fShown.Where(Function(c) c.Fixed = FixedStyle.Left)
@@ -161,7 +166,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Shows the view's rows and options again and puts the current cell on the focused row and column.</summary>
         Public Sub RefreshRows()
-            If fUpdating Then Return
+            If fUpdating OrElse IsDisposed Then Return
             fUpdating = True
             Try
                 Dim options = fView.OptionsView
@@ -186,6 +191,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
                 Dim row = rows.IndexOf(fView.FocusedRowHandle)
                 Dim col = Math.Max(0, fShown.IndexOf(fView.FocusedColumn))
+                If row < 0 AndAlso fTable.IsHandleCreated AndAlso fTable.CurrentCell IsNot Nothing Then fTable.CurrentCell = Nothing
                 If row >= 0 AndAlso col < fTable.Columns.Count AndAlso fTable.IsHandleCreated AndAlso
                    (fTable.CurrentCell Is Nothing OrElse fTable.CurrentCell.RowIndex <> row OrElse fTable.CurrentCell.ColumnIndex <> col) Then
                     Try
@@ -335,6 +341,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             fView.SelectRows(fTable.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) HandleAt(r.Index)).Where(Function(h) h >= 0).ToList())
         End Sub
 
+        ''' <summary>A press on a cell focuses its row and column.</summary>
+        Private Sub OnCellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim handle = HandleAt(e.RowIndex), column = ColumnAt(e.ColumnIndex)
+            If e.RowIndex < 0 OrElse fView.GetGroupRow(handle) IsNot Nothing Then Return
+            fView.FocusedRowHandle = handle
+            If column IsNot Nothing AndAlso fView.FocusedRowHandle = handle Then fView.FocusedColumn = column
+        End Sub
+
         Private Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 Then Return
             Dim handle = HandleAt(e.RowIndex), column = ColumnAt(e.ColumnIndex)
@@ -426,6 +440,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim value = CellEditor.Value(fEditor)
             If CriteriaNode.CompareValues(value, fEditorValue) = 0 OrElse (CellEditor.IsEmpty(value) AndAlso CellEditor.IsEmpty(fEditorValue)) Then Return
             fEditorValue = value
+            ' the user's first value in the new item row starts the row being added
+            If fEditorHandle = GridControl.NewItemRowHandle AndAlso fView.GetRow(fEditorHandle) Is Nothing Then fView.StartNewRow()
             fView.SetRowCellValue(fEditorHandle, fEditorColumn, value)
         End Sub
 
@@ -531,6 +547,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             MyBase.OnFormClosed(e)
             If DialogResult = DialogResult.OK Then
+                If fHandle = GridControl.NewItemRowHandle AndAlso fView.GetRow(fHandle) Is Nothing Then fView.StartNewRow()
                 For Each pair In fEditors
                     Dim value = CellEditor.Value(pair.Value)
                     If CriteriaNode.CompareValues(value, fView.GetRowCellValue(fHandle, pair.Key)) = 0 Then Continue For

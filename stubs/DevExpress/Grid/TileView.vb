@@ -173,6 +173,7 @@ Namespace DevExpress.XtraGrid.Views.Tile
         End Function
 
         Public Sub LayoutTiles()
+            If IsDisposed Then Return
             fTiles.Clear()
             fCaptions.Clear()
             Dim size = TileSize(), gap = Math.Max(fView.OptionsTiles.IndentBetweenItems, 8)

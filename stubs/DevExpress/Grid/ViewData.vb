@@ -25,6 +25,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private fGroups As New List(Of GroupRow)
         Private fNewItem As Object                      ' the row AddNewRow or the new item row started, until posted
         Private fAdding As Boolean
+        Private fBinding As Boolean
         Private fFocused As Integer = GridControl.InvalidRowHandle
         Private fFocusedKey As Object                   ' the focused row, found again after the list changed
         Private fModified As Boolean                    ' the focused row was edited since it was last posted
@@ -39,6 +40,18 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Reads the grid's data source again (the grid's DataSource, DataMember or MainView changed).</summary>
         Friend Sub Bind()
+            If fBinding Then Return
+            fBinding = True
+            Try
+                BindList()
+            Finally
+                fBinding = False
+            End Try
+            If Initialized Then PopulateColumns()
+            Rebuild()
+        End Sub
+
+        Private Sub BindList()
             Dim bl = TryCast(fList, IBindingList)
             If bl IsNot Nothing Then RemoveHandler bl.ListChanged, AddressOf OnListChanged
             If fCurrency IsNot Nothing Then RemoveHandler fCurrency.PositionChanged, AddressOf OnPositionChanged
@@ -65,8 +78,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If bl IsNot Nothing Then AddHandler bl.ListChanged, AddressOf OnListChanged
             If fCurrency IsNot Nothing Then AddHandler fCurrency.PositionChanged, AddressOf OnPositionChanged
             If fTables IsNot Nothing Then AddHandler fTables.CollectionChanged, AddressOf OnTablesChanged
-            If Initialized Then PopulateColumns()
-            Rebuild()
         End Sub
 
         ''' <summary>A view without columns gets one per field of its data (once the designer's setup is done).</summary>
@@ -101,7 +112,16 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>The list, bound again when the source could not give it before (a SqlDataSource filled later).</summary>
         Private Function List() As IList
-            If fList Is Nothing AndAlso GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso GridControl.DataSource IsNot Nothing Then Bind()
+            If fList Is Nothing AndAlso Not fBinding AndAlso GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso GridControl.DataSource IsNot Nothing Then
+                ' a source that could not give its rows before (a SqlDataSource whose query was not there) is asked again
+                fBinding = True
+                Try
+                    BindList()
+                Finally
+                    fBinding = False
+                End Try
+                If fList IsNot Nothing Then Rebuild()
+            End If
             Return fList
         End Function
 
@@ -178,8 +198,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                 focused = fRows.Count - 1
             End If
             SetFocused(focused)
-            Dim countChanged = RowCount <> fRowCount
-            fRowCount = RowCount
+            Dim count = fRows.Count + fGroups.Count
+            Dim countChanged = count <> fRowCount
+            fRowCount = count
             RefreshView()
             If focused <> oldFocused Then
                 fModified = False
@@ -262,10 +283,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If rowHandle = GridControl.NewItemRowHandle Then Return fNewItem
             If rows Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= fRows.Count Then Return Nothing
             Return rows(fRows(rowHandle))
-        End Function
-
-        Friend Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Return rowHandle = GridControl.NewItemRowHandle
         End Function
 
         ' ---- values ----
@@ -477,7 +494,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ''' <summary>Adds a new row to the data source (it stays out of the rows until posted) and focuses it.</summary>
-        Private Sub StartNewRow()
+        Friend Sub StartNewRow()
             Dim bl = TryCast(List(), IBindingList)
             If bl Is Nothing OrElse Not bl.AllowNew Then Return
             fAdding = True

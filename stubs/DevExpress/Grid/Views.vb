@@ -183,14 +183,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return FormatCell(column, GetRowCellValue(rowHandle, column))
         End Function
 
-        ' Writes the value into the row's field (the new item row starts a new row) and raises CellValueChanged.
+        ' Writes the value into the row's field and raises CellValueChanged (the new item row takes values once a row is
+        ' being added: AddNewRow, or the user's editing).
         Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
             If column IsNot Nothing Then SetRowCellValue(rowHandle, column.FieldName, value)
         End Sub
 
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
             List()
-            If rowHandle = GridControl.NewItemRowHandle AndAlso fNewItem Is Nothing Then StartNewRow()
             Dim item = GetRow(rowHandle)
             If item Is Nothing Then Return
             Dim column = Columns(fieldName)
@@ -296,14 +296,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             fModified = False
             PostRow()
         End Sub
-
-        ''' <summary>The row handle of the first row whose field equals the value (InvalidRowHandle when none).</summary>
-        Friend Function LocateByValue(fieldName As String, value As Object) As Integer
-            For h = 0 To DataRowCount - 1
-                If CriteriaNode.CompareValues(GetRowCellValue(h, fieldName), value) = 0 Then Return h
-            Next
-            Return GridControl.InvalidRowHandle
-        End Function
 
         ' The rows selected (the focused row when no other was).
         Friend Function IsRowSelected(rowHandle As Integer) As Boolean
@@ -522,6 +514,22 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Inherits Grid.GridView
 
         Public ReadOnly Property Bands As New DXCollection(Of GridBand)
+
+        ' The visible columns of the visible bands, band by band (a band's rows of columns side by side).
+        Friend Overrides Function ShownColumns() As List(Of Columns.GridColumn)
+            Dim visible = MyBase.ShownColumns()
+            If Bands.Count = 0 Then Return visible
+            Dim ordered As New List(Of Columns.GridColumn)
+            AddBandColumns(Bands, ordered)
+            Return ordered.Where(Function(c) visible.Contains(c)).ToList()
+        End Function
+
+        Private Shared Sub AddBandColumns(bands As IEnumerable(Of GridBand), ordered As List(Of Columns.GridColumn))
+            For Each band In bands.Where(Function(b) b.Visible AndAlso b.VisibleIndex >= 0).OrderBy(Function(b) b.VisibleIndex)
+                ordered.AddRange(band.Columns)
+                AddBandColumns(band.Children, ordered)
+            Next
+        End Sub
     End Class
 
     Partial Public Class AdvBandedGridView
