@@ -442,7 +442,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             fEditorValue = value
             ' the user's first value in the new item row starts the row being added
             If fEditorHandle = GridControl.NewItemRowHandle AndAlso fView.GetRow(fEditorHandle) Is Nothing Then fView.StartNewRow()
-            fView.SetRowCellValue(fEditorHandle, fEditorColumn, value)
+            Try
+                fView.SetRowCellValue(fEditorHandle, fEditorColumn, value)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is OverflowException
+                ' a text the field can't take leaves the cell as it was
+            End Try
         End Sub
 
         Public Sub CloseEditor(post As Boolean)
@@ -552,7 +556,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Dim value = CellEditor.Value(pair.Value)
                     If CriteriaNode.CompareValues(value, fView.GetRowCellValue(fHandle, pair.Key)) = 0 Then Continue For
                     If CellEditor.IsEmpty(value) AndAlso CellEditor.IsEmpty(fView.GetRowCellValue(fHandle, pair.Key)) Then Continue For
-                    fView.SetRowCellValue(fHandle, pair.Key, value)
+                    Try
+                        fView.SetRowCellValue(fHandle, pair.Key, value)
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is OverflowException
+                        ' a text the field can't take leaves the field as it was
+                    End Try
                 Next
                 fView.UpdateCurrentRow()
             ElseIf fHandle = GridControl.NewItemRowHandle Then
