@@ -65,12 +65,11 @@ Partial Public Class frmPOSMainScreen
         SqlDataSource2.Fill()
     End Sub
     ''' <summary>
-    ''' Returns the value of the column's first summary item, as a Double (the ledger entry's
-    ''' Debit and Closing Balance take it).
+    ''' Returns the value of the column's first summary item.
     ''' </summary>
     Public Function GetTotal(ByVal col As GridColumn) As Object
         Try
-            Return Convert.ToDouble(CType(col.Summary(0), GridSummaryItem).SummaryValue)
+            Return CType(col.Summary(0), GridSummaryItem).SummaryValue
         Catch ex As Exception
             ' Any failure, such as a column with no summary, returns the string "None" instead of
             ' a number.

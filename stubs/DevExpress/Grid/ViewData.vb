@@ -523,12 +523,17 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Case Data.SummaryItemType.Count
                     Return fRows.Count
                 Case Data.SummaryItemType.Sum
-                    Dim total As Decimal = 0D
+                    ' Added up as Decimal so that 112.1 + 56 is 168.1, and given back in the column's own type
+                    ' where that is floating point (the program puts the sums into Double fields).
+                    Dim total As Decimal = 0D, floating = False
                     For Each i In fRows
                         Dim v = GetValue(fList(i), field)
-                        If v IsNot Nothing AndAlso Not TypeOf v Is DBNull Then total += Convert.ToDecimal(v)
+                        If v IsNot Nothing AndAlso Not TypeOf v Is DBNull Then
+                            total += Convert.ToDecimal(v)
+                            floating = TypeOf v Is Double OrElse TypeOf v Is Single
+                        End If
                     Next
-                    Return total
+                    Return If(floating, CObj(CDbl(total)), total)
             End Select
             Return Nothing
         End Function
