@@ -78,6 +78,8 @@ Partial Public Class Startup
 
     End Sub
     Private Sub Startup_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        ' Mono raises Shown again each time the hidden window is shown (back from POS): the start runs once.
+        RemoveHandler MyBase.Shown, AddressOf Startup_Shown
         ' This mode is used when none of the registry values below is set.
         Dim _rolemode As RolemodeDB = RolemodeDB.OnlyForMyPC
 
