@@ -21,6 +21,14 @@ Namespace DevExpress.XtraEditors
             MyBase.OnCreateControl()
             Appearance.ApplyTo(Me)
         End Sub
+
+        ' With AllowHtmlString the text's <br> break the line and its other tags are not shown.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Not AllowHtmlString Then MyBase.OnPaint(e) : Return
+            Dim plain = Text.Replace("<br>", vbCrLf).Replace("<br/>", vbCrLf).Replace("<BR>", vbCrLf)
+            plain = System.Text.RegularExpressions.Regex.Replace(plain, "<[^>]*>", "")
+            TextRenderer.DrawText(e.Graphics, plain, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+        End Sub
     End Class
 
     Partial Public Class HyperlinkLabelControl
@@ -240,6 +248,13 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property ContextButtons As New DXCollection(Of SimpleContextButton)
 
         Public Event ContextButtonClick As ContextItemClickEventHandler
+
+        ' Without a data source the selected value is the selected item.
+        Public Shadows ReadOnly Property SelectedValue As Object
+            Get
+                Return If(DataSource Is Nothing, SelectedItem, MyBase.SelectedValue)
+            End Get
+        End Property
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()

@@ -255,8 +255,10 @@ Namespace DevExpress.XtraEditors.Repository
             Return New LookUpEditBase()
         End Function
 
-        ' The rows of DataSource (a BindingSource's rows as it filters and sorts them).
+        ' The rows of DataSource (a BindingSource's rows as it filters and sorts them, not the BindingSource itself:
+        ' what the lookup shows or focuses doesn't move the form's current row).
         Friend Function Rows() As IList
+            If TypeOf DataSource Is BindingSource Then Return CType(DataSource, BindingSource).List
             If TypeOf DataSource Is IListSource Then Return CType(DataSource, IListSource).GetList()
             Return If(TryCast(DataSource, IList), New ArrayList())
         End Function
@@ -350,7 +352,8 @@ Namespace DevExpress.XtraEditors.Repository
                 View.GridControl = New XtraGrid.GridControl()
                 View.GridControl.MainView = View
             End If
-            If View.GridControl.DataSource IsNot DataSource Then View.GridControl.DataSource = DataSource
+            Dim list = Rows()
+            If View.GridControl.DataSource IsNot list Then View.GridControl.DataSource = list
             For handle = 0 To View.DataRowCount - 1
                 If BaseEdit.SameValue(View.GetRowCellValue(handle, ValueMember), value) Then View.FocusedRowHandle = handle : Return
             Next
