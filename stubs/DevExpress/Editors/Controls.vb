@@ -104,7 +104,18 @@ Namespace DevExpress.XtraEditors
 
         Public Property AutoSizeMode As Boolean
         Public Property LineAlignment As Alignment
+        Private fLineColor As Color
+
         Public Property LineColor As Color
+            Get
+                Return fLineColor
+            End Get
+            Set(value As Color)
+                fLineColor = value
+                Invalidate()
+            End Set
+        End Property
+
         Public Property LineOrientation As Orientation
         Public Property LineStyle As System.Drawing.Drawing2D.DashStyle
         Public Property LineThickness As Integer = 1

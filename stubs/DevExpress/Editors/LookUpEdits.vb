@@ -9,6 +9,7 @@ Namespace DevExpress.XtraEditors
         Inherits PopupBaseEdit
 
         Private search As String = ""
+        Private refreshing As Boolean
 
         Public Shadows ReadOnly Property Properties As Repository.RepositoryItemLookUpEditBase
             Get
@@ -28,6 +29,23 @@ Namespace DevExpress.XtraEditors
             Next
             Return text
         End Function
+
+        ' When the rows change (e.g. refilled), the shown text follows once they are in.
+        Protected Overrides Function CreateInner() As Control
+            Dim box = MyBase.CreateInner()
+            Dim rows = TryCast(Properties.DataSource, IBindingList)
+            If rows IsNot Nothing Then AddHandler rows.ListChanged, AddressOf RowsChanged
+            Return box
+        End Function
+
+        Private Sub RowsChanged(sender As Object, e As ListChangedEventArgs)
+            If refreshing OrElse Not IsHandleCreated Then Return
+            refreshing = True
+            BeginInvoke(New MethodInvoker(Sub()
+                                              refreshing = False
+                                              ShowValue()
+                                          End Sub))
+        End Sub
 
         ' Typing opens the drop-down searching for the text.
         Protected Overrides Sub OnUserText(text As String)
