@@ -43,17 +43,7 @@ Partial Public Class New_Sale_Invoice
         End Try
     End Function
 
-    ''' <summary>
-    ''' The customer (TextEdit2's value as text) the form was last set for; Nothing before the first.
-    ''' </summary>
-    Dim shownCustomer As String
-
     Private Sub TextEdit2_EditValueChanged(sender As Object, e As EventArgs) Handles TextEdit2.EditValueChanged
-        ' The same customer again, e.g. its id read back from the invoice row as text, changes
-        ' nothing.
-        Dim customer = Convert.ToString(TextEdit2.EditValue)
-        If shownCustomer IsNot Nothing AndAlso customer = shownCustomer Then Return
-        shownCustomer = customer
         ' Each button keeps the customer's value in Tag and is enabled only when it is not empty.
         BarButtonItem3.Tag = LookUpColumn(sender, "Role")
         BarButtonItem3.Enabled = BarButtonItem3.Tag <> ""

@@ -87,6 +87,13 @@ Namespace DevExpress.XtraEditors
             WriteBindings()
         End Sub
 
+        ' Puts a value in without raising events (a grid cell's value as its editor opens).
+        Friend Sub LoadValue(value As Object)
+            fEditValue = value
+            shownText = Text
+            ShowValue()
+        End Sub
+
         Protected Overridable Function CreateRepositoryItem() As Repository.RepositoryItem
             Return New Repository.RepositoryItem()
         End Function
@@ -109,6 +116,10 @@ Namespace DevExpress.XtraEditors
                 If SameValue(field.GetValue(manager.Current), mine.GetValue(Me)) Then Continue For
                 Try
                     binding.WriteValue()
+                    ' The editor keeps its value as the field now holds it (a key 1 in a text field is "1"): the binding
+                    ' pushing that back is no change.
+                    Dim stored = field.GetValue(manager.Current)
+                    If binding.PropertyName = "EditValue" AndAlso SameValue(stored, fEditValue) Then fEditValue = stored
                 Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 End Try
             Next

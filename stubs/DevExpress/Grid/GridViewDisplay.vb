@@ -481,12 +481,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Shared Function Create(column As GridColumn, value As Object) As Control
             If column.ColumnEdit IsNot Nothing Then
                 Dim editor = column.ColumnEdit.CreateEditor()
-                ' the cell's value is put in quietly: the item's EditValueChanged is for the user's changes, so the value
-                ' goes in while the editor holds a blank item of its own, then the column's item comes back
-                editor.SetProperties(Nothing)
-                editor.EditValue = If(TypeOf value Is DBNull, Nothing, value)
-                editor.SetProperties(column.ColumnEdit)
-                editor.ShowValue()
+                ' the cell's value is put in quietly: the item's EditValueChanged is for the user's changes
+                editor.LoadValue(If(TypeOf value Is DBNull, Nothing, value))
                 Return editor
             End If
             Return New TextBox With {.Text = CriteriaNode.ToText(value), .BorderStyle = BorderStyle.FixedSingle}
