@@ -339,15 +339,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection
         Public ReadOnly Property OptionsView As New GridOptionsView
 
-        ' The focused column; setting it closes the open cell editor (posting its value) and raises FocusedColumnChanged.
+        ' The focused column (the first visible one until another is focused); setting it closes the open cell editor
+        ' (posting its value) and raises FocusedColumnChanged.
         Public Property FocusedColumn As GridColumn
             Get
-                Return fFocusedColumn
+                Return If(fFocusedColumn, ShownColumns().FirstOrDefault())
             End Get
             Set(value As GridColumn)
-                If value Is fFocusedColumn Then Return
+                If value Is FocusedColumn Then Return
                 CloseEditor()
-                Dim old = fFocusedColumn
+                Dim old = FocusedColumn
                 fFocusedColumn = value
                 RefreshView()
                 RaiseEvent FocusedColumnChanged(Me, New Base.FocusedColumnChangedEventArgs(old, value))
