@@ -11,9 +11,9 @@ Public Class New_Receipt
         ' Add any initialization after the InitializeComponent() call.
 
         Select Case Mode
-            Case Mode.EditRow
-                ' Business, bank checkbox and bank account are locked while editing, so the
-                ' adjustment entries go to the same ledgers as the original receipt.
+            Case Mode.EditRow, Mode.DeleteRow
+                ' Business, bank checkbox and bank account are locked while editing or deleting,
+                ' so the entries go to the same ledgers as the original receipt.
                 LayoutControlItem4.Enabled = False
                 LayoutControlItem3.Enabled = False
                 LayoutControlItem1.Enabled = False
@@ -24,8 +24,6 @@ Public Class New_Receipt
                 ' The loaded amount is kept so the ledgers can post only the difference from the
                 ' edited amount.
                 OldValue = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Amount")
-            Case Mode.DeleteRow
-
             Case Mode.ViewOnly
             Case Mode.PrintOnly
                 BanksTableAdapter.Fill(MitaTixDataSet.Banks, _CompanyCode)
@@ -37,7 +35,7 @@ Public Class New_Receipt
             Case Mode.NewRow
                 BanksTableAdapter.Fill(MitaTixDataSet.Banks, _CompanyCode)
                 BusinessTableAdapter.Fill(MitaTixDataSet.Business, _CompanyCode)
-                CompanyTableAdapter.Fill(MitaTixDataSet.Company)
+                CompanyTableAdapter.FillBy(MitaTixDataSet.Company, _CompanyCode)
                 ' The new row must exist before the date and receipt number are set on it.
                 ReceiptBindingSource.AddNew()
                 SetCurrentRowValueViaBinding(ReceiptBindingSource, "[Date]", Now)
@@ -150,7 +148,7 @@ Public Class New_Receipt
                 .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")
                 .Company_Code = _CompanyCode
                 .identy = Val(LookUpEdit2.EditValue)
-                .Credit = AmountSpinEdit.EditValue
+                .Credit = Val(AmountSpinEdit.EditValue)
                 ' For example, a balance of 5000 plus a receipt of 1200 gives 6200.
                 .Closing_Balance = Convert.ToDouble(ClosingBalance.Closing_Balance) + AmountSpinEdit.EditValue
             End With
@@ -183,7 +181,7 @@ Public Class New_Receipt
             With m
                 .Date = DateDateEdit.DateTime
                 .Type = "Payment Return"
-                .Debit = AmountSpinEdit.EditValue
+                .Debit = Val(AmountSpinEdit.EditValue)
                 .note = AmountSpinEdit.EditValue.ToString & " Adjust debit by Edit"
                 .Closing_Balance = Convert.ToDouble(ClosingBalance.Closing_Balance) + -AmountSpinEdit.EditValue
                 .Doc_No = GetCurrentRowValueViaBinding(ReceiptBindingSource, "Receipt Number")

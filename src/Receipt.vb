@@ -183,23 +183,64 @@ Public Class Receipt
                           Page.Text = PageCaptionAndName(0)
                           ' Name the ribbon pages.
                           Page.Name = PageCaptionAndName(1)
+                          ' The commands of this page, as the sale invoice list has them.
+                          Dim Manager = Startup.RibbonControl1.Manager
+                          Dim btnNew As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "New", .LargeGlyph = New Bitmap("Images/Add_32x32.png")}
+                          AddHandler btnNew.ItemClick, AddressOf NewRecord
+                          Dim btnRemove As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Remove", .LargeGlyph = New Bitmap("Images/Delete_32x32.png")}
+                          AddHandler btnRemove.ItemClick, Sub() EditRecord(Mode.DeleteRow)
+                          Dim btnEdit As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Edit", .LargeGlyph = New Bitmap("Images/Edit_32x32.png")}
+                          AddHandler btnEdit.ItemClick, Sub() EditRecord(Mode.EditRow)
+                          ' The body previews the receipt; the arrow opens Quick Print and the PDF export.
+                          Dim btnReceipt As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Receipt", .LargeGlyph = SharedImageCollection1.ImageSource.Images("FileInternetFax.png"),
+                              .ButtonStyle = BarButtonStyle.DropDown, .ActAsDropDown = False, .RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.Large}
+                          AddHandler btnReceipt.ItemClick, Sub() Reporting(MitaTix.Reporting.PRINTSHOW)
+                          Dim btnQuickPrint As New BarButtonItem(Manager, "Quick Print") With {.Id = Manager.GetNewItemId, .Glyph = New Bitmap("Images/PrintListRange (2).png")}
+                          AddHandler btnQuickPrint.ItemClick, Sub() Reporting(MitaTix.Reporting.PRINT)
+                          Dim btnExport As New BarSubItem(Manager, "Export To") With {.Glyph = New Bitmap("Images/SaveHollow.png")}
+                          Dim btnPdf As New BarButtonItem(Manager, "PDF") With {.Id = Manager.GetNewItemId, .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
+                          AddHandler btnPdf.ItemClick, Sub() Reporting(MitaTix.Reporting.PDF)
+                          btnExport.AddItems(New BarItem() {btnPdf})
+                          Dim popup As New PopupMenu(Manager)
+                          popup.ItemLinks.AddRange(New BarItem() {btnQuickPrint, btnExport})
+                          btnReceipt.DropDownControl = popup
+                          Dim btnRefresh As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")}
+                          AddHandler btnRefresh.ItemClick, AddressOf refresh
+                          Dim btnSMS As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Send" & vbCrLf & "Message", .LargeGlyph = New Bitmap("Images/custom mail 2.png")}
+                          AddHandler btnSMS.ItemClick, Sub() Reporting(MitaTix.Reporting.SMS)
+                          Dim btnMail As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images/CheckNames.png")}
+                          AddHandler btnMail.ItemClick, Sub() Reporting(MitaTix.Reporting.MAIL_RECEIPT)
+                          Dim GroupNew As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                          GroupNew.ItemLinks.Add(btnNew)
+                          Dim GroupDelete As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                          GroupDelete.ItemLinks.Add(btnRemove)
+                          Dim GroupAction As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                          GroupAction.ItemLinks.AddRange(New BarItem() {btnEdit, btnReceipt})
+                          Dim GroupRefresh As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                          GroupRefresh.ItemLinks.Add(btnRefresh)
+                          Dim GroupNotify As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+                          GroupNotify.ItemLinks.AddRange(New BarItem() {btnSMS, btnMail})
+                          Page.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {GroupNew, GroupDelete, GroupAction, GroupRefresh, GroupNotify})
+                          PageCategory.Pages.Add(Page)
                           Startup.RibbonControl1.SelectedPage = Page
                           Startup.RibbonControl1.PageCategories.Add(PageCategory)
                       End Sub)
         End Sub)
     End Sub
+    ''' <summary>
+    ''' Opens the focused receipt (card or list) in New_Receipt in the given mode, then reloads the
+    ''' list. EditRecordID changes only when a row is focused.
+    ''' </summary>
     Public Sub EditRecord(ByVal action As Mode)
-        If CheckRow(TileView1) Then
-            ' EditRecordID changes only when CheckRow passes; otherwise it keeps its previous
-            ' value.
-            EditRecordID = GetRowValue(TileView1, colid)
-
+        If checkrowreductionandgeteditrecordid() Then
+            Child(New New_Receipt(action), False)
+            refresh()
         End If
 
     End Sub
     Sub NewRecord()
-
-
+        Child(New New_Receipt(Mode.NewRow), False)
+        refresh()
     End Sub
     Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
