@@ -23,8 +23,54 @@ Public Class frmExpanses
         ' The binding source reads the "tblExpenses" member, which is the name of this query.
         Me.SqlDataSource1.Fill()
     End Sub
-    Private Sub LoadMenu()
-
+    ''' <summary>
+    ''' The commands of the expense page: a new expense (for purchases or for locals), the
+    ''' categories, the focused voucher previewed, printed, exported or sent, and a refresh.
+    ''' </summary>
+    Private Sub LoadMenu(Page As RibbonPage)
+        Dim Manager = Startup.RibbonControl1.Manager
+        Dim btnNew As New BarSubItem With {.Id = Manager.GetNewItemId, .Caption = "New", .LargeGlyph = New Bitmap("Images/Add_32x32.png")}
+        Dim btnPurchase As New BarButtonItem(Manager, "Purchase Expense")
+        AddHandler btnPurchase.ItemClick, Sub()
+                                              Child(New frmNew_Expenses("Purchase"), False)
+                                              refresh()
+                                          End Sub
+        Dim btnLocal As New BarButtonItem(Manager, "Local Expense")
+        AddHandler btnLocal.ItemClick, Sub()
+                                           Child(New frmNew_Expenses(""), False)
+                                           refresh()
+                                       End Sub
+        btnNew.AddItems(New BarItem() {btnPurchase, btnLocal})
+        Dim btnCategory As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Category", .LargeGlyph = SharedImageCollection1.ImageSource.Images("ListSetting.png")}
+        AddHandler btnCategory.ItemClick, AddressOf BtnCategoryGroupclick
+        ' The body previews the voucher; the arrow opens Quick Print and the PDF export.
+        Dim btnVoucher As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Voucher", .LargeGlyph = SharedImageCollection1.ImageSource.Images("FileInternetFax.png"),
+            .ButtonStyle = BarButtonStyle.DropDown, .ActAsDropDown = False, .RibbonStyle = RibbonItemStyles.Large}
+        AddHandler btnVoucher.ItemClick, Sub() Reporting(MitaTix.Reporting.PRINTPREVIEW)
+        Dim btnQuickPrint As New BarButtonItem(Manager, "Quick Print") With {.Id = Manager.GetNewItemId, .Glyph = New Bitmap("Images/PrintListRange (2).png")}
+        AddHandler btnQuickPrint.ItemClick, Sub() Reporting(MitaTix.Reporting.Print)
+        Dim btnExport As New BarSubItem(Manager, "Export To") With {.Glyph = New Bitmap("Images/SaveHollow.png")}
+        Dim btnPdf As New BarButtonItem(Manager, "PDF") With {.Id = Manager.GetNewItemId, .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
+        AddHandler btnPdf.ItemClick, Sub() Reporting(MitaTix.Reporting.PDF)
+        btnExport.AddItems(New BarItem() {btnPdf})
+        Dim popup As New PopupMenu(Manager)
+        popup.ItemLinks.AddRange(New BarItem() {btnQuickPrint, btnExport})
+        btnVoucher.DropDownControl = popup
+        Dim btnRefresh As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")}
+        AddHandler btnRefresh.ItemClick, AddressOf refresh
+        Dim btnSMS As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Send" & vbCrLf & "Message", .LargeGlyph = New Bitmap("Images/custom mail 2.png")}
+        AddHandler btnSMS.ItemClick, Sub() Reporting(MitaTix.Reporting.SMS)
+        Dim btnMail As New BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Mail", .LargeGlyph = New Bitmap("Images/CheckNames.png")}
+        AddHandler btnMail.ItemClick, Sub() Reporting(MitaTix.Reporting.EMAIL)
+        Dim GroupNew As New RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupNew.ItemLinks.AddRange(New BarItem() {btnNew, btnCategory})
+        Dim GroupAction As New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupAction.ItemLinks.Add(btnVoucher)
+        Dim GroupRefresh As New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupRefresh.ItemLinks.Add(btnRefresh)
+        Dim GroupNotify As New RibbonPageGroup("Notify") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupNotify.ItemLinks.AddRange(New BarItem() {btnSMS, btnMail})
+        Page.Groups.AddRange(New RibbonPageGroup() {GroupNew, GroupAction, GroupRefresh, GroupNotify})
     End Sub
     Function Reporting(ByVal Mode As MitaTix.Reporting)
         ' The work is posted straight back to the UI thread, so grid reads, dialogs and exports
@@ -151,12 +197,14 @@ Public Class frmExpanses
                          Me.Invoke(Sub() Startup.RibbonControl1.PageCategories.Add(ribbonPageCategory1))
                          RibbonPage1.Text = PageCaptionAndName(0)
                          RibbonPage1.Name = PageCaptionAndName(1)
+                         Me.Invoke(Sub() LoadMenu(RibbonPage1))
                          ribbonPageCategory1.Pages.Add(RibbonPage1)
                          Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
                      Else
                          Dim RibbonPage1 As New RibbonPage
                          RibbonPage1.Text = PageCaptionAndName(0)
                          RibbonPage1.Name = PageCaptionAndName(1)
+                         Me.Invoke(Sub() LoadMenu(RibbonPage1))
                          Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)).Pages.Add(RibbonPage1)
                          Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
                      End If
