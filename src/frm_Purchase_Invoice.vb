@@ -52,6 +52,10 @@ Public Class frm_Purchase_Invoice
         HideAllHeader()
         Dim doOk = Task.Run(
                     Sub()
+                        ' The ribbon is Startup's on the UI thread (a default form instance is per thread), as
+                        ' the sibling screens reach it through Invoke.
+                        Me.Invoke(Sub()
+                        Dim Groups = PageGroups()
                         With Startup.RibbonControl1
                             ' Categories are matched by Tag against element 1, the name, not the
                             ' caption in element 0. Both arrays need at least two elements.
@@ -68,6 +72,7 @@ Public Class frm_Purchase_Invoice
                                         .Tag = PageCaptionAndName(1),
                                         .Text = PageCaptionAndName(0)
                                     }
+                                NewPage.Groups.AddRange(Groups)
                                 NewCategory.Pages.Add(NewPage)
                                 .SelectedPage = NewPage
                                 .PageCategories.Add(NewCategory)
@@ -76,13 +81,65 @@ Public Class frm_Purchase_Invoice
                                         .Tag = PageCaptionAndName(1),
                                         .Text = PageCaptionAndName(0)
                                     }
+                                NewPage.Groups.AddRange(Groups)
                                 CategoryReference.Pages.Add(NewPage)
                                 .PageCategories.Add(CategoryReference)
                                 .SelectedPage = NewPage
                             End If
                         End With
+                        End Sub)
                     End Sub)
     End Sub
+    ''' <summary>
+    ''' The commands of the purchase page: a new invoice, the focused invoice edited, the list
+    ''' previewed, printed or exported, and the list refreshed, ungrouped, unsorted or unfiltered.
+    ''' </summary>
+    Private Function PageGroups() As DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Dim Manager = Startup.RibbonControl1.Manager
+        Dim btnNew As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "New", .LargeGlyph = New Bitmap("Images/Add_32x32.png")}
+        AddHandler btnNew.ItemClick, AddressOf itemPrint_ItemClick
+        Dim btnEdit As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Edit", .LargeGlyph = New Bitmap("Images/Edit_32x32.png")}
+        AddHandler btnEdit.ItemClick, Sub()
+                                          If CheckRow(GridView1) Then
+                                              EditRecordID = GetRowValue(GridView1, colid)
+                                              Child(New New_Purchase_Invoice(Mode.EditRow), True)
+                                              refresh()
+                                          End If
+                                      End Sub
+        ' The body previews the list; the arrow opens Quick Print and the PDF export.
+        Dim btnReport As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Report", .LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png"),
+            .ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown, .ActAsDropDown = False}
+        AddHandler btnReport.ItemClick, Sub() GridView1.ShowPrintPreview()
+        Dim btnQuickPrint As New DevExpress.XtraBars.BarButtonItem(Manager, "Quick Print") With {.Id = Manager.GetNewItemId, .Glyph = New Bitmap("Images/PrintListRange (2).png")}
+        AddHandler btnQuickPrint.ItemClick, Sub() GridView1.Print()
+        Dim btnExport As New DevExpress.XtraBars.BarSubItem(Manager, "Export To") With {.Glyph = New Bitmap("Images/SaveHollow.png")}
+        Dim btnPdf As New DevExpress.XtraBars.BarButtonItem(Manager, "PDF") With {.Id = Manager.GetNewItemId, .AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True}
+        AddHandler btnPdf.ItemClick, Sub()
+                                         Dim file = SaveFile(".PDF", "Purchase Invoices")
+                                         If file <> "" Then GridView1.ExportToPdf(file)
+                                     End Sub
+        btnExport.AddItems(New DevExpress.XtraBars.BarItem() {btnPdf})
+        Dim popup As New DevExpress.XtraBars.PopupMenu(Manager)
+        popup.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnQuickPrint, btnExport})
+        btnReport.DropDownControl = popup
+        Dim btnRefresh As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")}
+        AddHandler btnRefresh.ItemClick, AddressOf refresh
+        Dim btnClearGroup As New DevExpress.XtraBars.BarButtonItem(Manager, "Clear Group") With {.Id = Manager.GetNewItemId, .Glyph = ImageCollection1.Images("GroupItems.png")}
+        AddHandler btnClearGroup.ItemClick, Sub() GridView1.ClearGrouping()
+        Dim btnClearSort As New DevExpress.XtraBars.BarButtonItem(Manager, "Clear Sort") With {.Id = Manager.GetNewItemId, .Glyph = ImageCollection1.Images("SortRemoveAllSorts.png")}
+        AddHandler btnClearSort.ItemClick, Sub() GridView1.ClearSorting()
+        Dim btnClearFilter As New DevExpress.XtraBars.BarButtonItem(Manager, "Clear Filter") With {.Id = Manager.GetNewItemId, .Glyph = ImageCollection1.Images("FilterClear.png")}
+        AddHandler btnClearFilter.ItemClick, Sub() GridView1.ClearColumnsFilter()
+        Dim GroupNew As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupNew.ItemLinks.Add(btnNew)
+        Dim GroupAction As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupAction.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnEdit, btnReport})
+        Dim GroupRefresh As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupRefresh.ItemLinks.Add(btnRefresh)
+        Dim GroupAdditional As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupAdditional.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnClearGroup, btnClearSort, btnClearFilter})
+        Return {GroupNew, GroupAction, GroupRefresh, GroupAdditional}
+    End Function
     Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
         CreateOwnPage({"Invoice", "ctrinvpurchase"}, Color.FromArgb(216, 110, 142), {"Purchase", "pagesforpurchase"})
