@@ -126,7 +126,7 @@ Public Class frmBank_Balance
 
     Sub adjust()
         If CheckRow(TileView1) Then
-            Child(New New_Bank_Ledger("adjust", GetRowValue(TileView1, colbank)), False)
+            Child(New New_Bank_Ledger("Adjust", GetRowValue(TileView1, colbank)), False)
             ' Balances and the ledger are reloaded after Child returns.
             Refreshdbms()
         End If

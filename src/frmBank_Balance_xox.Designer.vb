@@ -76,6 +76,12 @@ Partial Class frmBank_Balance_xox
     Me.AccordionContentContainer1 = New DevExpress.XtraBars.Navigation.AccordionContentContainer()
     Me.AccordionControlElement1 = New DevExpress.XtraBars.Navigation.AccordionControlElement()
     Me.AccordionControlElement2 = New DevExpress.XtraBars.Navigation.AccordionControlElement()
+    Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+    Me.AdvBandedGridView1 = New DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView()
+    Me.GridBand1 = New DevExpress.XtraGrid.Views.BandedGrid.GridBand()
+    Me.colBankName = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+    Me.colExpr = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
+    Me.colBankName1 = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
     CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.SplitContainerControl1.SuspendLayout()
     CType(Me.GridControl2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -84,6 +90,9 @@ Partial Class frmBank_Balance_xox
     CType(Me.SharedImageCollection1.ImageSource, System.ComponentModel.ISupportInitialize).BeginInit()
     CType(Me.AccordionControl1, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.AccordionControl1.SuspendLayout()
+    Me.AccordionContentContainer1.SuspendLayout()
+    CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+    CType(Me.AdvBandedGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.SuspendLayout()
     '
     'colCredit
@@ -328,9 +337,59 @@ Partial Class frmBank_Balance_xox
     '
     Me.AccordionContentContainer1.Appearance.BackColor = System.Drawing.SystemColors.Control
     Me.AccordionContentContainer1.Appearance.Options.UseBackColor = True
+    Me.AccordionContentContainer1.Controls.Add(Me.GridControl1)
     Me.AccordionContentContainer1.Name = "AccordionContentContainer1"
     Me.AccordionContentContainer1.Size = New System.Drawing.Size(260, 332)
     Me.AccordionContentContainer1.TabIndex = 1
+    '
+    'GridControl1
+    '
+    Me.GridControl1.DataMember = "Bank Balance"
+    Me.GridControl1.DataSource = Me.SqlDataSource1
+    Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+    Me.GridControl1.Location = New System.Drawing.Point(0, 0)
+    Me.GridControl1.MainView = Me.AdvBandedGridView1
+    Me.GridControl1.Name = "GridControl1"
+    Me.GridControl1.Size = New System.Drawing.Size(260, 332)
+    Me.GridControl1.TabIndex = 0
+    Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.AdvBandedGridView1})
+    '
+    'AdvBandedGridView1
+    '
+    Me.AdvBandedGridView1.Bands.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.GridBand() {Me.GridBand1})
+    Me.AdvBandedGridView1.Columns.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn() {Me.colBankName, Me.colExpr, Me.colBankName1})
+    Me.AdvBandedGridView1.GridControl = Me.GridControl1
+    Me.AdvBandedGridView1.Name = "AdvBandedGridView1"
+    Me.AdvBandedGridView1.OptionsBehavior.Editable = False
+    Me.AdvBandedGridView1.OptionsView.ShowBands = False
+    Me.AdvBandedGridView1.OptionsView.ShowColumnHeaders = False
+    Me.AdvBandedGridView1.OptionsView.ShowGroupPanel = False
+    Me.AdvBandedGridView1.OptionsView.ShowIndicator = False
+    '
+    'GridBand1
+    '
+    Me.GridBand1.Caption = "GridBand1"
+    Me.GridBand1.Columns.Add(Me.colBankName)
+    Me.GridBand1.Columns.Add(Me.colExpr)
+    Me.GridBand1.Name = "GridBand1"
+    Me.GridBand1.VisibleIndex = 0
+    '
+    'colBankName
+    '
+    Me.colBankName.FieldName = "Bank Name"
+    Me.colBankName.Name = "colBankName"
+    Me.colBankName.Visible = True
+    '
+    'colExpr
+    '
+    Me.colExpr.FieldName = "Expr"
+    Me.colExpr.Name = "colExpr"
+    Me.colExpr.Visible = True
+    '
+    'colBankName1
+    '
+    Me.colBankName1.FieldName = "BankName"
+    Me.colBankName1.Name = "colBankName1"
     '
     'AccordionControlElement1
     '
@@ -363,6 +422,9 @@ Partial Class frmBank_Balance_xox
     CType(Me.SharedImageCollection1, System.ComponentModel.ISupportInitialize).EndInit()
     CType(Me.AccordionControl1, System.ComponentModel.ISupportInitialize).EndInit()
     Me.AccordionControl1.ResumeLayout(False)
+    CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.AdvBandedGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+    Me.AccordionContentContainer1.ResumeLayout(False)
     Me.ResumeLayout(False)
 
 End Sub
@@ -385,4 +447,10 @@ End Sub
     Friend WithEvents AccordionContentContainer1 As DevExpress.XtraBars.Navigation.AccordionContentContainer
     Friend WithEvents AccordionControlElement1 As DevExpress.XtraBars.Navigation.AccordionControlElement
     Friend WithEvents AccordionControlElement2 As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents AdvBandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView
+    Friend WithEvents GridBand1 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colBankName As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colExpr As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colBankName1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
 End Class

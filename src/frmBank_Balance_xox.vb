@@ -83,6 +83,13 @@ Public Class frmBank_Balance_xox
                      checkExportReportTarget.AddItems(New BarButtonItem() {checkExportReportTargetPDF})
                      checkPrintContext.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {checkPrintargetDesign, checkExportReportTarget})
                      BtCheckReportOption1.DropDownControl = checkPrintContext
+                     ' Report previews, Quick Print prints and PDF exports the ledger grid.
+                     AddHandler BtCheckReportOption1.ItemClick, Sub() GridView1.ShowPrintPreview()
+                     AddHandler checkPrintargetDesign.ItemClick, Sub() GridView1.Print()
+                     AddHandler checkExportReportTargetPDF.ItemClick, Sub()
+                                                                          Dim file = SaveFile(".PDF", "Bank Ledger")
+                                                                          If file <> "" Then GridView1.ExportToPdf(file)
+                                                                      End Sub
 
                      Dim GroupAddNewAction As RibbonPageGroup = New RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                      GroupAddNewAction.ItemLinks.AddRange(New BarItem() {BtCheckReportOption, BtCheckReportOption1})
@@ -90,6 +97,7 @@ Public Class frmBank_Balance_xox
 
                      'Refresh of Grid Components: 
                      Dim BarButtonCheckReportRefresh As BarButtonItem = New BarButtonItem With {.Id = Startup.RibbonControl1.Manager.GetNewItemId, .Caption = "Refresh", .LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")}
+                     AddHandler BarButtonCheckReportRefresh.ItemClick, Sub() SqlDataSource1.Fill()
                      Dim GroupRefresh As RibbonPageGroup = New RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                      GroupRefresh.ItemLinks.AddRange(New BarItem() {BarButtonCheckReportRefresh})
 
@@ -120,6 +128,9 @@ Public Class frmBank_Balance_xox
                      ' Date and Advanced go under the Filter sub-item. The clear commands sit
                      ' directly in the group.
                      AddNewBtGroupFilter.AddItems(New BarButtonItem() {BtDateFilter, BtAdvancedFilter})
+                     AddHandler BtClearSort.ItemClick, Sub() GridView1.ClearSorting()
+                     AddHandler BtClearGroup.ItemClick, Sub() GridView1.ClearGrouping()
+                     AddHandler BtClearFilter.ItemClick, Sub() GridView1.ClearColumnsFilter()
 
                      Dim GroupRecordFilter As RibbonPageGroup = New RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
                      GroupRecordFilter.ItemLinks.AddRange(New BarItem() {AddNewBtGroupFilter, BtClearGroup, BtClearSort, BtClearFilter})
@@ -193,9 +204,13 @@ Public Class frmBank_Balance_xox
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
 
     End Sub
-    Private Sub AdvBandedGridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub AdvBandedGridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles AdvBandedGridView1.FocusedRowChanged
 
         Try
+            ' The ledger of the bank chosen in the list on the left.
+            SqlDataSource2.Connection.ConnectionString = "XpoProvider=MSSqlServer;" + My.Settings.MitaTixConnectionString
+            SqlDataSource2.Queries(0).Parameters(0).Value = GetRowValue(AdvBandedGridView1, colBankName1)
+            SqlDataSource2.Fill()
         Catch ex As Exception
 
 
@@ -218,8 +233,14 @@ Public Class frmBank_Balance_xox
         Child(New frmNew_Expenses(""), False)
     End Sub
 
-    Private Shared Sub OpenAdjustment(sender As Object, e As ItemClickEventArgs)
-
+    ''' <summary>
+    ''' Adjusts the balance of the bank chosen in the list, then reloads its ledger.
+    ''' </summary>
+    Private Sub OpenAdjustment(sender As Object, e As ItemClickEventArgs)
+        If CheckRow(AdvBandedGridView1, "BankName") Then
+            Child(New New_Bank_Ledger("Adjust", GetRowValue(AdvBandedGridView1, colBankName1)), False)
+            SqlDataSource2.Fill()
+        End If
     End Sub
 
 
