@@ -135,6 +135,7 @@ Public Class Sale_InvoiceWindow
         Dim bntPDF As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         bntPDF.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
         bntPDF.Id = Startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler bntPDF.ItemClick, Sub() Reporting(MitaTix.Reporting.PDF)
 
         bntInvoice4.AddItems(New BarItem() {bntPDF})
         popup1.ItemLinks.AddRange(New BarItem() {bntInvoice1, bntInvoice4})
@@ -156,6 +157,7 @@ Public Class Sale_InvoiceWindow
         Dim btnReport1 As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Quick Print")
         btnReport1.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnReport1.Glyph = New Bitmap("Images/PrintListRange (2).png")
+        AddHandler btnReport1.ItemClick, Sub() GridView1.Print()
 
 
         Dim btnReport3 As BarSubItem = New BarSubItem(Startup.RibbonControl1.Manager, "Export To")
@@ -165,6 +167,11 @@ Public Class Sale_InvoiceWindow
         btnPdf.Caption = "PDF"
         btnPdf.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnPdf.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
+        ' Exports the list grid, as Quick Print beside it prints it.
+        AddHandler btnPdf.ItemClick, Sub()
+                                         Dim Path = SaveFile(".PDF", "Sale Invoices")
+                                         If Path <> "" Then GridView1.ExportToPdf(Path)
+                                     End Sub
 
         btnReport3.AddItems(New BarButtonItem() {btnPdf})
         popup2.ItemLinks.AddRange(New BarItem() {btnReport1, btnReport3})
@@ -180,6 +187,7 @@ Public Class Sale_InvoiceWindow
         btnRefresh.Id = Startup.RibbonControl1.Manager.GetNewItemId
         btnRefresh.Caption = "Refresh"
         btnRefresh.LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
+        AddHandler btnRefresh.ItemClick, AddressOf refresh
 
         Dim RefreshGroup As New RibbonPageGroup("Refresh")
         RefreshGroup.ShowCaptionButton = False
@@ -203,14 +211,17 @@ Public Class Sale_InvoiceWindow
         Dim btnClearSort As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
         btnClearSort.Glyph = Me.ImageCollection1.Images("SortRemoveAllSorts.png")
         btnClearSort.Id = Startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler btnClearSort.ItemClick, Sub() GridView1.ClearSorting()
 
         Dim btnClearGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group")
         btnClearGroup.Glyph = Me.ImageCollection1.Images("GroupItems.png")
         btnClearGroup.Id = Startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler btnClearGroup.ItemClick, Sub() GridView1.ClearGrouping()
 
         Dim btnClearFilter As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter")
         btnClearFilter.Glyph = Me.ImageCollection1.Images("FilterClear.png")
         btnClearFilter.Id = Startup.RibbonControl1.Manager.GetNewItemId
+        AddHandler btnClearFilter.ItemClick, Sub() GridView1.ClearColumnsFilter()
 
         btnFilter.AddItems(New BarButtonItem() {btnFilter1, btnFilter2})
 
@@ -400,6 +411,10 @@ Public Class Sale_InvoiceWindow
                     Child(New frmsaleinvoicenotify(id, MitaTix.NotifyMode.Email, ms), False)
                 Case MitaTix.Reporting.SMS
                     Child(New frmsaleinvoicenotify(id, MitaTix.NotifyMode.SMS, Nothing), False)
+                Case MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    ' The invoice mailed as PDF, then the text message, through the two cases above.
+                    Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT)
+                    Me.Reporting(MitaTix.Reporting.SMS)
                 Case MitaTix.Reporting.CSV
                     ' The file name is the short date followed by the format name. SaveFile gets
                     ' the format name as its first argument.

@@ -96,6 +96,7 @@ Public Class frmBusiness_Balance
         Dim SubPDF As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "PDF")
         SubPDF.AllowStubGlyph = False
         SubPDF.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        AddHandler SubPDF.ItemClick, Sub() Me.Reporting(MitaTix.Reporting.PDF)
         barexportto.AddItems(New DevExpress.XtraBars.BarButtonItem() {SubPDF})
         PopupMenubarchangedirection.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {barQuickPrint, barexportto})
         barcheck.DropDownControl = PopupMenubarchangedirection
@@ -107,6 +108,7 @@ Public Class frmBusiness_Balance
         bar5.Id = Startup.RibbonControl1.Manager.GetNewItemId()
         bar5.Caption = "Refresh"
         bar5.LargeGlyph = New Bitmap("Images/RefreshMeetingDetails.png")
+        AddHandler bar5.ItemClick, Sub() SqlDataSource1.Fill()
         Dim GroupaactionA5 As New RibbonPageGroup("Refresh")
         GroupaactionA5.ShowCaptionButton = False
         GroupaactionA5.AllowTextClipping = False
@@ -121,12 +123,15 @@ Public Class frmBusiness_Balance
         Dim ClearSort As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Sort")
         ClearSort.Glyph = ImageCollection1.Images.Item("SortRemoveAllSorts.png")
         ClearSort.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        AddHandler ClearSort.ItemClick, Sub() GridView1.ClearSorting()
         Dim ClearGroup As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Group")
         ClearGroup.Glyph = ImageCollection1.Images.Item("GroupItems.png")
         ClearGroup.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        AddHandler ClearGroup.ItemClick, Sub() GridView1.ClearGrouping()
         Dim ClearFilter As New DevExpress.XtraBars.BarButtonItem(Startup.RibbonControl1.Manager, "Clear Filter")
         ClearFilter.Glyph = ImageCollection1.Images.Item("FilterClear.png")
         ClearFilter.Id = Startup.RibbonControl1.Manager.GetNewItemId()
+        AddHandler ClearFilter.ItemClick, Sub() GridView1.ClearColumnsFilter()
         subFilter.AddItems(New DevExpress.XtraBars.BarButtonItem() {SubDate, SubFormBasic})
         Dim GroupAdditional As New RibbonPageGroup("Additional")
         GroupAdditional.ShowCaptionButton = False
@@ -280,6 +285,9 @@ Public Class frmBusiness_Balance
                     FileStream.Seek(0, SeekOrigin.Begin)
                     Child(New frmUserBalanceNotify(Row_Id, NotifyMode.Email, FileStream), False)
                 Case 6
+                    ' The ledger mailed as PDF, then the text message, through cases 5 and 7.
+                    Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT)
+                    Me.Reporting(MitaTix.Reporting.SMS)
                 Case 7
                     Child(New frmUserBalanceNotify(Row_Id, NotifyMode.SMS, Nothing), False)
                 Case 8
