@@ -82,7 +82,7 @@ Partial Public Class Startup
         Child(nbnl, False)
     End Sub
 
-    Private Sub BarButtonItem99_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem99.ItemClick
+    Private Sub BarButtonItem99_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem99.ItemClick, BarButtonItem169.ItemClick
         Dim nai As New Add_New_Item(Mode.NewRow, -1)
         Child(nai, False)
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class Startup
 
     End Sub
 
-    Private Sub BarButtonItem130_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem130.ItemClick
+    Private Sub BarButtonItem130_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem130.ItemClick, BarButtonItem167.ItemClick
         Dim nb As New New_Business(Mode.NewRow, -1)
         Child(nb, False)
     End Sub
@@ -482,6 +482,26 @@ Partial Public Class Startup
         ' This reuses the POS switch. Passing Nothing for sender and e works because that handler
         ' never reads them.
         BarButtonItem176_ItemClick(Nothing, Nothing)
+    End Sub
+
+    ' The radial menu's New Receipt and New Expense (Purchase, Local), under the same permissions as
+    ' the Receipt and Expense Studio screens.
+    Private Sub BarButtonItem168_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem168.ItemClick
+        If _globalloginJson.Receipt = 0 Then permistiondenied() : Exit Sub
+        Child(New New_Receipt(Mode.NewRow), False)
+    End Sub
+
+    Private Sub BarButtonItem172_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem172.ItemClick, BarButtonItem173.ItemClick
+        If _globalloginJson.Expenses = False Then permistiondenied() : Exit Sub
+        Child(New frmNew_Expenses(If(e.Item Is BarButtonItem172, "Purchase", "")), False)
+    End Sub
+
+    ''' <summary>
+    ''' The licence strip's button: XtraClasses.Activation captions it "Update" for a licensed product
+    ''' (check for a newer version) and "Activate" during the trial (the activation dialog).
+    ''' </summary>
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+        If SimpleButton3.Text = "Update" Then XtraClasses.UpdateVerson() Else Activatebox.ShowDialog()
     End Sub
 
 
