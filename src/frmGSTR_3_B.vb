@@ -92,6 +92,10 @@ Public Class frmGSTR_3_B
                                                                                                                    ' DevExpress data source which provider to use with
                                                                                                                    ' the plain SQL Server string from settings.
                                                                                                                    db_sale_invoice.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
+                                                                                                                   ' ccode, month and year, in the order the designer added them.
+                                                                                                                   db_sale_invoice.Queries(0).Parameters(0).Value = _CompanyCode
+                                                                                                                   db_sale_invoice.Queries(0).Parameters(1).Value = XMonth
+                                                                                                                   db_sale_invoice.Queries(0).Parameters(2).Value = XYear
                                                                                                                    db_sale_invoice.Fill()
                                                                                                                    ProgressBarControl1.EditValue = 30
                                                                                                                End Sub))

@@ -803,7 +803,7 @@ Partial Class frmMonthly_Report_xox
         '
         'NavBarItem10
         '
-        Me.NavBarItem10.Caption = "Octomber"
+        Me.NavBarItem10.Caption = "October"
         Me.NavBarItem10.Name = "NavBarItem10"
         '
         'NavBarItem11

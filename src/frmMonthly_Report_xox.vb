@@ -66,9 +66,9 @@ Public Class frmMonthly_Report_xox
                               PrintSummary.Caption = "Summary"
                               PrintSummary.LargeGlyph = ImageCollection1.Images("AutoSummarize.png")
                               AddHandler PrintSummary.ItemClick, Sub()
-                                                                     ' The month and year passed here are fixed values,
-                                                                     ' not the year or month chosen on this screen.
-                                                                     Child(New frmGSTR_1_Summary("November", 2017), False)
+                                                                     ' The month picked in the Months bar and the year
+                                                                     ' picked on the bottom bar.
+                                                                     Child(New frmGSTR_1_Summary(XMonth, CInt(OfficeNavigationBar1.SelectedItem.Text)), False)
                                                                  End Sub
                               Dim PrintExcel As New DevExpress.XtraBars.BarButtonItem
                               PrintExcel.RibbonStyle = RibbonItemStyles.SmallWithText
@@ -81,7 +81,7 @@ Public Class frmMonthly_Report_xox
                                                                    ' here, "csv" below) tells them apart, so it must be
                                                                    ' set before the form is created.
                                                                    EditRecordInvoiceID = ""
-                                                                   Child(New frmGSTR_1_Json("November", 2017, "Excel"), False)
+                                                                   Child(New frmGSTR_1_Json(XMonth, CInt(OfficeNavigationBar1.SelectedItem.Text), "Excel"), False)
                                                                End Sub
 
                               Dim PrintCSV As New DevExpress.XtraBars.BarButtonItem
@@ -91,7 +91,7 @@ Public Class frmMonthly_Report_xox
                               PrintCSV.Glyph = ImageCollection1.Images("FormExportToExcel.png")
                               AddHandler PrintCSV.ItemClick, Sub()
                                                                  EditRecordInvoiceID = "csv"
-                                                                 Child(New frmGSTR_1_Json("November", 2017, "Excel"), False)
+                                                                 Child(New frmGSTR_1_Json(XMonth, CInt(OfficeNavigationBar1.SelectedItem.Text), "Excel"), False)
                                                              End Sub
 
                               Dim PrintJSON As New DevExpress.XtraBars.BarButtonItem
@@ -105,7 +105,7 @@ Public Class frmMonthly_Report_xox
                                                                   ' The Json form opens only when frmTurnOver returns
                                                                   ' Yes; any other result stops here.
                                                                   If Child(openForm, False) = DialogResult.Yes Then
-                                                                      Child(New frmGSTR_1_Json("November", 2017, "Json"), False)
+                                                                      Child(New frmGSTR_1_Json(XMonth, CInt(OfficeNavigationBar1.SelectedItem.Text), "Json"), False)
                                                                   End If
                                                               End Sub
 
@@ -142,7 +142,7 @@ Public Class frmMonthly_Report_xox
                               GSTR_3_B.Caption = "B"
                               GSTR_3_B.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.True
                               AddHandler GSTR_3_B.ItemClick, Sub()
-                                                                 Child(New frmGSTR_3_B("November", 2017), False)
+                                                                 Child(New frmGSTR_3_B(XMonth, CInt(OfficeNavigationBar1.SelectedItem.Text)), False)
                                                              End Sub
 
                               Dim pgGSTR_3 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("GSTR-3")
@@ -236,7 +236,13 @@ Public Class frmMonthly_Report_xox
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The month picked in the Months bar, which the GSTR forms report on. "" (All, as at the
+    ''' start) matches every month of the year in their month filters.
+    ''' </summary>
+    Private XMonth As String = ""
     Private Sub NavBarControl1_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBarControl1.LinkClicked
+        XMonth = If(e.Link.Caption = "All", "", e.Link.Caption)
         ' "All" clears both filters. Any other caption filters both grids to rows whose Months
         ' text equals the caption exactly, so stored Month values must be spelled the same as the
         ' captions.
