@@ -21,7 +21,7 @@ Public Class Backup
         Try
             Msg(sfd.FileName)
             With z
-                .ZipCompress({"mr.businesskey.mdf", "mr.businesskey_log.ldf"}, "", sfd.FileName)
+                .ZipCompress({"DrateNex Office.mdf"}, "", sfd.FileName)
             End With
             Msg("OK")
         Catch ex As Exception
@@ -74,8 +74,10 @@ Public Class Backup
                                           Catch ex As Exception
                                           End Try
                                           Try
+                                              ' The database file in the program's folder, as the
+                                              ' auto backup at start zips it.
                                               With z
-                                                  .ZipCompress({"mr.businesskey.mdf", "mr.businesskey_log.ldf"}, "", sfd.FileName)
+                                                  .ZipCompress({"DrateNex Office.mdf"}, "", sfd.FileName)
                                               End With
                                               alert(Me.FindForm, "Backup finished!", "Succesfully backup has been created on local drive")
                                           Catch ex As Exception

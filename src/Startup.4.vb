@@ -61,7 +61,7 @@ Partial Public Class Startup
             Directory.CreateDirectory(Path.GetTempPath() & "\Northwind Studio Auto Backup")
             ' The timestamp uses hyphens rather than colons so the file name stays valid on
             ' Windows.
-            archiver.ZipCompress({"DrateNex Office.mdf", "DrateNex Office_log.ldf"}, "<ZIP_PASSWORD>", Path.GetTempPath() & "\Northwind Studio Auto Backup\" & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".northwindcare")
+            archiver.ZipCompress({"DrateNex Office.mdf"}, "<ZIP_PASSWORD>", Path.GetTempPath() & "\Northwind Studio Auto Backup\" & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".northwindcare")
             ' Both success and failure report back through Invoke, and each path calls
             ' hideprogress.
             Me.Invoke(Sub()
