@@ -1,0 +1,206 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+Imports DevExpress.XtraBars
+Imports ICSharpCode.SharpZipLib.Zip
+Imports MitaTix
+
+''' <summary>
+''' The jobs the buttons and ribbon items joined to the code they already had complete: a screen is
+''' shown as Startup shows it in its panel (or the main window's own item is pressed), and the user's
+''' steps are done in turn. Each test keeps to its own company.
+''' </summary>
+<Collection("Database")>
+Partial Public Class JoinedCommandsTests
+    ReadOnly db As SqlServerFixture
+
+    Public Sub New(db As SqlServerFixture)
+        Me.db = db
+        _CompanyCode = Value("INSERT INTO Company (CompanyName, CompanyState, [New Receipt Last]) VALUES ('Shop', 'Goa', 4); SELECT SCOPE_IDENTITY()")
+        _CompanyState = "Goa" : _NewReceiptPrefix = "RC" : _InvoiceLength = 3
+        _globalloginJson = New Login_Json
+    End Sub
+
+    Private Function Value(sql As String, ParamArray values As Object()) As Object
+        Return Table(sql, values).Rows(0)(0)
+    End Function
+
+    Private Function Table(sql As String, ParamArray values As Object()) As DataTable
+        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
+            For i = 0 To values.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            adapter.Fill(result)
+            Return result
+        End Using
+    End Function
+
+    ''' <summary>A customer (with a GST Tin when given) and an opening balance of 1000 in its ledger.</summary>
+    Private Function Customer(Optional gstin As String = Nothing) As Integer
+        Dim id As Integer = Value("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], [Company Code]) VALUES ('Asha', 'Asha', 'Goa', 'Business', @p0, @p1); SELECT SCOPE_IDENTITY()", If(gstin, CObj(DBNull.Value)), _CompanyCode)
+        Value("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], [Closing Balance]) VALUES ('Opening', @p0, @p1, 1000); SELECT 0", id, _CompanyCode)
+        Return id
+    End Function
+
+    ''' <summary>A bank account with its Bank Balance row and an opening balance of 5000 in its ledger.</summary>
+    Private Function Bank() As Integer
+        Dim id As Integer = Value("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('State Bank', @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)
+        Value("INSERT INTO [Bank Balance] (BankName, [Company Code], [Clossing Balance]) VALUES (@p0, @p1, 5000); SELECT 0", id, _CompanyCode)
+        Value("INSERT INTO [Bank Balance Ledger] (Type, identy, [Company Code], Credit, [Closing Balance]) VALUES ('Opening...', @p0, @p1, 5000, 5000); SELECT 0", id, _CompanyCode)
+        Return id
+    End Function
+
+    ''' <summary>The newest ledger row of a business or bank: type, doc no, credit, debit, closing balance.</summary>
+    Private Function Ledger(name As String, key As String, id As Integer) As Object()
+        Dim r = Table("SELECT TOP 1 * FROM [" & name & "] WHERE " & key & " = @p0 ORDER BY id DESC", id).Rows(0)
+        Return {r("Type"), r("Doc No"), r("Credit"), r("Debit"), r("Closing Balance")}
+    End Function
+
+    ''' <summary>
+    ''' Shows the screen docked in a window, as Startup shows it in its panel, and does the steps in
+    ''' turn, one a tick (a step returning False is tried again), answering message boxes with their
+    ''' first button; the window is closed after the last step. Returns the messages answered.
+    ''' </summary>
+    Private Shared Function Run(screen As Control, ParamArray steps As Func(Of Boolean)()) As List(Of String)
+        Dim todo As New Queue(Of Func(Of Boolean))(steps)
+        Dim messages As New List(Of String)
+        Dim failure As Exception = Nothing
+        Using host As New Form With {.Size = New Drawing.Size(1100, 700)}, answers As New DialogAnswers(
+            Function(f)
+                If f.Text = "Message" OrElse f.Text = "Attention!" Then
+                    If f.AcceptButton Is Nothing Then Return False
+                    messages.Add(DialogAnswers.Find(Of Label)(f).Text)
+                    f.AcceptButton = Nothing
+                    DialogAnswers.Press(DialogAnswers.Find(Of Button)(f))
+                ElseIf todo.Count = 0 Then
+                    host.Close()
+                Else
+                    Try
+                        If todo.Peek()() Then todo.Dequeue()
+                    Catch ex As Exception
+                        failure = ex
+                        todo.Clear()
+                        Application.OpenForms.Cast(Of Form)().Where(Function(o) o IsNot host).Reverse().ToList().ForEach(Sub(o) o.Close())
+                    End Try
+                End If
+                Return True
+            End Function, 60)
+            screen.Dock = DockStyle.Fill
+            host.Controls.Add(screen)
+            host.ShowDialog()
+            Assert.Null(failure)
+            Assert.True(todo.Count = 0, "step " & (steps.Length - todo.Count) & " never came to pass")
+        End Using
+        Return messages
+    End Function
+
+    ''' <summary>A step clicking the item, posted as DialogAnswers.Press posts a click, so that the dialog it opens is answered too.</summary>
+    Private Shared Function Click(item As BarItem) As Func(Of Boolean)
+        Return Function()
+                   Application.OpenForms(0).BeginInvoke(New MethodInvoker(AddressOf item.PerformClick))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A step pressing the item of that caption on the page the screen selected (in a group or its drop-down).</summary>
+    Private Shared Function Press(caption As String) As Func(Of Boolean)
+        Return Function()
+                   Dim page = MitaTix.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage
+                   If page Is Nothing Then Return False
+                   Dim items = page.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of BarItemLink)()).Select(Function(l) l.Item).ToList()
+                   items.AddRange(items.OfType(Of BarButtonItem)().Where(Function(b) b.DropDownControl IsNot Nothing).SelectMany(Function(b) b.DropDownControl.ItemLinks.Cast(Of BarItemLink)().Select(Function(l) l.Item)).ToList())
+                   Dim item = items.FirstOrDefault(Function(i) i.Caption = caption)
+                   Return item IsNot Nothing AndAlso Click(item)()
+               End Function
+    End Function
+
+    ''' <summary>A step filling the dialog of that type once it shows, then pressing its button.</summary>
+    Private Shared Function Fill(Of T As Form)(act As Action(Of T), button As Func(Of T, Button)) As Func(Of Boolean)
+        Return Function()
+                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(o) o.Visible)
+                   If f Is Nothing Then Return False
+                   act(f)
+                   DialogAnswers.Press(button(f))
+                   Return True
+               End Function
+    End Function
+
+    Private Shared Iterator Function All(root As Control) As IEnumerable(Of Control)
+        For Each c As Control In root.Controls
+            Yield c
+            For Each inner In All(c)
+                Yield inner
+            Next
+        Next
+    End Function
+
+    ''' <summary>A step waiting until no dialog of that type is open.</summary>
+    Private Shared Function Closed(Of T As Form)() As Func(Of Boolean)
+        Return Function() Not Application.OpenForms.OfType(Of T)().Any()
+    End Function
+
+    <Fact>
+    Public Sub The_radial_menus_New_Receipt_takes_a_payment_into_the_customers_and_the_banks_ledgers()
+        Dim business = Customer(), account = Bank()
+        Run(New Control,
+            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168),
+            Fill(Of New_Receipt)(Sub(f)
+                                     f.LookUpEdit1.EditValue = business
+                                     f.AmountSpinEdit.EditValue = 300D
+                                     f.CheckEdit1.Checked = True
+                                     f.LookUpEdit2.EditValue = account
+                                 End Sub, Function(f) f.SimpleButton1),
+            Closed(Of New_Receipt)())
+
+        Assert.Equal({"Payment", "RC005", 300.0, DBNull.Value, 1300.0}, Ledger("Business Balance Ledger", "Identy", business))
+        Assert.Equal({"Payment", "RC005", 300.0, DBNull.Value, 5300.0}, Ledger("Bank Balance Ledger", "identy", account))
+        Assert.Equal(5, Value("SELECT [New Receipt Last] FROM Company WHERE id = @p0", _CompanyCode))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_With_Message_on_the_Business_Balance_screen_mails_the_ledger_and_then_sends_the_message()
+        Dim business = Customer()
+        Value("INSERT INTO [Business Balance] (Business, CreditDebit, [Company Code]) VALUES (@p0, 1000, @p1); SELECT 0", business, _CompanyCode)
+        Dim screen As New frmBusiness_Balance
+        ' The customer has no e-mail address and no mobile number, so each notice says where it stopped.
+        Dim messages = Run(screen,
+            Function() screen.AdvBandedGridView2.DataRowCount = 1,
+            Function()
+                screen.AdvBandedGridView2.FocusedRowHandle = 0
+                ' What its Mail > Receipt With Message item does.
+                screen.BeginInvoke(New MethodInvoker(Sub() screen.Reporting(MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE)))
+                Return True
+            End Function,
+            Function() Not Application.OpenForms.OfType(Of frmUserBalanceNotify)().Any() AndAlso Not Application.OpenForms.OfType(Of WaitForm1)().Any())
+
+        Assert.Equal({"Business Email address not available.", "Mobile Number not available"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Local_Backup_zips_the_database_file_in_the_programs_folder()
+        ' The database as ./start.sh keeps it: "DrateNex Office.mdf" in the program's folder.
+        File.WriteAllText("DrateNex Office.mdf", "the database")
+        Dim target = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ShivaBackup")
+        Dim screen As New Backup
+        Run(screen,
+            Function()
+                DialogAnswers.Press(screen.DropDownButton4)
+                Return True
+            End Function,
+            Function()
+                ' The save dialog: the backup's path typed as its file name, then Save.
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Save backup File")
+                If dialog Is Nothing Then Return False
+                All(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = target
+                DialogAnswers.Press(All(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save"))
+                Return True
+            End Function,
+            Function() File.Exists(target))
+
+        Using zip As New ZipFile(target), entry = zip.GetInputStream(zip.GetEntry("DrateNex Office.mdf")), reader As New StreamReader(entry)
+            Assert.Equal("the database", reader.ReadToEnd())
+        End Using
+        File.Delete(target)
+        File.Delete("DrateNex Office.mdf")
+    End Sub
+End Class
