@@ -59,6 +59,10 @@ Partial Public Class New_Sale_Invoice
         End If
     End Sub
 
+    Private Sub RepositoryItemButtonEdit1_MouseHover(sender As Object, e As EventArgs) Handles RepositoryItemButtonEdit1.MouseHover
+        FlyHelp(sender, FlyOutMode.ViaControll, DevExpress.Utils.BeakPanelBeakLocation.Left, "Remove this item from the invoice")
+    End Sub
+
     Public Sub change()
         ' The due date is the invoice date plus SpinEdit1 days, months or years (index 0, 1, 2).
         Select Case ComboBoxEdit1.SelectedIndex

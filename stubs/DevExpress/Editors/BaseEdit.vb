@@ -209,6 +209,11 @@ Namespace DevExpress.XtraEditors
             AddHandler part.GotFocus, AddressOf PartGotFocus
         End Sub
 
+        Protected Overrides Sub OnMouseHover(e As EventArgs)
+            MyBase.OnMouseHover(e)
+            Properties.RaiseMouseHover(Me, e)
+        End Sub
+
         Private Sub PartGotFocus(sender As Object, e As EventArgs)
             MyBase.OnGotFocus(e)
         End Sub
@@ -314,6 +319,7 @@ Namespace DevExpress.XtraEditors
             part.Image = button.Image
             part.Tag = button
             AddHandler part.Click, Sub() PerformButtonClick(button)
+            AddHandler part.MouseHover, Sub(s, e) OnMouseHover(e)
             Return part
         End Function
 

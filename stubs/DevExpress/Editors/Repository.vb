@@ -20,13 +20,14 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
 
         Public Event EditValueChanged As EventHandler
+        Public Event MouseHover As EventHandler
 
         ''' <summary>A new editor control for this item, for a grid cell (part 2) or a bar item (part 3): an editor of the
         ''' item's kind (TextEdit, LookUpEdit, CheckEdit, ...) whose Properties is this item itself, so it has the item's
         ''' mask, buttons, items and data source. Set and read its EditValue. When its value changes the editor raises its
         ''' own EditValueChanged first and then this item's EditValueChanged with the editor as sender (so a holder that
         ''' follows the editor's event has taken the value when the item's handlers run); a button editor raises the
-        ''' item's ButtonClick likewise.</summary>
+        ''' item's ButtonClick likewise, and every editor the item's MouseHover.</summary>
         Public Function CreateEditor() As BaseEdit
             Dim editor = NewEditor()
             editor.SetProperties(Me)
@@ -45,6 +46,10 @@ Namespace DevExpress.XtraEditors.Repository
 
         Friend Sub RaiseEditValueChanged(sender As Object, e As EventArgs)
             RaiseEvent EditValueChanged(sender, e)
+        End Sub
+
+        Friend Sub RaiseMouseHover(sender As Object, e As EventArgs)
+            RaiseEvent MouseHover(sender, e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
