@@ -81,9 +81,11 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    ''' <summary>The borderless window (its back colour a 1-pixel border) a flyout panel shows in; it lets the panel go when it closes.</summary>
+    ''' <summary>The borderless window (its back colour a 1-pixel border) a flyout panel shows in; it lets the panel go when it
+    ''' closes. With CloseOnDeactivate a mouse press outside it hides it.</summary>
     Friend Class FlyoutHost
         Inherits Form
+        Implements IMessageFilter
 
         Friend CloseOnDeactivate As Boolean
 
@@ -93,10 +95,16 @@ Namespace DevExpress.Utils
             StartPosition = FormStartPosition.Manual
         End Sub
 
-        Protected Overrides Sub OnDeactivate(e As EventArgs)
-            MyBase.OnDeactivate(e)
-            If CloseOnDeactivate Then Hide()
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible AndAlso CloseOnDeactivate Then Application.AddMessageFilter(Me) Else Application.RemoveMessageFilter(Me)
         End Sub
+
+        ' Left, right or middle button down anywhere in the program.
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If (m.Msg = &H201 OrElse m.Msg = &H204 OrElse m.Msg = &H207) AndAlso Not Bounds.Contains(MousePosition) Then Hide()
+            Return False
+        End Function
 
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             Controls.Clear()
