@@ -25,10 +25,13 @@ Namespace DevExpress.XtraEditors
         ' With AllowHtmlString the text's <br> break the line and its other tags are not shown.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If Not AllowHtmlString Then MyBase.OnPaint(e) : Return
-            Dim plain = Text.Replace("<br>", vbCrLf).Replace("<br/>", vbCrLf).Replace("<BR>", vbCrLf)
-            plain = System.Text.RegularExpressions.Regex.Replace(plain, "<[^>]*>", "")
-            TextRenderer.DrawText(e.Graphics, plain, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
+            TextRenderer.DrawText(e.Graphics, PlainText(Text), Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
         End Sub
+
+        Friend Shared Function PlainText(html As String) As String
+            Dim plain = html.Replace("<br>", vbCrLf).Replace("<br/>", vbCrLf).Replace("<BR>", vbCrLf)
+            Return System.Text.RegularExpressions.Regex.Replace(plain, "<[^>]*>", "")
+        End Function
     End Class
 
     Partial Public Class HyperlinkLabelControl
@@ -56,6 +59,14 @@ Namespace DevExpress.XtraEditors
             If ImageToTextAlignment = ImageAlignToText.TopCenter Then TextImageRelation = TextImageRelation.ImageAboveText
             If ImageToTextAlignment = ImageAlignToText.LeftCenter OrElse ImageToTextAlignment = ImageAlignToText.LeftTop Then TextImageRelation = TextImageRelation.ImageBeforeText
             If ImageToTextAlignment = ImageAlignToText.RightCenter Then TextImageRelation = TextImageRelation.TextBeforeImage
+        End Sub
+
+        ' With AllowHtmlDraw the text shows as a LabelControl with AllowHtmlString shows it.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If AllowHtmlDraw <> DefaultBoolean.True Then MyBase.OnPaint(e) : Return
+            ButtonRenderer.DrawButton(e.Graphics, ClientRectangle, If(Enabled, VisualStyles.PushButtonState.Normal, VisualStyles.PushButtonState.Disabled))
+            TextRenderer.DrawText(e.Graphics, LabelControl.PlainText(Text), Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.WordBreak Or TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         End Sub
     End Class
 
