@@ -286,7 +286,8 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             MyBase.OnDrawItem(e)
-            If e.Index < 0 Then Return
+            ' Mono's ListBox calls this in every draw mode; its base has drawn a Normal item.
+            If e.Index < 0 OrElse DrawMode = DrawMode.Normal Then Return
             e.DrawBackground()
             TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
             Dim button = New Rectangle(e.Bounds.Right - ContextWidth, e.Bounds.Top, ContextWidth, e.Bounds.Height)
