@@ -430,7 +430,7 @@ Partial Class frmNew_Expenses
         '
         'MasterCategoryGridLookUpEdit
         '
-        Me.MasterCategoryGridLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblExpensesBindingSource, "MasterCategory", True))
+        Me.MasterCategoryGridLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblExpensesBindingSource, "Category", True))
         Me.MasterCategoryGridLookUpEdit.Location = New System.Drawing.Point(106, 89)
         Me.MasterCategoryGridLookUpEdit.Name = "MasterCategoryGridLookUpEdit"
         Me.MasterCategoryGridLookUpEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})

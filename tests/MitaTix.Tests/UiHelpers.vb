@@ -4,7 +4,8 @@ Imports System.Windows.Forms
 ''' Answers the modal dialogs the code under test opens, as a user would. A WinForms timer runs inside
 ''' the dialogs' own message loops and hands each open form to the test's answer, topmost first; the
 ''' answer acts on the form it knows and returns True. Clicks are posted (Press), so a dialog that a
-''' click opens is answered too. After the time limit every form is closed and TimedOut is set.
+''' click opens is answered too. After the time limit every form is disposed (which ends one that
+''' refuses to close, too) and TimedOut is set.
 ''' </summary>
 Public Class DialogAnswers
     Implements IDisposable
@@ -20,7 +21,7 @@ Public Class DialogAnswers
                                    If Now > deadline Then
                                        TimedOut = True
                                        timer.Stop()
-                                       forms.ForEach(Sub(f) f.Close())
+                                       forms.ForEach(Sub(f) f.Dispose())
                                        Return
                                    End If
                                    For Each f In forms
