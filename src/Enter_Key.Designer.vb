@@ -31,7 +31,7 @@ Partial Class Enter_Key
         Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelControl1.Appearance.Options.UseFont = True
         Me.LabelControl1.Location = New System.Drawing.Point(12, 12)
-        Me.LabelControl1.Size = New System.Drawing.Size(180, 21)
+        Me.LabelControl1.Size = New System.Drawing.Size(130, 21)
         Me.LabelControl1.Text = "Enter Product Key"
         Me.LabelControl1.Name = "LabelControl1"
         Me.LabelControl1.TabIndex = 0

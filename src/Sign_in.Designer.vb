@@ -39,7 +39,7 @@ Partial Class Sign_in
         Me.LabelControl1.Appearance.Options.UseFont = True
         Me.LabelControl1.Location = New System.Drawing.Point(20, 14)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(120, 28)
+        Me.LabelControl1.Size = New System.Drawing.Size(56, 28)
         Me.LabelControl1.TabIndex = 0
         Me.LabelControl1.Text = "Sign in"
         '
@@ -47,7 +47,7 @@ Partial Class Sign_in
         '
         Me.LabelControl2.Location = New System.Drawing.Point(20, 56)
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.Size = New System.Drawing.Size(120, 13)
+        Me.LabelControl2.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl2.TabIndex = 1
         Me.LabelControl2.Text = "User Name"
         '
@@ -62,7 +62,7 @@ Partial Class Sign_in
         '
         Me.LabelControl3.Location = New System.Drawing.Point(20, 105)
         Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(120, 13)
+        Me.LabelControl3.Size = New System.Drawing.Size(46, 13)
         Me.LabelControl3.TabIndex = 3
         Me.LabelControl3.Text = "Password"
         '

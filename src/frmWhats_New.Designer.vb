@@ -29,7 +29,7 @@ Partial Class frmWhats_New
         Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Segoe UI", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelControl1.Appearance.Options.UseFont = True
         Me.LabelControl1.Location = New System.Drawing.Point(12, 12)
-        Me.LabelControl1.Size = New System.Drawing.Size(140, 28)
+        Me.LabelControl1.Size = New System.Drawing.Size(110, 28)
         Me.LabelControl1.Text = "What's New"
         Me.LabelControl1.Name = "LabelControl1"
         Me.LabelControl1.TabIndex = 0

@@ -8,14 +8,37 @@ Namespace DevExpress.XtraEditors
     Partial Public Class LabelControl
         Inherits Label
 
+        Private fAutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
+
         Public Property AllowGlyphSkinning As DefaultBoolean
         Public Property AllowHtmlString As Boolean
-        Public Property AutoSizeMode As LabelAutoSizeMode
         Public Shadows Property BorderStyle As Controls.BorderStyles
         Public Property ImageAlignToText As ImageAlignToText
         Public Property StyleController As Object
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property AppearanceHovered As New AppearanceObject
+
+        ' The label is as large as its text (Vertical: as high, at its width) unless AutoSizeMode is None.
+        Public Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return fAutoSizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                fAutoSizeMode = value
+                AutoSize = value <> LabelAutoSizeMode.None
+            End Set
+        End Property
+
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Dim shown = If(AllowHtmlString, PlainText(Text), Text)
+            If AutoSizeMode <> LabelAutoSizeMode.Vertical Then Return TextRenderer.MeasureText(shown, Font) + Padding.Size
+            Dim lines = TextRenderer.MeasureText(shown, Font, New Size(Width - Padding.Horizontal, Integer.MaxValue), TextFormatFlags.WordBreak)
+            Return New Size(Width, lines.Height + Padding.Vertical)
+        End Function
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
@@ -413,6 +436,8 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         None
         Vertical
+        Horizontal
+        [Default]
     End Enum
 
     Public Enum RadioGroupItemsLayout
