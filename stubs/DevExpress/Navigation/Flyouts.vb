@@ -54,10 +54,16 @@ Namespace DevExpress.Utils
             HideBeakForm()
         End Sub
 
+        ' Mono measures a panel around a docked control as empty: an AutoSize panel is as large as its control wants.
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Return If(Controls.Count = 0, MyBase.GetPreferredSize(proposedSize), Controls(0).PreferredSize)
+        End Function
+
         Private Sub ShowAt(location As Point, beak As Boolean, closeOnOuterClick As Boolean)
             If fHost Is Nothing OrElse fHost.IsDisposed Then fHost = New FlyoutHost()
             If Parent IsNot fHost Then fHost.Controls.Add(Me)
             Dock = DockStyle.None
+            If AutoSize Then Size = PreferredSize
             Me.Location = New Point(1, 1)
             Visible = True
             If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
