@@ -26,7 +26,7 @@ Public Class frmActions
             For Each source In {New With {.Sheet = "3.1 Outward Supplies", .Data = CObj(gstr.db_sale_invoice), .Member = "Sale Invoice"},
                                 New With {.Sheet = "4 Eligible ITC", .Data = CObj(gstr.db_purchase_Invoice), .Member = "Purchase Invoice"}}
                 Dim rows As IList = ListBindingHelper.GetList(source.Data, source.Member)
-                Dim props = ListBindingHelper.GetListItemProperties(source.Data, source.Member, Nothing)
+                Dim props = ListBindingHelper.GetListItemProperties(rows)
                 Dim sheet = book.CreateSheet(source.Sheet)
                 Dim header = sheet.CreateRow(0)
                 For c = 0 To props.Count - 1

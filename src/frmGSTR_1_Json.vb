@@ -130,7 +130,7 @@ Public Class frmGSTR_1_Json
         Dim ofSection = Function(s As String) rows.Where(Function(r) r("Section") = s)
         Return New JObject(
             New JProperty("gstin", _CompanyGSTTin),
-            New JProperty("fp", DateTime.ParseExact(XMonth, "MMMM", CultureInfo.InvariantCulture).Month.ToString("00") & XYear.ToString),
+            New JProperty("fp", If(XMonth = "", "", DateTime.ParseExact(XMonth, "MMMM", CultureInfo.InvariantCulture).Month.ToString("00")) & XYear.ToString),
             New JProperty("gt", _CompanyAnualTurnOver),
             New JProperty("cur_gt", _companyQuartlyTurnOver),
             New JProperty("b2b", New JArray(ofSection("b2b").GroupBy(Function(r) r("GSTIN/UIN").ToString).Select(Function(g) New JObject(New JProperty("ctin", g.Key), New JProperty("inv", invoicesOf(g, True)))))),

@@ -8,9 +8,10 @@ Public Class frmGSTR_3_B
     Dim XMonth As String
     Dim XYear As Integer
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        Me.Close()
-        ' The chosen save path is handed to the actions form after this one closes.
+        ' The chosen save path is handed to the actions form, which writes the workbook from this
+        ' form's data, before this one closes (Mono takes a closed dialog off Application.OpenForms at once).
         Child(New frmActions(Saving), False)
+        Me.Close()
     End Sub
 
     Public Sub New(ByVal XMonthi As String, XYeari As Integer)
