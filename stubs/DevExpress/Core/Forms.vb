@@ -25,8 +25,22 @@ Namespace DevExpress.XtraEditors
         Inherits UserControl
 
         Public ReadOnly Property Appearance As New AppearanceObject
+        Private creatingHandle, createDeferred As Boolean
+
+        ' Mono raises OnCreateControl (and so Load) while the window is still being made, before Invoke knows the
+        ' window's thread (Invoke from another thread then runs there); WinForms raises it once the handle exists.
+        Protected Overrides Sub CreateHandle()
+            creatingHandle = True
+            Try
+                MyBase.CreateHandle()
+            Finally
+                creatingHandle = False
+            End Try
+            If createDeferred Then createDeferred = False : OnCreateControl()
+        End Sub
 
         Protected Overrides Sub OnCreateControl()
+            If creatingHandle Then createDeferred = True : Return
             MyBase.OnCreateControl()
             Appearance.ApplyTo(Me)
         End Sub

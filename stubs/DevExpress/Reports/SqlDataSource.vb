@@ -84,8 +84,53 @@ Namespace DevExpress.DataAccess.Sql
             For Each q In Queries
                 Result(q.Name)
             Next
-            Return CType(results, IListSource).GetList()
+            If fMembers Is Nothing Then fMembers = New Members(Me)
+            Return fMembers
         End Function
+
+        Private fMembers As Members
+
+        ''' <summary>The tables as binding members, as the DataSet gives them. The designers set a BindingSource's
+        ''' DataMember before its DataSource and the queries: WinForms keeps the member while the BindingSource
+        ''' initializes, Mono drops a member its source doesn't list. So while there are no queries yet, a member
+        ''' looked for is a query still to come, and its table is made for it.</summary>
+        Private Class Members
+            Inherits DataViewManager
+            Implements ITypedList
+
+            Private ReadOnly source As SqlDataSource
+
+            Public Sub New(source As SqlDataSource)
+                MyBase.New(source.results)
+                Me.source = source
+            End Sub
+
+            Private Function GetItemProperties(accessors As PropertyDescriptor()) As PropertyDescriptorCollection Implements ITypedList.GetItemProperties
+                Dim found = CType(source.results.DefaultViewManager, ITypedList).GetItemProperties(accessors)
+                If source.Queries.Count > 0 OrElse accessors?.Length > 0 Then Return found
+                Return New ToCome(source, found)
+            End Function
+
+            Private Function GetListName(accessors As PropertyDescriptor()) As String Implements ITypedList.GetListName
+                Return CType(source.results.DefaultViewManager, ITypedList).GetListName(accessors)
+            End Function
+        End Class
+
+        Private Class ToCome
+            Inherits PropertyDescriptorCollection
+
+            Private ReadOnly source As SqlDataSource
+
+            Public Sub New(source As SqlDataSource, found As PropertyDescriptorCollection)
+                MyBase.New(found.Cast(Of PropertyDescriptor)().ToArray())
+                Me.source = source
+            End Sub
+
+            Public Overrides Function Find(name As String, ignoreCase As Boolean) As PropertyDescriptor
+                source.Result(name)
+                Return CType(source.results.DefaultViewManager, ITypedList).GetItemProperties(Nothing).Find(name, ignoreCase)
+            End Function
+        End Class
     End Class
 
     Partial Public Class SqlDataConnection
