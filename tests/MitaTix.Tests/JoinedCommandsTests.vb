@@ -203,4 +203,91 @@ Partial Public Class JoinedCommandsTests
         File.Delete(target)
         File.Delete("DrateNex Office.mdf")
     End Sub
+
+    <Fact>
+    Public Sub A_receipt_made_from_the_Receipt_list_shows_there_and_Remove_takes_it_and_its_ledger_postings_back()
+        Dim business = Customer(), account = Bank()
+        Dim list As New Receipt
+        Run(list,
+            Press("New"),
+            Fill(Of New_Receipt)(Sub(f)
+                                     f.LookUpEdit1.EditValue = business
+                                     f.AmountSpinEdit.EditValue = 300D
+                                     f.CheckEdit1.Checked = True
+                                     f.LookUpEdit2.EditValue = account
+                                 End Sub, Function(f) f.SimpleButton1),
+            Closed(Of New_Receipt)(),
+            Function()
+                ' The list shows it; its card is picked for Remove.
+                If list.TileView1.RowCount <> 1 Then Return False
+                list.TileView1.FocusedRowHandle = 0
+                Return True
+            End Function,
+            Press("Remove"),
+            Fill(Of New_Receipt)(Sub(f) Assert.Equal(300.0, CDbl(f.AmountSpinEdit.EditValue)), Function(f) f.SimpleButton1),
+            Closed(Of New_Receipt)())
+
+        Assert.Equal(0, Value("SELECT COUNT(*) FROM Receipt WHERE [Company Code] = @p0", _CompanyCode))
+        Assert.Equal({"Payment Return", "RC005", DBNull.Value, 300.0, 1000.0}, Ledger("Business Balance Ledger", "Identy", business))
+        Assert.Equal({"Payment Return", "RC005", DBNull.Value, 300.0, 5000.0}, Ledger("Bank Balance Ledger", "identy", account))
+    End Sub
+
+    <Fact>
+    Public Sub Adjust_on_the_Bank_Balance_screen_posts_to_the_chosen_banks_ledger()
+        Bank()
+        Dim account = Bank()
+        Dim screen As New frmBank_Balance_xox
+        Dim view = screen.AdvBandedGridView1
+        Run(screen,
+            Function() view.RowCount = 2,
+            Function()
+                view.FocusedRowHandle = Enumerable.Range(0, 2).First(Function(i) CInt(view.GetRowCellValue(i, screen.colBankName1)) = account)
+                Return True
+            End Function,
+            Function() screen.GridView1.DataRowCount = 1,
+            Press("Adjust"),
+            Fill(Of New_Bank_Ledger)(Sub(f)
+                                         f.SpinEdit1.EditValue = 250D
+                                         f.ComboBoxEdit1.SelectedIndex = 1
+                                     End Sub, Function(f) f.SimpleButton1),
+            Function() screen.GridView1.DataRowCount = 2)
+
+        Assert.Equal({"Adjust", DBNull.Value, DBNull.Value, 250.0, 4750.0}, Ledger("Bank Balance Ledger", "identy", account))
+    End Sub
+
+    <Fact>
+    Public Sub The_GSTR_1_summary_shows_the_sales_of_the_month_and_year_picked_on_Return_View()
+        Dim buyer = Customer("30AAAAA0000A1Z5")
+        For Each sale In {({"S-1", "October", 50.0}), ({"S-2", "November", 100.0})}
+            Dim id = Value("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Company Code], Month, Year) VALUES (@p0, @p1, @p2, @p3, 2018); SELECT SCOPE_IDENTITY()", sale(0), buyer, _CompanyCode, sale(1))
+            Value("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [Taxable Values], [CGST Amt.], [SGST Amt.], [Total Amt.]) VALUES (@p0, @p1, @p2, @p3, @p3, @p4); SELECT 0", id, _CompanyCode, sale(2), sale(2) * 0.09, sale(2) * 1.18)
+        Next
+        Dim screen As New frmMonthly_Report_xox
+        Dim overview As DataTable = Nothing
+        Run(screen,
+            Function()
+                ' The greeting on the screen's first show.
+                Dim hi = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot screen.FindForm() AndAlso All(f).OfType(Of Button)().Any(Function(b) b.Text = "OK"))
+                If hi Is Nothing Then Return False
+                DialogAnswers.Press(hi, "OK")
+                Return True
+            End Function,
+            Function()
+                All(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = "2018").PerformClick()
+                Dim november = All(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = "November")
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(november, {New LinkLabelLinkClickedEventArgs(november.Links(0))})
+                Return True
+            End Function,
+            Press("Summary"),
+            Function()
+                Dim summary = Application.OpenForms.OfType(Of frmGSTR_1_Summary)().FirstOrDefault(Function(f) f.GridControl5.DataSource IsNot Nothing)
+                If summary Is Nothing Then Return False
+                overview = CType(summary.GridControl5.DataSource, DataTable)
+                summary.Close()
+                Return True
+            End Function)
+
+        Dim b2b = overview.Rows.Cast(Of DataRow)().Single(Function(r) r("Name") = "B2B Invoice")
+        Assert.Equal({"1", "100", "9", "118"}, {b2b("Count"), b2b("Total Taxable"), b2b("Total CGST"), b2b("Total Grand")})
+    End Sub
 End Class
