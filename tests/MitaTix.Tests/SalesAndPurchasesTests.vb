@@ -238,6 +238,31 @@ Public Class SalesAndPurchasesTests
         Assert.Equal({"October", "November"}, json("b2b").Single()("inv").Select(Function(i) i("inum").ToString))
     End Sub
 
+    <Fact>
+    Public Sub The_report_designer_saves_a_changed_label_into_the_layout_the_invoice_prints_with()
+        Dim layout = Path.Combine("Report", "Sale Invoice.repx")
+        Dim shipped = IO.File.ReadAllBytes(layout)
+        Try
+            Dim name As String = Nothing
+            ' Workshop > Sale Invoice on the main window, then the first label picked in the list, retitled and saved.
+            Run(Sub() MitaTix.My.MyProject.Forms.Startup.BarButtonItem164.PerformClick(),
+                Step_(Of Rpt_Devloper)(Sub(f)
+                                           Dim label = Enumerable.Range(0, f.ListBoxControl1.Items.Count).Select(Function(i)
+                                                                                                                   f.ListBoxControl1.SelectedIndex = i
+                                                                                                                   Return TryCast(f.PropertyGrid1.SelectedObject, DevExpress.XtraReports.UI.XRLabel)
+                                                                                                               End Function).First(Function(l) l IsNot Nothing)
+                                           name = label.Name
+                                           label.Text = "Bill of Supply"
+                                           f.SimpleButton1.PerformClick()
+                                       End Sub))
+
+            Dim saved = DevExpress.XtraReports.UI.XtraReport.FromFile(layout, True)
+            Assert.Equal("Bill of Supply", saved.Bands.Cast(Of DevExpress.XtraReports.UI.Band).SelectMany(Function(b) b.Controls.Cast(Of DevExpress.XtraReports.UI.XRControl)).OfType(Of DevExpress.XtraReports.UI.XRLabel).Single(Function(c) c.Name = name).Text)
+        Finally
+            IO.File.WriteAllBytes(layout, shipped)
+        End Try
+    End Sub
+
     ''' <summary>Presses the button (posted, see DialogAnswers.Press); True, as an answer that acted.</summary>
     Private Shared Function Press(button As Button) As Boolean
         DialogAnswers.Press(button)
