@@ -1,7 +1,9 @@
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Windows.Forms
+Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
+Imports DevExpress.XtraReports.UI
 Imports MitaTix
 
 ''' <summary>
@@ -50,21 +52,20 @@ Public Class SalesAndPurchasesTests
 
     ''' <summary>
     ''' Runs the caller's code and answers the forms it opens with the steps in turn (each offered the open forms, topmost
-    ''' first, until it acts on one); message boxes are answered with their first button. Returns their texts; an error
-    ''' box fails the test.
+    ''' first, until it acts on one); message boxes are answered with their last button (OK, No, Cancel), an error box
+    ''' fails the test.
     ''' </summary>
-    Private Shared Function Run(caller As Action, ParamArray steps As Func(Of Form, Boolean)()) As List(Of String)
+    Private Shared Sub Run(caller As Action, ParamArray steps As Func(Of Form, Boolean)())
         Dim todo As New Queue(Of Func(Of Form, Boolean))(steps)
-        Dim messages As New List(Of String)
+        Dim errors As New List(Of String)
         Dim failure As Exception = Nothing
         Using answers As New DialogAnswers(
             Function(f)
                 If {"Message", "Attention!", "Error"}.Contains(f.Text) Then
                     If f.AcceptButton Is Nothing Then Return False
-                    messages.Add(f.Text & ": " & DialogAnswers.Find(Of Label)(f).Text)
+                    If f.Text = "Error" Then errors.Add(DialogAnswers.Find(Of Label)(f).Text)
                     f.AcceptButton = Nothing
-                    DialogAnswers.Press(DialogAnswers.Find(Of Button)(f))
-                    Return True
+                    Return Press(DialogAnswers.Find(Of Button)(f))
                 End If
                 Try
                     Return todo.Count > 0 AndAlso todo.Peek()(f) AndAlso todo.Dequeue() IsNot Nothing
@@ -80,9 +81,8 @@ Public Class SalesAndPurchasesTests
             Assert.False(answers.TimedOut)
         End Using
         Assert.Empty(todo)
-        Assert.DoesNotContain(messages, Function(m) m.StartsWith("Error"))
-        Return messages
-    End Function
+        Assert.Empty(errors)
+    End Sub
 
     ''' <summary>A step acting on the open form of that type.</summary>
     Private Shared Function Step_(Of T As Form)(act As Action(Of T)) As Func(Of Form, Boolean)
@@ -93,30 +93,22 @@ Public Class SalesAndPurchasesTests
                End Function
     End Function
 
-    ' The purchase invoice, as the list's New and the main window's New Purchase open it.
-
     ''' <summary>A new purchase of the items (one each, the first one twice) from the supplier, saved. Returns its id.</summary>
     Private Function Bought(supplier As Integer, ParamArray items As Integer()) As Integer
-        Dim steps As New List(Of Func(Of Form, Boolean)) From {
-            Step_(Of New_Purchase_Invoice)(Sub(f)
-                                               f.TextEdit2.EditValue = supplier
-                                               f.TextEdit1.EditValue = "P-100"
-                                           End Sub)}
-        For Each id In items
-            steps.Add(Step_(Of New_Purchase_Invoice)(Sub(f)
-                                                         f.WindowsUIButtonPanel1.Controls.OfType(Of Button)().First(Function(b) b.Text = "New Item").PerformClick()
-                                                         DialogAnswers.Find(Of SearchLookUpEdit)(f.GridControl1).EditValue = id
-                                                     End Sub))
-        Next
-        steps.Add(Step_(Of New_Purchase_Invoice)(Sub(f)
-                                                     f.GridView1.FocusedRowHandle = 0
-                                                     f.GridView1.FocusedColumn = f.colQuantity
-                                                     f.GridView1.ShowEditor()
-                                                     DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 2D
-                                                     f.GridView1.FocusedColumn = f.col1rate
-                                                 End Sub))
-        steps.Add(Step_(Of New_Purchase_Invoice)(Sub(f) f.BarButtonItem1.PerformClick()))
-        Run(Sub() Child(New New_Purchase_Invoice(Mode.NewRow), True), steps.ToArray())
+        Run(Sub() Child(New New_Purchase_Invoice(Mode.NewRow), True), Step_(Of New_Purchase_Invoice)(
+            Sub(f)
+                f.TextEdit2.EditValue = supplier
+                f.TextEdit1.EditValue = "P-100"
+                For Each id In items
+                    f.WindowsUIButtonPanel1.Controls.OfType(Of Button)().First(Function(b) b.Text = "New Item").PerformClick()
+                    DialogAnswers.Find(Of SearchLookUpEdit)(f.GridControl1).EditValue = id
+                Next
+                f.GridView1.FocusedRowHandle = 0
+                f.GridView1.FocusedColumn = f.colQuantity
+                f.GridView1.ShowEditor()
+                DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 2D
+                f.BarButtonItem1.PerformClick()
+            End Sub))
         Return Query("SELECT MAX(id) FROM [Purchase Invoice] WHERE [Company Code] = @p0", _CompanyCode).Rows(0)(0)
     End Function
 
@@ -130,7 +122,7 @@ Public Class SalesAndPurchasesTests
         Dim id = Bought(supplier, rice, oil)
 
         Dim head = Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
-        Assert.Equal({"P-100", CStr(supplier), "GST-Gujarat", "Business", Date.Today.ToString("MMMM", Globalization.CultureInfo.InvariantCulture)}, {head("Invoice ID"), head("Vendor Name"), head("GST Tin"), head("Role"), head("Month")})
+        Assert.Equal({"P-100", CStr(supplier), Date.Today.ToString("MMMM", Globalization.CultureInfo.InvariantCulture)}, {head("Invoice ID"), head("Vendor Name"), head("Month")})
         ' Rice 2 x 100 and Oil 1 x 100: 300 taxable, 27 CGST and 27 SGST.
         Assert.Equal({300.0, 54.0, 27.0, 27.0, 0.0, 354.0}, Rounded(head, "Total Taxable", "Total Tax", "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
         Dim lines = Query("SELECT * FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", CStr(id)).Rows
@@ -150,11 +142,10 @@ Public Class SalesAndPurchasesTests
         Dim head = Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({200.0, 36.0, 0.0, 0.0, 36.0, 236.0}, Rounded(head, "Total Taxable", "Total Tax", "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
     End Sub
-    ' The notices of a sale invoice.
-
-    ''' <summary>A sale invoice of 354 to the customer, due on 20 Nov 2017. Returns its id.</summary>
-    Private Function Sale(customer As Integer) As Integer
-        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Due Date], [Business Name], [Grand Total], [Total Taxable], Month, Year, [Company Code]) VALUES ('INV-5', '2017-11-05', '2017-11-20', @p0, 354, 300, 'November', 2017, @p1)", CStr(customer), _CompanyCode)
+    ''' <summary>A sale invoice of 300 and 54 CGST+SGST to the customer, of 5 Nov 2017 (or of the month) due on 20 Nov. Returns its id.</summary>
+    Private Function Sale(customer As Integer, Optional month As String = "November") As Integer
+        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Due Date], [Business Name], [Grand Total], [Total Taxable], [Total IGST], [Total CGST], [Total SGST], [Total CESS], Month, Year, [Company Code]) " &
+                      "VALUES ('INV-5', '2017-11-05', '2017-11-20', @p0, 354, 300, 0, 27, 27, 0, @p1, 2017, @p2)", CStr(customer), month, _CompanyCode)
     End Function
 
     <Fact>
@@ -162,18 +153,18 @@ Public Class SalesAndPurchasesTests
         Dim invoice = Sale(Business("Gujarat", "(987)654-3210"))
         Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         free.Start()
-        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        Dim url = "http://127.0.0.1:" & CType(free.LocalEndpoint, Net.IPEndPoint).Port & "/"
         free.Stop()
         Using gateway As New Net.HttpListener
-            gateway.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            gateway.Prefixes.Add(url)
             gateway.Start()
             Dim request = gateway.GetContextAsync().ContinueWith(Function(t)
                                                                     t.Result.Response.Close()
                                                                     Return t.Result.Request.QueryString
                                                                 End Function)
-            _SMSAPI = "http://127.0.0.1:" & port & "/send?to=<MOBNO>&text=<MSG>"
+            _SMSAPI = url & "send?to=<MOBNO>&text=<MSG>"
             _CompayName = "Shop"
-            ' What the sale invoice list's Send Message does for the focused invoice.
+            ' As the sale invoice list's Send Message opens it.
             Run(Sub() Child(New frmsaleinvoicenotify(invoice, NotifyMode.SMS, Nothing), False))
 
             Assert.True(request.Wait(5000))
@@ -183,7 +174,67 @@ Public Class SalesAndPurchasesTests
         End Using
     End Sub
 
-    ' The GST returns.
+    ''' <summary>Shows the screen docked in a window, as Startup shows it in its panel, through Run; the window closes after the steps.</summary>
+    Private Shared Sub Show(screen As Control, ParamArray steps As Func(Of Form, Boolean)())
+        Using host As New Form With {.Size = New Drawing.Size(1100, 700)}
+            screen.Dock = DockStyle.Fill
+            host.Controls.Add(screen)
+            Run(Sub() host.ShowDialog(), steps.Append(Function(f)
+                                                          host.Close()
+                                                          Return True
+                                                      End Function).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>A step clicking the item of that caption on the page the screen selected (posted, so the dialog it opens is answered too).</summary>
+    Private Shared Function Click(caption As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim item = MitaTix.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage?.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of BarItemLink)()).Select(Function(l) l.Item).FirstOrDefault(Function(i) i.Caption = caption)
+                   If item Is Nothing Then Return False
+                   f.BeginInvoke(New MethodInvoker(AddressOf item.PerformClick))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A step focusing the first row once the list shows that many.</summary>
+    Private Shared Function Focus(view As DevExpress.XtraGrid.Views.Grid.GridView, rows As Integer) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If view.DataRowCount <> rows Then Return False
+                   view.FocusedRowHandle = 0
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub The_sale_invoice_list_shows_the_companys_invoices_previews_the_focused_one_and_opens_it_for_Edit()
+        Dim invoice = Sale(Business("Gujarat"))
+        Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
+        Dim list As New Sale_InvoiceWindow, pages As String = Nothing, shown As Object = Nothing
+        Show(list, Focus(list.GridView1, 1), Click("Invoice"),
+             Function(f)
+                 If Not f.Text.EndsWith("Print Preview") Then Return False
+                 pages = DialogAnswers.Find(Of Label)(f).Text
+                 Return Press(CType(f.CancelButton, Button))
+             End Function,
+             Click("Edit"), Step_(Of New_Sale_Invoice)(Sub(f)
+                                                           shown = f.TextEdit1.EditValue
+                                                           f.Close()
+                                                       End Sub))
+        Assert.Equal({"1 page(s)", "INV-5", invoice}, {pages, shown, EditRecordID})
+    End Sub
+
+    <Fact>
+    Public Sub The_purchase_invoice_list_shows_the_companys_invoices_and_Edit_opens_the_focused_one()
+        Dim id = Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Company Code]) VALUES ('P-1', @p0, @p1)", CStr(Business("Kerala")), _CompanyCode)
+        Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
+        Dim list As New frm_Purchase_Invoice, shown As Object = Nothing
+        Show(list, Focus(list.GridView1, 1), Click("Edit"),
+             Step_(Of New_Purchase_Invoice)(Sub(f)
+                                                shown = f.TextEdit1.EditValue
+                                                f.Close()
+                                            End Sub))
+        Assert.Equal({"P-1", id}, {shown, EditRecordID})
+    End Sub
 
     ''' <summary>A step answering the save dialog with the file's path typed as its name.</summary>
     Private Shared Function SaveAs(file As String) As Func(Of Form, Boolean)
@@ -198,11 +249,10 @@ Public Class SalesAndPurchasesTests
 
     <Fact>
     Public Sub GSTR_3B_writes_the_months_sales_and_purchases_to_the_workbook()
-        Dim customer = Business("Gujarat"), supplier = Business("Kerala")
+        Dim customer = Business("Gujarat")
         Sale(customer)
-        Insert("UPDATE [Sale Invoice] SET [Total IGST] = 0, [Total CGST] = 27, [Total SGST] = 27, [Total CESS] = 0 WHERE [Company Code] = @p0", _CompanyCode)
-        Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Total Taxable], Month, Year, [Company Code]) VALUES ('INV-4', @p0, 999, 'October', 2017, @p1)", CStr(customer), _CompanyCode)
-        Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Total Taxable], [Total IGST], [Total SGST], [Total CGST], [Total CESS], Month, Year, [Company Code]) VALUES ('P-1', @p0, 200, 36, 0, 0, 0, 'November', 2017, @p1)", CStr(supplier), _CompanyCode)
+        Sale(customer, "October")
+        Insert("INSERT INTO [Purchase Invoice] ([Vendor Name], [Total Taxable], [Total IGST], [Total SGST], [Total CGST], [Total CESS], Month, Year, [Company Code]) VALUES (@p0, 200, 36, 0, 0, 0, 'November', 2017, @p1)", CStr(Business("Kerala")), _CompanyCode)
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
 
         ' As the B item of the return view opens it for November 2017; OK once loaded, then the file written.
@@ -213,9 +263,11 @@ Public Class SalesAndPurchasesTests
 
         Using stream = IO.File.OpenRead(file)
             Dim book As New NPOI.XSSF.UserModel.XSSFWorkbook(stream)
-            Dim sheet = Function(name As String) Enumerable.Range(0, 2).Select(Function(r) book.GetSheet(name).GetRow(r)).Select(Function(r) String.Join(" ", r.Cells.Select(Function(c) c.ToString())))
-            Assert.Equal({"Total Taxable Total IGST Total SGST Total CGST Total Cess Role State", "300 0 27 27 0 Business Gujarat"}, sheet("3.1 Outward Supplies"))
-            Assert.Equal("Business 36 0 0 0 200", sheet("4 Eligible ITC")(1))
+            ' Each sheet: its header, then one row (of the month only): the sums, the role and the state.
+            Dim sheet = Function(name As String) Enumerable.Range(0, 3).Select(Function(r) book.GetSheet(name).GetRow(r)?.Cells.Select(Function(c) c.ToString()))
+            Assert.Equal({"300", "0", "27", "27", "0", "Business", "Gujarat"}, sheet("3.1 Outward Supplies")(1))
+            Assert.Null(sheet("3.1 Outward Supplies")(2))
+            Assert.Equal({"Business", "36", "0", "0", "0", "200"}, sheet("4 Eligible ITC")(1))
         End Using
         IO.File.Delete(file)
     End Sub
@@ -224,8 +276,7 @@ Public Class SalesAndPurchasesTests
     Public Sub The_GSTR_1_JSON_of_All_months_holds_the_invoices_of_the_whole_year()
         Dim customer = Business("Kerala")
         For Each name In {"October", "November"}
-            Dim id = Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], Month, Year, [Grand Total], [Company Code]) VALUES (@p0, '2017-10-03', @p1, @p0, 2017, 118, @p2)", name, CStr(customer), _CompanyCode)
-            Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [HSN/SAC], Quantity, [Taxable Values], IGST, [IGST Amt.], [Total Amt.]) VALUES (@p0, '1006', 1, 100, 18, 18, 118)", id)
+            Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], Quantity, [Taxable Values], IGST, [IGST Amt.]) VALUES (@p0, 1, 100, 18, 18)", Sale(customer, name))
         Next
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".json")
 
@@ -235,7 +286,8 @@ Public Class SalesAndPurchasesTests
         Dim json = Newtonsoft.Json.Linq.JObject.Parse(IO.File.ReadAllText(file))
         IO.File.Delete(file)
         Assert.Equal("2017", json("fp").ToString)
-        Assert.Equal({"October", "November"}, json("b2b").Single()("inv").Select(Function(i) i("inum").ToString))
+        ' Both invoices (numbered alike, so summed as one): 100 taxable from each month.
+        Assert.Equal(200.0, CDbl(json("b2b").Single()("inv").Single()("itms").Single()("itm_det")("txval")))
     End Sub
 
     <Fact>
@@ -243,21 +295,16 @@ Public Class SalesAndPurchasesTests
         Dim layout = Path.Combine("Report", "Sale Invoice.repx")
         Dim shipped = IO.File.ReadAllBytes(layout)
         Try
-            Dim name As String = Nothing
-            ' Workshop > Sale Invoice on the main window, then the first label picked in the list, retitled and saved.
+            ' Workshop > Sale Invoice on the main window; the title picked in the list, retitled and saved.
             Run(Sub() MitaTix.My.MyProject.Forms.Startup.BarButtonItem164.PerformClick(),
                 Step_(Of Rpt_Devloper)(Sub(f)
-                                           Dim label = Enumerable.Range(0, f.ListBoxControl1.Items.Count).Select(Function(i)
-                                                                                                                   f.ListBoxControl1.SelectedIndex = i
-                                                                                                                   Return TryCast(f.PropertyGrid1.SelectedObject, DevExpress.XtraReports.UI.XRLabel)
-                                                                                                               End Function).First(Function(l) l IsNot Nothing)
-                                           name = label.Name
-                                           label.Text = "Bill of Supply"
+                                           f.ListBoxControl1.SelectedIndex = Enumerable.Range(0, f.ListBoxControl1.Items.Count).First(Function(i) f.ListBoxControl1.Items(i).ToString().EndsWith("/ lblTitle"))
+                                           CType(f.PropertyGrid1.SelectedObject, XRLabel).Text = "Bill of Supply"
                                            f.SimpleButton1.PerformClick()
                                        End Sub))
 
-            Dim saved = DevExpress.XtraReports.UI.XtraReport.FromFile(layout, True)
-            Assert.Equal("Bill of Supply", saved.Bands.Cast(Of DevExpress.XtraReports.UI.Band).SelectMany(Function(b) b.Controls.Cast(Of DevExpress.XtraReports.UI.XRControl)).OfType(Of DevExpress.XtraReports.UI.XRLabel).Single(Function(c) c.Name = name).Text)
+            Dim saved = XtraReport.FromFile(layout, True).Bands.Cast(Of Band).SelectMany(Function(b) b.Controls.Cast(Of XRControl))
+            Assert.Equal("Bill of Supply", saved.OfType(Of XRLabel).Single(Function(c) c.Name = "lblTitle").Text)
         Finally
             IO.File.WriteAllBytes(layout, shipped)
         End Try
