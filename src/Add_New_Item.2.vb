@@ -342,7 +342,7 @@ Partial Public Class Add_New_Item
     ''' Groups are refilled after the group form so new or changed groups show in the lookup.
     ''' </summary>
     Private Sub GroupLookUpEdit_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles GroupLookUpEdit.ButtonClick
-        If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis) Then
+        If (e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete) Then
             Child(New frmItemGroup, False)
             Item_GroupTableAdapter.Fill(MitaTixDataSet.Item_Group, _CompanyCode)
             If IsDBNull(GroupLookUpEdit.EditValue) Then
@@ -447,7 +447,7 @@ Partial Public Class Add_New_Item
 
 
     Private Sub LookUpEdit1_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit1.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             Child(New frmProductType, False)
             Product_TypeTableAdapter.Fill(MitaTixDataSet.Product_Type, _CompanyCode)
 
@@ -460,14 +460,14 @@ Partial Public Class Add_New_Item
     End Sub
 
     Private Sub LookUpEdit4_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit4.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             Child(New frmTags, False)
             TagTableAdapter.Fill(MitaTixDataSet.Tag, _CompanyCode)
         End If
     End Sub
 
     Private Sub LookUpEdit3_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit3.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             Child(New frmVariant, False)
             Variant_TypeTableAdapter.Fill(MitaTixDataSet.Variant_Type, _CompanyCode)
         End If
@@ -478,7 +478,7 @@ Partial Public Class Add_New_Item
     ''' afterwards so the new entry shows.
     ''' </summary>
     Private Sub LookUpEdit2_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookUpEdit2.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             If IsDBNull(LookUpEdit1.EditValue) Then
                 Msg("First select a brand")
             Else

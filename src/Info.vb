@@ -1,7 +1,7 @@
 Imports DevExpress.XtraEditors
 
 Public Class Info
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles DropDownButton2.Click
         ErrorReport = "Internal"
         Child(Report, False)
     End Sub

@@ -26,10 +26,9 @@ Partial Public Class New_Sale_Invoice
         End Select
     End Sub
     ''' <summary>
-    ''' The footer sum of the column (its first summary item) as a Double, which the ledger's
-    ''' Credit and Debit take; a sum may come as a Decimal.
+    ''' The footer sum of the column (its first summary item), which the ledger's Credit and Debit take.
     ''' </summary>
     Function GetTotal(col As DevExpress.XtraGrid.Columns.GridColumn) As Double
-        Return Convert.ToDouble(CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue)
+        Return CType(col.Summary(0), DevExpress.XtraGrid.GridSummaryItem).SummaryValue
     End Function
 End Class

@@ -77,7 +77,8 @@ Partial Public Class Startup
     End Sub
 
     Private Sub CreateDefaultLedgers()
-        CreateBedger(True, False, False)
+        ' On the UI thread, where Startup (a default instance is per thread) is this window.
+        Me.Invoke(Sub() CreateBedger(True, False, False))
     End Sub
 
     Private Sub ShowSelectCompany()

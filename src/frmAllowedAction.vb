@@ -24,6 +24,8 @@ Public Class frmAllowedAction
     End Sub
 
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
+        ' The rights shown, and saved by SimpleButton1, are those of the current row: the chosen user's.
+        LoginBindingSource.Position = LoginBindingSource.Find("id", LookUpEdit1.EditValue)
         Try
             Dim J As Login_Json = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Login_Json)(GetCurrentRowValueViaBinding(LoginBindingSource, "Json"))
             CheckedListBoxControl1.Items(0).CheckState = J.Expenses

@@ -407,7 +407,7 @@ Public Class frmBusiness_Balance
             ' Moves the text 5 pixels up and 5 to the right inside the cell bounds.
             rect.Y = rect.Y - 5
             rect.X = rect.X + 5
-            e.Appearance.DrawString(e.Cache, CType(IIf(e.DisplayText < 0, e.DisplayText.ToString.Replace("-", "") & " Debit", e.DisplayText.ToString.Replace("-", "") & " Credit"), String), rect)
+            e.Appearance.DrawString(e.Cache, CType(IIf(Val(e.DisplayText) < 0, e.DisplayText.ToString.Replace("-", "") & " Debit", e.DisplayText.ToString.Replace("-", "") & " Credit"), String), rect)
             ' Marks the cell handled so the grid does not also paint the raw signed value.
             e.Handled = True
         End If

@@ -1,8 +1,8 @@
 ' Stands in for Workstation.LicenseManagement, the trial licence class of the maker's own licence
 ' library (not published), written from its callers (XtraClasses.Activation, Acount, Activatebox,
-' About). The trial starts on first use; its state is kept per user in the registry under
-' HKCU\Software\Licensing\<product>\<app>, and each new instance reads it. Only ActivateProduct()
-' licenses.
+' About). The trial starts on first use, for the days its first caller names; its state is kept per
+' user in the registry under HKCU\Software\Licensing\<product>\<app>, and each new instance reads it.
+' Only ActivateProduct() licenses.
 Imports System.Globalization
 Imports Microsoft.Win32
 
@@ -24,7 +24,10 @@ Namespace Workstation
                 k.SetValue("Start", start.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture))
                 k.SetValue("LastSeen", _today.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture))
                 _activated = k.GetValue("Activated") IsNot Nothing
-                _expire = start.AddDays(trialDays)
+                ' The trial's length is set when it starts (by the start's check); a caller naming other days
+                ' later (About) doesn't move its end. A damaged value counts as no days.
+                If k.GetValue("Days") Is Nothing Then k.SetValue("Days", trialDays)
+                _expire = start.AddDays(If(TypeOf k.GetValue("Days") Is Integer, CInt(k.GetValue("Days")), 0))
             End Using
         End Sub
 

@@ -2,7 +2,6 @@
 ' Part 3 (bars): bar items (buttons, sub menus, check, edit and static items) and their click event.
 ' Each link of an item on a ribbon group, menu or status bar is shown by a tool strip item (a view) that follows the item's state.
 
-Imports System.Text.RegularExpressions
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraBars
@@ -157,7 +156,7 @@ Namespace DevExpress.XtraBars
         Friend Overridable Sub Apply(view As ToolStripItem)
             If view.IsDisposed Then Return
             ' Captions with AllowHtmlText carry <br>, <b>, <size=..> and <color=..> tags: shown as plain text.
-            view.Text = If(AllowHtmlText = DefaultBoolean.False, fCaption, Regex.Replace(If(fCaption, "").Replace("<br>", vbLf), "<[^>]*>", ""))
+            view.Text = If(AllowHtmlText = DefaultBoolean.False, fCaption, XtraEditors.LabelControl.PlainText(If(fCaption, "")))
             view.Enabled = fEnabled
             view.Visible = fVisibility <> BarItemVisibility.Never AndAlso fVisibility <> BarItemVisibility.OnlyInCustomizing
             Dim small = If(fGlyph, ImageOptions.Image)

@@ -65,7 +65,8 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Enum RibbonControlColorScheme
         Blue
         Black
-        DarkBlue
+        ' Startup's designer sets CType(8, …), which Startup and Acount take as "DarkBlue".
+        DarkBlue = 8
         Green
         Orange
         Purple

@@ -509,7 +509,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub RemoveRow(item As Object, handle As Integer)
             Dim index = fList.IndexOf(item)
-            If index < 0 Then Return
+            ' The rows of a SqlDataSource are read-only: deleting one leaves it (and the focus) where it is.
+            If index < 0 OrElse TypeOf GridControl?.DataSource Is DataAccess.Sql.SqlDataSource Then Return
             fList.RemoveAt(index)
             fSelection.Remove(RowKey(item))
             RaiseEvent RowDeleted(Me, New Data.RowDeletedEventArgs(handle, item))
