@@ -4,8 +4,8 @@ Imports System.Windows.Forms
 ''' Answers the modal dialogs the code under test opens, as a user would. A WinForms timer runs inside
 ''' the dialogs' own message loops and hands each open form to the test's answer, topmost first; the
 ''' answer acts on the form it knows and returns True. Clicks are posted (Press), so a dialog that a
-''' click opens is answered too. After the time limit every form is disposed (which ends one that
-''' refuses to close, too) and TimedOut is set.
+''' click opens is answered too. After the time limit every form is disposed, one a tick (which ends one
+''' that refuses to close, too) and TimedOut is set.
 ''' </summary>
 Public Class DialogAnswers
     Implements IDisposable
@@ -19,9 +19,10 @@ Public Class DialogAnswers
         AddHandler timer.Tick, Sub()
                                    Dim forms = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Reverse().ToList()
                                    If Now > deadline Then
+                                       ' One form a tick, topmost first, so each goes from within its own modal loop
+                                       ' (Mono's loop of a form disposed under another one's waits for ever).
                                        TimedOut = True
-                                       timer.Stop()
-                                       forms.ForEach(Sub(f) f.Dispose())
+                                       If forms.Count = 0 Then timer.Stop() Else forms(0).Dispose()
                                        Return
                                    End If
                                    For Each f In forms

@@ -509,8 +509,11 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub RemoveRow(item As Object, handle As Integer)
             Dim index = fList.IndexOf(item)
-            ' The rows of a SqlDataSource are read-only: deleting one leaves it (and the focus) where it is.
-            If index < 0 OrElse TypeOf GridControl?.DataSource Is DataAccess.Sql.SqlDataSource Then Return
+            ' The rows of a SqlDataSource (bound directly or through a BindingSource) are read-only: deleting one
+            ' leaves it (and the focus) where it is.
+            Dim source = GridControl?.DataSource
+            If TypeOf source Is BindingSource Then source = CType(source, BindingSource).DataSource
+            If index < 0 OrElse TypeOf source Is DataAccess.Sql.SqlDataSource Then Return
             fList.RemoveAt(index)
             fSelection.Remove(RowKey(item))
             RaiseEvent RowDeleted(Me, New Data.RowDeletedEventArgs(handle, item))
