@@ -342,6 +342,18 @@ Public Class frminventory
         End If
     End Sub
 
+    ''' <summary>
+    ''' Fills the stock tiles and the low-stock list for the company, as frmManageItem's refresh fills its
+    ''' list; the Me.Refresh() calls of this screen (Load, Refresh and after each change) call it.
+    ''' </summary>
+    Sub refresh()
+        For Each source In {SqlDataSource1, SqlDataSource2}
+            source.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
+            source.Queries(0).Parameters(0).Value = _CompanyCode
+            source.Fill()
+        Next
+    End Sub
+
     Private Sub frminventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CreateOwnPage({"Manage", "ctrinventorymanage"}, Color.FromArgb(207, 78, 81), {"Inventory", "pageinventory"})
         Me.Refresh()
