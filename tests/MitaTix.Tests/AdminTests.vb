@@ -77,29 +77,20 @@ Public Class AdminTests
     ''' <summary>A step answering the message (a message box or a flyout) that says text, with its first button (OK, Yes).</summary>
     Private Shared Function Said(text As String) As Func(Of Form, Boolean)
         Return Function(f) (f.GetType() Is GetType(Form) OrElse TypeOf f Is DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog) AndAlso
-                           All(f).OfType(Of Label)().Any(Function(l) l.Text.Contains(text)) AndAlso Act(Sub() DialogAnswers.Press(If(TryCast(f.AcceptButton, Button), All(f).OfType(Of Button)().First())))
+                           DialogAnswers.AllControls(f).OfType(Of Label)().Any(Function(l) l.Text.Contains(text)) AndAlso Act(Sub() DialogAnswers.Press(If(TryCast(f.AcceptButton, Button), DialogAnswers.AllControls(f).OfType(Of Button)().First())))
     End Function
 
     ''' <summary>A step filling the grid's edit form with the texts, in the order of its boxes, then Update.</summary>
     Private Shared Function EditForm(ParamArray texts As String()) As Func(Of Form, Boolean)
         Return Function(f)
                    If f.GetType().Name <> "EditForm" Then Return False
-                   Dim boxes = All(f).OfType(Of TextBox)().ToList()
+                   Dim boxes = DialogAnswers.AllControls(f).OfType(Of TextBox)().ToList()
                    For i = 0 To texts.Length - 1
                        boxes(i).Text = texts(i)
                    Next
                    DialogAnswers.Press(f, "Update")
                    Return True
                End Function
-    End Function
-
-    Private Shared Iterator Function All(root As Control) As IEnumerable(Of Control)
-        For Each c As Control In root.Controls
-            Yield c
-            For Each inner In All(c)
-                Yield inner
-            Next
-        Next
     End Function
 
     Private Shared Function Focus(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As Object) As Boolean
@@ -355,7 +346,7 @@ Public Class AdminTests
                                     Dim credentials = TryCast(f, Manage_Credentials)
                                     If credentials Is Nothing Then Return False
                                     credentials.NavigationPane1.SelectedPage = pick(credentials)
-                                    DialogAnswers.Press(All(credentials.NavigationPane1).OfType(Of Button)().First(Function(b) b.Text = caption))
+                                    DialogAnswers.Press(DialogAnswers.AllControls(credentials.NavigationPane1).OfType(Of Button)().First(Function(b) b.Text = caption))
                                     Return True
                                 End Function
                      End Function
@@ -510,7 +501,7 @@ Public Class AdminTests
                 If f IsNot main OrElse Not main.Visible Then Return False
                 ' Back in the main window: the backstage's Exit.
                 main.RibbonControl1.Controls.OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Text = "File").PerformClick()
-                DialogAnswers.Press(All(main).OfType(Of Button)().First(Function(b) b.Text = "Exit"))
+                DialogAnswers.Press(DialogAnswers.AllControls(main).OfType(Of Button)().First(Function(b) b.Text = "Exit"))
                 Return True
             End Function)
         Assert.Equal(New Object() {True, "1", BarItemVisibility.Always, "There're no notification available", "admin, " & _CompayName, False}, seen.ToArray())

@@ -103,7 +103,7 @@ Partial Public Class JoinedCommandsTests
             Function()
                 Dim preview = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text.EndsWith("Print Preview"))
                 If preview Is Nothing Then Return False
-                shown = shown.Concat(All(preview).OfType(Of Label)().Select(Function(l) l.Text)).ToArray()
+                shown = shown.Concat(DialogAnswers.AllControls(preview).OfType(Of Label)().Select(Function(l) l.Text)).ToArray()
                 preview.Close()
                 Application.OpenForms.OfType(Of frmBarCode_Generator)().Single().Close()
                 Return True

@@ -125,15 +125,6 @@ Partial Public Class JoinedCommandsTests
                End Function
     End Function
 
-    Private Shared Iterator Function All(root As Control) As IEnumerable(Of Control)
-        For Each c As Control In root.Controls
-            Yield c
-            For Each inner In All(c)
-                Yield inner
-            Next
-        Next
-    End Function
-
     ''' <summary>A step waiting until no dialog of that type is open.</summary>
     Private Shared Function Closed(Of T As Form)() As Func(Of Boolean)
         Return Function() Not Application.OpenForms.OfType(Of T)().Any()
@@ -191,8 +182,8 @@ Partial Public Class JoinedCommandsTests
                 ' The save dialog: the backup's path typed as its file name, then Save.
                 Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Save backup File")
                 If dialog Is Nothing Then Return False
-                All(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = target
-                DialogAnswers.Press(All(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save"))
+                DialogAnswers.AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = target
+                DialogAnswers.Press(DialogAnswers.AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save"))
                 Return True
             End Function,
             Function() File.Exists(target))
@@ -267,14 +258,14 @@ Partial Public Class JoinedCommandsTests
         Run(screen,
             Function()
                 ' The greeting on the screen's first show.
-                Dim hi = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot screen.FindForm() AndAlso All(f).OfType(Of Button)().Any(Function(b) b.Text = "OK"))
+                Dim hi = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot screen.FindForm() AndAlso DialogAnswers.AllControls(f).OfType(Of Button)().Any(Function(b) b.Text = "OK"))
                 If hi Is Nothing Then Return False
                 DialogAnswers.Press(hi, "OK")
                 Return True
             End Function,
             Function()
-                All(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = "2018").PerformClick()
-                Dim november = All(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = "November")
+                DialogAnswers.AllControls(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = "2018").PerformClick()
+                Dim november = DialogAnswers.AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = "November")
                 GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(november, {New LinkLabelLinkClickedEventArgs(november.Links(0))})
                 Return True
             End Function,

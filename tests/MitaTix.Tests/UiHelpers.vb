@@ -51,7 +51,7 @@ Public Class DialogAnswers
         Press(AllControls(form).OfType(Of Button)().First(Function(b) b.Text = text))
     End Sub
 
-    Private Shared Iterator Function AllControls(root As Control) As IEnumerable(Of Control)
+    Public Shared Iterator Function AllControls(root As Control) As IEnumerable(Of Control)
         For Each c As Control In root.Controls
             Yield c
             For Each inner In AllControls(c)
