@@ -300,6 +300,35 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub Allowed_Company_gives_a_user_a_company_and_takes_it_back()
+        Dim clerk = Value("INSERT INTO Login (UserName, UserPassword) VALUES ('clerk51', 'pw'); SELECT SCOPE_IDENTITY()")
+        Dim info As New Info
+        Dim allowedMeanwhile As Object = Nothing
+        Use(Page(info),
+            Click(info.BarButtonItem7),
+            Function(f)
+                Dim allowed = TryCast(f, frmAllowedCompany)
+                If allowed Is Nothing Then Return False
+                allowed.LookUpEdit1.EditValue = clerk
+                Focus(allowed.GridView1, "id", _CompanyCode)
+                DialogAnswers.Press(allowed.SimpleButton1)
+                Return True
+            End Function,
+            Function(f)
+                Dim allowed = TryCast(f, frmAllowedCompany)
+                If allowed Is Nothing OrElse allowed.GridView2.DataRowCount <> 1 Then Return False
+                allowedMeanwhile = Value("SELECT Company FROM AllowUserForCompany WHERE UserName = @p0", clerk)
+                allowed.GridView2.FocusedRowHandle = 0
+                allowed.SimpleButton2.PerformClick()
+                DialogAnswers.Press(allowed.SimpleButton3)
+                Return True
+            End Function,
+            Done(info))
+        Assert.Equal(_CompanyCode, allowedMeanwhile)
+        Assert.Null(Value("SELECT id FROM AllowUserForCompany WHERE UserName = @p0", clerk))
+    End Sub
+
+    <Fact>
     Public Sub Allowed_Actions_takes_Expenses_from_a_user_who_after_sign_in_is_refused_it_but_gets_Receipt()
         Dim clerk = Value("INSERT INTO Login (UserName, UserPassword, Json) VALUES ('clerk52', 'pw52', '{""Expenses"":1,""Receipt"":1}'); SELECT SCOPE_IDENTITY()")
         Dim info As New Info

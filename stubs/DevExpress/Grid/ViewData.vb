@@ -505,6 +505,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             fModified = False
             Rebuild()
+            ' The new row becomes current as in WinForms (Mono's BindingSource.AddNew leaves the Position on the old
+            ' row, so its EndEdit would not post the new one); moved after Rebuild, whose focus sync would drop it.
+            If fNewItem IsNot Nothing AndAlso fCurrency IsNot Nothing Then fCurrency.Position = fList.IndexOf(fNewItem)
         End Sub
 
         Private Sub RemoveRow(item As Object, handle As Integer)
