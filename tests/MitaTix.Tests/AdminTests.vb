@@ -21,13 +21,8 @@ Public Class AdminTests
     End Sub
 
     Private Function Value(sql As String, ParamArray values As Object()) As Object
-        Using adapter As New System.Data.SqlClient.SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return If(result.Rows.Count = 0, Nothing, result.Rows(0)(0))
-        End Using
+        Dim rows = db.Query(sql, values).Rows
+        Return If(rows.Count = 0, Nothing, rows(0)(0))
     End Function
 
     ''' <summary>Runs open (which shows the screen modally) while the open forms are answered with the steps in turn: each

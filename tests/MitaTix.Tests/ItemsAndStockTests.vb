@@ -19,7 +19,7 @@ Partial Public Class JoinedCommandsTests
     End Sub
 
     Private Function Rows(sql As String, ParamArray values As Object()) As IEnumerable(Of String)
-        Return Table(sql, values).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))
+        Return db.Query(sql, values).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))
     End Function
 
     ''' <summary>A step focusing the row of that id (or the first) once the list shows that many.</summary>

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
@@ -22,17 +21,7 @@ Partial Public Class JoinedCommandsTests
     End Sub
 
     Private Function Value(sql As String, ParamArray values As Object()) As Object
-        Return Table(sql, values).Rows(0)(0)
-    End Function
-
-    Private Function Table(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
+        Return db.Query(sql, values).Rows(0)(0)
     End Function
 
     ''' <summary>A customer (with a GST Tin when given) and an opening balance of 1000 in its ledger.</summary>
@@ -52,7 +41,7 @@ Partial Public Class JoinedCommandsTests
 
     ''' <summary>The newest ledger row of a business or bank: type, doc no, credit, debit, closing balance.</summary>
     Private Function Ledger(name As String, key As String, id As Integer) As Object()
-        Dim r = Table("SELECT TOP 1 * FROM [" & name & "] WHERE " & key & " = @p0 ORDER BY id DESC", id).Rows(0)
+        Dim r = db.Query("SELECT TOP 1 * FROM [" & name & "] WHERE " & key & " = @p0 ORDER BY id DESC", id).Rows(0)
         Return {r("Type"), r("Doc No"), r("Credit"), r("Debit"), r("Closing Balance")}
     End Function
 

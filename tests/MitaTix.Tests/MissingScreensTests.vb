@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Windows.Forms
 Imports MitaTix
@@ -16,23 +15,9 @@ Public Class MissingScreensTests
         Me.db = db
     End Sub
 
-    Private Function Query(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
-    End Function
-
-    Private Function Insert(sql As String, ParamArray values As Object()) As Integer
-        Return Query(sql & "; SELECT CONVERT(int, SCOPE_IDENTITY())", values).Rows(0)(0)
-    End Function
-
     ''' <summary>A company, as Select_Company sets it; its expenses are numbered EX- after 6.</summary>
     Private Sub Company(gstin As String, state As String)
-        _CompanyCode = Insert("INSERT INTO Company (CompanyName, [Company GST-Tin], CompanyState, [New Expense Last]) VALUES ('Test', @p0, @p1, 6)", gstin, state)
+        _CompanyCode = db.Insert("INSERT INTO Company (CompanyName, [Company GST-Tin], CompanyState, [New Expense Last]) VALUES ('Test', @p0, @p1, 6)", gstin, state)
         _CompanyState = state : _CompanyGSTTin = gstin : _InvoiceLength = 3 : _NewExpensePrefix = "EX-"
     End Sub
 
@@ -78,19 +63,19 @@ Public Class MissingScreensTests
         End Using
 
         Assert.Equal("State Bank", shown)
-        Dim bank = Query("SELECT [Bank Name], [A/C No], [IFSC Code], [Branch Name] FROM Banks WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
+        Dim bank = db.Query("SELECT [Bank Name], [A/C No], [IFSC Code], [Branch Name] FROM Banks WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"State Bank", "1234", "SBIN0001", "Panaji"}, bank.ItemArray)
     End Sub
 
     <Fact>
     Public Sub An_expense_pays_a_purchase_from_the_bank()
         Company("", "Goa")
-        Dim vendor = Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [Company Code]) VALUES ('Vendor', 'V', 'Goa', 'Business', @p0)", _CompanyCode)
-        Dim bank = Insert("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('State Bank', @p0)", _CompanyCode)
-        Dim purchase = Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Grand Total], [Company Code]) VALUES ('P-7', @p0, 1000, @p1)", vendor.ToString, _CompanyCode)
-        Dim category = Insert("INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES (1, 1, @p0)", _CompanyCode)
-        Insert("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], Credit, [Closing Balance]) VALUES ('Purchase Item', @p0, @p1, 1000, 1000)", vendor, _CompanyCode)
-        Insert("INSERT INTO [Bank Balance Ledger] (Type, identy, [Company Code], Credit, [Closing Balance]) VALUES ('Opening', @p0, @p1, 5000, 5000)", bank, _CompanyCode)
+        Dim vendor = db.Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [Company Code]) VALUES ('Vendor', 'V', 'Goa', 'Business', @p0)", _CompanyCode)
+        Dim bank = db.Insert("INSERT INTO Banks ([Bank Name], [Company Code]) VALUES ('State Bank', @p0)", _CompanyCode)
+        Dim purchase = db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Grand Total], [Company Code]) VALUES ('P-7', @p0, 1000, @p1)", vendor.ToString, _CompanyCode)
+        Dim category = db.Insert("INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES (1, 1, @p0)", _CompanyCode)
+        db.Insert("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], Credit, [Closing Balance]) VALUES ('Purchase Item', @p0, @p1, 1000, 1000)", vendor, _CompanyCode)
+        db.Insert("INSERT INTO [Bank Balance Ledger] (Type, identy, [Company Code], Credit, [Closing Balance]) VALUES ('Opening', @p0, @p1, 5000, 5000)", bank, _CompanyCode)
 
         Dim filled As Object() = Nothing
         Using answers As New DialogAnswers(InTurn(
@@ -110,26 +95,26 @@ Public Class MissingScreensTests
 
         ' The purchase chosen brings its number, vendor and total.
         Assert.Equal({True, "P-7", vendor, 1000.0}, filled)
-        Dim expenseRow = Query("SELECT [Expense ID], InvoiceID, [Business/Customer], Amount, Type, Category FROM tblExpenses WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
+        Dim expenseRow = db.Query("SELECT [Expense ID], InvoiceID, [Business/Customer], Amount, Type, Category FROM tblExpenses WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"EX-007", "P-7", vendor.ToString, 1000.0, "Purchase", category}, expenseRow.ItemArray)
-        Dim paid = Query("SELECT TOP 1 Debit, [Closing Balance], [Doc No] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", vendor).Rows(0)
+        Dim paid = db.Query("SELECT TOP 1 Debit, [Closing Balance], [Doc No] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", vendor).Rows(0)
         Assert.Equal({1000.0, 0.0, "EX-007"}, paid.ItemArray)
-        Dim out = Query("SELECT TOP 1 Debit, [Closing Balance], [Doc No] FROM [Bank Balance Ledger] WHERE identy = @p0 ORDER BY id DESC", bank).Rows(0)
+        Dim out = db.Query("SELECT TOP 1 Debit, [Closing Balance], [Doc No] FROM [Bank Balance Ledger] WHERE identy = @p0 ORDER BY id DESC", bank).Rows(0)
         Assert.Equal({1000.0, 4000.0, "EX-007"}, out.ItemArray)
-        Assert.Equal(7, Query("SELECT [New Expense Last] FROM Company WHERE id = @p0", _CompanyCode).Rows(0)(0))
+        Assert.Equal(7, db.Query("SELECT [New Expense Last] FROM Company WHERE id = @p0", _CompanyCode).Rows(0)(0))
     End Sub
 
     <Fact>
     Public Sub The_GSTR_1_JSON_of_a_month_holds_its_B2B_B2C_and_HSN_sections()
         Company("27AAAAA0000A1Z5", "Maharashtra")
-        Dim trader = Insert("INSERT INTO Business ([Business Name], [User Name], Role, [GST Tin], State, [Company Code]) VALUES ('Trader', 'T', 'Business', '29BBBBB1111B1Z5', 'Karnataka', @p0)", _CompanyCode)
-        Dim person = Insert("INSERT INTO Business ([Business Name], [User Name], Role, State, [Company Code]) VALUES ('Person', 'P', 'Individual', 'Maharashtra', @p0)", _CompanyCode)
-        Dim visitor = Insert("INSERT INTO Business ([Business Name], [User Name], Role, State, [Company Code]) VALUES ('Visitor', 'V', 'Individual', 'Karnataka', @p0)", _CompanyCode)
+        Dim trader = db.Insert("INSERT INTO Business ([Business Name], [User Name], Role, [GST Tin], State, [Company Code]) VALUES ('Trader', 'T', 'Business', '29BBBBB1111B1Z5', 'Karnataka', @p0)", _CompanyCode)
+        Dim person = db.Insert("INSERT INTO Business ([Business Name], [User Name], Role, State, [Company Code]) VALUES ('Person', 'P', 'Individual', 'Maharashtra', @p0)", _CompanyCode)
+        Dim visitor = db.Insert("INSERT INTO Business ([Business Name], [User Name], Role, State, [Company Code]) VALUES ('Visitor', 'V', 'Individual', 'Karnataka', @p0)", _CompanyCode)
         ' One item at 18% on each invoice: IGST to the customers in Karnataka, CGST and SGST to the one in Maharashtra.
         For Each sale In {({"S-1", trader, "October", 100}), ({"S-2", trader, "November", 100}), ({"S-3", person, "November", 300000}), ({"S-4", visitor, "November", 300000}), ({"S-5", visitor, "November", 100})}
             Dim taxable As Double = sale(3), inter = sale(1) <> person
-            Dim id = Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], Month, Year, [Grand Total], [Company Code]) VALUES (@p0, '2017-11-03', @p1, @p2, 2017, @p3, @p4)", sale(0), sale(1).ToString, sale(2), taxable * 1.18, _CompanyCode)
-            Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [HSN/SAC], Quantity, [Taxable Values], IGST, CGST, SGST, [IGST Amt.], [CGST Amt.], [SGST Amt.], [Total Amt.]) " &
+            Dim id = db.Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], Month, Year, [Grand Total], [Company Code]) VALUES (@p0, '2017-11-03', @p1, @p2, 2017, @p3, @p4)", sale(0), sale(1).ToString, sale(2), taxable * 1.18, _CompanyCode)
+            db.Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [HSN/SAC], Quantity, [Taxable Values], IGST, CGST, SGST, [IGST Amt.], [CGST Amt.], [SGST Amt.], [Total Amt.]) " &
                    "VALUES (@p0, @p1, '1001', 1, @p2, @p3, @p4, @p4, @p2 * @p3 / 100, @p2 * @p4 / 100, @p2 * @p4 / 100, @p2 * 1.18)", id, _CompanyCode, taxable, If(inter, 18, 0), If(inter, 0, 9))
         Next
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".json")

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 Imports MitaTix
@@ -19,18 +18,8 @@ Public Class PartiesAndBanksTests
     End Sub
 
     Private Function Value(sql As String, ParamArray values As Object()) As Object
-        Dim rows = Table(sql, values).Rows
+        Dim rows = db.Query(sql, values).Rows
         Return If(rows.Count = 0, Nothing, rows(0)(0))
-    End Function
-
-    Private Function Table(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
     End Function
 
     ''' <summary>A business of the company (role Business when a GST Tin is given, else Individual); its id.</summary>
@@ -41,7 +30,7 @@ Public Class PartiesAndBanksTests
 
     ''' <summary>The rows of a ledger for a business or bank, oldest first: type, credit, debit, closing balance.</summary>
     Private Function Ledger(name As String, key As String, id As Integer) As String()
-        Return Table("SELECT Type, Credit, Debit, [Closing Balance] FROM [" & name & "] WHERE " & key & " = @p0 AND [Company Code] = @p1 ORDER BY id", id, _CompanyCode).Rows.
+        Return db.Query("SELECT Type, Credit, Debit, [Closing Balance] FROM [" & name & "] WHERE " & key & " = @p0 AND [Company Code] = @p1 ORDER BY id", id, _CompanyCode).Rows.
             Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
 
@@ -133,7 +122,7 @@ Public Class PartiesAndBanksTests
                                      Return Press(f.SimpleButton1)
                                  End Function))
 
-        Dim row = Table("SELECT id, CompanyState, [New Sale Prefix], [Invoice Length], [New Sale Last] FROM Company WHERE CompanyName = 'Second Shop'").Rows.Cast(Of DataRow).Single()
+        Dim row = db.Query("SELECT id, CompanyState, [New Sale Prefix], [Invoice Length], [New Sale Last] FROM Company WHERE CompanyName = 'Second Shop'").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Goa", "SS", 5, 0}, row.ItemArray.Skip(1))
         Assert.Equal(1, Value("SELECT COUNT(*) FROM AllowUserForCompany WHERE UserName = 1 AND Company = @p0", row("id")))
         Assert.Contains(row("id"), _availablecompany.Cast(Of Object))
@@ -150,7 +139,7 @@ Public Class PartiesAndBanksTests
               End Function,
               Function(f) _CompayName = "Shop & Co" AndAlso Leave(screen)(f))
 
-        Assert.Equal({"Shop & Co", "SC", 4}, Table("SELECT CompanyName, [New Sale Prefix], [Invoice Length] FROM Company WHERE id = @p0", _CompanyCode).Rows(0).ItemArray)
+        Assert.Equal({"Shop & Co", "SC", 4}, db.Query("SELECT CompanyName, [New Sale Prefix], [Invoice Length] FROM Company WHERE id = @p0", _CompanyCode).Rows(0).ItemArray)
         Assert.Equal({"SC", 4}, {_NewSalePrefix, CObj(_InvoiceLength)})
     End Sub
 
@@ -166,7 +155,7 @@ Public Class PartiesAndBanksTests
                                        Return Press(f.SimpleButton1)
                                    End Function))
 
-        Dim party = Table("SELECT id, Role, [GST Tin], State FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
+        Dim party = db.Query("SELECT id, Role, [GST Tin], State FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Business", "30AAAAA0000A1Z5", "Goa"}, party.ItemArray.Skip(1))
         Assert.Equal(1, Value("SELECT COUNT(*) FROM [Business Balance] WHERE Business = @p0 AND [Company Code] = @p1", party("id"), _CompanyCode))
         Assert.Equal({"Opening  500 -500"}, Ledger("Business Balance Ledger", "Identy", party("id")))
@@ -200,7 +189,7 @@ Public Class PartiesAndBanksTests
                                        Return Press(f.SimpleButton1)
                                    End Function))
 
-        Dim party = Table("SELECT id, Role, [GST Tin] FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
+        Dim party = db.Query("SELECT id, Role, [GST Tin] FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Individual", ""}, party.ItemArray.Skip(1))
         Assert.Equal({"Opening 300  300"}, Ledger("Business Balance Ledger", "Identy", party("id")))
     End Sub
@@ -223,7 +212,7 @@ Public Class PartiesAndBanksTests
             Function(f) screen.GridView1.DataRowCount = 1 AndAlso Leave(screen)(f))
 
         Assert.Equal({"Are you sure to delete this record?"}, messages)
-        Assert.Equal({"Asha Traders", "30AAAAA0000A1Z5", "Panaji"}, Table("SELECT [Business Name], [GST Tin], City FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
+        Assert.Equal({"Asha Traders", "30AAAAA0000A1Z5", "Panaji"}, db.Query("SELECT [Business Name], [GST Tin], City FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
     End Sub
 
     <Fact>
@@ -277,7 +266,7 @@ Public Class PartiesAndBanksTests
 
         Assert.Equal({"Are you sure?"}, messages)
         Assert.Equal(second, Value("SELECT ActiveBank FROM Company WHERE id = @p0", _CompanyCode))
-        Assert.Equal({"Union Bank"}, Table("SELECT [Bank Name] FROM Banks WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"Union Bank"}, db.Query("SELECT [Bank Name] FROM Banks WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>
@@ -358,6 +347,6 @@ Public Class PartiesAndBanksTests
 
         Assert.Empty(messages)
         Assert.Equal({1, 2}, shown)
-        Assert.Equal({first}, Table("SELECT Business FROM [Business Balance] WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
+        Assert.Equal({first}, db.Query("SELECT Business FROM [Business Balance] WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))))
     End Sub
 End Class

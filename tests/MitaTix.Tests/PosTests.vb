@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports MitaTix
@@ -16,24 +15,10 @@ Public Class PosTests
         Me.db = db
     End Sub
 
-    Private Function Query(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
-    End Function
-
-    Private Function Insert(sql As String, ParamArray values As Object()) As Integer
-        Return Query(sql & "; SELECT CONVERT(int, SCOPE_IDENTITY())", values).Rows(0)(0)
-    End Function
-
     ''' <summary>A company in Gujarat, as Select_Company sets it; its Visitor, the customer a new invoice starts with,
     ''' lives there too.</summary>
     Private Function NewCompany() As Integer
-        Dim code = Insert("INSERT INTO Company (CompanyName, CompanyState, [New Sale Prefix], [New Sale Last], [Invoice Length]) VALUES ('Counter Mart', 'Gujarat', 'POS-', 0, 3)")
+        Dim code = db.Insert("INSERT INTO Company (CompanyName, CompanyState, [New Sale Prefix], [New Sale Last], [Invoice Length]) VALUES ('Counter Mart', 'Gujarat', 'POS-', 0, 3)")
         _CompanyCode = code : _CompanyState = "Gujarat" : _InvoiceLength = 3 : _NewSalePrefix = "POS-"
         Customer(code, "Visitor", "Gujarat")
         Return code
@@ -41,19 +26,19 @@ Public Class PosTests
 
     ''' <summary>A customer with an opening balance of 0 in the party ledger.</summary>
     Private Function Customer(code As Integer, name As String, state As String) As Integer
-        Dim id = Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], [Company Code]) VALUES (@p0, @p1, @p2, 'Individual', @p3, @p4)",
+        Dim id = db.Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], [Company Code]) VALUES (@p0, @p1, @p2, 'Individual', @p3, @p4)",
                         name, name & code, state, "GT" & code, code)
-        Insert("INSERT INTO [Business Balance Ledger] (Type, [Company Code], Identy, [Closing Balance]) VALUES ('Opening', @p0, @p1, 0)", code, id)
+        db.Insert("INSERT INTO [Business Balance Ledger] (Type, [Company Code], Identy, [Closing Balance]) VALUES ('Opening', @p0, @p1, 0)", code, id)
         Return id
     End Function
 
     ''' <summary>An item with 50 in stock; its barcode is the company code and the name.</summary>
     Private Function NewItem(code As Integer, name As String, price As Double, igst As Double, Optional cess As Double = 0,
                              Optional discount As Double = 0, Optional weighed As Boolean = False) As Integer
-        Dim id = Insert("INSERT INTO Item ([Item Name], [SKU/Barcode], [Selling Price], IGST, CGST, SGST, CESS, Discount, AskWeight, Measure, [Variant Name], [Company Code]) " &
+        Dim id = db.Insert("INSERT INTO Item ([Item Name], [SKU/Barcode], [Selling Price], IGST, CGST, SGST, CESS, Discount, AskWeight, Measure, [Variant Name], [Company Code]) " &
                         "VALUES (@p0, @p1, @p2, @p3, @p4, @p4, @p5, @p6, @p7, @p8, @p0, @p9)",
                         name, code & "-" & name, price, igst, igst / 2, cess, discount, weighed, If(weighed, "kg", "pc"), code)
-        Insert("INSERT INTO tblinventoryledger (Item, Purchased, Available, Type) VALUES (@p0, 50, 50, 'Opening')", id)
+        db.Insert("INSERT INTO tblinventoryledger (Item, Purchased, Available, Type) VALUES (@p0, 50, 50, 'Opening')", id)
         Return id
     End Function
 
@@ -111,7 +96,7 @@ Public Class PosTests
         Dim code = NewCompany()
         Dim tea = NewItem(code, "Tea", 100, 18)
         Dim soap = NewItem(code, "Soap", 50, 12, cess:=1)
-        Dim visitor As Integer = Query("SELECT id FROM Business WHERE [Company Code] = @p0", code).Rows(0)(0)
+        Dim visitor As Integer = db.Query("SELECT id FROM Business WHERE [Company Code] = @p0", code).Rows(0)(0)
         Use(Nothing, Scan(code & "-Tea"), Scan(code & "-Soap"), Scan(code & "-Tea"),
             Sub(pos)
                 ' Tea twice: 200 taxable, CGST 18 and SGST 18 in the company's state, 236; soap: 50, 3 and 3, CESS 0.5, 56.5.
@@ -123,19 +108,19 @@ Public Class PosTests
                 Assert.Equal(0, pos.GridView5.DataRowCount)
             End Sub)
 
-        Dim invoice = Query("SELECT * FROM [Sale Invoice] WHERE [Company Code] = @p0", code).Rows.Cast(Of DataRow).Single()
+        Dim invoice = db.Query("SELECT * FROM [Sale Invoice] WHERE [Company Code] = @p0", code).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"POS-001", visitor.ToString}, {invoice("Invoice ID"), invoice("Business Name")})
         Assert.Equal({250.0, 21.0, 21.0, 0.0, 0.5, 42.5, 292.5},
                      {"Total Taxable", "Total CGST", "Total SGST", "Total IGST", "Total CESS", "Total Tax", "Grand Total"}.Select(Function(c) invoice(c)))
-        Dim lines = Query("SELECT Item, Quantity, [Total Amt.] FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", invoice("id")).Rows
+        Dim lines = db.Query("SELECT Item, Quantity, [Total Amt.] FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", invoice("id")).Rows
         Assert.Equal({tea.ToString, 2.0, 236.0, soap.ToString, 1.0, 56.5}, lines(0).ItemArray.Concat(lines(1).ItemArray))
         For Each sold In {({tea, 2, 48}), ({soap, 1, 49})}
-            Dim stock = Query("SELECT TOP 1 Sold, Available, [Doc No] FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", sold(0)).Rows(0)
+            Dim stock = db.Query("SELECT TOP 1 Sold, Available, [Doc No] FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", sold(0)).Rows(0)
             Assert.Equal({sold(1), sold(2), "POS-001"}, stock.ItemArray)
         Next
-        Dim ledger = Query("SELECT TOP 1 Type, Debit, [Closing Balance], [Doc No] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", visitor).Rows(0)
+        Dim ledger = db.Query("SELECT TOP 1 Type, Debit, [Closing Balance], [Doc No] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", visitor).Rows(0)
         Assert.Equal({"Sale Item", 292.5, -292.5, "POS-001"}, ledger.ItemArray)
-        Assert.Equal(1, Query("SELECT [New Sale Last] FROM Company WHERE id = @p0", code).Rows(0)(0))
+        Assert.Equal(1, db.Query("SELECT [New Sale Last] FROM Company WHERE id = @p0", code).Rows(0)(0))
     End Sub
 
     <Fact>

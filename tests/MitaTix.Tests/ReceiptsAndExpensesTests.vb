@@ -97,9 +97,9 @@ Partial Public Class JoinedCommandsTests
 
         ' Paid in cash: no bank, so only the payee's ledger moves.
         Assert.Equal({"EX-007", business.ToString, 500.0, "Local", category, True, "Cash", DBNull.Value},
-                     Table("SELECT [Expense ID], [Business/Customer], Amount, Type, Category, [Adjust Credit/Debit], [Payment Method], [My Bank] FROM tblExpenses WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
+                     db.Query("SELECT [Expense ID], [Business/Customer], Amount, Type, Category, [Adjust Credit/Debit], [Payment Method], [My Bank] FROM tblExpenses WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
         Assert.Equal({"Opening    1000", "Expenses EX-007 500  1500", "Expenses EX-007  500 1000"},
-                     Table("SELECT Type, [Doc No], Credit, Debit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id", business).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+                     db.Query("SELECT Type, [Doc No], Credit, Debit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id", business).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
     End Sub
 
     <Fact>
@@ -155,7 +155,7 @@ Partial Public Class JoinedCommandsTests
             Fill(Of frmGroup_Category)(Sub(f) listed = f.GridView1.DataRowCount, Function(f) f.SimpleButton2))
 
         Assert.Equal(1, listed)
-        Assert.Equal({"Travel", "Taxi"}, Table("SELECT m.[Master Category], s.[Sub Category] FROM ExpensesOfCategory c JOIN [Master Category] m ON m.id = c.[Master Category] JOIN [Sub Category] s ON s.id = c.[Sub Category] " &
+        Assert.Equal({"Travel", "Taxi"}, db.Query("SELECT m.[Master Category], s.[Sub Category] FROM ExpensesOfCategory c JOIN [Master Category] m ON m.id = c.[Master Category] JOIN [Sub Category] s ON s.id = c.[Sub Category] " &
                                                "WHERE c.[Company Code] = @p0 AND m.[Company Code] = @p0 AND s.[Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports DevExpress.XtraReports.UI
 
@@ -14,16 +13,6 @@ Public Class ReportLayoutTests
         Me.db = db
     End Sub
 
-    Private Function Insert(sql As String, ParamArray values As Object()) As Integer
-        Using cn As New SqlConnection(db.ConnectionString), cmd As New SqlCommand(sql & "; SELECT CONVERT(int, SCOPE_IDENTITY())", cn)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cn.Open()
-            Return CInt(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     Private Shared Function Csv(report As XtraReport) As String
         Dim file = Path.GetTempFileName()
         report.ExportToCsv(file)
@@ -36,15 +25,15 @@ Public Class ReportLayoutTests
 
     <Fact>
     Public Sub The_sale_invoice_shows_the_one_invoice_with_its_items_and_totals()
-        Dim company = Insert("INSERT INTO [Company] ([CompanyName], [CompanyState]) VALUES (@p0, @p1)", "Layout Traders", "Goa")
-        Dim buyer = Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Lotus Stores", "Lata", "Goa")
+        Dim company = db.Insert("INSERT INTO [Company] ([CompanyName], [CompanyState]) VALUES (@p0, @p1)", "Layout Traders", "Goa")
+        Dim buyer = db.Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Lotus Stores", "Lata", "Goa")
         Dim invoice = 0
         For Each number In {"LT-7", "LT-8"}
-            invoice = Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Total Taxable], [Grand Total]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+            invoice = db.Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Business Name], [Company Code], [Total Taxable], [Grand Total]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                              number, New Date(2017, 11, 5), buyer.ToString(), company, 948.0, 995.4)
         Next
-        Dim rice = Insert("INSERT INTO [Item] ([Item Name], [Company Code]) VALUES (@p0, @p1)", "Rice 5kg", company)
-        Insert("INSERT INTO [Sale Invoice Item List] ([Item], [Quantity], [Total Amt.], [Invoice Code], [Company Code]) VALUES (@p0, @p1, @p2, @p3, @p4)", rice.ToString(), 2.0, 945.0, invoice, company)
+        Dim rice = db.Insert("INSERT INTO [Item] ([Item Name], [Company Code]) VALUES (@p0, @p1)", "Rice 5kg", company)
+        db.Insert("INSERT INTO [Sale Invoice Item List] ([Item], [Quantity], [Total Amt.], [Invoice Code], [Company Code]) VALUES (@p0, @p1, @p2, @p3, @p4)", rice.ToString(), 2.0, 945.0, invoice, company)
 
         Dim report = Layout("Sale Invoice")
         report.FilterString = "id=" & invoice
@@ -65,13 +54,13 @@ Public Class ReportLayoutTests
 
     <Fact>
     Public Sub The_ledger_shows_the_business_lines_under_the_period_in_the_tag()
-        Dim company = Insert("INSERT INTO [Company] ([CompanyName], [CompanyState]) VALUES (@p0, @p1)", "Ledger Co", "Goa")
-        Dim one = Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Mango Mart", "M", "Goa")
-        Dim other = Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Other Mart", "O", "Goa")
+        Dim company = db.Insert("INSERT INTO [Company] ([CompanyName], [CompanyState]) VALUES (@p0, @p1)", "Ledger Co", "Goa")
+        Dim one = db.Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Mango Mart", "M", "Goa")
+        Dim other = db.Insert("INSERT INTO [Business] ([Business Name], [User Name], [State]) VALUES (@p0, @p1, @p2)", "Other Mart", "O", "Goa")
         Const line = "INSERT INTO [Business Balance Ledger] ([Date], [Type], [Doc No], [Credit], [Debit], [Company Code], [Identy], [Closing Balance]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)"
-        Insert(line, New Date(2017, 11, 10), "Receipt", "R-2", 500.0, 0.0, company, one, -495.4)
-        Insert(line, New Date(2017, 11, 5), "Sale", "S-1", 0.0, 995.4, company, one, -995.4)
-        Insert(line, New Date(2017, 11, 6), "Sale", "S-9", 0.0, 10.0, company, other, -10.0)
+        db.Insert(line, New Date(2017, 11, 10), "Receipt", "R-2", 500.0, 0.0, company, one, -495.4)
+        db.Insert(line, New Date(2017, 11, 5), "Sale", "S-1", 0.0, 995.4, company, one, -995.4)
+        db.Insert(line, New Date(2017, 11, 6), "Sale", "S-9", 0.0, 10.0, company, other, -10.0)
 
         Dim report = Layout("Ledger_Report")
         report.FilterString = "Business=" & one

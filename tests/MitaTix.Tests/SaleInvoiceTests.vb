@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
 Imports MitaTix
@@ -23,17 +22,7 @@ Public Class SaleInvoiceTests
     End Sub
 
     Private Function Value(sql As String, ParamArray values As Object()) As Object
-        Return Table(sql, values).Rows(0)(0)
-    End Function
-
-    Private Function Table(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
+        Return db.Query(sql, values).Rows(0)(0)
     End Function
 
     Private Function Customer(state As String) As Integer
@@ -50,12 +39,12 @@ Public Class SaleInvoiceTests
 
     ''' <summary>The item's newest stock ledger row.</summary>
     Private Function Stock(id As Integer) As DataRow
-        Return Table("SELECT TOP 1 * FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", id).Rows(0)
+        Return db.Query("SELECT TOP 1 * FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", id).Rows(0)
     End Function
 
     ''' <summary>The customer's newest ledger row.</summary>
     Private Function Ledger(id As Integer) As DataRow
-        Return Table("SELECT TOP 1 * FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", id).Rows(0)
+        Return db.Query("SELECT TOP 1 * FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", id).Rows(0)
     End Function
 
     Private Shared Function Rounded(row As DataRow, ParamArray columns As String()) As IEnumerable(Of Double)
@@ -145,13 +134,13 @@ Public Class SaleInvoiceTests
     Public Sub A_new_invoice_for_another_state_is_taxed_IGST_and_saved_with_its_lines_stock_and_ledger()
         Dim id = Sold(far, {pen, 2}, {ink, 1})
 
-        Dim head = Table("SELECT * FROM [Sale Invoice] WHERE id = @p0", id).Rows(0)
+        Dim head = db.Query("SELECT * FROM [Sale Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({"INV008", CStr(far), "GST-Kerala", "Business", Date.Today.ToString("MMMM", Globalization.CultureInfo.InvariantCulture)}, {head("Invoice ID"), head("Business Name"), head("GST Tin"), head("Role"), head("Month")})
         ' Pen 2 x 100 and Ink 1 x 50: 250 taxable, 45 IGST, 295 in all.
         Assert.Equal({250.0, 45.0, 45.0, 0.0, 0.0, 295.0, 295.0}, Rounded(head, "Total Taxable", "Total Tax", "Total IGST", "Total CGST", "Total SGST", "Total Invoice", "Grand Total"))
         Assert.Equal(8, Value("SELECT [New Sale Last] FROM Company WHERE id = @p0", _CompanyCode))
 
-        Dim lines = Table("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", id).Rows
+        Dim lines = db.Query("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", id).Rows
         Assert.Equal({CStr(pen), CStr(ink)}, lines.Cast(Of DataRow).Select(Function(r) r("Item")))
         Assert.Equal({2.0, 100.0, 200.0, 36.0, 0.0, 236.0, 2.0}, Rounded(lines(0), "Quantity", "1/Rate", "Taxable Values", "IGST Amt.", "CGST Amt.", "Total Amt.", "Last Quantity"))
         Assert.Equal({1.0, 50.0, 9.0, 59.0}, Rounded(lines(1), "Quantity", "1/Rate", "IGST Amt.", "Total Amt."))
@@ -166,9 +155,9 @@ Public Class SaleInvoiceTests
     Public Sub A_customer_of_the_company_state_is_taxed_half_CGST_half_SGST()
         Dim id = Sold(near, {pen, 1})
 
-        Dim line = Table("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0", id).Rows(0)
+        Dim line = db.Query("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0", id).Rows(0)
         Assert.Equal({9.0, 9.0, 0.0, 118.0}, Rounded(line, "CGST Amt.", "SGST Amt.", "IGST Amt.", "Total Amt."))
-        Dim head = Table("SELECT * FROM [Sale Invoice] WHERE id = @p0", id).Rows(0)
+        Dim head = db.Query("SELECT * FROM [Sale Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({9.0, 9.0, 0.0, 118.0}, Rounded(head, "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
     End Sub
 
@@ -180,11 +169,11 @@ Public Class SaleInvoiceTests
         Use(Mode.EditRow, SetQuantity(0, 1), RemoveLine(1), AddLine(pen), SetQuantity(1, 2), Save())
 
         ' Pen: 10 - 3 = 7, 2 back = 9, 2 sold again = 7. Ink: 10 - 1 = 9, 1 back = 10.
-        Dim penRows = Table("SELECT Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id", pen).Rows.Cast(Of DataRow)
+        Dim penRows = db.Query("SELECT Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id", pen).Rows.Cast(Of DataRow)
         Assert.Equal({"Opening", "Sale", "Sale Item Returned", "Sale Item Again"}, penRows.Select(Function(r) r("Type")))
         Assert.Equal({10, 7, 9, 7}, penRows.Select(Function(r) r("Available")))
         Assert.Equal({"Sale Item Return", 10}, {Stock(ink)("Type"), Stock(ink)("Available")})
-        Assert.Equal(2, Table("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0", id).Rows.Count)
+        Assert.Equal(2, db.Query("SELECT * FROM [Sale Invoice Item List] WHERE [Invoice Code] = @p0", id).Rows.Count)
         ' 413 (3 Pens at 118 and an Ink at 59) became 354: a credit of 59.
         Assert.Equal({59.0, 1000.0 - 413 + 59}, Rounded(Ledger(far), "Credit", "Closing Balance"))
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
@@ -17,36 +16,22 @@ Public Class SalesAndPurchasesTests
 
     Public Sub New(db As SqlServerFixture)
         Me.db = db
-        _CompanyCode = Insert("INSERT INTO Company (CompanyName, CompanyState, [Company GST-Tin]) VALUES ('Shop', 'Gujarat', '24AAAAA0000A1Z5')")
+        _CompanyCode = db.Insert("INSERT INTO Company (CompanyName, CompanyState, [Company GST-Tin]) VALUES ('Shop', 'Gujarat', '24AAAAA0000A1Z5')")
         _CompanyState = "Gujarat" : _CompanyGSTTin = "24AAAAA0000A1Z5" : _InvoiceLength = 3
     End Sub
 
-    Private Function Query(sql As String, ParamArray values As Object()) As DataTable
-        Using adapter As New SqlDataAdapter(sql, db.ConnectionString), result As New DataTable
-            For i = 0 To values.Length - 1
-                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            adapter.Fill(result)
-            Return result
-        End Using
-    End Function
-
-    Private Function Insert(sql As String, ParamArray values As Object()) As Integer
-        Return Query(sql & "; SELECT CONVERT(int, SCOPE_IDENTITY())", values).Rows(0)(0)
-    End Function
-
     ''' <summary>A business of that state with 1000 on its ledger.</summary>
     Private Function Business(state As String, Optional mobile As String = Nothing) As Integer
-        Dim id = Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], Mobile, [Company Code]) VALUES (@p0, @p0, @p1, 'Business', @p2, @p3, @p4)",
+        Dim id = db.Insert("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], Mobile, [Company Code]) VALUES (@p0, @p0, @p1, 'Business', @p2, @p3, @p4)",
                         state & " Traders", state, "GST-" & state, If(mobile, CObj(DBNull.Value)), _CompanyCode)
-        Insert("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], [Closing Balance]) VALUES ('Opening', @p0, @p1, 1000)", id, _CompanyCode)
+        db.Insert("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], [Closing Balance]) VALUES ('Opening', @p0, @p1, 1000)", id, _CompanyCode)
         Return id
     End Function
 
     ''' <summary>An item at 18% GST bought at 100, with 10 in stock.</summary>
     Private Function Item(name As String) As Integer
-        Dim id = Insert("INSERT INTO Item ([Item Name], Type, [HSN/SAC], IGST, CGST, SGST, CESS, Discount, [Purchase Price], [Purchase Include Tax], [Company Code]) VALUES (@p0, 'Goods', '1006', 18, 9, 9, 0, 0, 100, 0, @p1)", name, _CompanyCode)
-        Insert("INSERT INTO tblinventoryledger (Item, Available, Type) VALUES (@p0, 10, 'Opening')", id)
+        Dim id = db.Insert("INSERT INTO Item ([Item Name], Type, [HSN/SAC], IGST, CGST, SGST, CESS, Discount, [Purchase Price], [Purchase Include Tax], [Company Code]) VALUES (@p0, 'Goods', '1006', 18, 9, 9, 0, 0, 100, 0, @p1)", name, _CompanyCode)
+        db.Insert("INSERT INTO tblinventoryledger (Item, Available, Type) VALUES (@p0, 10, 'Opening')", id)
         Return id
     End Function
 
@@ -109,7 +94,7 @@ Public Class SalesAndPurchasesTests
                 DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 2D
                 f.BarButtonItem1.PerformClick()
             End Sub))
-        Return Query("SELECT MAX(id) FROM [Purchase Invoice] WHERE [Company Code] = @p0", _CompanyCode).Rows(0)(0)
+        Return db.Query("SELECT MAX(id) FROM [Purchase Invoice] WHERE [Company Code] = @p0", _CompanyCode).Rows(0)(0)
     End Function
 
     Private Shared Function Rounded(row As DataRow, ParamArray columns As String()) As Double()
@@ -121,17 +106,17 @@ Public Class SalesAndPurchasesTests
         Dim supplier = Business("Gujarat"), rice = Item("Rice"), oil = Item("Oil")
         Dim id = Bought(supplier, rice, oil)
 
-        Dim head = Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
+        Dim head = db.Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({"P-100", CStr(supplier), Date.Today.ToString("MMMM", Globalization.CultureInfo.InvariantCulture)}, {head("Invoice ID"), head("Vendor Name"), head("Month")})
         ' Rice 2 x 100 and Oil 1 x 100: 300 taxable, 27 CGST and 27 SGST.
         Assert.Equal({300.0, 54.0, 27.0, 27.0, 0.0, 354.0}, Rounded(head, "Total Taxable", "Total Tax", "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
-        Dim lines = Query("SELECT * FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", CStr(id)).Rows
+        Dim lines = db.Query("SELECT * FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0 ORDER BY id", CStr(id)).Rows
         Assert.Equal({CStr(rice), CStr(oil)}, lines.Cast(Of DataRow).Select(Function(r) r("Item")))
         Assert.Equal({2.0, 200.0, 18.0, 18.0, 0.0, 236.0, 2.0}, Rounded(lines(0), "Quantity", "Taxable Values", "CGST Amt.", "SGST Amt.", "IGST Amt.", "Total Amt.", "Last Quantity"))
 
-        Dim stock = Query("SELECT TOP 1 Type, [Doc No], Purchased, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", rice).Rows(0)
+        Dim stock = db.Query("SELECT TOP 1 Type, [Doc No], Purchased, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", rice).Rows(0)
         Assert.Equal({"Purchase", "P-100", 2, 12}, stock.ItemArray)
-        Dim ledger = Query("SELECT TOP 1 Type, [Doc No], Credit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", supplier).Rows(0)
+        Dim ledger = db.Query("SELECT TOP 1 Type, [Doc No], Credit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", supplier).Rows(0)
         Assert.Equal({"Purchase Item", "P-100", 354.0, 1354.0}, ledger.ItemArray)
     End Sub
 
@@ -139,12 +124,12 @@ Public Class SalesAndPurchasesTests
     Public Sub A_purchase_from_another_state_is_taxed_IGST()
         Dim id = Bought(Business("Kerala"), Item("Rice"))
 
-        Dim head = Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
+        Dim head = db.Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({200.0, 36.0, 0.0, 0.0, 36.0, 236.0}, Rounded(head, "Total Taxable", "Total Tax", "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
     End Sub
     ''' <summary>A sale invoice of 300 and 54 CGST+SGST to the customer, of 5 Nov 2017 (or of the month) due on 20 Nov. Returns its id.</summary>
     Private Function Sale(customer As Integer, Optional month As String = "November") As Integer
-        Return Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Due Date], [Business Name], [Grand Total], [Total Taxable], [Total IGST], [Total CGST], [Total SGST], [Total CESS], Month, Year, [Company Code]) " &
+        Return db.Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Invoice Date], [Due Date], [Business Name], [Grand Total], [Total Taxable], [Total IGST], [Total CGST], [Total SGST], [Total CESS], Month, Year, [Company Code]) " &
                       "VALUES ('INV-5', '2017-11-05', '2017-11-20', @p0, 354, 300, 0, 27, 27, 0, @p1, 2017, @p2)", CStr(customer), month, _CompanyCode)
     End Function
 
@@ -208,7 +193,7 @@ Public Class SalesAndPurchasesTests
     <Fact>
     Public Sub The_sale_invoice_list_shows_the_companys_invoices_previews_the_focused_one_and_opens_it_for_Edit()
         Dim invoice = Sale(Business("Gujarat"))
-        Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
+        db.Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
         Dim list As New Sale_InvoiceWindow, pages As String = Nothing, shown As Object = Nothing
         Show(list, Focus(list.GridView1, 1), Click("Invoice"),
              Function(f)
@@ -225,8 +210,8 @@ Public Class SalesAndPurchasesTests
 
     <Fact>
     Public Sub The_purchase_invoice_list_shows_the_companys_invoices_and_Edit_opens_the_focused_one()
-        Dim id = Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Company Code]) VALUES ('P-1', @p0, @p1)", CStr(Business("Kerala")), _CompanyCode)
-        Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
+        Dim id = db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Company Code]) VALUES ('P-1', @p0, @p1)", CStr(Business("Kerala")), _CompanyCode)
+        db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
         Dim list As New frm_Purchase_Invoice, shown As Object = Nothing
         Show(list, Focus(list.GridView1, 1), Click("Edit"),
              Step_(Of New_Purchase_Invoice)(Sub(f)
@@ -252,7 +237,7 @@ Public Class SalesAndPurchasesTests
         Dim customer = Business("Gujarat")
         Sale(customer)
         Sale(customer, "October")
-        Insert("INSERT INTO [Purchase Invoice] ([Vendor Name], [Total Taxable], [Total IGST], [Total SGST], [Total CGST], [Total CESS], Month, Year, [Company Code]) VALUES (@p0, 200, 36, 0, 0, 0, 'November', 2017, @p1)", CStr(Business("Kerala")), _CompanyCode)
+        db.Insert("INSERT INTO [Purchase Invoice] ([Vendor Name], [Total Taxable], [Total IGST], [Total SGST], [Total CGST], [Total CESS], Month, Year, [Company Code]) VALUES (@p0, 200, 36, 0, 0, 0, 'November', 2017, @p1)", CStr(Business("Kerala")), _CompanyCode)
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
 
         ' As the B item of the return view opens it for November 2017; OK once loaded, then the file written.
@@ -276,7 +261,7 @@ Public Class SalesAndPurchasesTests
     Public Sub The_GSTR_1_JSON_of_All_months_holds_the_invoices_of_the_whole_year()
         Dim customer = Business("Kerala")
         For Each name In {"October", "November"}
-            Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], Quantity, [Taxable Values], IGST, [IGST Amt.]) VALUES (@p0, 1, 100, 18, 18)", Sale(customer, name))
+            db.Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], Quantity, [Taxable Values], IGST, [IGST Amt.]) VALUES (@p0, 1, 100, 18, 18)", Sale(customer, name))
         Next
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".json")
 

@@ -40,6 +40,22 @@ Public Class SqlServerFixture
         MitaTix.My.MySettings.Default("MitaTixConnectionString") = ConnectionString
     End Sub
 
+    ''' <summary>The rows the SQL gives, with the values as its parameters @p0, @p1, ...</summary>
+    Public Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Using adapter As New SqlDataAdapter(sql, ConnectionString), result As New DataTable
+            For i = 0 To values.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            adapter.Fill(result)
+            Return result
+        End Using
+    End Function
+
+    ''' <summary>Runs the INSERT and gives the new row's id.</summary>
+    Public Function Insert(sql As String, ParamArray values As Object()) As Integer
+        Return Query(sql & "; SELECT CONVERT(int, SCOPE_IDENTITY())", values).Rows(0)(0)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         SqlConnection.ClearAllPools()
         If Not server.HasExited Then server.Kill()

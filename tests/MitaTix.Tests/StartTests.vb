@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports MitaTix
 
@@ -18,16 +17,8 @@ Public Class StartTests
     <Fact>
     Public Sub Sign_in_refuses_a_wrong_password_and_then_sets_the_session_for_the_company_choice()
         ' A company that admin (Login id 1) is allowed to use, as frmAllowedCompany allows one.
-        Dim company As Integer
-        Using cn As New SqlConnection(db.ConnectionString)
-            cn.Open()
-            Dim add As New SqlCommand("INSERT INTO Company (CompanyName, CompanyState) VALUES (@name, 'Goa'); SELECT CAST(SCOPE_IDENTITY() AS int)", cn)
-            add.Parameters.AddWithValue("@name", "Start Test Traders")
-            company = CInt(add.ExecuteScalar())
-            Dim allow As New SqlCommand("INSERT INTO AllowUserForCompany (UserName, Company) VALUES (1, @company)", cn)
-            allow.Parameters.AddWithValue("@company", company)
-            allow.ExecuteNonQuery()
-        End Using
+        Dim company = db.Insert("INSERT INTO Company (CompanyName, CompanyState) VALUES (@p0, 'Goa')", "Start Test Traders")
+        db.Insert("INSERT INTO AllowUserForCompany (UserName, Company) VALUES (1, @p0)", company)
         ' The role mode start.sh sets: the program asks for its server.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\RenriBex", "OnlyForLocalPC", "1")
         GlobalModule._UserName = 0
