@@ -17,6 +17,8 @@ Public Class Select_Company
         InitializeComponent()
         FillCompanies()
     End Sub
+    ' The allowed-company filter that FillCompanies sets and the search keeps.
+    Dim companyfilter As String
     Sub FillCompanies()
         ' The table must be filled before the id filter is applied. ClearBeforeFill is True, so a
         ' refill replaces the rows instead of appending.
@@ -34,6 +36,7 @@ Public Class Select_Company
         Catch ex As Exception
             Me.AdvBandedGridView1.ActiveFilterString = "[id] = -1"
         End Try
+        companyfilter = Me.AdvBandedGridView1.ActiveFilterString
     End Sub
     Private Sub HyperlinkLabelControl1_Click(sender As Object, e As EventArgs) Handles HyperlinkLabelControl1.Click
         Child(New NewCompany(Mode.NewRow), False)
@@ -83,7 +86,7 @@ Public Class Select_Company
     End Sub
 
     Private Sub AdvBandedGridView1_MouseDown(sender As Object, e As MouseEventArgs) Handles AdvBandedGridView1.MouseDown
-
+        If e.Button = MouseButtons.Right AndAlso AdvBandedGridView1.CalcHitInfo(e.Location).InRow Then PopupMenu1.ShowPopup(Control.MousePosition)
 
     End Sub
 
@@ -191,7 +194,7 @@ Public Class Select_Company
     Private Sub SearchControl3_EditValueChanged(sender As Object, e As EventArgs) Handles SearchControl3.EditValueChanged
         ' Single quotes are doubled so a name with an apostrophe still parses as filter criteria.
         ' Empty text gives '%%', which matches every non-null name.
-        Me.AdvBandedGridView1.ActiveFilterString = "CompanyName LIKE '%" + Replace(CStr(sender.editvalue), "'", "''") + "%'"
+        Me.AdvBandedGridView1.ActiveFilterString = "(" & companyfilter & ") And CompanyName LIKE '%" + Replace(CStr(sender.editvalue), "'", "''") + "%'"
     End Sub
 
     Private Sub SearchControl3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SearchControl3.SelectedIndexChanged

@@ -324,6 +324,44 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub Select_Company_s_search_lists_only_the_user_s_companies()
+        Value("INSERT INTO Company (CompanyName, CompanyState) VALUES (@p0, 'Goa'); SELECT 0", _CompayName & " Not Allowed")
+        _availablecompany.Clear() : _availablecompany.Add(_CompanyCode)
+        Dim listed As Object() = Nothing
+        ' As the start opens it (Startup.ShowSelectCompany).
+        Use(Sub() Child(New Select_Company(), False),
+            Function(f)
+                Dim companies = TryCast(f, Select_Company)
+                If companies Is Nothing Then Return False
+                companies.SearchControl3.EditValue = _CompayName
+                listed = Enumerable.Range(0, companies.AdvBandedGridView1.DataRowCount).Select(Function(h) companies.AdvBandedGridView1.GetRowCellValue(h, "id")).ToArray()
+                Return Act(AddressOf f.Close)
+            End Function)
+        Assert.Equal(New Object() {_CompanyCode}, listed)
+    End Sub
+
+    <Fact>
+    Public Sub Select_Company_removes_the_company_right_clicked_by_its_menu_s_Delete()
+        Dim closing = CInt(Value("INSERT INTO Company (CompanyName, CompanyState) VALUES ('Closing Works', 'Goa'); SELECT SCOPE_IDENTITY()"))
+        _availablecompany.Clear() : _availablecompany.AddRange({_CompanyCode, closing})
+        Dim menu As ContextMenuStrip = Nothing
+        Use(Sub() Child(New Select_Company(), False),
+            Function(f)
+                Dim companies = TryCast(f, Select_Company)
+                If companies Is Nothing Then Return False
+                Dim table = DialogAnswers.Find(Of DataGridView)(companies.GridControl1)
+                Dim row = table.GetRowDisplayRectangle(Enumerable.Range(0, 2).First(Function(h) Equals(companies.AdvBandedGridView1.GetRowCellValue(h, "id"), closing)), False)
+                GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(table, {New MouseEventArgs(MouseButtons.Right, 1, row.X + 5, row.Y + 5, 0)})
+                menu = CType(GetType(PopupMenu).GetField("fMenu", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(companies.PopupMenu1), ContextMenuStrip)
+                menu?.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Delete").PerformClick()
+                menu?.Close()
+                Return Act(AddressOf f.Close)
+            End Function)
+        Assert.NotNull(menu)
+        Assert.Equal({0, 1}, {CInt(Value("SELECT COUNT(*) FROM Company WHERE id = @p0", closing)), CInt(Value("SELECT COUNT(*) FROM Company WHERE id = @p0", _CompanyCode))})
+    End Sub
+
+    <Fact>
     Public Sub Allowed_Actions_takes_Expenses_from_a_user_who_after_sign_in_is_refused_it_but_gets_Receipt()
         Dim clerk = Value("INSERT INTO Login (UserName, UserPassword, Json) VALUES ('clerk52', 'pw52', '{""Expenses"":1,""Receipt"":1}'); SELECT SCOPE_IDENTITY()")
         Dim info As New Info
