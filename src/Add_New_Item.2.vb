@@ -37,6 +37,8 @@ Partial Public Class Add_New_Item
 
                 ' Loads the record keyed by EditRecordID, not by What, so EditRecordID must
                 ' already hold the id when the form is built in this mode.
+                ' The HSN list is filled first, so the item's HSN code shows its rates.
+                Me.HSNTableAdapter.Fill(Me.MitaTixDataSet.HSN)
                 ItemTableAdapter.FillBy(MitaTixDataSet.Item, EditRecordID)
         End Select
     End Sub

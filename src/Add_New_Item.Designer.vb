@@ -369,6 +369,7 @@ Partial Class Add_New_Item
         '
         'LookUpEdit4
         '
+        Me.LookUpEdit4.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ItemBindingSource, "Tag", True))
         Me.LookUpEdit4.Location = New System.Drawing.Point(125, 247)
         Me.LookUpEdit4.Name = "LookUpEdit4"
         Me.LookUpEdit4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)})
@@ -409,6 +410,7 @@ Partial Class Add_New_Item
         '
         'LookUpEdit3
         '
+        Me.LookUpEdit3.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ItemBindingSource, "Variant Type", True))
         Me.LookUpEdit3.Location = New System.Drawing.Point(125, 314)
         Me.LookUpEdit3.Name = "LookUpEdit3"
         Me.LookUpEdit3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)})
@@ -426,6 +428,7 @@ Partial Class Add_New_Item
         '
         'LookUpEdit2
         '
+        Me.LookUpEdit2.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ItemBindingSource, "Brand", True))
         Me.LookUpEdit2.Location = New System.Drawing.Point(125, 223)
         Me.LookUpEdit2.Name = "LookUpEdit2"
         Me.LookUpEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)})
@@ -463,6 +466,7 @@ Partial Class Add_New_Item
         '
         'TextEdit9
         '
+        Me.TextEdit9.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ItemBindingSource, "Find Key", True))
         Me.TextEdit9.Location = New System.Drawing.Point(125, 405)
         Me.TextEdit9.Name = "TextEdit9"
         Me.TextEdit9.Size = New System.Drawing.Size(151, 20)

@@ -32,7 +32,7 @@ Public Class HSN_Code
 
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        Child(New HSN_Code, False)
+        Child(New Add_HSN, False)
         ' ClearBeforeFill is set, so this reload replaces every row and drops any unsaved edits in
         ' this list.
         Me.HSNTableAdapter.Fill(Me.MitaTixDataSet.HSN)

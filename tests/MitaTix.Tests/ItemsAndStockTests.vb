@@ -74,7 +74,13 @@ Partial Public Class JoinedCommandsTests
     <Fact>
     Public Sub Manage_Item_lists_the_companys_items_and_refreshes_edits_and_removes_them()
         HSN()
-        Dim pen = Item("Pen"), ink = 0, list As New frmManageItem
+        Dim pen = Item("Pen"), ink = 0, list As New frmManageItem, shown As String() = Nothing
+        ' Its product type, brand, tag, variant type and find key.
+        Dim kind = Value("INSERT INTO [Product Type] (Name, [Company Code]) VALUES ('Pens', @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)
+        Dim marks = {kind, Value("INSERT INTO Brand (Name, [Company Code], ProductType) VALUES ('Parker', @p0, @p1); SELECT SCOPE_IDENTITY()", _CompanyCode, kind),
+                     Value("INSERT INTO Tag (Name, [Company Code]) VALUES ('New', @p0); SELECT SCOPE_IDENTITY()", _CompanyCode),
+                     Value("INSERT INTO [Variant Type] (Type, [Company Code]) VALUES ('Colour', @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)}
+        Value("UPDATE Item SET [Product Type] = @p0, Brand = @p1, Tag = @p2, [Variant Type] = @p3, [Find Key] = 42 WHERE id = @p4; SELECT 0", marks(0), marks(1), marks(2), marks(3), pen)
         Value("INSERT INTO Item ([Item Name], [Company Code]) VALUES ('Not ours', @p0); SELECT 0", _CompanyCode + 1000)
         Run(list, OwnPage(), Focus(list.GridView1, 1),
             Function()
@@ -83,15 +89,17 @@ Partial Public Class JoinedCommandsTests
             End Function,
             Press("Refresh"), Focus(list.GridView1, 2, pen), Press("Edit"),
             Fill(Of Add_New_Item)(Sub(f)
-                                      ' The rates show empty on an edit (the HSN lookup is filled after the item).
-                                      f.IGSTTextEdit.EditValue = "18" : f.CESSTextEdit.EditValue = "0"
+                                      shown = {f.IGSTTextEdit.Text, f.CGSTTextEdit.Text, f.SGSTTextEdit.Text, f.CESSTextEdit.Text,
+                                               f.LookUpEdit1.Text, f.LookUpEdit2.Text, f.LookUpEdit4.Text, f.LookUpEdit3.Text, f.TextEdit9.Text}
                                       f.TextEdit7.EditValue = 120.0
                                   End Sub, Function(f) f.SimpleButton1),
             Closed(Of Add_New_Item)(),
             Focus(list.GridView1, 2, ink), PressYes("Remove"),
             Function() Not CBool(Value("SELECT COUNT(*) FROM Item WHERE id = @p0", ink)))
 
-        Assert.Equal({"Pen 120 9608"}, Rows("SELECT [Item Name], [Selling Price], [HSN/SAC] FROM Item WHERE [Company Code] = @p0", _CompanyCode))
+        ' The edit shows the rates of the item's HSN code (12%, not the item's 18%) and the item's marks.
+        Assert.Equal({"12.00", "6.00", "6.00", "0.00", "Pens", "Parker", "New", "Colour", "42"}, shown)
+        Assert.Equal({"Pen 120 9608 12"}, Rows("SELECT [Item Name], [Selling Price], [HSN/SAC], IGST FROM Item WHERE [Company Code] = @p0", _CompanyCode))
     End Sub
 
     <Fact>
@@ -114,18 +122,28 @@ Partial Public Class JoinedCommandsTests
     End Sub
 
     <Fact>
-    Public Sub HSN_Code_List_saves_a_code_edited_in_its_grid()
+    Public Sub HSN_Code_List_saves_a_code_edited_in_its_grid_and_lists_one_added_by_Add()
         HSN()
+        Value("DELETE FROM HSN WHERE HSN_Code = '4820'; SELECT 0")
+        Dim codes As IEnumerable(Of String) = Nothing
         Run(New Control, Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem3),
             Fill(Of HSN_Code)(Sub(f)
                                   Dim row = Enumerable.Range(0, f.GridView1.DataRowCount).First(Function(h) f.GridView1.GetRowCellValue(h, "HSN_Code").ToString = "9608")
                                   f.GridView1.FocusedRowHandle = row
                                   f.GridView1.SetRowCellValue(row, "IGST", 5)
                                   f.GridView1.UpdateCurrentRow()
-                              End Sub, Function(f) f.SimpleButton2),
+                              End Sub, Function(f) f.SimpleButton1),
+            Fill(Of Add_HSN)(Sub(f)
+                                 f.HSN_CodeTextEdit.EditValue = "4820" : f.DescriptionMemoEdit.EditValue = "Notebooks"
+                                 f.IGSTTextEdit.EditValue = "12" : f.CESSTextEdit.EditValue = "0"
+                             End Sub, Function(f) f.SimpleButton1),
+            Closed(Of Add_HSN)(),
+            Fill(Of HSN_Code)(Sub(f) codes = Enumerable.Range(0, f.GridView1.DataRowCount).Select(Function(h) f.GridView1.GetRowCellValue(h, "HSN_Code").ToString).ToList(), Function(f) f.SimpleButton2),
             Closed(Of HSN_Code)())
 
         Assert.Equal(5.0, Value("SELECT IGST FROM HSN WHERE HSN_Code = '9608'"))
+        Assert.Equal({"Notebooks 12 6 6 0"}, Rows("SELECT Description, IGST, CGST, SGST, CESS FROM HSN WHERE HSN_Code = '4820'"))
+        Assert.Contains("4820", codes)
     End Sub
 
     ''' <summary>The steps of a master added through the + of the item form's editor: Add, the name in its edit form, save.</summary>
@@ -160,13 +178,15 @@ Partial Public Class JoinedCommandsTests
         steps.Add(Fill(Of Add_New_Item)(Sub(f)
                                             f.TextEdit1.EditValue = "Pen" : f.TypeTextEdit.SelectedIndex = 1 : f.TextEdit2.EditValue = "9608"
                                             f.GroupLookUpEdit.EditValue = ofCompany("[Item Group]")
+                                            f.LookUpEdit2.EditValue = ofCompany("Brand") : f.LookUpEdit3.EditValue = ofCompany("[Variant Type]")
+                                            f.LookUpEdit4.EditValue = ofCompany("Tag") : f.TextEdit9.EditValue = "42"
                                         End Sub, Function(f) f.SimpleButton1))
         steps.Add(Closed(Of Add_New_Item)())
         Run(New Control, steps.ToArray())
 
         Assert.Equal({"Stationery", "New", "Colour", "Diwali"}, {"[Group Name] FROM [Item Group]", "Name FROM Tag", "Type FROM [Variant Type]", "Name FROM tblOffer"}.Select(Function(c) Value("SELECT " & c & " WHERE [Company Code] = @p0", _CompanyCode)))
         Assert.Equal({"Parker " & ofCompany("[Product Type]").ToString}, Rows("SELECT Name, ProductType FROM Brand WHERE [Company Code] = @p0", _CompanyCode))
-        Assert.Equal({ofCompany("[Item Group]") & " " & ofCompany("[Product Type]")}, Rows("SELECT [Group], [Product Type] FROM Item WHERE [Company Code] = @p0", _CompanyCode))
+        Assert.Equal({String.Join(" ", {"[Item Group]", "[Product Type]", "Brand", "Tag", "[Variant Type]"}.Select(ofCompany)) & " 42"}, Rows("SELECT [Group], [Product Type], Brand, Tag, [Variant Type], [Find Key] FROM Item WHERE [Company Code] = @p0", _CompanyCode))
     End Sub
 
     <Fact>
