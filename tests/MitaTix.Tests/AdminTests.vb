@@ -390,11 +390,11 @@ Public Class AdminTests
                                                          End Sub))
         Dim before = main.PanelControl1.Controls.Cast(Of Control)().ToList()
         Using host As New Form
-            Use(Sub() host.ShowDialog(), Function(f) f Is host AndAlso Act(Sub() host.BeginInvoke(New MethodInvoker(AddressOf main.BarButtonItem109.PerformClick))),
+            Use(Sub() host.ShowDialog(), Function(f) f Is host AndAlso DialogAnswers.ClickRibbon(main.BarButtonItem109),
                 Said("Permission Denied!!"), Function(f) f Is host AndAlso Act(AddressOf host.Close))
         End Using
         Assert.Equal(before, main.PanelControl1.Controls.Cast(Of Control)().ToList())
-        main.BarButtonItem39.PerformClick()
+        DialogAnswers.OpenFromRibbon(main.BarButtonItem39)
         Assert.IsType(Of Receipt)(main.PanelControl1.Controls(0))
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class JoinedCommandsTests
     <Fact>
     Public Sub Add_New_Item_saves_a_good_with_its_HSN_rates_and_its_opening_stock()
         HSN()
-        Run(New Control, Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem99),
+        Run(New Control, Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem99),
             Fill(Of Add_New_Item)(Sub(f)
                                       f.TextEdit1.EditValue = "Pen" : f.TypeTextEdit.SelectedIndex = 0
                                       f.TextEdit2.EditValue = "9608" : f.IGSTTextEdit.EditValue = "18"
@@ -126,7 +126,7 @@ Partial Public Class JoinedCommandsTests
         HSN()
         Value("DELETE FROM HSN WHERE HSN_Code = '4820'; SELECT 0")
         Dim codes As IEnumerable(Of String) = Nothing
-        Run(New Control, Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem3),
+        Run(New Control, Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem3),
             Fill(Of HSN_Code)(Sub(f)
                                   Dim row = Enumerable.Range(0, f.GridView1.DataRowCount).First(Function(h) f.GridView1.GetRowCellValue(h, "HSN_Code").ToString = "9608")
                                   f.GridView1.FocusedRowHandle = row
@@ -167,7 +167,7 @@ Partial Public Class JoinedCommandsTests
     Public Sub Item_masters_added_from_the_item_forms_lookups_belong_to_the_company_and_go_on_the_item()
         HSN()
         Dim ofCompany = Function(list As String) Value("SELECT id FROM " & list & " WHERE [Company Code] = @p0", _CompanyCode)
-        Dim steps As New List(Of Func(Of Boolean)) From {Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem99)}
+        Dim steps As New List(Of Func(Of Boolean)) From {Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem99)}
         steps.AddRange(Master(Of frmItemGroup)(Function(f) f.GroupLookUpEdit, "Group Name", "Stationery", tab:=0))
         steps.AddRange(Master(Of frmTags)(Function(f) f.LookUpEdit4, "Name", "New"))
         steps.AddRange(Master(Of frmVariant)(Function(f) f.LookUpEdit3, "Type", "Colour"))

@@ -91,6 +91,11 @@ Partial Public Class JoinedCommandsTests
                End Function
     End Function
 
+    ''' <summary>A step clicking the main window's ribbon item on the button its group shows (DialogAnswers.ClickRibbon).</summary>
+    Private Shared Function Ribbon(item As BarItem) As Func(Of Boolean)
+        Return Function() DialogAnswers.ClickRibbon(item)
+    End Function
+
     ''' <summary>A step pressing the item of that caption on the page the screen selected (in a group or its drop-down).</summary>
     Private Shared Function Press(caption As String) As Func(Of Boolean)
         Return Function()

@@ -115,7 +115,7 @@ Public Class PartiesAndBanksTests
 
     <Fact>
     Public Sub New_Company_saves_the_company_and_allows_it_for_the_signed_in_user()
-        Drive(Sub() MitaTix.My.MyProject.Forms.Startup.BarButtonItem25.PerformClick(),
+        Drive(Sub() DialogAnswers.OpenFromRibbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem25),
               Use(Of NewCompany)(Function(f)
                                      f.NameTextEdit.EditValue = "Second Shop" : f.StateComboBoxEdit.EditValue = "Goa"
                                      f.SalePrefixTextEdit.EditValue = "SS" : f.LengthTextEdit.EditValue = "5"
@@ -145,7 +145,7 @@ Public Class PartiesAndBanksTests
 
     <Fact>
     Public Sub NewOne_saves_a_business_with_its_opening_debit_as_a_balance_and_a_negative_ledger_line()
-        Drive(Sub() MitaTix.My.MyProject.Forms.Startup.BarButtonItem130.PerformClick(),
+        Drive(Sub() DialogAnswers.OpenFromRibbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem130),
               Use(Of New_Business)(Function(f)
                                        f.RoleImageComboBoxEdit.SelectedIndex = 0
                                        f.TextEdit1.EditValue = "Asha Traders" : f.TextEdit3.EditValue = "Asha"
@@ -251,7 +251,7 @@ Public Class PartiesAndBanksTests
     <Fact>
     Public Sub The_active_bank_chosen_is_written_to_the_company_and_a_bank_is_deleted_from_the_list()
         Dim first = Account("State Bank"), second = Account("Union Bank")
-        Dim messages = Drive(Sub() MitaTix.My.MyProject.Forms.Startup.BarButtonItem53.PerformClick(),
+        Dim messages = Drive(Sub() DialogAnswers.OpenFromRibbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem53),
             Use(Of Bank)(Function(f)
                              If f.GridView1.DataRowCount <> 2 Then Return False
                              f.LookUpEdit1.EditValue = second

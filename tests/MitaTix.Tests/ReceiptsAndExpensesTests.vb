@@ -163,7 +163,7 @@ Partial Public Class JoinedCommandsTests
     Public Sub More_Template_opens_the_chosen_template_in_its_workshop()
         Dim templates As String() = Nothing, title As String = Nothing, text As String = Nothing
         Dim chooser = Function() Application.OpenForms.Cast(Of Form)().Select(Function(f) DialogAnswers.Find(Of frmTemplates)(f)).FirstOrDefault(Function(c) c IsNot Nothing)
-        Run(New Control, Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem152),
+        Run(New Control, Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem152),
             Function()
                 If chooser() Is Nothing Then Return False
                 templates = chooser().ListBoxControl1.Items.Cast(Of Object).Select(Function(i) i.ToString).OrderBy(Function(t) t).ToArray()

@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports DevExpress.XtraBars
 
 ''' <summary>
 ''' Answers the modal dialogs the code under test opens, as a user would. A WinForms timer runs inside
@@ -59,6 +60,39 @@ Public Class DialogAnswers
             Next
         Next
     End Function
+
+    ''' <summary>
+    ''' Clicks the item as a user does, on the button the main window's ribbon shows for it in its group (its page selected
+    ''' first); the button must show in full within its group. False until the ribbon shows the page.
+    ''' </summary>
+    Public Shared Function ClickRibbon(item As BarItem) As Boolean
+        Dim main = MitaTix.My.MyProject.Forms.Startup, ribbon = main.RibbonControl1
+        Dim page = ribbon.Pages.First(Function(p) p.Groups.Any(Function(g) g.ItemLinks.Any(Function(l) l.Item Is item)))
+        Dim group = page.Groups.First(Function(g) g.ItemLinks.Any(Function(l) l.Item Is item))
+        ' The ribbon builds its page once it has its window, as when the main window shows.
+        If Not ribbon.IsHandleCreated Then
+            Dim made = {main.Handle, ribbon.Handle}
+        End If
+        If ribbon.SelectedPage IsNot page Then ribbon.SelectedPage = page
+        Dim boxes = ribbon.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.Cast(Of Control)().ToList()
+        If Not boxes.Select(Function(b) b.Controls.OfType(Of Label)().Single().Text).SequenceEqual(page.Groups.Select(Function(g) g.Text)) Then Return False
+        Dim strip = boxes(page.Groups.IndexOf(group)).Controls.OfType(Of ToolStrip)().Single()
+        Dim button = strip.Items.Cast(Of ToolStripItem)().Single(Function(b) b.Text = item.Caption)
+        Assert.True(button.Available AndAlso button.Enabled AndAlso button.Placement = ToolStripItemPlacement.Main AndAlso strip.ClientRectangle.Contains(button.Bounds),
+                    item.Caption & " does not show in its group " & group.Text)
+        ribbon.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
+        Return True
+    End Function
+
+    ''' <summary>Clicks the item as ClickRibbon does, from outside a dialog's loop; returns once what it opened has closed.</summary>
+    Public Shared Sub OpenFromRibbon(item As BarItem)
+        For tries = 1 To 50
+            If ClickRibbon(item) Then Exit For
+            Application.DoEvents()
+        Next
+        ' Runs the posted click, and with it what it opens until that closes.
+        Application.DoEvents()
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()

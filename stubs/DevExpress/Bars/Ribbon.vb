@@ -135,6 +135,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Function GroupView(group As RibbonPageGroup) As Control
             Dim strip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False}
             BarItemLink.Fill(strip.Items, Deferred.Snapshot(group.ItemLinks), False, True)
+            ' Laid out before it is measured: under Mono a scaled image counts in an item's width only once the item is placed.
+            strip.PerformLayout()
             Dim caption As New Label With {.Text = group.Text, .Dock = DockStyle.Bottom, .Height = 18, .TextAlign = ContentAlignment.MiddleCenter}
             Dim box As New Panel With {.Height = Math.Max(60, fGroups.ClientSize.Height - SystemInformation.HorizontalScrollBarHeight - 6), .Enabled = group.Enabled, .BorderStyle = BorderStyle.FixedSingle}
             box.Width = Math.Max(strip.PreferredSize.Width, TextRenderer.MeasureText(group.Text, caption.Font).Width + 30) + 4
