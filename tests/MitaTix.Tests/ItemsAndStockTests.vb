@@ -48,7 +48,10 @@ Partial Public Class JoinedCommandsTests
                                       f.TextEdit1.EditValue = "Pen" : f.TypeTextEdit.SelectedIndex = 0
                                       f.TextEdit2.EditValue = "9608" : f.IGSTTextEdit.EditValue = "18"
                                       f.TextEdit7.EditValue = 100.0
-                                      f.CheckEdit3.Checked = True : f.ComboBoxEdit1.SelectedIndex = 0 : f.SpinEdit1.EditValue = 25D
+                                      f.TabbedControlGroup1.SelectedTabPageIndex = 2 : f.CheckEdit3.Checked = True
+                                      ' Its stock boxes show, on the Inventory tab, once it is ticked.
+                                      Assert.True({f.SpinEdit1, f.ComboBoxEdit1, f.TextEdit5, f.TextEdit6}.All(AddressOf DialogAnswers.ShownInPlace))
+                                      f.ComboBoxEdit1.SelectedIndex = 0 : f.SpinEdit1.EditValue = 25D
                                       f.TextEdit5.EditValue = "5" : f.TextEdit6.EditValue = "10"
                                   End Sub, Function(f) f.SimpleButton1),
             Closed(Of Add_New_Item)())

@@ -150,7 +150,9 @@ Public Class PartiesAndBanksTests
                                        f.RoleImageComboBoxEdit.SelectedIndex = 0
                                        f.TextEdit1.EditValue = "Asha Traders" : f.TextEdit3.EditValue = "Asha"
                                        f.TextEdit4.EditValue = "30AAAAA0000A1Z5" : f.StateComboBoxEdit.EditValue = "Goa"
-                                       f.CheckEdit1.Checked = True
+                                       f.TabbedControlGroup1.SelectedTabPageIndex = 1 : f.CheckEdit1.Checked = True
+                                       ' The amount and CR/DR boxes show once it is ticked.
+                                       Assert.True(DialogAnswers.ShownInPlace(f.SpinEdit1) AndAlso DialogAnswers.ShownInPlace(f.ComboBoxEdit1))
                                        f.SpinEdit1.EditValue = 500D : f.ComboBoxEdit1.SelectedIndex = 1
                                        Return Press(f.SimpleButton1)
                                    End Function))

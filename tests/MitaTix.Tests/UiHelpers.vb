@@ -94,6 +94,11 @@ Public Class DialogAnswers
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Whether the control shows, where its parent puts it (under Mono a window can be left apart from its parent's).</summary>
+    Public Shared Function ShownInPlace(control As Control) As Boolean
+        Return control.Visible AndAlso control.PointToScreen(Drawing.Point.Empty) = control.Parent.PointToScreen(control.Location)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
     End Sub

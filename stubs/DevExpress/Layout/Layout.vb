@@ -213,9 +213,18 @@ Namespace DevExpress.XtraLayout
                 Dim gap = width + If(TextToControlDistance > 0, TextToControlDistance, 5)
                 area = New Rectangle(area.X + gap, area.Y, Math.Max(area.Width - gap, 0), area.Height)
             End If
+            If Control.IsHandleCreated Then MakeHandle(container)
             container.Controls.Add(Control)
             Control.Bounds = area
             If Not Enabled Then Control.Enabled = False
+        End Sub
+
+        ' Under Mono a control that has its window joins the container's only when the container has one (else it keeps a
+        ' window of its own, off the form, when shown): a hidden group or a tab page not yet shown gets its own, parents first.
+        Private Shared Sub MakeHandle(container As Control)
+            If container Is Nothing OrElse container.IsHandleCreated Then Return
+            MakeHandle(container.Parent)
+            Dim handle = container.Handle
         End Sub
 
         Friend Overrides Sub ApplyState(parentShown As Boolean)
