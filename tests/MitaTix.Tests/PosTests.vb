@@ -99,6 +99,20 @@ Public Class PosTests
         Dim visitor As Integer = db.Query("SELECT id FROM Business WHERE [Company Code] = @p0", code).Rows(0)(0)
         Use(Nothing, Scan(code & "-Tea"), Scan(code & "-Soap"), Scan(code & "-Tea"),
             Sub(pos)
+                ' At the window's size and at the screen's, the left panel shows its buttons, totals and customer box whole.
+                For Each size In {pos.ParentForm.Size, Screen.PrimaryScreen.Bounds.Size}
+                    pos.ParentForm.Size = size
+                    For Each c As Control In {pos.SimpleButton2, pos.SimpleButton5, pos.SimpleButton4, pos.SimpleButton3, pos.LabelControl10, pos.LookUpEdit1, pos.SimpleButton1}
+                        Dim p = c.Parent
+                        Do Until p Is Nothing
+                            Assert.True(p.RectangleToScreen(p.ClientRectangle).Contains(c.Parent.RectangleToScreen(c.Bounds)), c.Name & " at " & size.ToString)
+                            p = p.Parent
+                        Loop
+                    Next
+                Next
+                Assert.Equal(932, pos.SplitContainerControl1.Panel1.Width)
+            End Sub,
+            Sub(pos)
                 ' Tea twice: 200 taxable, CGST 18 and SGST 18 in the company's state, 236; soap: 50, 3 and 3, CESS 0.5, 56.5.
                 Assert.Equal({2.0, 236.0}, Line(pos, tea, "Quantity", "Total Amt_"))
                 Assert.Equal({1.0, 56.5}, Line(pos, soap, "Quantity", "Total Amt_"))

@@ -217,11 +217,13 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>Two panels side by side (Horizontal) or one above the other; SplitterPosition is the size of the fixed
-    ''' panel (Panel1 unless FixedPanel is Panel2); PanelVisibility shows both or one.</summary>
+    ''' panel (Panel1 unless FixedPanel is Panel2), as far as the control's size allows; PanelVisibility shows both or one.</summary>
     Partial Public Class SplitContainerControl
         Inherits SplitContainer
+        Implements ISupportInitialize
 
         Private fPanelVisibility As SplitPanelVisibility
+        Private applying As Boolean
 
         Public Shadows Property FixedPanel As SplitFixedPanel
         Public Property Horizontal As Boolean = True
@@ -237,13 +239,39 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
+        ' The designer adds the panels' controls before it sets the size and the split: their anchors count from the
+        ' panels as these stand at EndInit.
+        Public Shadows Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Panel1.SuspendLayout()
+            Panel2.SuspendLayout()
+        End Sub
+
+        Public Shadows Sub EndInit() Implements ISupportInitialize.EndInit
+            applying = True
             Orientation = If(Horizontal, Orientation.Vertical, Orientation.Horizontal)
-            If FixedPanel = SplitFixedPanel.Panel2 Then MyBase.FixedPanel = System.Windows.Forms.FixedPanel.Panel2
+            MyBase.FixedPanel = If(FixedPanel = SplitFixedPanel.Panel2, System.Windows.Forms.FixedPanel.Panel2, System.Windows.Forms.FixedPanel.Panel1)
+            applying = False
+            ApplySplit()
+            Panel1.ResumeLayout(False)
+            Panel2.ResumeLayout(False)
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            ApplySplit()
+            MyBase.OnSizeChanged(e)
+        End Sub
+
+        Private Sub ApplySplit()
             Dim total = If(Horizontal, Width, Height) - SplitterWidth
             Dim first = If(FixedPanel = SplitFixedPanel.Panel2, total - SplitterPosition, SplitterPosition)
-            If SplitterPosition > 0 AndAlso first > Panel1MinSize AndAlso first < total - Panel2MinSize Then SplitterDistance = first
+            applying = True
+            If SplitterPosition > 0 AndAlso total > Panel1MinSize + Panel2MinSize Then SplitterDistance = Math.Max(Panel1MinSize, Math.Min(first, total - Panel2MinSize))
+            applying = False
+        End Sub
+
+        ' A drag of the splitter sets the fixed panel's size.
+        Private Sub Moved(sender As Object, e As SplitterEventArgs) Handles Me.SplitterMoved
+            If Not applying Then SplitterPosition = If(FixedPanel = SplitFixedPanel.Panel2, If(Horizontal, Width, Height) - SplitterWidth - SplitterDistance, SplitterDistance)
         End Sub
     End Class
 
@@ -449,6 +477,7 @@ Namespace DevExpress.XtraEditors
     End Enum
 
     Public Enum SplitFixedPanel
+        Panel1
         Panel2
     End Enum
 
