@@ -84,8 +84,24 @@ Partial Public Class JoinedCommandsTests
         Dim business = Customer()
         Dim category = Value("INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES (1, 1, @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)
         Dim list As New frmExpanses
+        Dim escaped = False, combo = Function(f As frmNew_Expenses) f.MasterCategoryGridLookUpEdit.Controls.OfType(Of Button)().Single()
         Run(list, Command("Local Expense"),
             Fill(Of frmNew_Expenses)(Sub(f)
+                                     End Sub, combo),
+            Function()
+                ' Escape in the category's drop-down closes it and leaves the focus in the category, free to go on.
+                Dim drop = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) TypeOf o.Tag Is DevExpress.XtraEditors.GridLookUpEdit)
+                If drop Is Nothing Then Return escaped
+                If drop.ContainsFocus AndAlso Not escaped Then
+                    escaped = True
+                    drop.BeginInvoke(New MethodInvoker(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(drop, {New KeyEventArgs(Keys.Escape)})))
+                End If
+                Return False
+            End Function,
+            Fill(Of frmNew_Expenses)(Sub(f)
+                                         Assert.True(f.MasterCategoryGridLookUpEdit.ContainsFocus)
+                                         f.AmountTextEdit.Focus()
+                                         Assert.True(f.AmountTextEdit.ContainsFocus)
                                          f.LookUpEdit1.EditValue = business
                                          f.AmountTextEdit.EditValue = 500
                                          f.ComboBoxEdit2.EditValue = "Cash"

@@ -29,6 +29,9 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Size = New Size(100, 20)
+            ' The editor writes its bindings itself (WriteBindings); Mono's Binding writing them again when the user leaves
+            ' would keep the focus in an editor whose text its field can't take (a blank lookup's "" in a number field).
+            AddHandler DataBindings.CollectionChanged, Sub(s, e) If e.Action = CollectionChangeAction.Add Then CType(e.Element, Binding).DataSourceUpdateMode = DataSourceUpdateMode.Never
         End Sub
 
         Public Property MenuManager As Object
@@ -413,7 +416,11 @@ Namespace DevExpress.XtraEditors
         Friend Sub ClosePopup()
             Dim shown = popup
             popup = Nothing
-            If shown IsNot Nothing Then shown.Close() : shown.Dispose()
+            If shown Is Nothing Then Return
+            ' The focus goes back to the editor when the drop-down had it (Escape, a pick), not when the user went elsewhere.
+            Dim hadFocus = shown.ContainsFocus
+            shown.Close() : shown.Dispose()
+            If hadFocus Then Focus()
         End Sub
     End Class
 
