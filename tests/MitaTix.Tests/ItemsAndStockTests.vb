@@ -110,7 +110,12 @@ Partial Public Class JoinedCommandsTests
         Dim pen = Item("Pen", "8901"), ink = Item("Ink"), shown As String() = Nothing, list As New frmManageItem
         Dim messages = Run(list, OwnPage(), Focus(list.GridView1, 2, ink), Press("BarCode" & vbCrLf & "Sheet"),
             Focus(list.GridView1, 2, pen), Press("BarCode" & vbCrLf & "Sheet"),
-            Fill(Of frmBarCode_Generator)(Sub(f) shown = {f.LabelControl1.Text, f.BarCodeControl1.Text}, Function(f) f.SimpleButton1),
+            Fill(Of frmBarCode_Generator)(Sub(f)
+                                              ' The generator's own box shows the barcode: its bars read back as it.
+                                              Dim box As New Drawing.Bitmap(f.BarCodeControl1.Width, f.BarCodeControl1.Height)
+                                              f.BarCodeControl1.DrawToBitmap(box, New Drawing.Rectangle(Drawing.Point.Empty, box.Size))
+                                              shown = {f.LabelControl1.Text, New ZXing.BarcodeReader().Decode(box)?.Text}
+                                          End Sub, Function(f) f.SimpleButton1),
             Function()
                 Dim preview = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text.EndsWith("Print Preview"))
                 If preview Is Nothing Then Return False

@@ -85,9 +85,9 @@ Partial Public Class JoinedCommandsTests
         Dim category = Value("INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES (1, 1, @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)
         Dim list As New frmExpanses
         Dim escaped = False, combo = Function(f As frmNew_Expenses) f.MasterCategoryGridLookUpEdit.Controls.OfType(Of Button)().Single()
+        ' The Date box shows the date Load put in the new row; then the category's drop-down is opened.
         Run(list, Command("Local Expense"),
-            Fill(Of frmNew_Expenses)(Sub(f)
-                                     End Sub, combo),
+            Fill(Of frmNew_Expenses)(Sub(f) Assert.Equal(Now.Date.ToString("d"), f.DateDateEdit.Controls.OfType(Of TextBox)().Single().Text), combo),
             Function()
                 ' Escape in the category's drop-down closes it and leaves the focus in the category, free to go on.
                 Dim drop = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) TypeOf o.Tag Is DevExpress.XtraEditors.GridLookUpEdit)

@@ -230,6 +230,16 @@ Namespace DevExpress.XtraEditors
             MyBase.OnHandleCreated(e)
             CreateParts()
         End Sub
+
+        ' Mono's DataRowView tells no binding of a value the code puts in a new row (as a form's Load does): the editor
+        ' reads its bindings again when it shows.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Not Visible Then Return
+            For Each binding As Binding In DataBindings
+                binding.ReadValue()
+            Next
+        End Sub
     End Class
 
     Partial Public Class TextEdit

@@ -174,11 +174,24 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>The bars of its Text as Code 128 (ZXing.Net encodes it) over the text, inside its Padding.</summary>
     Partial Public Class BarCodeControl
         Inherits Control
 
         Public Property BorderStyle As Controls.BorderStyles
         Public Property Symbology As XtraPrinting.BarCode.Code128Generator
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Text = "" Then Return
+            Dim modules = New ZXing.OneD.Code128Writer().encode(Text)
+            Dim area = New Rectangle(Padding.Left, Padding.Top, Width - Padding.Horizontal, Height - Padding.Vertical - Font.Height)
+            Dim w = area.Width / CSng(modules.Length)
+            For i = 0 To modules.Length - 1
+                If modules(i) Then e.Graphics.FillRectangle(Brushes.Black, area.Left + i * w, area.Top, w, area.Height)
+            Next
+            TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(area.Left, area.Bottom, area.Width, Font.Height), ForeColor, TextFormatFlags.HorizontalCenter)
+        End Sub
     End Class
 
     Partial Public Class PanelControl
