@@ -84,10 +84,11 @@ Namespace DevExpress.XtraEditors
             If ImageToTextAlignment = ImageAlignToText.RightCenter Then TextImageRelation = TextImageRelation.TextBeforeImage
         End Sub
 
-        ' With AllowHtmlDraw the text shows as a LabelControl with AllowHtmlString shows it.
+        ' With AllowHtmlDraw the text shows as a LabelControl with AllowHtmlString shows it, on the button's own colour.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If AllowHtmlDraw <> DefaultBoolean.True Then MyBase.OnPaint(e) : Return
-            ButtonRenderer.DrawButton(e.Graphics, ClientRectangle, If(Enabled, VisualStyles.PushButtonState.Normal, VisualStyles.PushButtonState.Disabled))
+            e.Graphics.Clear(BackColor)
+            If ButtonStyle <> XtraEditors.Controls.BorderStyles.NoBorder Then ControlPaint.DrawBorder3D(e.Graphics, ClientRectangle)
             TextRenderer.DrawText(e.Graphics, LabelControl.PlainText(Text), Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
                                   TextFormatFlags.WordBreak Or TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         End Sub
