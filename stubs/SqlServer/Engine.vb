@@ -215,7 +215,8 @@ Friend Class Engine
                 End If
                 Dim n = rd.FieldCount
                 r.Names = Enumerable.Range(0, n).Select(Function(i) rd.GetName(i)).ToArray()
-                r.Kinds = Enumerable.Range(0, n).Select(Function(i) KindOf(rd.GetDataTypeName(i))).ToArray()
+                ' With no row, SQLite names declared types only: INTEGER is then an IDENTITY column (TSql.ColumnDef), an int.
+                r.Kinds = Enumerable.Range(0, n).Select(Function(i) If(Not rd.HasRows AndAlso rd.GetDataTypeName(i) = "INTEGER", "i"c, KindOf(rd.GetDataTypeName(i)))).ToArray()
                 While rd.Read()
                     Dim row(n - 1) As Object
                     rd.GetValues(row)

@@ -198,7 +198,7 @@ Partial Public Class JoinedCommandsTests
     End Sub
 
     <Fact>
-    Public Sub Stock_Manage_takes_in_new_stock_and_adjusts_it_from_its_last_balance()
+    Public Sub Stock_Manage_takes_in_new_stock_adjusts_it_from_its_last_balance_and_shows_the_tile_s_ledger()
         Dim pen = Item("Pen"), screen As New frminventory
         Run(screen, OwnPage(), Press("New" & vbCrLf & "Inventory"),
             Fill(Of frmNew_Inventory)(Sub(f)
@@ -210,8 +210,16 @@ Partial Public Class JoinedCommandsTests
             Fill(Of frmNew_Inventory)(Sub(f)
                                           f.ComboBoxEdit1.SelectedIndex = 1 : f.SpinEdit1.EditValue = 5D
                                       End Sub, Function(f) f.SimpleButton1),
-            Closed(Of frmNew_Inventory)())
+            Closed(Of frmNew_Inventory)(),
+            Function()
+                ' A click on the tile shows its ledger.
+                Dim tiles = screen.GridControl1.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "TilesPanel")
+                tiles.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tiles, {New MouseEventArgs(MouseButtons.Left, 1, 20, 20, 0)})
+                Return True
+            End Function,
+            Function() screen.GridView1.DataRowCount = 2)
 
         Assert.Equal({"Opening 40  40", "Adjust  5 35"}, Rows("SELECT Type, Purchased, Sold, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id", pen))
+        Assert.Equal({"Sale 5", "Purchase 40", "Available 75"}, screen.ChartControl1.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) p.Argument & " " & p.Values(0)))
     End Sub
 End Class
