@@ -402,7 +402,8 @@ Public Class AdminTests
     Public Sub Manage_Credentials_adds_staff_keeps_the_admin_and_refreshes_the_user_s_companies()
         Value("INSERT INTO AllowUserForCompany (UserName, Company) VALUES (1, @p0); SELECT 0", _CompanyCode)
         _availablecompany.Clear()
-        Dim info As New Info
+        Dim clerk = Value("INSERT INTO Login (UserName, UserPassword, Json) VALUES ('clerk53', 'pw53', '{""Expenses"":0,""Receipt"":1}'); SELECT SCOPE_IDENTITY()")
+        Dim info As New Info, actions As String() = Nothing
         Dim header = Function(pick As Func(Of Manage_Credentials, DevExpress.XtraBars.Navigation.NavigationPage), caption As String) As Func(Of Form, Boolean)
                          Return Function(f)
                                     Dim credentials = TryCast(f, Manage_Credentials)
@@ -418,8 +419,18 @@ Public Class AdminTests
             EditForm("Cashier"),
             Function(f) TypeOf f Is Manage_Credentials AndAlso Focus(CType(f, Manage_Credentials).GridView1, "id", 1) AndAlso header(Function(c) c.NavigationPage3, "Delete")(f),
             Said("You can't delete admin domain"),
-            Function(f) TypeOf f Is Manage_Credentials AndAlso Act(AddressOf f.Close),
+            Function(f)
+                ' The Actions page shows a user's rights.
+                Dim credentials = TryCast(f, Manage_Credentials)
+                If credentials Is Nothing Then Return False
+                credentials.NavigationPane1.SelectedPage = credentials.NavigationPage2
+                credentials.LookUpEdit1.EditValue = clerk
+                Dim rows = credentials.AdvBandedGridView1
+                actions = Enumerable.Range(0, rows.DataRowCount).Select(Function(h) $"{rows.GetRowCellValue(h, "Perform")} {rows.GetRowCellValue(h, "Mode")}").ToArray()
+                Return Act(AddressOf f.Close)
+            End Function,
             Done(info))
+        Assert.Equal({"Expenses False", "Receipt True"}, actions)
         Assert.Equal(_CompanyCode, Value("SELECT [Company Code] FROM Staff WHERE Staff = 'Cashier'"))
         Assert.Equal("admin", Value("SELECT UserName FROM Login WHERE id = 1"))
         Assert.Contains(CObj(_CompanyCode), _availablecompany.ToArray())
