@@ -519,6 +519,12 @@ INSERT INTO [dbo].[State] ([State]) VALUES
  ('Uttar Pradesh'), ('Uttarakhand'), ('West Bengal');
 GO
 
+-- The units (Add_New_Item's Measure lookup shows Name and keeps Value on the item).
+INSERT INTO [dbo].[Measurement] ([Name], [Value]) VALUES
+ ('Pieces', 'Pcs'), ('Numbers', 'Nos'), ('Boxes', 'Box'), ('Packets', 'Pkt'), ('Dozens', 'Doz'), ('Pairs', 'Pair'),
+ ('Kilograms', 'Kg'), ('Grams', 'g'), ('Litres', 'L'), ('Millilitres', 'ml'), ('Metres', 'm');
+GO
+
 -- The first user: Login id 1 is the admin that Manage_Credentials keeps from being deleted.
 -- Sign-in name admin, password admin.
 SET IDENTITY_INSERT [dbo].[Login] ON;

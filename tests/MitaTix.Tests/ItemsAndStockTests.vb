@@ -41,13 +41,13 @@ Partial Public Class JoinedCommandsTests
     End Function
 
     <Fact>
-    Public Sub Add_New_Item_saves_a_good_with_its_HSN_rates_and_its_opening_stock()
+    Public Sub Add_New_Item_saves_a_good_with_its_HSN_rates_its_unit_and_its_opening_stock()
         HSN()
         Run(New Control, Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem99),
             Fill(Of Add_New_Item)(Sub(f)
                                       f.TextEdit1.EditValue = "Pen" : f.TypeTextEdit.SelectedIndex = 0
                                       f.TextEdit2.EditValue = "9608" : f.IGSTTextEdit.EditValue = "18"
-                                      f.TextEdit7.EditValue = 100.0
+                                      f.TextEdit7.EditValue = 100.0 : f.MeasureTextEdit.ItemIndex = 0
                                       f.TabbedControlGroup1.SelectedTabPageIndex = 2 : f.CheckEdit3.Checked = True
                                       ' Its stock boxes show, on the Inventory tab, once it is ticked.
                                       Assert.True({f.SpinEdit1, f.ComboBoxEdit1, f.TextEdit5, f.TextEdit6}.All(AddressOf DialogAnswers.ShownInPlace))
@@ -57,7 +57,7 @@ Partial Public Class JoinedCommandsTests
             Closed(Of Add_New_Item)())
 
         Dim id = Value("SELECT id FROM Item WHERE [Company Code] = @p0", _CompanyCode)
-        Assert.Equal({"Pen Good 9608 Pens 18 9 9 0 100"}, Rows("SELECT [Item Name], Type, [HSN/SAC], [HSN/SAC Detail], IGST, CGST, SGST, CESS, [Selling Price] FROM Item WHERE id = @p0", id))
+        Assert.Equal({"Pen Good 9608 Pens 18 9 9 0 100 Pcs"}, Rows("SELECT [Item Name], Type, [HSN/SAC], [HSN/SAC Detail], IGST, CGST, SGST, CESS, [Selling Price], Measure FROM Item WHERE id = @p0", id))
         Assert.Equal({"18 9 9"}, Rows("SELECT IGST, CGST, SGST FROM HSN WHERE HSN_Code = '9608'"))
         Assert.Equal({"25 5 10"}, Rows("SELECT CreditDebit, [Warn Quantity], [ReOrder Quantity] FROM tblInventory WHERE Item = @p0 AND [Company Code] = @p1", id, _CompanyCode))
         Assert.Equal({"Opening 25 25 "}, Rows("SELECT Type, Purchased, Available, Sold FROM tblinventoryledger WHERE Item = @p0", id))
