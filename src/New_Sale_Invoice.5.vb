@@ -6,6 +6,7 @@ Partial Public Class New_Sale_Invoice
         ' recalculates and commits the line being edited before validation and save.
         GridView1.FocusedColumn = GridView1.VisibleColumns(1)
         GridView1.FocusedColumn = GridView1.VisibleColumns(0)
+        If GridView1.DataRowCount = 0 Then Exit Sub
         If DxValidationProvider1.Validate Then
             WaitStart()
             ' Stock and the customer's ledger are posted before the invoice itself is saved.

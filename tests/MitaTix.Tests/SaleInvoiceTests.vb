@@ -152,6 +152,14 @@ Public Class SaleInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Save_with_no_line_saves_nothing_and_keeps_the_form_open()
+        Use(Mode.NewRow, PickCustomer(far), Save(), Sub(f) f.Close())
+
+        Assert.Equal(0, Value("SELECT COUNT(*) FROM [Sale Invoice] WHERE [Business Name] = @p0", CStr(far)))
+        Assert.Equal("Opening", Ledger(far)("Type"))
+    End Sub
+
+    <Fact>
     Public Sub A_customer_of_the_company_state_is_taxed_half_CGST_half_SGST()
         Dim id = Sold(near, {pen, 1})
 
