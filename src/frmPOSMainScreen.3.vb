@@ -61,6 +61,11 @@ Partial Public Class frmPOSMainScreen
 
         save()
 
+        ' The bill of the saved sale, in the layout Workshop > POS Receipt designs: every print choice (RadioGroup1) has this one.
+        Dim xrp As XtraReport = XtraReport.FromFile("Report\Sale Invoice_POS.repx", True)
+        xrp.FilterString = "id=" & GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "id").ToString
+        Dim printTool = New ReportPrintTool(xrp)
+        printTool.ShowPreviewDialog()
 
         globalchangenames = True
         SimpleButton9_Click(Nothing, Nothing)

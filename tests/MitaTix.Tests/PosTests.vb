@@ -92,12 +92,18 @@ Public Class PosTests
     End Function
 
     <Fact>
-    Public Sub A_counter_sale_writes_the_invoice_its_lines_the_stock_and_the_party_ledger()
+    Public Sub A_counter_sale_writes_the_invoice_its_lines_the_stock_and_the_party_ledger_and_previews_its_bill()
         Dim code = NewCompany()
         Dim tea = NewItem(code, "Tea", 100, 18)
         Dim soap = NewItem(code, "Soap", 50, 12, cess:=1)
         Dim visitor As Integer = db.Query("SELECT id FROM Business WHERE [Company Code] = @p0", code).Rows(0)(0)
-        Use(Nothing, Scan(code & "-Tea"), Scan(code & "-Soap"), Scan(code & "-Tea"),
+        Dim bill As String = Nothing
+        Use(Function(f)
+                ' TAKE ORDER shows the bill in the print preview, then goes on to the next invoice.
+                bill = f.Text & " " & DialogAnswers.AllControls(f).OfType(Of Label)().Single().Text
+                f.Close()
+                Return True
+            End Function, Scan(code & "-Tea"), Scan(code & "-Soap"), Scan(code & "-Tea"),
             Sub(pos)
                 ' At the window's size and at the screen's, the left panel shows its buttons, totals and customer box whole.
                 For Each size In {pos.ParentForm.Size, Screen.PrimaryScreen.Bounds.Size}
@@ -117,11 +123,11 @@ Public Class PosTests
                 Assert.Equal({2.0, 236.0}, Line(pos, tea, "Quantity", "Total Amt_"))
                 Assert.Equal({1.0, 56.5}, Line(pos, soap, "Quantity", "Total Amt_"))
                 Assert.Equal({"42.5", "292.5"}, {pos.LabelControl1.Text, pos.LabelControl8.Text})
-                pos.SimpleButton2.PerformClick()
-                ' TAKE ORDER goes on to the next invoice.
-                Assert.Equal(0, pos.GridView5.DataRowCount)
-            End Sub)
+                DialogAnswers.Press(pos.SimpleButton2)
+            End Sub,
+            Sub(pos) Assert.Equal(0, pos.GridView5.DataRowCount))
 
+        Assert.Equal("Sale Invoice POS - Print Preview 1 page(s)", bill)
         Dim invoice = db.Query("SELECT * FROM [Sale Invoice] WHERE [Company Code] = @p0", code).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"POS-001", visitor.ToString}, {invoice("Invoice ID"), invoice("Business Name")})
         Assert.Equal({250.0, 21.0, 21.0, 0.0, 0.5, 42.5, 292.5},
