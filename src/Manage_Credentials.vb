@@ -173,8 +173,8 @@ Public Class Manage_Credentials
         Catch ex As Exception
 
         End Try
-        jsndt.Rows.Add(json.Expenses <> 0, "Expenses", "Expense Studio and new expenses")
-        jsndt.Rows.Add(json.Receipt <> 0, "Receipt", "Receipt Studio and new receipts")
+        jsndt.Rows.Add(json.Expenses <> 0, "Expenses")
+        jsndt.Rows.Add(json.Receipt <> 0, "Receipt")
 
         GridControl4.DataSource = jsndt
     End Sub
