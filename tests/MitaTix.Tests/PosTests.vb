@@ -160,10 +160,11 @@ Public Class PosTests
     End Sub
 
     <Fact>
-    Public Sub The_item_discount_is_taken_per_unit_and_the_overall_discount_off_the_grand_total()
+    Public Sub The_item_discount_is_taken_per_unit_the_overall_discount_off_the_grand_total_and_the_next_sale_starts_afresh()
         Dim code = NewCompany()
         Dim rice = NewItem(code, "Rice", 200, 5, discount:=10)
         Use(Function(f)
+                If f.Text.EndsWith("Print Preview") Then f.Close() : Return True
                 Dim amount = DialogAnswers.Find(Of ItemQuantity)(f)
                 If amount Is Nothing Then Return False
                 amount.TextEdit1.Text = "9"
@@ -176,7 +177,22 @@ Public Class PosTests
                 Assert.Equal("20", pos.LabelControl6.Text)
                 DialogAnswers.Press(pos.SimpleButton5)
             End Sub,
-            Sub(pos) Assert.Equal("390.00", pos.LabelControl10.Text))
+            Sub(pos)
+                Assert.Equal("390.00", pos.LabelControl10.Text)
+                DialogAnswers.Press(pos.SimpleButton2)
+            End Sub,
+            Sub(pos) Assert.Equal({"", "0.00"}, {pos.LabelControl12.Text, pos.LabelControl10.Text}),
+            Scan(code & "-Rice"),
+            Sub(pos) DialogAnswers.Press(pos.SimpleButton2))
+
+        ' Each sale is an invoice of its own; the bill shows the screen's discount and grand total.
+        Dim invoices = db.Query("SELECT id, [Invoice ID], OverAllDiscount FROM [Sale Invoice] WHERE [Company Code] = @p0 ORDER BY id", code).Rows
+        Assert.Equal({"POS-001", "9", "POS-002", ""}, invoices.Cast(Of DataRow).SelectMany(Function(r) {r(1).ToString, r(2).ToString}))
+        Dim csv = IO.Path.GetTempFileName()
+        Dim bill = DevExpress.XtraReports.UI.XtraReport.FromFile("Report\Sale Invoice_POS.repx", True)
+        bill.FilterString = "id=" & invoices(0)(0).ToString
+        bill.ExportToCsv(csv)
+        Assert.Contains("Discount,9.00" & vbLf & "Total,390.00", IO.File.ReadAllText(csv).Replace(vbCr, ""))
     End Sub
 
     <Fact>

@@ -31,7 +31,32 @@ Namespace DevExpress.XtraEditors
             Size = New Size(100, 20)
             ' The editor writes its bindings itself (WriteBindings); Mono's Binding writing them again when the user leaves
             ' would keep the focus in an editor whose text its field can't take (a blank lookup's "" in a number field).
-            AddHandler DataBindings.CollectionChanged, Sub(s, e) If e.Action = CollectionChangeAction.Add Then CType(e.Element, Binding).DataSourceUpdateMode = DataSourceUpdateMode.Never
+            AddHandler DataBindings.CollectionChanged, Sub(s, e)
+                                                           If e.Action <> CollectionChangeAction.Add Then Return
+                                                           Dim binding = CType(e.Element, Binding)
+                                                           binding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                                                           If TypeOf binding.DataSource Is BindingSource Then FollowAddNew(CType(binding.DataSource, BindingSource))
+                                                       End Sub
+        End Sub
+
+        ' Mono's BindingSource.AddNew leaves the Position where it was (WinForms moves it to the new row, which the code
+        ' then fills through the bindings, as the POS screen's next sale does): a BindingSource an editor is bound to
+        ' moves to the row its AddNew adds.
+        Private Shared ReadOnly followed As New Runtime.CompilerServices.ConditionalWeakTable(Of BindingSource, Object)
+
+        Private Shared Sub FollowAddNew(source As BindingSource)
+            Dim seen As Object = Nothing
+            If followed.TryGetValue(source, seen) Then Return
+            followed.Add(source, New Object)
+            AddHandler source.AddingNew, Sub()
+                                             Dim added As ListChangedEventHandler = Nothing
+                                             added = Sub(s, e)
+                                                         If e.ListChangedType <> ListChangedType.ItemAdded Then Return
+                                                         RemoveHandler source.ListChanged, added
+                                                         source.Position = e.NewIndex
+                                                     End Sub
+                                             AddHandler source.ListChanged, added
+                                         End Sub
         End Sub
 
         Public Property MenuManager As Object
