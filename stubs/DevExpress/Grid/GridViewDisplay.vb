@@ -139,7 +139,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 fTable.Columns.Clear()
                 For Each column In fShown
                     Dim cell As DataGridViewColumn
-                    If TypeOf column.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit Then
+                    ' A check box also for a Boolean field that has no editor of its own.
+                    If TypeOf column.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit OrElse (column.ColumnEdit Is Nothing AndAlso column.ColumnType Is GetType(Boolean)) Then
                         cell = New DataGridViewCheckBoxColumn()
                     ElseIf TypeOf column.ColumnEdit Is XtraEditors.Repository.RepositoryItemPictureEdit Then
                         cell = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
@@ -242,6 +243,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     e.Value = ToImage(fView.GetRowCellValue(handle, column))
                 Case Else
                     e.Value = fView.GetRowCellDisplayText(handle, column)
+                    ' An editor with AllowHtmlDraw shows the text's HTML as a label does.
+                    Dim edit = TryCast(column.ColumnEdit, XtraEditors.Repository.RepositoryItemTextEdit)
+                    If edit IsNot Nothing AndAlso edit.AllowHtmlDraw = Utils.DefaultBoolean.True Then e.Value = XtraEditors.LabelControl.PlainText(CStr(e.Value))
             End Select
         End Sub
 
@@ -294,13 +298,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Dim image = CType(info.ViewInfo, XtraEditors.ViewInfo.TextEditViewInfo).ContextImage
             If args.DisplayText = text AndAlso image Is Nothing Then Return
-            e.PaintBackground(e.ClipBounds, True)
+            ' The back is filled here: Mono's PaintBackground leaves out the selected row's colour.
+            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+            Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor))
+                e.Graphics.FillRectangle(back, e.CellBounds)
+            End Using
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
             Dim bounds = e.CellBounds
             If image IsNot Nothing Then
                 e.Graphics.DrawImage(image, bounds.X + 2, bounds.Y + (bounds.Height - 16) \ 2, 16, 16)
                 bounds = New Rectangle(bounds.X + 20, bounds.Y, bounds.Width - 20, bounds.Height)
             End If
-            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
             TextRenderer.DrawText(e.Graphics, args.DisplayText, e.CellStyle.Font, bounds,
                                   If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
             e.Handled = True

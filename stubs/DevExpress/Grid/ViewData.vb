@@ -49,6 +49,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             If Initialized Then PopulateColumns()
             Rebuild()
+            ' The columns again, as the fields' types (a Boolean's check box) are known now.
+            LayoutChanged()
         End Sub
 
         Private Sub BindList()
