@@ -123,10 +123,12 @@ Partial Public Class JoinedCommandsTests
         Dim business = Customer()
         Value("UPDATE Business SET [Email ID] = 'asha@shop.test' WHERE id = @p0; SELECT 0", business)
         Value("INSERT INTO tblExpenses (Date, InvoiceID, [Business/Customer], Amount, [My Bank], Type, [Expense ID], [Company Code]) VALUES ('2024-03-05', 'P-7', @p0, 1000, @p1, 'Purchase', 'EX-007', @p2); SELECT 0", business.ToString, Bank().ToString, _CompanyCode)
-        ' The company's mail host: an address of this machine the test listens at, on the port the program uses.
-        Dim pick As New Random, host As New IPAddress({127, CByte(pick.Next(1, 255)), CByte(pick.Next(1, 255)), CByte(pick.Next(1, 255))})
+        ' The company's mail host: this machine, where the test listens on the port the program uses (127.0.0.1: a
+        ' sandbox may not reach loopback's other addresses, and the mail would wait out its timeout).
+        Dim host = IPAddress.Loopback
         Dim said As New List(Of String), told As String = Nothing
         Dim server As New TcpListener(host, 587)
+        server.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
         server.Start()
         server.BeginAcceptTcpClient(Sub(r)
                                         Using client = server.EndAcceptTcpClient(r), stream = client.GetStream(), reader As New StreamReader(stream), writer As New StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
