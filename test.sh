@@ -17,4 +17,5 @@ fi
 dotnet build src/MitaTix.vbproj -nologo -v q
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 dotnet build tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo -v q
-dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo --no-build -e HOME="$home"
+# A test that makes no progress for five minutes ends the run, named, rather than holding it up.
+dotnet test tests/MitaTix.Tests/MitaTix.Tests.vbproj -nologo --no-build -e HOME="$home" --blame-hang-timeout 5m
