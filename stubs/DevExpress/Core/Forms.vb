@@ -46,6 +46,24 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>Runs work that a worker thread asks of the controls (the notify forms send from a pool thread: their
+    ''' messages, wait form and rich text) on the thread of the program's first form, as Invoke does: Mono's WinForms
+    ''' lays out and measures text with state its threads share, and two threads at it corrupt it.</summary>
+    Friend Module UiThread
+        Friend Function Run(Of T)(work As Func(Of T)) As T
+            Dim first = If(Application.OpenForms.Count > 0, Application.OpenForms(0), Nothing)
+            If first IsNot Nothing AndAlso first.IsHandleCreated AndAlso first.InvokeRequired Then Return CType(first.Invoke(work), T)
+            Return work()
+        End Function
+
+        Friend Sub Run(work As Action)
+            Run(Function()
+                    work()
+                    Return True
+                End Function)
+        End Sub
+    End Module
+
     ''' <summary>A modal message: the text, and a button for each answer that the buttons allow; Show returns the
     ''' answer picked (Escape or the close box give Cancel, or No, or the only answer).</summary>
     Partial Public Class XtraMessageBox
@@ -53,9 +71,11 @@ Namespace DevExpress.XtraEditors
 
         Public Shared Function Show(text As String, Optional caption As String = "", Optional buttons As MessageBoxButtons = MessageBoxButtons.OK,
                                     Optional icon As MessageBoxIcon = MessageBoxIcon.None) As DialogResult
-            Dim message As New Label With {.Text = text, .Padding = New Padding(12)}
-            message.Size = TextRenderer.MeasureText(message.Text, message.Font, New Size(460, 0), TextFormatFlags.WordBreak) + New Size(30, 30)
-            Return XtraDialog.ShowModal(message, caption, buttons)
+            Return UiThread.Run(Function()
+                                    Dim message As New Label With {.Text = text, .Padding = New Padding(12)}
+                                    message.Size = TextRenderer.MeasureText(message.Text, message.Font, New Size(460, 0), TextFormatFlags.WordBreak) + New Size(30, 30)
+                                    Return XtraDialog.ShowModal(message, caption, buttons)
+                                End Function)
         End Function
     End Class
 
@@ -142,8 +162,10 @@ Namespace DevExpress.XtraSplashScreen
         Private Shared splash As Form
 
         Public Shared Sub ShowForm(formType As Type)
-            CloseForm(False)
-            Show(CType(Activator.CreateInstance(formType), Form))
+            XtraEditors.UiThread.Run(Sub()
+                                         CloseForm(False)
+                                         Show(CType(Activator.CreateInstance(formType), Form))
+                                     End Sub)
         End Sub
 
         Public Shared Sub ShowImage(image As Image, fadeIn As Boolean)
@@ -159,7 +181,9 @@ Namespace DevExpress.XtraSplashScreen
         End Sub
 
         Public Shared Sub CloseForm(Optional fadeOut As Boolean = True)
-            If splash IsNot Nothing Then splash.Close() : splash.Dispose() : splash = Nothing
+            XtraEditors.UiThread.Run(Sub()
+                                         If splash IsNot Nothing Then splash.Close() : splash.Dispose() : splash = Nothing
+                                     End Sub)
         End Sub
     End Class
 

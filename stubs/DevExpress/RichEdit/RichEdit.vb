@@ -23,11 +23,14 @@ Namespace DevExpress.XtraRichEdit
             RaiseEvent BeforeExport(Me, e)
         End Sub
 
-        ''' <summary>Loads an .rtf file (a file that is not RTF as plain text); the path may use '\'.</summary>
+        ''' <summary>Loads an .rtf file (a file that is not RTF as plain text); the path may use '\'. Edits run on the
+        ''' program's first form's thread (UiThread).</summary>
         Public Sub LoadDocument(fileName As String)
             Dim content = File.ReadAllText(fileName.Replace("\"c, Path.DirectorySeparatorChar))
             Document.Pictures.Clear()
-            If content.StartsWith("{\rtf") Then Rtf = content Else Text = content
+            XtraEditors.UiThread.Run(Sub()
+                                         If content.StartsWith("{\rtf") Then Rtf = content Else Text = content
+                                     End Sub)
         End Sub
     End Class
 
@@ -87,13 +90,19 @@ Namespace DevExpress.XtraRichEdit.API.Native
         End Property
 
         Public Sub InsertText(position As DocumentPosition, text As String)
-            editor.Select(position.Offset, 0)
-            editor.SelectedText = text
+            XtraEditors.UiThread.Run(Sub()
+                                         editor.Select(position.Offset, 0)
+                                         editor.SelectedText = text
+                                     End Sub)
         End Sub
 
         ''' <summary>Replaces each occurrence (only where it stands as a whole word when the options say so) and
         ''' returns how many it replaced.</summary>
         Public Function ReplaceAll(find As String, replaceWith As String, options As SearchOptions) As Integer
+            Return XtraEditors.UiThread.Run(Function() Replace(find, replaceWith, options))
+        End Function
+
+        Private Function Replace(find As String, replaceWith As String, options As SearchOptions) As Integer
             If String.IsNullOrEmpty(find) Then Return 0
             Dim text = editor.Text, count = 0
             Dim at = text.LastIndexOf(find, StringComparison.OrdinalIgnoreCase)
