@@ -8,11 +8,13 @@ export MONO_IOMAP=all
 home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  # Xvfb takes a free display and writes its number once it takes connections (a slow start or a display
+  # still held by an earlier run left every test without one).
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$home/display" >/dev/null 2>&1 &
   xvfb=$!
   trap 'kill $xvfb 2>/dev/null || true; rm -rf "$home"' EXIT
-  export DISPLAY=:97
-  sleep 1
+  while [ ! -s "$home/display" ] && kill -0 $xvfb 2>/dev/null; do sleep 0.2; done
+  export DISPLAY=:$(cat "$home/display")
 fi
 dotnet build src/MitaTix.vbproj -nologo -v q
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
