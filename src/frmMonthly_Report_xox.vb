@@ -270,6 +270,10 @@ Public Class frmMonthly_Report_xox
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
+        ' The designer's bar ends at 2019; each later year up to the current one follows it.
+        For y = 2020 To Now.Year
+            OfficeNavigationBar1.Items.Add(New DevExpress.XtraBars.Navigation.NavigationBarItem With {.Text = y.ToString})
+        Next
     End Sub
 
 End Class
