@@ -87,6 +87,7 @@ Partial Class frmGSTR_1_Summary
         Dim QueryParameter4 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim QueryParameter5 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim QueryParameter6 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
+        Dim QueryParameter13 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim Join3 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
         Dim RelationColumnInfo3 As DevExpress.DataAccess.Sql.RelationColumnInfo = New DevExpress.DataAccess.Sql.RelationColumnInfo()
         Dim Join4 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
@@ -122,6 +123,7 @@ Partial Class frmGSTR_1_Summary
         Dim QueryParameter7 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim QueryParameter8 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim QueryParameter9 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
+        Dim QueryParameter14 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
         Dim Join5 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
         Dim RelationColumnInfo5 As DevExpress.DataAccess.Sql.RelationColumnInfo = New DevExpress.DataAccess.Sql.RelationColumnInfo()
         Dim Join6 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
@@ -623,6 +625,9 @@ Partial Class frmGSTR_1_Summary
         SelectQuery2.Columns.Add(Column18)
         SelectQuery2.Columns.Add(Column19)
         SelectQuery2.Columns.Add(Column20)
+        SelectQuery2.FilterString = "IsNullOrEmpty([Business.GST Tin]) And IsNull([Business.State], '') <> ?state And" & _
+    " [Sale Invoice.Grand Total] > 250000 And [Sale Invoice.Year] = ?year And StartsW" & _
+    "ith([Sale Invoice.Month], ?month) And [Sale Invoice.Company Code] = ?ccode"
         SelectQuery2.GroupFilterString = ""
         ColumnExpression23.ColumnName = "Role"
         ColumnExpression23.Table = Table6
@@ -642,9 +647,12 @@ Partial Class frmGSTR_1_Summary
         QueryParameter6.Name = "ccode"
         QueryParameter6.Type = GetType(Integer)
         QueryParameter6.ValueInfo = "1036"
+        QueryParameter13.Name = "state"
+        QueryParameter13.Type = GetType(String)
         SelectQuery2.Parameters.Add(QueryParameter4)
         SelectQuery2.Parameters.Add(QueryParameter5)
         SelectQuery2.Parameters.Add(QueryParameter6)
+        SelectQuery2.Parameters.Add(QueryParameter13)
         RelationColumnInfo3.NestedKeyColumn = "Invoice Code"
         RelationColumnInfo3.ParentKeyColumn = "id"
         Join3.KeyColumns.Add(RelationColumnInfo3)
@@ -825,6 +833,9 @@ Partial Class frmGSTR_1_Summary
         SelectQuery3.Columns.Add(Column28)
         SelectQuery3.Columns.Add(Column29)
         SelectQuery3.Columns.Add(Column30)
+        SelectQuery3.FilterString = "IsNullOrEmpty([Business.GST Tin]) And Not (IsNull([Business.State], '') <> ?stat" & _
+    "e And [Sale Invoice.Grand Total] > 250000) And [Sale Invoice.Year] = ?year And S" & _
+    "tartsWith([Sale Invoice.Month], ?month) And [Sale Invoice.Company Code] = ?ccode"
         SelectQuery3.GroupFilterString = ""
         ColumnExpression35.ColumnName = "Role"
         ColumnExpression35.Table = Table9
@@ -844,9 +855,12 @@ Partial Class frmGSTR_1_Summary
         QueryParameter9.Name = "ccode"
         QueryParameter9.Type = GetType(Integer)
         QueryParameter9.ValueInfo = "1036"
+        QueryParameter14.Name = "state"
+        QueryParameter14.Type = GetType(String)
         SelectQuery3.Parameters.Add(QueryParameter7)
         SelectQuery3.Parameters.Add(QueryParameter8)
         SelectQuery3.Parameters.Add(QueryParameter9)
+        SelectQuery3.Parameters.Add(QueryParameter14)
         RelationColumnInfo5.NestedKeyColumn = "Invoice Code"
         RelationColumnInfo5.ParentKeyColumn = "id"
         Join5.KeyColumns.Add(RelationColumnInfo5)

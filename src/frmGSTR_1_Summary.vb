@@ -20,7 +20,7 @@ Public Class frmGSTR_1_Summary
         ' so all four grids read the same database.
         SqlDataSource1.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
         ' Parameters are set by index in the order the designer added them: 0 is year, 1 is month,
-        ' 2 is company code.
+        ' 2 is company code; B2C Large and Small (2 and 3) add 3, the company's state.
         SqlDataSource1.Queries(0).Parameters(0).Value = XYear
         ' Month is matched with StartsWith, so a prefix such as "Nov" also selects rows whose
         ' month begins with it.
@@ -32,12 +32,14 @@ Public Class frmGSTR_1_Summary
         SqlDataSource2.Queries(0).Parameters(0).Value = XYear
         SqlDataSource2.Queries(0).Parameters(1).Value = XMonth
         SqlDataSource2.Queries(0).Parameters(2).Value = _CompanyCode
+        SqlDataSource2.Queries(0).Parameters(3).Value = _CompanyState
         SqlDataSource2.Fill()
 
         SqlDataSource3.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
         SqlDataSource3.Queries(0).Parameters(0).Value = XYear
         SqlDataSource3.Queries(0).Parameters(1).Value = XMonth
         SqlDataSource3.Queries(0).Parameters(2).Value = _CompanyCode
+        SqlDataSource3.Queries(0).Parameters(3).Value = _CompanyState
         SqlDataSource3.Fill()
 
         SqlDataSource4.Connection.ConnectionString = "XpoProvider=MSSqlServer;" & My.Settings.MitaTixConnectionString
