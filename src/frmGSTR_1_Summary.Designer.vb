@@ -143,7 +143,7 @@ Partial Class frmGSTR_1_Summary
         Dim Column36 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
         Dim ColumnExpression42 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
         Dim Column37 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
-        Dim ColumnExpression43 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim ColumnExpression43 As DevExpress.DataAccess.Sql.CustomExpression = New DevExpress.DataAccess.Sql.CustomExpression()
         Dim Table11 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
         Dim Column38 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
         Dim ColumnExpression44 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
@@ -314,7 +314,7 @@ Partial Class frmGSTR_1_Summary
         ColumnExpression8.Table = Table3
         Column8.Expression = ColumnExpression8
         Column9.Alias = "Sum_Total Tax"
-        ColumnExpression9.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Sum
+        ColumnExpression9.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Max
         ColumnExpression9.ColumnName = "Total Tax"
         ColumnExpression9.Table = Table2
         Column9.Expression = ColumnExpression9
@@ -603,7 +603,7 @@ Partial Class frmGSTR_1_Summary
         ColumnExpression19.Table = Table5
         Column17.Expression = ColumnExpression19
         Column18.Alias = "Sum_Total Tax"
-        ColumnExpression20.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Sum
+        ColumnExpression20.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Max
         ColumnExpression20.ColumnName = "Total Tax"
         ColumnExpression20.Table = Table4
         Column18.Expression = ColumnExpression20
@@ -811,7 +811,7 @@ Partial Class frmGSTR_1_Summary
         ColumnExpression31.Table = Table8
         Column27.Expression = ColumnExpression31
         Column28.Alias = "Sum_Total Tax"
-        ColumnExpression32.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Sum
+        ColumnExpression32.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Max
         ColumnExpression32.ColumnName = "Total Tax"
         ColumnExpression32.Table = Table7
         Column28.Expression = ColumnExpression32
@@ -1013,10 +1013,10 @@ Partial Class frmGSTR_1_Summary
         Column36.Expression = ColumnExpression42
         Column37.Alias = "Sum_Total Tax"
         ColumnExpression43.Aggregate = DevExpress.DataAccess.Sql.AggregationType.Sum
-        ColumnExpression43.ColumnName = "Total Tax"
+        ColumnExpression43.Expression = "[Sale Invoice Item List.CGST Amt.] + [Sale Invoice Item List.SGST Amt.] + [Sale " & _
+    "Invoice Item List.IGST Amt.] + [Sale Invoice Item List.CESS Amt.]"
         Table11.MetaSerializable = "30|30|125|550"
         Table11.Name = "Sale Invoice"
-        ColumnExpression43.Table = Table11
         Column37.Expression = ColumnExpression43
         ColumnExpression44.ColumnName = "HSN/SAC"
         ColumnExpression44.Table = Table10

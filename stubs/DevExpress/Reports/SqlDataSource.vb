@@ -298,6 +298,7 @@ Namespace DevExpress.DataAccess.Sql
     Public Enum AggregationType
         None
         Count
+        Max
         Sum
     End Enum
 
