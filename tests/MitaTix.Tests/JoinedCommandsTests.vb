@@ -24,9 +24,9 @@ Partial Public Class JoinedCommandsTests
         Return db.Query(sql, values).Rows(0)(0)
     End Function
 
-    ''' <summary>A customer (with a GST Tin when given) and an opening balance of 1000 in its ledger.</summary>
-    Private Function Customer(Optional gstin As String = Nothing) As Integer
-        Dim id As Integer = Value("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], [Company Code]) VALUES ('Asha', 'Asha', 'Goa', 'Business', @p0, @p1); SELECT SCOPE_IDENTITY()", If(gstin, CObj(DBNull.Value)), _CompanyCode)
+    ''' <summary>A customer (with a GST Tin when given, in Goa unless another state is given) and an opening balance of 1000 in its ledger.</summary>
+    Private Function Customer(Optional gstin As String = Nothing, Optional state As String = "Goa") As Integer
+        Dim id As Integer = Value("INSERT INTO Business ([Business Name], [User Name], State, Role, [GST Tin], [Company Code]) VALUES ('Asha', 'Asha', @p2, 'Business', @p0, @p1); SELECT SCOPE_IDENTITY()", If(gstin, CObj(DBNull.Value)), _CompanyCode, state)
         Value("INSERT INTO [Business Balance Ledger] (Type, Identy, [Company Code], [Closing Balance]) VALUES ('Opening', @p0, @p1, 1000); SELECT 0", id, _CompanyCode)
         Return id
     End Function
@@ -242,10 +242,16 @@ Partial Public Class JoinedCommandsTests
 
     <Fact>
     Public Sub The_GSTR_1_summary_shows_the_sales_of_the_month_and_year_picked_on_Return_View()
-        Dim buyer = Customer("30AAAAA0000A1Z5")
-        For Each sale In {({"S-1", "October", 50.0}), ({"S-2", "November", 100.0})}
-            Dim id = Value("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Company Code], Month, Year) VALUES (@p0, @p1, @p2, @p3, 2018); SELECT SCOPE_IDENTITY()", sale(0), buyer, _CompanyCode, sale(1))
-            Value("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [Taxable Values], [CGST Amt.], [SGST Amt.], [Total Amt.]) VALUES (@p0, @p1, @p2, @p3, @p3, @p4); SELECT 0", id, _CompanyCode, sale(2), sale(2) * 0.09, sale(2) * 1.18)
+        Dim buyer = Customer("30AAAAA0000A1Z5"), month = Now.ToString("MMMM", Globalization.CultureInfo.InvariantCulture)
+        ' Invoice ID, buyer, month, lines, each line's taxable value, CGST (as SGST) and IGST rate: a B2B sale of another
+        ' month, one of two lines of this month, and this month's B2C sales within Goa and of over 2,50,000 to Delhi.
+        For Each sale In {({"S-0", buyer, Now.AddMonths(1).ToString("MMMM", Globalization.CultureInfo.InvariantCulture), 1, 50.0, 9, 0}), ({"S-1", buyer, month, 2, 100.0, 9, 0}),
+                          ({"S-2", Customer(), month, 1, 1000.0, 9, 0}), ({"S-3", Customer(, "Delhi"), month, 1, 300000.0, 0, 18})}
+            Dim taxable = sale(3) * sale(4), tax = taxable * (2 * sale(5) + sale(6)) / 100
+            Dim id = Value("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Company Code], Month, Year, [Total Tax], [Grand Total]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6); SELECT SCOPE_IDENTITY()", sale(0), sale(1), _CompanyCode, sale(2), Now.Year, tax, taxable + tax)
+            For line = 1 To sale(3)
+                Value("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [Taxable Values], [CGST Amt.], [SGST Amt.], [IGST Amt.], [CESS Amt.], [Total Amt.]) VALUES (@p0, @p1, @p2, @p3, @p3, @p4, 0, @p5); SELECT 0", id, _CompanyCode, sale(4), sale(4) * sale(5) / 100, sale(4) * sale(6) / 100, sale(4) * (100 + 2 * sale(5) + sale(6)) / 100)
+            Next
         Next
         Dim screen As New frmMonthly_Report_xox
         Dim overview As DataTable = Nothing
@@ -258,9 +264,9 @@ Partial Public Class JoinedCommandsTests
                 Return True
             End Function,
             Function()
-                DialogAnswers.AllControls(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = "2018").PerformClick()
-                Dim november = DialogAnswers.AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = "November")
-                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(november, {New LinkLabelLinkClickedEventArgs(november.Links(0))})
+                DialogAnswers.AllControls(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = Now.Year.ToString).PerformClick()
+                Dim link = DialogAnswers.AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = month)
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
                 Return True
             End Function,
             Press("Summary"),
@@ -272,7 +278,11 @@ Partial Public Class JoinedCommandsTests
                 Return True
             End Function)
 
-        Dim b2b = overview.Rows.Cast(Of DataRow)().Single(Function(r) r("Name") = "B2B Invoice")
-        Assert.Equal({"1", "100", "9", "118"}, {b2b("Count"), b2b("Total Taxable"), b2b("Total CGST"), b2b("Total Grand")})
+        ' The overview's row of that name: count, CGST, IGST, taxable, total tax and total amount.
+        Dim row = Function(name As String) overview.Rows.Cast(Of DataRow)().Single(Function(r) r("Name") = name).ItemArray.Select(Function(v) v.ToString).Where(Function(v, i) {1, 2, 4, 6, 7, 8}.Contains(i)).ToArray()
+        Assert.Equal({"1", "18", "0", "200", "36", "236"}, row("B2B Invoice"))
+        Assert.Equal({"1", "0", "54000", "300000", "54000", "354000"}, row("B2C Large"))
+        Assert.Equal({"1", "90", "0", "1000", "180", "1180"}, row("B2C Small"))
+        Assert.Equal("54216", row("HSN Wise")(4))
     End Sub
 End Class
