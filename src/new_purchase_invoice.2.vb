@@ -3,9 +3,9 @@ Partial Public Class New_Purchase_Invoice
 
     Dim iDeletedDictionary As IList(Of DeletedList) = New List(Of DeletedList)
     ''' <summary>
-    ''' The mode decides what is loaded. Edit loads the invoice and its items for EditRecordID and
-    ''' disables LayoutControlItem4. AddNew loads only the lookup tables and starts a new invoice
-    ''' row.
+    ''' The mode decides what is loaded. Edit and Delete load the invoice and its items for
+    ''' EditRecordID and disable LayoutControlItem4 (Delete removes them on Shown). AddNew loads
+    ''' only the lookup tables and starts a new invoice row.
     ''' </summary>
     Public Sub New(Mode As Mode)
         InitializeComponent()
@@ -15,7 +15,7 @@ Partial Public Class New_Purchase_Invoice
         Me.MaximizeBox = True
         globamode = Mode
         Select Case Mode
-            Case Mode.Edit
+            Case Mode.Edit, Mode.Delete
                 LayoutControlItem4.Enabled = False
                 Me.CompanyTableAdapter.FillBy(Me.MitaTixDataSet.Company, _CompanyCode)
                 Me.ItemTableAdapter.Fill(Me.MitaTixDataSet.Item, _CompanyCode)
@@ -24,8 +24,6 @@ Partial Public Class New_Purchase_Invoice
                 Me.Purchase_Invoice_Item_ListTableAdapter.Fill(Me.MitaTixDataSet.Purchase_Invoice_Item_List, _CompanyCode, EditRecordID)
             Case Mode.View
 
-            Case Mode.Delete
-                PurchaseInvoiceBindingSource.RemoveCurrent()
             Case Mode.AddNew
                 Me.CompanyTableAdapter.FillBy(Me.MitaTixDataSet.Company, _CompanyCode)
                 Me.ItemTableAdapter.Fill(Me.MitaTixDataSet.Item, _CompanyCode)
@@ -158,17 +156,15 @@ Partial Public Class New_Purchase_Invoice
         Else
             RibbonControl1.ApplicationDocumentCaption = ""
         End If
-        ' Both branches clear every item row, so no row keeps tax values entered under the other
-        ' set of columns. The button panel is enabled only while a supplier is selected.
-        If TextEdit2.Text <> "" Then
+        ' A new invoice drops its item rows, so no row keeps tax values entered under the other set
+        ' of columns. An invoice opened for edit or delete keeps them: its supplier cannot change
+        ' (the binding puts it in as the form shows, after the rows are loaded). The button panel is
+        ' enabled only while a supplier is selected.
+        If globamode = Mode.NewRow Then
             GridView1.SelectAll()
             GridView1.DeleteSelectedRows()
-            WindowsUIButtonPanel1.Enabled = True
-        Else
-            GridView1.SelectAll()
-            GridView1.DeleteSelectedRows()
-            WindowsUIButtonPanel1.Enabled = False
         End If
+        WindowsUIButtonPanel1.Enabled = TextEdit2.Text <> ""
     End Sub
 
 End Class
