@@ -192,7 +192,8 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
     End Class
 
-    ''' <summary>The ribbon's page categories, also by caption; a category already in it is not added again.</summary>
+    ''' <summary>The ribbon's page categories, also by caption; a category already in it is not added again, but shows
+    ''' again (a screen adds its hidden category back when it opens again).</summary>
     Partial Public Class RibbonPageCategoryCollection
         Inherits DXCollection(Of RibbonPageCategory)
 
@@ -203,7 +204,10 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageCategory)
-            If Contains(item) Then Return
+            If Contains(item) Then
+                item.Visible = True
+                Return
+            End If
             MyBase.InsertItem(index, item)
             BarsChange.Raise()
         End Sub
