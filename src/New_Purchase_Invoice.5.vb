@@ -129,6 +129,11 @@ Partial Public Class New_Purchase_Invoice
                 End If
             End Using
         End If
+        ' The lines and the invoice are removed only now, once the postings above have read them.
+        For Each line As DataRow In Me.MitaTixDataSet.Purchase_Invoice_Item_List.Select()
+            line.Delete()
+        Next
+        PurchaseInvoiceBindingSource.RemoveCurrent()
         ' The ledger rows above are already committed, so a failure saving the invoice does not
         ' undo them.
         Try

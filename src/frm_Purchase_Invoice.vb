@@ -91,13 +91,23 @@ Public Class frm_Purchase_Invoice
                     End Sub)
     End Sub
     ''' <summary>
-    ''' The commands of the purchase page: a new invoice, the focused invoice edited, the list
-    ''' previewed, printed or exported, and the list refreshed, ungrouped, unsorted or unfiltered.
+    ''' The commands of the purchase page: a new invoice, the focused invoice removed or edited,
+    ''' the list previewed, printed or exported, and the list refreshed, ungrouped, unsorted or
+    ''' unfiltered.
     ''' </summary>
     Private Function PageGroups() As DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Dim Manager = Startup.RibbonControl1.Manager
         Dim btnNew As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "New", .LargeGlyph = New Bitmap("Images/Add_32x32.png")}
         AddHandler btnNew.ItemClick, AddressOf itemPrint_ItemClick
+        ' Remove opens the focused invoice in DeleteRow mode, which asks, posts back and removes it.
+        Dim btnRemove As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Remove", .LargeGlyph = New Bitmap("Images/Delete_32x32.png")}
+        AddHandler btnRemove.ItemClick, Sub()
+                                            If CheckRow(GridView1) Then
+                                                EditRecordID = GetRowValue(GridView1, colid)
+                                                Child(New New_Purchase_Invoice(Mode.DeleteRow), True)
+                                                refresh()
+                                            End If
+                                        End Sub
         Dim btnEdit As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Edit", .LargeGlyph = New Bitmap("Images/Edit_32x32.png")}
         AddHandler btnEdit.ItemClick, Sub()
                                           If CheckRow(GridView1) Then
@@ -132,13 +142,15 @@ Public Class frm_Purchase_Invoice
         AddHandler btnClearFilter.ItemClick, Sub() GridView1.ClearColumnsFilter()
         Dim GroupNew As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("New") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupNew.ItemLinks.Add(btnNew)
+        Dim GroupDelete As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Delete") With {.ShowCaptionButton = False, .AllowTextClipping = False}
+        GroupDelete.ItemLinks.Add(btnRemove)
         Dim GroupAction As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Action") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupAction.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnEdit, btnReport})
         Dim GroupRefresh As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Refresh") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupRefresh.ItemLinks.Add(btnRefresh)
         Dim GroupAdditional As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Additional") With {.ShowCaptionButton = False, .AllowTextClipping = False}
         GroupAdditional.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnClearGroup, btnClearSort, btnClearFilter})
-        Return {GroupNew, GroupAction, GroupRefresh, GroupAdditional}
+        Return {GroupNew, GroupDelete, GroupAction, GroupRefresh, GroupAdditional}
     End Function
     Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)

@@ -37,8 +37,8 @@ Public Class SalesAndPurchasesTests
 
     ''' <summary>
     ''' Runs the caller's code and answers the forms it opens with the steps in turn (each offered the open forms, topmost
-    ''' first, until it acts on one); message boxes are answered with their last button (OK, No, Cancel), an error box
-    ''' fails the test.
+    ''' first, until it acts on one); message boxes are answered with their last button (OK, No, Cancel), a question that
+    ''' the next step answers (Yes) excepted; an error box fails the test.
     ''' </summary>
     Private Shared Sub Run(caller As Action, ParamArray steps As Func(Of Form, Boolean)())
         Dim todo As New Queue(Of Func(Of Form, Boolean))(steps)
@@ -49,6 +49,7 @@ Public Class SalesAndPurchasesTests
                 If {"Message", "Attention!", "Error"}.Contains(f.Text) Then
                     If f.AcceptButton Is Nothing Then Return False
                     If f.Text = "Error" Then errors.Add(DialogAnswers.Find(Of Label)(f).Text)
+                    If f.AcceptButton.DialogResult = DialogResult.Yes AndAlso todo.Count > 0 AndAlso todo.Peek()(f) Then Return todo.Dequeue() IsNot Nothing
                     f.AcceptButton = Nothing
                     Return Press(DialogAnswers.Find(Of Button)(f))
                 End If
@@ -171,10 +172,12 @@ Public Class SalesAndPurchasesTests
         End Using
     End Sub
 
-    ''' <summary>A step clicking the item of that caption on the page the screen selected (posted, so the dialog it opens is answered too).</summary>
+    ''' <summary>A step clicking the item of that caption on the page the screen selected, once the ribbon shows the page (posted, so the dialog it opens is answered too).</summary>
     Private Shared Function Click(caption As String) As Func(Of Form, Boolean)
         Return Function(f)
-                   Dim item = MitaTix.My.MyProject.Forms.Startup.RibbonControl1.SelectedPage?.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of BarItemLink)()).Select(Function(l) l.Item).FirstOrDefault(Function(i) i.Caption = caption)
+                   Dim ribbon = MitaTix.My.MyProject.Forms.Startup.RibbonControl1
+                   If Not ribbon.Pages.Contains(ribbon.SelectedPage) AndAlso Not ribbon.PageCategories.Cast(Of DevExpress.XtraBars.Ribbon.RibbonPageCategory).Any(Function(c) c.Visible AndAlso c.Pages.Contains(ribbon.SelectedPage)) Then Return False
+                   Dim item = ribbon.SelectedPage?.Groups.SelectMany(Function(g) g.ItemLinks.Cast(Of BarItemLink)()).Select(Function(l) l.Item).FirstOrDefault(Function(i) i.Caption = caption)
                    If item Is Nothing Then Return False
                    f.BeginInvoke(New MethodInvoker(AddressOf item.PerformClick))
                    Return True
@@ -208,18 +211,50 @@ Public Class SalesAndPurchasesTests
         Assert.Equal({"1 page(s)", "INV-5", invoice}, {pages, shown, EditRecordID})
     End Sub
 
+    ''' <summary>A step answering Yes to the question that says text.</summary>
+    Private Shared Function Yes(text As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If f.Text <> "Message" OrElse Not DialogAnswers.Find(Of Label)(f).Text.Contains(text) Then Return False
+                   Dim button = f.AcceptButton
+                   f.AcceptButton = Nothing
+                   Return Press(CType(button, Button))
+               End Function
+    End Function
+
     <Fact>
-    Public Sub The_purchase_invoice_list_shows_the_companys_invoices_and_Edit_opens_the_focused_one()
-        Dim id = db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Company Code]) VALUES ('P-1', @p0, @p1)", CStr(Business("Kerala")), _CompanyCode)
+    Public Sub The_purchase_invoice_list_opens_the_focused_invoice_with_its_lines_for_Edit_and_Remove_takes_it_back()
+        Dim supplier = Business("Kerala"), rice = Item("Rice")
+        Dim id = Bought(supplier, rice)
         db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
-        Dim list As New frm_Purchase_Invoice, shown As Object = Nothing
+        Dim list As New frm_Purchase_Invoice, shown As Object() = Nothing
+        ' Edit shows the invoice and its line (Rice 2); the quantity made 3 and saved.
         Show(list, Focus(list.GridView1, 1), Click("Edit"),
              Step_(Of New_Purchase_Invoice)(Sub(f)
-                                                shown = f.TextEdit1.EditValue
-                                                f.Close()
-                                            End Sub))
-        Assert.Equal({"P-1", id}, {shown, EditRecordID})
+                                                shown = {f.TextEdit1.EditValue, f.GridView1.DataRowCount, EditRecordID}
+                                                f.GridView1.FocusedRowHandle = 0
+                                                f.GridView1.FocusedColumn = f.colQuantity
+                                                f.GridView1.ShowEditor()
+                                                DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 3D
+                                                f.BeginInvoke(New MethodInvoker(AddressOf f.BarButtonItem1.PerformClick))
+                                            End Sub),
+             Function(f) Not Application.OpenForms.OfType(Of New_Purchase_Invoice)().Any())
+        Assert.Equal({"P-100", 1, id}, shown)
+        Dim stock = Function() db.Query("SELECT TOP 1 Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", rice).Rows(0).ItemArray
+        Dim ledger = Function() db.Query("SELECT TOP 1 Type, Debit, Credit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", supplier).Rows(0).ItemArray
+        ' Only the differences: 1 more Rice (12 to 13), 118 more credit (236 to 354).
+        Assert.Equal({"Purchase Item", 13}, stock())
+        Assert.Equal({"Purchase Item", DBNull.Value, 118.0, 1354.0}, ledger())
+
+        ' The list opened again shows its page: Remove, answered Yes, takes the invoice and its line away, the stock and
+        ' the supplier's credit back.
+        list = New frm_Purchase_Invoice
+        Show(list, Focus(list.GridView1, 1), Click("Remove"), Yes("Are you sure want to delete invoice?"), Function(f) list.GridView1.DataRowCount = 0)
+        Assert.Equal(0, db.Query("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)(0))
+        Assert.Equal(0, db.Query("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0", CStr(id)).Rows(0)(0))
+        Assert.Equal({"Purchase Item Return", 10}, stock())
+        Assert.Equal({"Purchase Invoice Deleted", 354.0, DBNull.Value, 1000.0}, ledger())
     End Sub
+
 
     ''' <summary>A step answering the save dialog with the file's path typed as its name.</summary>
     Private Shared Function SaveAs(file As String) As Func(Of Form, Boolean)
