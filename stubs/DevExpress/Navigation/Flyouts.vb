@@ -27,16 +27,16 @@ Namespace DevExpress.Utils
             If OwnerControl Is Nothing Then Return
             Dim r = OwnerControl.RectangleToScreen(OwnerControl.ClientRectangle)
             Select Case OptionsBeakPanel.BeakLocation
-                Case BeakPanelBeakLocation.Bottom : ShowAt(New Point(r.Left, r.Top - Height), True, False)
-                Case BeakPanelBeakLocation.Left : ShowAt(New Point(r.Right, r.Top), True, False)
-                Case BeakPanelBeakLocation.Right : ShowAt(New Point(r.Left - Width, r.Top), True, False)
-                Case Else : ShowAt(New Point(r.Left, r.Bottom), True, False)
+                Case BeakPanelBeakLocation.Bottom : ShowAt(New Point(r.Left, r.Top - Height), True, Options.CloseOnOuterClick)
+                Case BeakPanelBeakLocation.Left : ShowAt(New Point(r.Right, r.Top), True, Options.CloseOnOuterClick)
+                Case BeakPanelBeakLocation.Right : ShowAt(New Point(r.Left - Width, r.Top), True, Options.CloseOnOuterClick)
+                Case Else : ShowAt(New Point(r.Left, r.Bottom), True, Options.CloseOnOuterClick)
             End Select
         End Sub
 
         ''' <summary>Shows the panel just below and right of the screen location.</summary>
         Public Sub ShowBeakForm(location As Point, Optional immediate As Boolean = False)
-            ShowAt(location + New Size(12, 12), True, False)
+            ShowAt(location + New Size(12, 12), True, Options.CloseOnOuterClick)
         End Sub
 
         Public Sub HideBeakForm()
@@ -87,8 +87,9 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    ''' <summary>The borderless window (its back colour a 1-pixel border) a flyout panel shows in; it lets the panel go when it
-    ''' closes. With CloseOnDeactivate a mouse press outside it hides it.</summary>
+    ''' <summary>The borderless window (its back colour a 1-pixel border) a flyout panel shows in; it closes with the form
+    ''' that owns it (Mono leaves an owned window open when its owner closes) and lets the panel go when it closes. With
+    ''' CloseOnDeactivate a mouse press outside it (and outside the drop-downs it opened) hides it.</summary>
     Friend Class FlyoutHost
         Inherits Form
         Implements IMessageFilter
@@ -101,6 +102,11 @@ Namespace DevExpress.Utils
             StartPosition = FormStartPosition.Manual
         End Sub
 
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            If Owner IsNot Nothing Then AddHandler Owner.FormClosed, Sub() If Not IsDisposed Then Close()
+        End Sub
+
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)
             If Visible AndAlso CloseOnDeactivate Then Application.AddMessageFilter(Me) Else Application.RemoveMessageFilter(Me)
@@ -108,7 +114,8 @@ Namespace DevExpress.Utils
 
         ' Left, right or middle button down anywhere in the program.
         Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-            If (m.Msg = &H201 OrElse m.Msg = &H204 OrElse m.Msg = &H207) AndAlso Not Bounds.Contains(MousePosition) Then Hide()
+            If (m.Msg = &H201 OrElse m.Msg = &H204 OrElse m.Msg = &H207) AndAlso Not Bounds.Contains(MousePosition) AndAlso
+               Not OwnedForms.Any(Function(f) f.Visible AndAlso f.Bounds.Contains(MousePosition)) Then Hide()
             Return False
         End Function
 
