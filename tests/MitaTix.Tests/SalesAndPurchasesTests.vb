@@ -226,11 +226,16 @@ Public Class SalesAndPurchasesTests
         Dim supplier = Business("Kerala"), rice = Item("Rice")
         Dim id = Bought(supplier, rice)
         db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
-        Dim list As New frm_Purchase_Invoice, shown As Object() = Nothing
-        ' Edit shows the invoice and its line (Rice 2); the quantity made 3 and saved.
+        Dim list As New frm_Purchase_Invoice, shown As Object() = Nothing, flyout As Control = Nothing
+        ' Edit shows the invoice, its line (Rice 2) and both line buttons in their panel; the due date's "After" shows;
+        ' the quantity made 3 and saved.
         Show(list, Focus(list.GridView1, 1), Click("Edit"),
              Step_(Of New_Purchase_Invoice)(Sub(f)
-                                                shown = {f.TextEdit1.EditValue, f.GridView1.DataRowCount, EditRecordID}
+                                                Dim buttons = f.WindowsUIButtonPanel1.Controls.OfType(Of Button)
+                                                f.DateEdit2.Controls.OfType(Of Button)().First(Function(b) CType(b.Tag, Controls.EditorButton).Kind = Controls.ButtonPredefines.Glyph).PerformClick()
+                                                flyout = f.FlyoutPanel2
+                                                shown = {f.TextEdit1.EditValue, f.GridView1.DataRowCount, EditRecordID, flyout.FindForm().Visible,
+                                                         String.Join(", ", buttons.Where(Function(b) f.WindowsUIButtonPanel1.ClientRectangle.Contains(b.Bounds)).Select(Function(b) b.Text))}
                                                 f.GridView1.FocusedRowHandle = 0
                                                 f.GridView1.FocusedColumn = f.colQuantity
                                                 f.GridView1.ShowEditor()
@@ -238,7 +243,9 @@ Public Class SalesAndPurchasesTests
                                                 f.BeginInvoke(New MethodInvoker(AddressOf f.BarButtonItem1.PerformClick))
                                             End Sub),
              Function(f) Not Application.OpenForms.OfType(Of New_Purchase_Invoice)().Any())
-        Assert.Equal({"P-100", 1, id}, shown)
+        Assert.Equal({"P-100", 1, id, True, "New Item, Delete Item"}, shown)
+        ' The flyout's window went with its form.
+        Assert.Null(flyout.FindForm())
         Dim stock = Function() db.Query("SELECT TOP 1 Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", rice).Rows(0).ItemArray
         Dim ledger = Function() db.Query("SELECT TOP 1 Type, Debit, Credit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", supplier).Rows(0).ItemArray
         ' Only the differences: 1 more Rice (12 to 13), 118 more credit (236 to 354).
@@ -254,7 +261,6 @@ Public Class SalesAndPurchasesTests
         Assert.Equal({"Purchase Item Return", 10}, stock())
         Assert.Equal({"Purchase Invoice Deleted", 354.0, DBNull.Value, 1000.0}, ledger())
     End Sub
-
 
     ''' <summary>A step answering the save dialog with the file's path typed as its name.</summary>
     Private Shared Function SaveAs(file As String) As Func(Of Form, Boolean)

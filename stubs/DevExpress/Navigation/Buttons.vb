@@ -59,8 +59,9 @@ Namespace DevExpress.XtraBars.Docking2010
         Friend ReadOnly UseCaption As Boolean
     End Class
 
-    ''' <summary>A button per element of Buttons (its caption, or its tool tip when the caption is not shown);
-    ''' a click raises ButtonClick with the button.</summary>
+    ''' <summary>A button per element of Buttons (its caption, or its tool tip when the caption is not shown or empty, in
+    ''' place of the image DevExpress shows), the buttons side by side sharing the panel, each text in a font small enough
+    ''' to fit; a click raises ButtonClick with the button.</summary>
     Partial Public Class WindowsUIButtonPanel
         Inherits FlowLayoutPanel
 
@@ -78,16 +79,29 @@ Namespace DevExpress.XtraBars.Docking2010
 
         Private Sub Build()
             Deferred.DisposeChildren(Me)
+            Dim count = Math.Max(1, Buttons.Where(Function(b) b.Properties.Visible).Count())
             For Each button In Buttons
                 Dim properties = button.Properties
                 Dim shown = TryCast(button, WindowsUIButton)
                 Dim view As New Button With {.Image = properties.Image, .Tag = properties.Tag, .Enabled = properties.Enabled,
-                                             .Visible = properties.Visible, .AutoSize = True, .TextImageRelation = TextImageRelation.ImageBeforeText,
-                                             .Text = If(shown Is Nothing OrElse shown.UseCaption, properties.Caption, properties.ToolTip)}
+                                             .Visible = properties.Visible, .Margin = Padding.Empty, .TextImageRelation = TextImageRelation.Overlay,
+                                             .Size = New Size(ClientSize.Width \ count, ClientSize.Height),
+                                             .Text = If(shown Is Nothing OrElse shown.UseCaption AndAlso properties.Caption <> "", properties.Caption, properties.ToolTip)}
+                view.Font = Fitted(view.Text, view.Font, view.Size - New Size(10, 10))
                 AddHandler view.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonEventArgs(button))
                 Controls.Add(view)
             Next
         End Sub
+
+        ' The font, smaller until the text fits the room (broken at its spaces).
+        Private Shared Function Fitted(text As String, font As Font, room As Size) As Font
+            Do While font.Size > 6
+                Dim needed = TextRenderer.MeasureText(text, font, room, TextFormatFlags.WordBreak)
+                If needed.Width <= room.Width AndAlso needed.Height <= room.Height Then Exit Do
+                font = New Font(font.FontFamily, font.Size - 0.5F, font.Style)
+            Loop
+            Return font
+        End Function
     End Class
 
     Partial Public Class ButtonEventArgs
