@@ -59,7 +59,9 @@ Public Class frmAddCategory
         Me.ExpensesOfCategoryTableAdapter.Fill(Me.DatasetExtra.ExpensesOfCategory, _CompanyCode)
         Select Case formMode
             Case Mode.NewRow
+                ' The new row (the last) is made current, so Save fills it and not a saved pairing.
                 Me.ExpensesOfCategoryBindingSource.AddNew()
+                Me.ExpensesOfCategoryBindingSource.MoveLast()
             Case Mode.EditRow
                 ' The filter leaves only the record being edited, so that record is the current
                 ' row that Save later writes to.

@@ -21,6 +21,12 @@ Partial Public Class JoinedCommandsTests
                End Function
     End Function
 
+    ''' <summary>An expense category of the company: a new main and a new sub category paired (the pairing's id).</summary>
+    Private Function ExpenseCategory(main As String, [sub] As String) As Object
+        Return Value("INSERT INTO [Master Category] ([Master Category], [Company Code]) VALUES (@p0, @p2); INSERT INTO [Sub Category] ([Sub Category], [Company Code]) VALUES (@p1, @p2); " &
+                     "INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES ((SELECT MAX(id) FROM [Master Category]), (SELECT MAX(id) FROM [Sub Category]), @p2); SELECT SCOPE_IDENTITY()", main, [sub], _CompanyCode)
+    End Function
+
     ''' <summary>A step waiting for the screen's own ribbon page (made after this call; an earlier screen's page stays selected until then).</summary>
     Private Shared Function OwnPage() As Func(Of Boolean)
         Dim ribbon = MitaTix.My.MyProject.Forms.Startup.RibbonControl1, earlier = ribbon.SelectedPage
@@ -158,6 +164,7 @@ Partial Public Class JoinedCommandsTests
 
     <Fact>
     Public Sub Category_on_the_Expense_list_makes_a_category_of_a_new_main_and_a_new_sub_category()
+        ExpenseCategory("Food", "Tea")
         Dim list As New frmExpanses, listed = -1
         Dim plus = Function(lookup As DevExpress.XtraEditors.LookUpEdit) lookup.Controls.OfType(Of Button)().First(Function(b) CType(b.Tag, DevExpress.XtraEditors.Controls.EditorButton).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
         Run(list, OwnPage(), Press("Category"),
@@ -172,9 +179,10 @@ Partial Public Class JoinedCommandsTests
             Closed(Of frmAddCategory)(),
             Fill(Of frmGroup_Category)(Sub(f) listed = f.GridView1.DataRowCount, Function(f) f.SimpleButton2))
 
-        Assert.Equal(1, listed)
-        Assert.Equal({"Travel", "Taxi"}, db.Query("SELECT m.[Master Category], s.[Sub Category] FROM ExpensesOfCategory c JOIN [Master Category] m ON m.id = c.[Master Category] JOIN [Sub Category] s ON s.id = c.[Sub Category] " &
-                                               "WHERE c.[Company Code] = @p0 AND m.[Company Code] = @p0 AND s.[Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single().ItemArray)
+        ' A pairing of its own, beside the one the company had.
+        Assert.Equal(2, listed)
+        Assert.Equal({"Food Tea", "Travel Taxi"}, Rows("SELECT m.[Master Category], s.[Sub Category] FROM ExpensesOfCategory c JOIN [Master Category] m ON m.id = c.[Master Category] JOIN [Sub Category] s ON s.id = c.[Sub Category] " &
+                                                     "WHERE c.[Company Code] = @p0 AND m.[Company Code] = @p0 AND s.[Company Code] = @p0 ORDER BY c.id", _CompanyCode))
     End Sub
 
     <Fact>
