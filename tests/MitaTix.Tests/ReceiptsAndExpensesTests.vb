@@ -88,7 +88,7 @@ Partial Public Class JoinedCommandsTests
         _NewExpensePrefix = "EX-"
         Value("UPDATE Company SET [New Expense Last] = 6 WHERE id = @p0; SELECT 0", _CompanyCode)
         Dim business = Customer()
-        Dim category = Value("INSERT INTO ExpensesOfCategory ([Master Category], [Sub Category], [Company Code]) VALUES (1, 1, @p0); SELECT SCOPE_IDENTITY()", _CompanyCode)
+        Dim category = ExpenseCategory("Travel", "Taxi")
         Dim list As New frmExpanses
         Dim escaped = False, combo = Function(f As frmNew_Expenses) f.MasterCategoryGridLookUpEdit.Controls.OfType(Of Button)().Single()
         ' The Date box shows the date Load put in the new row; then the category's drop-down is opened.
@@ -99,6 +99,8 @@ Partial Public Class JoinedCommandsTests
                 Dim drop = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) TypeOf o.Tag Is DevExpress.XtraEditors.GridLookUpEdit)
                 If drop Is Nothing Then Return escaped
                 If drop.ContainsFocus AndAlso Not escaped Then
+                    ' It shows the category as its view does: the main category it is grouped by, the sub category's name.
+                    Assert.Equal({"Travel", "Taxi"}, DialogAnswers.Find(Of DataGridView)(drop).Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))
                     escaped = True
                     drop.BeginInvoke(New MethodInvoker(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(drop, {New KeyEventArgs(Keys.Escape)})))
                 End If

@@ -273,7 +273,7 @@ Namespace DevExpress.XtraEditors.Repository
             Return If(prop Is Nothing, Nothing, prop.GetValue(row))
         End Function
 
-        Friend Shared Function GetFieldText(row As Object, field As String) As String
+        Friend Overridable Function GetFieldText(row As Object, field As String) As String
             Return Convert.ToString(FieldValue(row, field))
         End Function
 
@@ -344,9 +344,16 @@ Namespace DevExpress.XtraEditors.Repository
             Return New GridLookUpEdit()
         End Function
 
+        ' The view's columns: those it groups by (its group rows show them), then its visible ones.
         Friend Overrides Function PopupFields() As List(Of KeyValuePair(Of String, String))
             If View Is Nothing OrElse View.VisibleColumns.Count = 0 Then Return MyBase.PopupFields()
-            Return View.VisibleColumns.Select(Function(c) New KeyValuePair(Of String, String)(c.FieldName, c.GetCaption())).ToList()
+            Return View.GroupedColumns().Concat(View.VisibleColumns).Select(Function(c) New KeyValuePair(Of String, String)(c.FieldName, c.GetCaption())).ToList()
+        End Function
+
+        ' A field shows as the view's column shows it (its ColumnEdit's display text, its DisplayFormat).
+        Friend Overrides Function GetFieldText(row As Object, field As String) As String
+            Dim column = If(View Is Nothing, Nothing, View.Columns(field))
+            Return If(column Is Nothing, MyBase.GetFieldText(row, field), View.FormatCell(column, FieldValue(row, field)))
         End Function
 
         ' The popup view follows the value: its grid shows DataSource and its focused row is the row of the value,
