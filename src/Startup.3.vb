@@ -291,6 +291,10 @@ Partial Public Class Startup
         Child(HSN_Code, False)
     End Sub
 
+    Private Sub BarButtonItem174_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem174.ItemClick
+        Child(New frmItemGroup, False)
+    End Sub
+
 
     Private Sub BarButtonItem138_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
 

@@ -198,6 +198,13 @@ Partial Public Class JoinedCommandsTests
     End Sub
 
     <Fact>
+    Public Sub Product_Group_on_the_ribbon_opens_the_product_group_list_and_saves_a_group_added_there()
+        Run(New Control, {Ribbon(MitaTix.My.MyProject.Forms.Startup.BarButtonItem174)}.Concat(Master(Of frmItemGroup)(Nothing, "Group Name", "Stationery").Skip(1)).ToArray())
+
+        Assert.Equal("Stationery", Value("SELECT [Group Name] FROM [Item Group] WHERE [Company Code] = @p0", _CompanyCode))
+    End Sub
+
+    <Fact>
     Public Sub Stock_Manage_takes_in_new_stock_adjusts_it_from_its_last_balance_and_shows_the_tile_s_ledger()
         Dim pen = Item("Pen"), screen As New frminventory
         Run(screen, OwnPage(), Press("New" & vbCrLf & "Inventory"),
