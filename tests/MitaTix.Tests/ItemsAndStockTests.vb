@@ -215,6 +215,8 @@ Partial Public Class JoinedCommandsTests
             Closed(Of frmNew_Inventory)(),
             Focus(screen.TileView1, 1), Press("Adjust"),
             Fill(Of frmNew_Inventory)(Sub(f)
+                                          ' Its Save button shows within the form: the hidden boxes gave their room up.
+                                          Assert.True(f.ClientRectangle.Contains(f.RectangleToClient(f.SimpleButton1.RectangleToScreen(f.SimpleButton1.ClientRectangle))))
                                           f.ComboBoxEdit1.SelectedIndex = 1 : f.SpinEdit1.EditValue = 5D
                                       End Sub, Function(f) f.SimpleButton1),
             Closed(Of frmNew_Inventory)(),

@@ -7,7 +7,8 @@ Namespace DevExpress.XtraLayout
 
     ''' <summary>When first shown, places the items of Root: each item's control at the item's designer position (inside
     ''' the item, after its caption), a bordered group as a GroupBox, a tabbed group as a TabControl. An item's Visibility
-    ''' and Enabled, set before or after, hide or disable its control and caption.</summary>
+    ''' and Enabled, set before or after, hide or disable its control and caption; a hidden item gives its room up to
+    ''' the items below it.</summary>
     Partial Public Class LayoutControl
         Inherits Panel
         Implements ISupportInitialize
@@ -28,7 +29,9 @@ Namespace DevExpress.XtraLayout
         End Sub
 
         Friend Sub ApplyStates()
-            If built Then Root.ApplyState(True)
+            If Not built Then Return
+            Root.ApplyState(True)
+            Root.MoveUp(0)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -44,6 +47,7 @@ Namespace DevExpress.XtraLayout
 
         Private fText As String = ""
         Private fVisibility As Utils.LayoutVisibility
+        Private raised As Integer
         ' The layout control that placed the item (Nothing until then).
         Friend Layout As LayoutControl
 
@@ -87,6 +91,25 @@ Namespace DevExpress.XtraLayout
         ' Shows or hides the item's parts: shown when its parent is and its Visibility is Always.
         Friend Overridable Sub ApplyState(parentShown As Boolean)
         End Sub
+
+        ' The room at the item's foot that it gives up: all of it when hidden.
+        Friend Overridable Function Freed() As Integer
+            Return If(Visibility = Utils.LayoutVisibility.Always, 0, Size.Height)
+        End Function
+
+        ' Puts the item's parts dy higher than where Place put them (moving them by the change: a scrolled layout's
+        ' controls are where it shows them).
+        Friend Overridable Sub MoveUp(dy As Integer)
+            For Each part In Parts().Where(Function(c) c IsNot Nothing)
+                part.Top -= dy - raised
+            Next
+            raised = dy
+        End Sub
+
+        ' The controls Place put in the container for the item.
+        Protected Overridable Function Parts() As Control()
+            Return {}
+        End Function
 
         Protected Overridable Sub ShowText()
         End Sub
@@ -162,6 +185,43 @@ Namespace DevExpress.XtraLayout
             Next
         End Sub
 
+        ' The bands (top, bottom) of the items' height that no shown item takes up: where hidden items were, and the room
+        ' shown groups gave up at their foot.
+        Private Function FreeBands() As List(Of Integer())
+            Dim bands As New List(Of Integer())
+            If Items.Count = 0 Then Return bands
+            Dim y = Items.Min(Function(i) i.Location.Y)
+            For Each item In Items.Where(Function(i) i.Visibility = Utils.LayoutVisibility.Always).OrderBy(Function(i) i.Location.Y)
+                If item.Location.Y > y Then bands.Add({y, item.Location.Y})
+                y = Math.Max(y, item.Location.Y + item.Size.Height - item.Freed())
+            Next
+            Dim bottom = Items.Max(Function(i) i.Location.Y + i.Size.Height)
+            If bottom > y Then bands.Add({y, bottom})
+            Return bands
+        End Function
+
+        Friend Overrides Function Freed() As Integer
+            If Visibility <> Utils.LayoutVisibility.Always Then Return Size.Height
+            Return FreeBands().Sum(Function(b) b(1) - b(0))
+        End Function
+
+        ' Each item moves up by the free bands above it (and, outside a box, with the group).
+        Friend Overrides Sub MoveUp(dy As Integer)
+            MyBase.MoveUp(dy)
+            If box IsNot Nothing Then
+                box.Height = Size.Height - Freed()
+                dy = 0
+            End If
+            Dim bands = FreeBands()
+            For Each item In Items
+                item.MoveUp(dy + bands.Where(Function(b) b(1) <= item.Location.Y).Sum(Function(b) b(1) - b(0)))
+            Next
+        End Sub
+
+        Protected Overrides Function Parts() As Control()
+            Return {box}
+        End Function
+
         Protected Overrides Sub ShowText()
             If box IsNot Nothing Then box.Text = If(TextVisible, Text, "")
         End Sub
@@ -218,6 +278,10 @@ Namespace DevExpress.XtraLayout
             Control.Bounds = area
             If Not Enabled Then Control.Enabled = False
         End Sub
+
+        Protected Overrides Function Parts() As Control()
+            Return {Control, caption}
+        End Function
 
         ' Under Mono a control that has its window joins the container's only when the container has one (else it keeps a
         ' window of its own, off the form, when shown): a hidden group or a tab page not yet shown gets its own, parents first.
@@ -295,6 +359,18 @@ Namespace DevExpress.XtraLayout
                 page.ApplyState(shown)
             Next
         End Sub
+
+        ' The tabs keep their height; each page's items move up within it.
+        Friend Overrides Sub MoveUp(dy As Integer)
+            MyBase.MoveUp(dy)
+            For Each page In TabPages
+                page.MoveUp(0)
+            Next
+        End Sub
+
+        Protected Overrides Function Parts() As Control()
+            Return {tabs}
+        End Function
     End Class
 
     Partial Public Class OptionsItemText
