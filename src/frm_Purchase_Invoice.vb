@@ -99,23 +99,18 @@ Public Class frm_Purchase_Invoice
         Dim Manager = Startup.RibbonControl1.Manager
         Dim btnNew As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "New", .LargeGlyph = New Bitmap("Images/Add_32x32.png")}
         AddHandler btnNew.ItemClick, AddressOf itemPrint_ItemClick
-        ' Remove opens the focused invoice in DeleteRow mode, which asks, posts back and removes it.
+        ' Edit and Remove open the focused invoice in their mode (DeleteRow asks, posts back and removes it).
+        Dim OpenFocused = Sub(action As Mode)
+                              If CheckRow(GridView1) Then
+                                  EditRecordID = GetRowValue(GridView1, colid)
+                                  Child(New New_Purchase_Invoice(action), True)
+                                  refresh()
+                              End If
+                          End Sub
         Dim btnRemove As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Remove", .LargeGlyph = New Bitmap("Images/Delete_32x32.png")}
-        AddHandler btnRemove.ItemClick, Sub()
-                                            If CheckRow(GridView1) Then
-                                                EditRecordID = GetRowValue(GridView1, colid)
-                                                Child(New New_Purchase_Invoice(Mode.DeleteRow), True)
-                                                refresh()
-                                            End If
-                                        End Sub
+        AddHandler btnRemove.ItemClick, Sub() OpenFocused(Mode.DeleteRow)
         Dim btnEdit As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Edit", .LargeGlyph = New Bitmap("Images/Edit_32x32.png")}
-        AddHandler btnEdit.ItemClick, Sub()
-                                          If CheckRow(GridView1) Then
-                                              EditRecordID = GetRowValue(GridView1, colid)
-                                              Child(New New_Purchase_Invoice(Mode.EditRow), True)
-                                              refresh()
-                                          End If
-                                      End Sub
+        AddHandler btnEdit.ItemClick, Sub() OpenFocused(Mode.EditRow)
         ' The body previews the list; the arrow opens Quick Print and the PDF export.
         Dim btnReport As New DevExpress.XtraBars.BarButtonItem With {.Id = Manager.GetNewItemId, .Caption = "Report", .LargeGlyph = New Bitmap("Images/CreateReportInDesignView.png"),
             .ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown, .ActAsDropDown = False}
