@@ -96,7 +96,7 @@ Partial Public Class New_Purchase_Invoice
                     .Date = Now
                     .Doc_No = TextEdit1.Text
                     .Item = Val(iID1)
-                    .Available = Convert.ToInt32(aqty) + iQty
+                    .Available = Convert.ToInt32(aqty) - iQty
                     .Type = "Purchase Item Return"
                     .Note = "<color=red>" + iQty.ToString + " Item returned"
                 End With

@@ -223,12 +223,12 @@ Public Class SalesAndPurchasesTests
 
     <Fact>
     Public Sub The_purchase_invoice_list_opens_the_focused_invoice_with_its_lines_for_Edit_and_Remove_takes_it_back()
-        Dim supplier = Business("Kerala"), rice = Item("Rice")
-        Dim id = Bought(supplier, rice)
+        Dim supplier = Business("Kerala"), rice = Item("Rice"), soap = Item("Soap")
+        Dim id = Bought(supplier, rice, soap)
         db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
         Dim list As New frm_Purchase_Invoice, shown As Object() = Nothing, flyout As Control = Nothing
-        ' Edit shows the invoice, its line (Rice 2) and both line buttons in their panel; the due date's "After" shows;
-        ' the quantity made 3 and saved.
+        ' Edit shows the invoice, its lines (Rice 2, Soap 1) and both line buttons in their panel; the due date's "After"
+        ' shows; the Soap line deleted, Rice made 4 and saved.
         Show(list, Focus(list.GridView1, 1), Click("Edit"),
              Step_(Of New_Purchase_Invoice)(Sub(f)
                                                 Dim buttons = f.WindowsUIButtonPanel1.Controls.OfType(Of Button)
@@ -236,21 +236,25 @@ Public Class SalesAndPurchasesTests
                                                 flyout = f.FlyoutPanel2
                                                 shown = {f.TextEdit1.EditValue, f.GridView1.DataRowCount, EditRecordID, flyout.FindForm().Visible,
                                                          String.Join(", ", buttons.Where(Function(b) f.WindowsUIButtonPanel1.ClientRectangle.Contains(b.Bounds)).Select(Function(b) b.Text))}
+                                                f.GridView1.FocusedRowHandle = 1
+                                                buttons.First(Function(b) b.Text = "Delete Item").PerformClick()
                                                 f.GridView1.FocusedRowHandle = 0
                                                 f.GridView1.FocusedColumn = f.colQuantity
                                                 f.GridView1.ShowEditor()
-                                                DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 3D
+                                                DialogAnswers.Find(Of SpinEdit)(f.GridControl1).EditValue = 4D
                                                 f.BeginInvoke(New MethodInvoker(AddressOf f.BarButtonItem1.PerformClick))
                                             End Sub),
              Function(f) Not Application.OpenForms.OfType(Of New_Purchase_Invoice)().Any())
-        Assert.Equal({"P-100", 1, id, True, "New Item, Delete Item"}, shown)
+        Assert.Equal({"P-100", 2, id, True, "New Item, Delete Item"}, shown)
         ' The flyout's window went with its form.
         Assert.Null(flyout.FindForm())
-        Dim stock = Function() db.Query("SELECT TOP 1 Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", rice).Rows(0).ItemArray
+        Dim stock = Function(item As Integer) db.Query("SELECT TOP 1 Type, Available FROM tblinventoryledger WHERE Item = @p0 ORDER BY id DESC", item).Rows(0).ItemArray
         Dim ledger = Function() db.Query("SELECT TOP 1 Type, Debit, Credit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id DESC", supplier).Rows(0).ItemArray
-        ' Only the differences: 1 more Rice (12 to 13), 118 more credit (236 to 354).
-        Assert.Equal({"Purchase Item", 13}, stock())
-        Assert.Equal({"Purchase Item", DBNull.Value, 118.0, 1354.0}, ledger())
+        ' Only the differences: 2 more Rice (12 to 14), the deleted line's Soap taken back (11 to 10), 118 more credit
+        ' (354 to 472).
+        Assert.Equal({"Purchase Item", 14}, stock(rice))
+        Assert.Equal({"Purchase Item Return", 10}, stock(soap))
+        Assert.Equal({"Purchase Item", DBNull.Value, 118.0, 1472.0}, ledger())
 
         ' The list opened again shows its page: Remove, answered Yes, takes the invoice and its line away, the stock and
         ' the supplier's credit back.
@@ -258,8 +262,14 @@ Public Class SalesAndPurchasesTests
         Show(list, Focus(list.GridView1, 1), Click("Remove"), Yes("Are you sure want to delete invoice?"), Function(f) list.GridView1.DataRowCount = 0)
         Assert.Equal(0, db.Query("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)(0))
         Assert.Equal(0, db.Query("SELECT COUNT(*) FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0", CStr(id)).Rows(0)(0))
-        Assert.Equal({"Purchase Item Return", 10}, stock())
-        Assert.Equal({"Purchase Invoice Deleted", 354.0, DBNull.Value, 1000.0}, ledger())
+        Assert.Equal({"Purchase Item Return", 10}, stock(rice))
+        Assert.Equal({"Purchase Invoice Deleted", 472.0, DBNull.Value, 1000.0}, ledger())
+
+        ' A purchase saved with no lines is removed as well.
+        id = db.Insert("INSERT INTO [Purchase Invoice] ([Invoice ID], [Vendor Name], [Company Code]) VALUES ('P-101', @p0, @p1)", supplier.ToString, _CompanyCode)
+        list = New frm_Purchase_Invoice
+        Show(list, Focus(list.GridView1, 1), Click("Remove"), Yes("Are you sure want to delete invoice?"), Function(f) list.GridView1.DataRowCount = 0)
+        Assert.Equal(0, db.Query("SELECT COUNT(*) FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)(0))
     End Sub
 
     ''' <summary>A step answering the save dialog with the file's path typed as its name.</summary>

@@ -533,8 +533,9 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Return fRows.Count
                 Case Data.SummaryItemType.Sum
                     ' Added up as Decimal so that 112.1 + 56 is 168.1, and given back in the column's own type
-                    ' where that is floating point (the program puts the sums into Double fields).
-                    Dim total As Decimal = 0D, floating = False
+                    ' where that is floating point (the program puts the sums into Double fields), with no rows too.
+                    Dim column = Columns(field)
+                    Dim total As Decimal = 0D, floating = column IsNot Nothing AndAlso {GetType(Double), GetType(Single)}.Contains(GetFieldType(column))
                     For Each i In fRows
                         Dim v = GetValue(fList(i), field)
                         If v IsNot Nothing AndAlso Not TypeOf v Is DBNull Then
