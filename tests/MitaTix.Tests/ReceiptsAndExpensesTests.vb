@@ -125,11 +125,9 @@ Partial Public Class JoinedCommandsTests
         Assert.Equal({"Opening    1000", "Expenses EX-007 500  1500", "Expenses EX-007  500 1000"},
                      db.Query("SELECT Type, [Doc No], Credit, Debit, [Closing Balance] FROM [Business Balance Ledger] WHERE Identy = @p0 ORDER BY id", business).Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
         ' Its voucher, loaded and filtered as the list's print does, names the category as the drop-down does.
-        Dim voucher = DevExpress.XtraReports.UI.XtraReport.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Report", "rptExpenses.repx"), True)
+        Dim voucher = ReportLayoutTests.Layout("rptExpenses")
         voucher.FilterString = "id=" & Value("SELECT id FROM tblExpenses WHERE [Company Code] = @p0", _CompanyCode).ToString
-        Dim file = Path.GetTempFileName()
-        voucher.ExportToCsv(file)
-        Assert.Contains("Category,Travel | Taxi", IO.File.ReadAllText(file))
+        Assert.Contains("Category,Travel | Taxi", ReportLayoutTests.Csv(voucher))
     End Sub
 
     <Fact>

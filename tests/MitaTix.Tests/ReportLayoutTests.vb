@@ -13,13 +13,13 @@ Public Class ReportLayoutTests
         Me.db = db
     End Sub
 
-    Private Shared Function Csv(report As XtraReport) As String
+    Friend Shared Function Csv(report As XtraReport) As String
         Dim file = Path.GetTempFileName()
         report.ExportToCsv(file)
         Return IO.File.ReadAllText(file)
     End Function
 
-    Private Shared Function Layout(name As String) As XtraReport
+    Friend Shared Function Layout(name As String) As XtraReport
         Return XtraReport.FromFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Report", name & ".repx"), True)
     End Function
 
