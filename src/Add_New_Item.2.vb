@@ -26,7 +26,9 @@ Partial Public Class Add_New_Item
                     SetCurrentRowValueViaBinding(ItemBindingSource, "Type", "Service")
                 End If
             Case 3
-                ItemBindingSource.RemoveCurrent()
+                If ItemBindingSource.Count > 0 Then
+                    ItemBindingSource.RemoveCurrent()
+                End If
 
             Case 0
                 ' Opening stock is switched off here, so on save this mode always closes after the
@@ -89,6 +91,7 @@ Partial Public Class Add_New_Item
             End If
         Catch ex As Exception
             ErrorMessage(ex)
+            Return
         End Try
 
         Try
