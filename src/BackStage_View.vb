@@ -26,9 +26,9 @@ Public Class BackStage_View
                 TransitionManager1.StartTransition(Me.BackstageViewClientControl2)
                 ' The Info, Backup and Account panels are all emptied, so only the newly picked
                 ' page holds a form and each visit builds a fresh instance.
-                Me.BackstageViewClientControl2.Controls.Clear()
-                Me.BackstageViewClientControl4.Controls.Clear()
-                Me.BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(Me.BackstageViewClientControl2)
+                ClearPanel(Me.BackstageViewClientControl4)
+                ClearPanel(Me.BackstageViewClientControl1)
                 Dim Backup_Form As New Backup()
                 ' Zero offsets pin the page to the panel's top-left corner; the panel scrolls if
                 ' the page is larger.
@@ -38,9 +38,9 @@ Public Class BackStage_View
                 TransitionManager1.EndTransition()
             Case "Account"
                 TransitionManager1.StartTransition(Me.BackstageViewClientControl4)
-                Me.BackstageViewClientControl2.Controls.Clear()
-                Me.BackstageViewClientControl4.Controls.Clear()
-                Me.BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(Me.BackstageViewClientControl2)
+                ClearPanel(Me.BackstageViewClientControl4)
+                ClearPanel(Me.BackstageViewClientControl1)
                 Dim Account_Form As New Acount
                 Account_Form.Top = 0
                 Account_Form.Left = 0
@@ -48,9 +48,9 @@ Public Class BackStage_View
                 TransitionManager1.EndTransition()
             Case "Info"
                 TransitionManager1.StartTransition(Me.BackstageViewClientControl1)
-                Me.BackstageViewClientControl2.Controls.Clear()
-                Me.BackstageViewClientControl4.Controls.Clear()
-                Me.BackstageViewClientControl1.Controls.Clear()
+                ClearPanel(Me.BackstageViewClientControl2)
+                ClearPanel(Me.BackstageViewClientControl4)
+                ClearPanel(Me.BackstageViewClientControl1)
                 Dim Info As New Info()
                 Info.Top = 0
                 Info.Left = 0
@@ -79,5 +79,12 @@ Public Class BackStage_View
     End Sub
 
     Private Sub BackStage_View_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    End Sub
+
+    Private Sub ClearPanel(ByVal panel As Control)
+        For i As Integer = panel.Controls.Count - 1 To 0 Step -1
+            panel.Controls(i).Dispose()
+        Next
+        panel.Controls.Clear()
     End Sub
 End Class
