@@ -56,8 +56,8 @@ Public Class Backup
         With sfd
             .Filter = "Backup File|*.ShivaBackup"
             .Title = "Save backup File"
-            ' The suggested name is today's date in the current culture's short format.
-            .FileName = Date.Now.ToShortDateString
+            ' The suggested name is today's date, written without path separators.
+            .FileName = Date.Now.ToString("yyyy-MM-dd")
         End With
         If sfd.ShowDialog() = DialogResult.OK Then
             Dim sk As New Task(
