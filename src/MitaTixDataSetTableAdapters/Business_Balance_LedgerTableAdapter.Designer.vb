@@ -182,9 +182,9 @@ Namespace MitaTixDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [Business Balance Ledger] ([Date], [Type], [Doc No], [Bank Name], [C"& _ 
-                "redit], [Debit], [Company Code], [Identy], [Closing Balance], [Note], [Identy]) "& _ 
+                "redit], [Debit], [Company Code], [Identy], [Closing Balance], [Note]) "& _ 
                 "VALUES (@Date, @Type, @Doc_No, @Bank_Name, @Credit, @Debit, @Company_Code, @Iden"& _ 
-                "ty, @Closing_Balance, @Note, @Expr1);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, Date, Type,"& _ 
+                "ty, @Closing_Balance, @Note);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, Date, Type,"& _ 
                 " [Doc No], [Bank Name], Credit, Debit, [Company Code], Identy, [Closing Balance]"& _ 
                 ", Note, Identy AS Expr1 FROM [Business Balance Ledger] WHERE (id = SCOPE_IDENTIT"& _ 
                 "Y())"
@@ -205,7 +205,7 @@ Namespace MitaTixDataSetTableAdapters
             Me._adapter.UpdateCommand.CommandText = "UPDATE [Business Balance Ledger] SET [Date] = @Date, [Type] = @Type, [Doc No] = @"& _ 
                 "Doc_No, [Bank Name] = @Bank_Name, [Credit] = @Credit, [Debit] = @Debit, [Company"& _ 
                 " Code] = @Company_Code, [Identy] = @Identy, [Closing Balance] = @Closing_Balance"& _ 
-                ", [Note] = @Note, [Identy] = @Expr1 WHERE (([id] = @Original_id) AND ((@IsNull_D"& _ 
+                ", [Note] = @Note WHERE (([id] = @Original_id) AND ((@IsNull_D"& _ 
                 "ate = 1 AND [Date] IS NULL) OR ([Date] = @Original_Date)) AND ((@IsNull_Type = 1"& _ 
                 " AND [Type] IS NULL) OR ([Type] = @Original_Type)) AND ((@IsNull_Doc_No = 1 AND "& _ 
                 "[Doc No] IS NULL) OR ([Doc No] = @Original_Doc_No)) AND ((@IsNull_Bank_Name = 1 "& _ 
