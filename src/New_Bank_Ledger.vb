@@ -35,7 +35,11 @@ Public Class New_Bank_Ledger
 
         ' Adjust mode writes only a ledger row and never saves the bound Bank Balance row.
         If identy = "Adjust" Then
-            Linq_Management()
+            Try
+                Linq_Management()
+            Catch ex As Exception
+                ErrorMessage(ex)
+            End Try
             Exit Sub
         End If
         Try
