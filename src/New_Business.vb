@@ -47,6 +47,7 @@ Public Class New_Business
             Me.BusinessTableAdapter.Update(Me.MitaTixDataSet.Business)
         Catch ex As Exception
             ErrorMessage(ex)
+            Exit Sub
         End Try
         ' An opening balance is only created for new rows, and only after the Business row has
         ' been saved, because the balance row and the ledger both take the id of the current
