@@ -147,7 +147,7 @@ Partial Public Class New_Purchase_Invoice
         'Taxable Value mins discount
         Dim taxable As Integer = Val(GetRowValue(GridView1, colTaxableValues)) - Val(GetRowValue(GridView1, colTotalDiscount))
         'Caculate all tax with this equation ans store in variable Tatal_Tax_value
-        Dim Tatal_Tax_value As Integer = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
+        Dim Tatal_Tax_value As Double = Val(GetRowValue(GridView1, colCGSTAmt_)) + Val(GetRowValue(GridView1, colSGSTAmt_)) + Val(GetRowValue(GridView1, colIGSTAmt_)) + Val(GetRowValue(GridView1, colCESSAmt_))
 
         GlobalModule.SetRowValue(GridView1, colTotalAmt_, Val(GetRowValue(GridView1, colTaxableValues)) + Tatal_Tax_value)
 
@@ -233,7 +233,7 @@ Partial Public Class New_Purchase_Invoice
             GridView1.AddNewRow()
         Else
             ' Reached when validation fails, so the item pick is reset.
-            Me.RepositoryItemSearchLookUpEdit1.ValueMember = 0
+            GridView1.HideEditor()
             Msg("Business Name not available")
         End If
     End Sub

@@ -127,6 +127,12 @@ Public Class SalesAndPurchasesTests
 
         Dim head = db.Query("SELECT * FROM [Purchase Invoice] WHERE id = @p0", id).Rows(0)
         Assert.Equal({200.0, 36.0, 0.0, 0.0, 36.0, 236.0}, Rounded(head, "Total Taxable", "Total Tax", "Total CGST", "Total SGST", "Total IGST", "Grand Total"))
+
+        ' A tax with paise stays whole in the line's total: 2 x 105 at 18% is 247.80.
+        Dim dal = Item("Dal")
+        db.Query("UPDATE Item SET [Purchase Price] = 105 WHERE id = @p0", dal)
+        Dim line = db.Query("SELECT [Total Amt.] FROM [Purchase Invoice Item List] WHERE [Invoice Code] = @p0", CStr(Bought(Business("Kerala"), dal))).Rows(0)
+        Assert.Equal({247.8}, Rounded(line, "Total Amt."))
     End Sub
     ''' <summary>A sale invoice of 300 and 54 CGST+SGST to the customer, of 5 Nov 2017 (or of the month) due on 20 Nov. Returns its id.</summary>
     Private Function Sale(customer As Integer, Optional month As String = "November") As Integer

@@ -32,6 +32,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             fPanel?.CloseEditor(True)
         End Sub
 
+        ' Closes the open cell editor without posting its value.
+        Public Sub HideEditor()
+            fPanel?.CloseEditor(False)
+        End Sub
+
         Friend Sub OpenEditor()
             fPanel?.OpenEditor()
         End Sub
