@@ -18,13 +18,13 @@ Public Class RibbonClass
     End Function
     Public Shared Function FireInternalDatabase(ByVal str As String)
         Try
-            Dim cn As SqlClient.SqlConnection
-            Dim cmd As SqlClient.SqlCommand
-            cn = New SqlClient.SqlConnection(My.Settings.MitaTixConnectionString)
-            cmd = New SqlClient.SqlCommand(str, cn)
-            cn.Open()
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            Using cn As New SqlClient.SqlConnection(My.Settings.MitaTixConnectionString)
+                Using cmd As New SqlClient.SqlCommand(str, cn)
+                    cn.Open()
+                    cmd.ExecuteNonQuery()
+                    cn.Close()
+                End Using
+            End Using
         Catch ex As Exception
 
         End Try
