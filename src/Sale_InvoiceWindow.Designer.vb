@@ -461,7 +461,7 @@ Partial Class Sale_InvoiceWindow
         SelectQuery2.Columns.Add(Column12)
         SelectQuery2.Columns.Add(Column13)
         SelectQuery2.Columns.Add(Column14)
-        SelectQuery2.FilterString = "StartsWith([Sale Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery2.FilterString = "[Sale Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery2.GroupFilterString = ""
         SelectQuery2.MetaSerializable = "20|20|100|103"
         SelectQuery2.Name = "Sale Invoice Item List"

@@ -201,10 +201,18 @@ Public Class SalesAndPurchasesTests
 
     <Fact>
     Public Sub The_sale_invoice_list_shows_the_companys_invoices_previews_the_focused_one_and_opens_it_for_Edit()
-        Dim invoice = Sale(Business("Gujarat"))
+        Dim invoice = Sale(Business("Gujarat")), rice = Item("Rice")
         db.Insert("INSERT INTO [Sale Invoice] ([Invoice ID], [Company Code]) VALUES ('X-1', @p0)", _CompanyCode + 1)
-        Dim list As New Sale_InvoiceWindow, pages As String = Nothing, shown As Object = Nothing
-        Show(list, Focus(list.GridView1, 1), Click("Invoice"),
+        ' A line of the invoice and one of the invoice whose code begins with its code.
+        For Each code In {invoice, invoice * 10}
+            db.Insert("INSERT INTO [Sale Invoice Item List] ([Invoice Code], Item, [Company Code]) VALUES (@p0, @p1, @p2)", code, CStr(rice), _CompanyCode)
+        Next
+        Dim list As New Sale_InvoiceWindow, pages As String = Nothing, shown As Object = Nothing, lines = 0
+        Show(list, Focus(list.GridView1, 1),
+             Function(f)
+                 lines = list.GridView2.DataRowCount
+                 Return lines > 0
+             End Function, Click("Invoice"),
              Function(f)
                  If Not f.Text.EndsWith("Print Preview") Then Return False
                  pages = DialogAnswers.Find(Of Label)(f).Text
@@ -214,7 +222,7 @@ Public Class SalesAndPurchasesTests
                                                            shown = f.TextEdit1.EditValue
                                                            f.Close()
                                                        End Sub))
-        Assert.Equal({"1 page(s)", "INV-5", invoice}, {pages, shown, EditRecordID})
+        Assert.Equal({"1 page(s)", "INV-5", invoice, 1}, {pages, shown, EditRecordID, lines})
     End Sub
 
     ''' <summary>A step answering Yes to the question that says text.</summary>
