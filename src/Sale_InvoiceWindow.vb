@@ -57,9 +57,10 @@ Public Class Sale_InvoiceWindow
         page.Name = addWindowName
 
         For Each existCategory As Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If existCategory.Name Is category.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(category)
+            If existCategory.Name = category.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(existCategory)
                 Startup.RibbonControl1.Pages.Remove(page)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = page
@@ -292,29 +293,29 @@ Public Class Sale_InvoiceWindow
         btnOnlyReceipt.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         btnReceiptWithMessage.ItemInMenuAppearance.Normal.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
         Dim btnNotify As New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Notify")
-        ' The caption button builds a fresh popup with the mail and SMS setting items on every
-        ' click and shows it at the mouse position.
+        ' The caption button shows a popup with the mail and SMS setting items at the mouse
+        ' position.
         btnNotify.ShowCaptionButton = True
         btnNotify.AllowTextClipping = False
+        Dim popupControlContainer1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
+        Dim bntMail As New DevExpress.XtraBars.BarButtonItem
+        bntMail.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
+        bntMail.Caption = "Mail Setting"
+
+        Dim bntSMS As New DevExpress.XtraBars.BarButtonItem
+        bntSMS.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
+        bntSMS.Caption = "SMS Setting"
+
+        AddHandler bntSMS.ItemClick, Sub()
+                                         RibbonClass.SMSMMANAGER()
+                                     End Sub
+
+        AddHandler bntMail.ItemClick, Sub()
+                                          Child(Email_Manager, False)
+                                      End Sub
+        popupControlContainer1.AddItem(bntMail)
+        popupControlContainer1.AddItem(bntSMS)
         AddHandler btnNotify.CaptionButtonClick, Sub()
-                                                     Dim popupControlContainer1 As New DevExpress.XtraBars.PopupMenu(Startup.RibbonControl1.Manager)
-                                                     Dim bntMail As New DevExpress.XtraBars.BarButtonItem
-                                                     bntMail.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
-                                                     bntMail.Caption = "Mail Setting"
-
-                                                     Dim bntSMS As New DevExpress.XtraBars.BarButtonItem
-                                                     bntSMS.AllowStubGlyph = DevExpress.Utils.DefaultBoolean.[True]
-                                                     bntSMS.Caption = "SMS Setting"
-
-                                                     AddHandler bntSMS.ItemClick, Sub()
-                                                                                      RibbonClass.SMSMMANAGER()
-                                                                                  End Sub
-
-                                                     AddHandler bntMail.ItemClick, Sub()
-                                                                                       Child(Email_Manager, False)
-                                                                                   End Sub
-                                                     popupControlContainer1.AddItem(bntMail)
-                                                     popupControlContainer1.AddItem(bntSMS)
                                                      popupControlContainer1.ShowPopup(Control.MousePosition)
 
                                                  End Sub
@@ -408,14 +409,17 @@ Public Class Sale_InvoiceWindow
                     ' the notify form reads it from the start. The stream is handed over and not
                     ' disposed here.
                     ms.Seek(0, SeekOrigin.Begin)
+                    WaitStop()
                     Child(New frmsaleinvoicenotify(id, MitaTix.NotifyMode.Email, ms), False)
                 Case MitaTix.Reporting.SMS
+                    WaitStop()
                     Child(New frmsaleinvoicenotify(id, MitaTix.NotifyMode.SMS, Nothing), False)
                 Case MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
                     ' The invoice mailed as PDF, then the text message, through the two cases above.
                     Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT)
                     Me.Reporting(MitaTix.Reporting.SMS)
                 Case MitaTix.Reporting.CSV
+                    WaitStop()
                     ' The file name is the short date followed by the format name. SaveFile gets
                     ' the format name as its first argument.
                     Dim Path = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToShortDateString + MitaTix.Reporting.CSV.ToString)
@@ -426,6 +430,7 @@ Public Class Sale_InvoiceWindow
                         System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                     End If
                 Case MitaTix.Reporting.IMAGE
+                    WaitStop()
                     Dim Path = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToShortDateString + MitaTix.Reporting.IMAGE.ToString)
                     xrp.ExportToImage(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -433,6 +438,7 @@ Public Class Sale_InvoiceWindow
                         System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                     End If
                 Case MitaTix.Reporting.PDF
+                    WaitStop()
 
                     Dim Path = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToShortDateString + MitaTix.Reporting.PDF.ToString)
                     xrp.ExportToPdf(Path)
@@ -441,6 +447,7 @@ Public Class Sale_InvoiceWindow
                         System.Diagnostics.Process.Start(System.IO.Path.GetDirectoryName(Path), System.IO.Path.GetFileName(Path))
                     End If
                 Case MitaTix.Reporting.WEBPAGE
+                    WaitStop()
                     Dim Path = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToShortDateString + MitaTix.Reporting.WEBPAGE.ToString)
                     xrp.ExportToHtml(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -467,7 +474,7 @@ Public Class Sale_InvoiceWindow
             SqlDataSource1.Fill()
 
         Catch ex As Exception
-
+            Msg(ex.Message)
         End Try
     End Sub
 
@@ -494,8 +501,8 @@ Public Class Sale_InvoiceWindow
                 nb.SmallImage = ImageCollection1.Images("Time_16x16.png")
             End If
             Select Case col.FieldName.ToLower
-                ' The id column gets a nav item but is not linked into any group.
-                Case "id", "Company Code"
+                ' The id and Company Code columns get a nav item but are not linked into any group.
+                Case "id", "company code"
 
                 Case Else
                     ' The same item is linked into all three groups. A click is told apart only by
