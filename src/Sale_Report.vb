@@ -133,11 +133,12 @@ Partial Public Class Sale_Report
 
     ''' <summary>
     ''' Each chart point reads a total captured by a SummaryCalculated handler below. If the chart
-    ''' prints before those summaries are calculated, the points show 0. Points.Add appends, so
-    ''' every PrintOnPage call adds another full set of points.
+    ''' prints before those summaries are calculated, the points show 0. The series is cleared
+    ''' first, so every PrintOnPage call leaves exactly one set of points.
     ''' </summary>
     Private Sub XrChart1_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles XrChart1.PrintOnPage
         Try
+            XrChart1.Series(0).Points.Clear()
             ' Convert.ToInt32 rounds half to even, so an item rate of 1234.5 plots as 1234. The
             ' other points keep their fractions.
             XrChart1.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint("ItemRate", Convert.ToInt32(ItemRate)))
@@ -194,7 +195,6 @@ Partial Public Class Sale_Report
 
 
     Private Sub XrLabel31_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles XrLabel31.PrintOnPage
-        Msg(XrLabel3.Text)
         ' The comparison is exact and case-sensitive. Any other text, including empty, marks the
         ' sale B2C.
         If XrLabel3.Text = "Business" Then
