@@ -353,8 +353,10 @@ Partial Class Select_Company
         'colstar
         '
         Me.colstar.ColumnEdit = Me.RepositoryItemRatingControl1
+        Me.colstar.FieldName = "colstar"
         Me.colstar.Name = "colstar"
         Me.colstar.UnboundExpression = "[New Expense Last] + [New Receipt Last] + [New Sale Last]"
+        Me.colstar.UnboundType = DevExpress.Data.UnboundColumnType.[Decimal]
         Me.colstar.Visible = True
         '
         'RepositoryItemRatingControl1

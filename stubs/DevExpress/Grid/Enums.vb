@@ -17,6 +17,7 @@ Namespace DevExpress.Data
 
     Public Enum UnboundColumnType
         Bound
+        [Decimal]
         [String]
         [Object]
     End Enum
