@@ -96,12 +96,12 @@ Public Class Send_Email
         Try
 
 
-            CloseBox = False
+            Me.Invoke(Sub() CloseBox = False)
 
             Dim senderEmail = New MailAddress(GetCurrentRowValueViaBinding(CompanyBindingSource, "From"), GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailDisplayName"))
 
             Dim receiverEmail = New MailAddress(dictionery("[%123_TO123%]"), dictionery("[123%UserNameOfBusiness%123]"))
-            Dim mess = New MailMessage(senderEmail, receiverEmail)
+            Using mess = New MailMessage(senderEmail, receiverEmail)
             mess.Subject = GetCurrentRowValueViaBinding(CompanyBindingSource, dictionery("[123%Mail Templet%123]") + " Subject")
             ' A subject of "0" falls back to the template name with every "EF" removed, so
             ' "WelcomeEF" becomes "Welcome".
@@ -116,8 +116,8 @@ Public Class Send_Email
             Dim attachment = New Attachment(b, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
             mess.Attachments.Add(attachment)
             Dim exporter As RichEditMailMessageExporter = New RichEditMailMessageExporter(richEdit, mess)
-            exporter.Export()
-            Dim client = New SmtpClient(GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailHost"))
+            Me.Invoke(Sub() exporter.Export())
+            Using client = New SmtpClient(GetCurrentRowValueViaBinding(CompanyBindingSource, "EmailHost"))
             Dim password As String
 
 
@@ -133,11 +133,17 @@ Public Class Send_Email
 
             client.EnableSsl = True
             client.Send(mess)
-            alert(Startup, "Mail Sent!", "Mail has been sent to the client")
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            End Using
+            End Using
+            Me.Invoke(Sub()
+                          alert(Startup, "Mail Sent!", "Mail has been sent to the client")
+                          Me.DialogResult = Windows.Forms.DialogResult.OK
+                      End Sub)
         Catch ex As Exception
-            Me.DialogResult = DialogResult.No
-            GlobalModule.ErrorMessage(ex)
+            Me.Invoke(Sub()
+                          Me.DialogResult = DialogResult.No
+                          GlobalModule.ErrorMessage(ex)
+                      End Sub)
         End Try
     End Sub
 
@@ -145,8 +151,8 @@ Public Class Send_Email
         Timer1.Start()
 
 
-        ' Turning off cross-thread checks lets the task below read richEdit and set DialogResult
-        ' from a worker thread without WinForms throwing InvalidOperationException.
+        ' Cross-thread checks are turned off. The task below passes its editor and form access to
+        ' the UI thread through Invoke.
         Control.CheckForIllegalCrossThreadCalls = False
         Dim t As New Task(Sub()
                               If InformType = "EMAIL" Then
@@ -195,10 +201,10 @@ Public Class Send_Email
         Dim res As String
         Dim reqUrl As String = GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSURL")
         Dim finalurl As String = reqUrl
-        finalurl = finalurl.Replace("<MOBNO>", dictionery("[123%UserPhoneNumber%123]").ToString)
-        ' Only the message is URL-encoded, so "Hi there" becomes "Hi+there". The phone number is
-        ' inserted as it stands.
-        finalurl = finalurl.Replace("<MSG>", System.Net.WebUtility.UrlEncode(richEdit.Document.Text))
+        finalurl = finalurl.Replace("<MOBNO>", System.Net.WebUtility.UrlEncode(dictionery("[123%UserPhoneNumber%123]").ToString))
+        ' The message and the phone number are URL-encoded, so "Hi there" becomes "Hi+there" and a
+        ' leading "+" becomes "%2B".
+        finalurl = finalurl.Replace("<MSG>", System.Net.WebUtility.UrlEncode(CStr(Me.Invoke(Function() richEdit.Document.Text))))
         Try
             Dim request As HttpWebRequest = DirectCast(WebRequest.Create(finalurl), HttpWebRequest)
             ' 20000 ms is a 20-second timeout.
@@ -209,24 +215,28 @@ Public Class Send_Email
             request.ContentType = "application/x-www-form-urlencoded"
             request.Credentials = CredentialCache.DefaultCredentials
             request.UserAgent = "Mozilla/4.0 (compatible; MSIE 5.01; Windows NT 5.0)"
-            Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+            Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
             Dim receiveStream As Stream = response.GetResponseStream()
-            Dim readStream As StreamReader = New StreamReader(receiveStream)
+            Using readStream As StreamReader = New StreamReader(receiveStream)
             res = readStream.ReadToEnd()
             readStream.Close()
+            End Using
+            End Using
         Catch ex As Exception
             res = ex.Message
-            Me.Close()
-            GlobalModule.ErrorMessage(ex)
+            Me.Invoke(Sub()
+                          Me.Close()
+                          GlobalModule.ErrorMessage(ex)
+                      End Sub)
+            Return
         End Try
 
-        ' On a request error, res holds the exception message, so that text is also tested against
-        ' the configured success text.
+        ' Only a response body that was read is tested against the configured success text.
         If (res.Contains(GetCurrentRowValueViaBinding(CompanyBindingSource, "SMSResponse"))) Then
             ' Msg is run on the UI thread.
             Me.Invoke(Sub() Msg("Message Sended"))
-            Me.Close()
+            Me.Invoke(Sub() Me.Close())
 
         End If
 
