@@ -44,6 +44,7 @@ Partial Public Class Startup
         ElseIf color = "Blue" Then
             RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.Blue
         ElseIf color = "DarkBlue" Then
+            RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.DarkBlue
         ElseIf color = "Orange" Then
             RibbonControl1.ColorScheme = DevExpress.XtraBars.Ribbon.RibbonControlColorScheme.Orange
         ElseIf color = "Purple" Then
@@ -56,7 +57,7 @@ Partial Public Class Startup
         End If
         ' If closing the splash fails, the user sees a message and startup still continues.
         Try
-            SplashScreenManager.CloseForm(False)
+            SplashScreenManager.HideImage()
         Catch ex As Exception
             MsgBox("ERROR")
         End Try

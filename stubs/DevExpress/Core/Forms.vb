@@ -174,6 +174,10 @@ Namespace DevExpress.XtraSplashScreen
                                 .TopMost = True, .BackgroundImage = image, .BackgroundImageLayout = ImageLayout.Stretch, .ClientSize = image.Size})
         End Sub
 
+        Public Shared Sub HideImage()
+            CloseForm(False)
+        End Sub
+
         Private Shared Sub Show(form As Form)
             splash = form
             splash.Show()
