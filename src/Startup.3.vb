@@ -34,7 +34,9 @@ Partial Public Class Startup
     Private Sub PanelControl2_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PanelControl2.Paint
         ' The line is drawn at Height - 1 because that is the last visible pixel row. Drawing at
         ' Height would fall outside the panel.
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(208, 208, 124), 1), 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+        Using linePen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(208, 208, 124), 1)
+            e.Graphics.DrawLine(linePen, 0, PanelControl2.Height - 1, PanelControl2.Width, PanelControl2.Height - 1)
+        End Using
     End Sub
 
     Private Sub ToolTipController1_BeforeShow_1(sender As Object, e As DevExpress.Utils.ToolTipControllerShowEventArgs) Handles ToolTipController1.BeforeShow
@@ -272,7 +274,7 @@ Partial Public Class Startup
 
     Private Sub ListBoxControl1_ContextButtonClick(sender As Object, e As DevExpress.Utils.ContextItemClickEventArgs) Handles ListBoxControl1.ContextButtonClick
 
-        ListBoxControl1.Items.Remove(ListBoxControl1.SelectedValue)
+        ListBoxControl1.Items.RemoveAt(CInt(e.DataItem))
         CreateBedger(False, False, True)
 
 

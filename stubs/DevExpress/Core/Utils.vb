@@ -55,6 +55,8 @@ Namespace DevExpress.Utils
 
     Partial Public Class ContextItemClickEventArgs
         Inherits EventArgs
+        ' A list box's item index.
+        Public Property DataItem As Object
     End Class
 
     Public Delegate Sub ContextItemClickEventHandler(sender As Object, e As ContextItemClickEventArgs)

@@ -369,7 +369,7 @@ Namespace DevExpress.XtraEditors
             Dim index = IndexFromPoint(e.Location)
             If ContextButtons.Count = 0 OrElse index < 0 OrElse e.X < ClientSize.Width - ContextWidth Then Return
             SelectedIndex = index
-            RaiseEvent ContextButtonClick(Me, New ContextItemClickEventArgs())
+            RaiseEvent ContextButtonClick(Me, New ContextItemClickEventArgs With {.DataItem = index})
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
