@@ -6,14 +6,18 @@ Public Class XtraClasses
     Public Shared Sub Shot()
         Try
             Dim ActiveSize As Size = New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
-            Dim screenBitmap As Bitmap = New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
-            Dim graphic As Graphics = Graphics.FromImage(screenBitmap)
-            graphic.CopyFromScreen(New Point(0, 0), New Point(0, 0), ActiveSize)
-            graphic.DrawString("Northwind Users", New Font("Segoe UI", 15), Brushes.Black, 300, 300)
-            Dim Gr As Object = SaveFile(".bmp", Date.Now.ToString("dd-MMM-yy"))
-            If Gr <> "" Then
-                screenBitmap.Save(CStr(Gr))
-            End If
+            Using screenBitmap As Bitmap = New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
+                Using graphic As Graphics = Graphics.FromImage(screenBitmap)
+                    graphic.CopyFromScreen(New Point(0, 0), New Point(0, 0), ActiveSize)
+                    Using fnt As New Font("Segoe UI", 15)
+                        graphic.DrawString("Northwind Users", fnt, Brushes.Black, 300, 300)
+                    End Using
+                End Using
+                Dim Gr As Object = SaveFile(".bmp", Date.Now.ToString("dd-MMM-yy"))
+                If Gr <> "" Then
+                    screenBitmap.Save(CStr(Gr))
+                End If
+            End Using
         Catch ex As Exception
             ErrorMessage(ex)
         End Try
@@ -21,6 +25,9 @@ Public Class XtraClasses
     Public Shared Function UpdateVerson()
         WaitStart()
         Try
+            If File.Exists(System.IO.Path.GetTempPath() & "/Framework.txt") Then
+                File.Delete(System.IO.Path.GetTempPath() & "/Framework.txt")
+            End If
             My.Computer.Network.DownloadFile("ftp://ftp.drivehq.com/Update Manager/Pineapple Studio/Verson.txt", System.IO.Path.GetTempPath() & "/Framework.txt", "<FTP_USER>", "<FTP_PASSWORD>")
             Using sr As New StreamReader(System.IO.Path.GetTempPath() & "/Framework.txt")
                 Dim first As String = sr.ReadLine()
