@@ -30,7 +30,7 @@ Public Class frmAddBrands
             Me.BrandTableAdapter.Update(Me.MitaTixDataSet.Brand)
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
 
     End Sub
