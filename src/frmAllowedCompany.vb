@@ -21,7 +21,11 @@ Public Class frmAllowedCompany
 
     Private Sub LookUpEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles LookUpEdit1.EditValueChanged
         ' The UserName column holds the login id, not the name, because the user lookups use id as
-        ' ValueMember. This needs a user to be selected, since EditValue.ToString is called on it.
+        ' ValueMember. With no user selected, only rows without a user are shown.
+        If LookUpEdit1.EditValue Is Nothing OrElse IsDBNull(LookUpEdit1.EditValue) Then
+            GridView2.ActiveFilterString = "[UserName] Is Null"
+            Return
+        End If
         GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString
     End Sub
 
@@ -34,10 +38,17 @@ Public Class frmAllowedCompany
         GridView2.SetFocusedRowCellValue(colCompany, GridView1.GetFocusedRowCellValue(colid))
         ' Validate and EndEdit commit the new row before Update writes it. Fill then reloads the
         ' table with database values (ClearBeforeFill), and the filter is applied again.
-        Me.Validate()
-        AllowUserForCompanyBindingSource.EndEdit()
-        AllowUserForCompanyTableAdapter.Update(DatasetExtra.AllowUserForCompany)
-        AllowUserForCompanyTableAdapter.Fill(DatasetExtra.AllowUserForCompany)
+        Try
+            Me.Validate()
+            AllowUserForCompanyBindingSource.EndEdit()
+            AllowUserForCompanyTableAdapter.Update(DatasetExtra.AllowUserForCompany)
+            AllowUserForCompanyTableAdapter.Fill(DatasetExtra.AllowUserForCompany)
+        Catch ex As Exception
+            For Each row As System.Data.DataRow In DatasetExtra.AllowUserForCompany.Select("", "", System.Data.DataViewRowState.Added)
+                row.RejectChanges()
+            Next
+            ErrorMessage(ex)
+        End Try
         GridView2.OptionsBehavior.Editable = False
         GridView2.ActiveFilterString = "[UserName]=" & LookUpEdit1.EditValue.ToString
     End Sub
