@@ -116,7 +116,7 @@ Partial Class frmBank_Balance_xox
     Column1.Alias = "Expr"
     CustomExpression1.Expression = "IIF([Bank Balance.Clossing Balance]<0, REPLACE(TOSTR([Bank Balance.Clossing Bal" & _
     "ance]), '-', '')+' Debit', REPLACE(TOSTR([Bank Balance.Clossing Balance]), '-', '" & _
-    "')+' Cebit')" & Global.Microsoft.VisualBasic.ChrW(10)
+    "')+' Credit')" & Global.Microsoft.VisualBasic.ChrW(10)
     Column1.Expression = CustomExpression1
     ColumnExpression18.ColumnName = "Bank Name"
     Table8.MetaSerializable = "185|30|125|132"
