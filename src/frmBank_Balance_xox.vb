@@ -4,25 +4,25 @@ Imports DevExpress.XtraBars.Ribbon
 Imports MitaTix.GlobalModule
 Public Class frmBank_Balance_xox
     ''' <summary>
-    ''' Builds this panel's ribbon category and page on a pool thread, and returns before the page
+    ''' Builds this panel's ribbon category and page in a call queued on the UI thread, and returns before the page
     ''' exists. In both arrays, index 0 is the caption and index 1 is the name.
     ''' </summary>
     Sub CreateOwnPage(ByVal CategoryCaptionAndName As String(), ByVal CategoryColor As Color, ByVal PageCaptionAndName As String())
         GlobalModule.HideAllHeader()
-        Task.Run(Sub()
+        BeginInvoke(New MethodInvoker(Sub()
                      Dim ownerCategory As RibbonPageCategory = New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True) With {
 .AutoStretchPageHeaders = True,
 .Name = CategoryCaptionAndName(1)
 }
                      Dim peopleOwnerPage As RibbonPage = New RibbonPage(PageCaptionAndName(0)) With {.Name = PageCaptionAndName(1)}
 
-                     ' Both objects removed here are the ones just created, not OneCategory. The
-                     ' match uses Is, which compares the two name strings by reference, not by
-                     ' text.
+                     ' A category left from an earlier opening is removed with its pages. The
+                     ' match compares the two name strings by text.
                      For Each OneCategory As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory
-                         If OneCategory.Name Is ownerCategory.Name Then
-                             Startup.RibbonControl1.PageCategories.Remove(ownerCategory)
+                         If OneCategory.Name = ownerCategory.Name Then
+                             Startup.RibbonControl1.PageCategories.Remove(OneCategory)
                              Startup.RibbonControl1.Pages.Remove(peopleOwnerPage)
+                             Exit For
                          End If
                      Next
                      ' Invoke runs the Add on this control's UI thread and blocks until it
@@ -184,7 +184,7 @@ Public Class frmBank_Balance_xox
                      ' The page is selected last, after all its groups are added, and on the UI
                      ' thread.
                      Invoke(New MethodInvoker(Sub() Startup.RibbonControl1.SelectedPage = peopleOwnerPage))
-                 End Sub)
+                 End Sub))
     End Sub
     ''' <summary>
     ''' The ribbon is only started here. The data fill below does not wait for the page.
@@ -212,8 +212,7 @@ Public Class frmBank_Balance_xox
             SqlDataSource2.Queries(0).Parameters(0).Value = GetRowValue(AdvBandedGridView1, colBankName1)
             SqlDataSource2.Fill()
         Catch ex As Exception
-
-
+            Msg(ex.Message)
         End Try
 
     End Sub
