@@ -30,9 +30,10 @@ Public Class frmBusiness_Balance
         Dim RibbonA1 As New RibbonPage(PageCaptionAndName(0))
         RibbonA1.Name = PageCaptionAndName(1)
         For Each pc As DevExpress.XtraBars.Ribbon.RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If pc.Name Is (RibbonCategory1.Name) Then
-                Startup.RibbonControl1.PageCategories.Remove(RibbonCategory1)
+            If pc.Name = RibbonCategory1.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(pc)
                 Startup.RibbonControl1.Pages.Remove(RibbonA1)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = RibbonA1
@@ -182,17 +183,15 @@ Public Class frmBusiness_Balance
         Dim GroupNotify As New RibbonPageGroup("Notify")
         GroupNotify.ShowCaptionButton = True
         GroupNotify.AllowTextClipping = False
-        ' The settings menu is built fresh on each click and shown at the mouse position.
-        AddHandler GroupNotify.CaptionButtonClick, Sub()
-                                                       Dim settingmenu As New PopupMenu(Startup.RibbonControl1.Manager)
-                                                       Dim mailsetting As New BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "Mail Setting"}
-                                                       Dim smssetting As New BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "SMS Setting"}
-                                                       AddHandler smssetting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
-                                                       AddHandler mailsetting.ItemClick, Sub() Child(Email_Manager, False)
-                                                       settingmenu.AddItem(mailsetting)
-                                                       settingmenu.AddItem(smssetting)
-                                                       settingmenu.ShowPopup(Control.MousePosition)
-                                                   End Sub
+        ' The settings menu is shown at the mouse position.
+        Dim settingmenu As New PopupMenu(Startup.RibbonControl1.Manager)
+        Dim mailsetting As New BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "Mail Setting"}
+        Dim smssetting As New BarButtonItem With {.AllowStubGlyph = DefaultBoolean.True, .Caption = "SMS Setting"}
+        AddHandler smssetting.ItemClick, Sub() RibbonClass.SMSMMANAGER()
+        AddHandler mailsetting.ItemClick, Sub() Child(Email_Manager, False)
+        settingmenu.AddItem(mailsetting)
+        settingmenu.AddItem(smssetting)
+        AddHandler GroupNotify.CaptionButtonClick, Sub() settingmenu.ShowPopup(Control.MousePosition)
         subMail.AddItems(New DevExpress.XtraBars.BarButtonItem() {barreceiptmail, barreceiptmailandmessage})
         GroupNotify.ItemLinks.AddRange({bar14, subMail})
         With RibbonCategory1
@@ -235,6 +234,7 @@ Public Class frmBusiness_Balance
                 ' is needed.
                 my_Report.FilterString = "Business=" & Row_Id.ToString
             End If
+            If Mode <> 1 AndAlso Mode <> 2 Then WaitStop()
             Select Case Mode
                 Case 0
                     Dim Filename As String = (MitaTix.Reporting.PDF).ToString
@@ -340,12 +340,13 @@ Public Class frmBusiness_Balance
     Public Sub deleterec()
         If CheckRow(AdvBandedGridView2) Then
             Try
+                Dim delId As Double = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id))
                 Me.AdvBandedGridView2.DeleteSelectedRows()
                 Dim db As New DataClasses1DataContext
                 ' The record is looked up by the Business Balance id, not the Business id held in
                 ' colid2. If nothing matches, bc is Nothing, DeleteOnSubmit throws and
                 ' ErrorMessage reports it.
-                Dim bc As Business_Balance = (From i In db.Business_Balances Where i.id = Val(GetRowValue(AdvBandedGridView2, colBusinessBalance_id)) Select i).FirstOrDefault
+                Dim bc As Business_Balance = (From i In db.Business_Balances Where i.id = delId Select i).FirstOrDefault
                 db.Business_Balances.DeleteOnSubmit(bc)
                 db.SubmitChanges()
             Catch ex As Exception
@@ -371,7 +372,9 @@ Public Class frmBusiness_Balance
             SqlDataSource2.Queries(0).Parameters(0).Value = GetRowValue(AdvBandedGridView2, colid2)
             SqlDataSource2.Fill()
         Catch ex As Exception
-
+            ErrorMessage(ex)
+            ChartControl1.Series(0).Points.Clear()
+            Exit Sub
         Finally
 
         End Try
