@@ -33,7 +33,13 @@ Public Class frmConnectionAdmine
             If ButtonEdit1.Text = "." Then
                 My.Settings("MitaTixConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Trusted_Connection=True", ".")
             Else
-                My.Settings("MitaTixConnectionString") = String.Format("Data Source={0};Initial Catalog=DrateNex Office;Persist Security Info=True;User ID={1};Password={2}", ipa, TextEdit1.Text, TextEdit2.Text)
+                Dim csb As New Data.SqlClient.SqlConnectionStringBuilder()
+                csb.DataSource = ipa
+                csb.InitialCatalog = "DrateNex Office"
+                csb.PersistSecurityInfo = True
+                csb.UserID = TextEdit1.Text
+                csb.Password = TextEdit2.Text
+                My.Settings("MitaTixConnectionString") = csb.ConnectionString
             End If
 
 
@@ -82,10 +88,10 @@ Public Class frmConnectionAdmine
     Private Sub frmConnectionAdmine_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "Connect To Master"
         If My.Settings.rea Then
-            CheckEdit1.Checked = True
             ButtonEdit1.Text = My.Settings.ip
             TextEdit1.Text = My.Settings.uname
             TextEdit2.Text = My.Settings.password
+            CheckEdit1.Checked = True
             SimpleButton2_Click(Nothing, Nothing)
 
         End If
