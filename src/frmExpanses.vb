@@ -92,6 +92,7 @@ Public Class frmExpanses
                                    If id > 0 Then
                                        Dim report As XtraReport
                                        WaitStart()
+                                       Try
                                        ' SMS needs no report, so report stays Nothing on that path
                                        ' and only the SMS case runs with it.
                                        If Mode <> MitaTix.Reporting.SMS Then
@@ -117,14 +118,17 @@ Public Class frmExpanses
                                                ' The stream is rewound so the notify form reads the
                                                ' PDF from its first byte.
                                                ms.Seek(0, SeekOrigin.Begin)
+                                               WaitStop()
                                                Child(New frmExprensesNotify(id, NotifyMode.Email, ms), False)
                                            Case MitaTix.Reporting.SMS
+                                               WaitStop()
                                                Child(New frmExprensesNotify(id, NotifyMode.SMS, Nothing), False)
 
                                            Case MitaTix.Reporting.CSV
 
                                                ' The default file name is the short date followed
                                                ' by the mode name.
+                                               WaitStop()
                                                Dim savepath = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToShortDateString & MitaTix.Reporting.CSV.ToString)
                                                report.ExportToCsv(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -134,6 +138,7 @@ Public Class frmExpanses
                                                End If
                                            Case MitaTix.Reporting.IMAGE
 
+                                               WaitStop()
                                                Dim savepath = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.IMAGE.ToString)
                                                report.ExportToImage(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -144,6 +149,7 @@ Public Class frmExpanses
 
                                            Case MitaTix.Reporting.PDF
 
+                                               WaitStop()
                                                Dim savepath = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToShortDateString & MitaTix.Reporting.PDF.ToString)
                                                report.ExportToPdf(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -154,6 +160,7 @@ Public Class frmExpanses
 
                                            Case MitaTix.Reporting.WEBPAGE
 
+                                               WaitStop()
                                                Dim savepath = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.WEBPAGE.ToString)
                                                report.ExportToHtml(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -162,6 +169,10 @@ Public Class frmExpanses
                                                    Process.Start(Path.GetDirectoryName(savepath), System.IO.Path.GetFileName(savepath))
                                                End If
                                        End Select
+                                       Catch
+                                           WaitStop()
+                                           Throw
+                                       End Try
 
                                    Else
 
@@ -185,7 +196,7 @@ Public Class frmExpanses
         HideAllHeader()
         Task.Run(Sub()
 
-                     If Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)) Is Nothing Then
+                     If Me.Invoke(Function() Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0))) Is Nothing Then
                          Dim ribbonPageCategory1 As New RibbonPageCategory
                          Dim RibbonPage1 As New RibbonPage
                          ribbonPageCategory1.Color = CategoryColor
@@ -198,14 +209,15 @@ Public Class frmExpanses
                          RibbonPage1.Text = PageCaptionAndName(0)
                          RibbonPage1.Name = PageCaptionAndName(1)
                          Me.Invoke(Sub() LoadMenu(RibbonPage1))
-                         ribbonPageCategory1.Pages.Add(RibbonPage1)
+                         Me.Invoke(Sub() ribbonPageCategory1.Pages.Add(RibbonPage1))
                          Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
                      Else
                          Dim RibbonPage1 As New RibbonPage
                          RibbonPage1.Text = PageCaptionAndName(0)
                          RibbonPage1.Name = PageCaptionAndName(1)
                          Me.Invoke(Sub() LoadMenu(RibbonPage1))
-                         Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)).Pages.Add(RibbonPage1)
+                         Me.Invoke(Sub() Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)).Pages.Add(RibbonPage1))
+                         Me.Invoke(Sub() Startup.RibbonControl1.PageCategories(CategoryCaptionAndName(0)).Visible = True)
                          Me.Invoke(Sub() Startup.RibbonControl1.SelectedPage = RibbonPage1)
                      End If
 
