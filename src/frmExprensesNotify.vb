@@ -71,9 +71,9 @@ Public Class frmExprensesNotify
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Task.Run(Sub()
-                     Senditnow(publicmode)
-                 End Sub)
+        Me.BeginInvoke(New Windows.Forms.MethodInvoker(Sub()
+                                                           Senditnow(publicmode)
+                                                       End Sub))
 
     End Sub
 
@@ -93,9 +93,10 @@ Public Class frmExprensesNotify
         Try
             ' Parentheses and hyphens are stripped from the number, so "(12)3-4" becomes "1234" in
             ' place of <MOBNO>.
-            Dim uri As String = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            Dim uri As String = _SMSAPI.Replace("<MOBNO>", System.Uri.EscapeDataString(GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", ""))).Replace("<MSG>", System.Uri.EscapeDataString(richcontrol.Document.Text))
             Dim theRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create(uri), System.Net.HttpWebRequest)
             Dim theResponse As System.Net.HttpWebResponse = CType(theRequest.GetResponse(), System.Net.HttpWebResponse)
+            theResponse.Close()
         Catch Exp As Exception
             Msg("We can't send message. Because may be.." + vbNewLine + "1. Mobile number not available" + vbNewLine + "2. SMS API not specified" + vbNewLine + "3. Internet is limited")
             ErrorMessage(Exp)
@@ -111,7 +112,7 @@ Public Class frmExprensesNotify
             Try
                 Dim Emailsendport As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
                 Dim Emailreceiptmatadar As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-                Dim Mail As New System.Net.Mail.MailMessage(Emailsendport, Emailreceiptmatadar)
+                Using Mail As New System.Net.Mail.MailMessage(Emailsendport, Emailreceiptmatadar)
                 If _SendInvoiceCopyToMe = True Then
                     Mail.To.Add("sales@vendor.example")
                 End If
@@ -120,13 +121,15 @@ Public Class frmExprensesNotify
                 Mail.Attachments.Add(data)
                 Dim exporter As New Send_Email.RichEditMailMessageExporter(richcontrol, Mail)
                 exporter.Export()
-                Dim Client As New System.Net.Mail.SmtpClient(_EmailHost)
+                Using Client As New System.Net.Mail.SmtpClient(_EmailHost)
                 Client.Port = 587
                 Dim pass As String = IIf(_EmailPassword = "123%Hidden%123", "YOUR_EMAIL_PASSWORD", _EmailPassword)
                 Client.Credentials = New System.Net.NetworkCredential(_From, pass)
                 Client.EnableSsl = True
                 Client.Send(Mail)
+                End Using
                 Me.DialogResult = Windows.Forms.DialogResult.OK
+                End Using
             Catch Exp As Exception
                 Me.DialogResult = Windows.Forms.DialogResult.No
                 ErrorMessage(Exp)
@@ -139,9 +142,13 @@ Public Class frmExprensesNotify
         ' Created in Load, which runs before Shown, so the control exists by the time Senditnow
         ' starts.
         richcontrol = New RichEditControl()
-        ' Senditnow runs on a worker thread and reads GridView1 and closes the form, so
-        ' cross-thread checks are turned off to keep those calls from throwing.
+        ' Senditnow reads GridView1 and closes the form; cross-thread checks are turned off
+        ' here.
         Control.CheckForIllegalCrossThreadCalls = False
+    End Sub
+
+    Private Sub frmExprensesNotify_FormClosed(sender As Object, e As Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        richcontrol.Dispose()
     End Sub
     Dim publicmode As NotifyMode
 End Class
