@@ -29,6 +29,7 @@ Public Class frmForm
             TblOfferTableAdapter.Update(Me.MitaTixDataSet.tblOffer)
             Me.Close()
         Catch ex As Exception
+            ErrorMessage(ex)
 
         End Try
     End Sub
