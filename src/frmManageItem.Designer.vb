@@ -602,7 +602,7 @@ Partial Class frmManageItem
         GridFormatRule2.Name = "Format1"
         FormatConditionRuleExpression2.Appearance.FontStyleDelta = System.Drawing.FontStyle.Strikeout
         FormatConditionRuleExpression2.Appearance.Options.UseFont = True
-        FormatConditionRuleExpression2.Expression = "[Expire Date] <= Today()"
+        FormatConditionRuleExpression2.Expression = "[ExpireDate] <= Today()"
         GridFormatRule2.Rule = FormatConditionRuleExpression2
         Me.GridView1.FormatRules.Add(GridFormatRule1)
         Me.GridView1.FormatRules.Add(GridFormatRule2)
