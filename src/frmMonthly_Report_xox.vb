@@ -31,12 +31,12 @@ Public Class frmMonthly_Report_xox
     End Sub
     ''' <summary>
     ''' Builds the "Tax Return" ribbon category with one page of GSTR actions. Index 0 of each array
-    ''' is the caption and index 1 the name. The work runs on a pool thread; the calls that touch
-    ''' the live ribbon are wrapped in Invoke.
+    ''' is the caption and index 1 the name. The work runs on the UI thread through Invoke, as the
+    ''' calls touch the live ribbon.
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
-        Dim cc = Task.Run(Sub()
+        Dim cc = Invoke(Sub()
                               Dim newCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
                               newCategory.AutoStretchPageHeaders = True
                               newCategory.Name = CategoryCaptionAndName(1)
@@ -47,13 +47,11 @@ Public Class frmMonthly_Report_xox
                               ' name still finds the earlier category.
                               For Each i As RibbonPageCategory In DirectCast(Startup.RibbonControl1.TotalPageCategory, RibbonPageCategory).Collection
                                   If i.Name = newCategory.Name Then
-                                      Startup.RibbonControl1.PageCategories.Remove(newCategory)
+                                      Startup.RibbonControl1.PageCategories.Remove(i)
                                       Startup.RibbonControl1.Pages.Remove(newPage)
+                                      Exit For
                                   End If
                               Next
-                              Invoke(Sub()
-                                         Startup.RibbonControl1.SelectedPage = newPage
-                                     End Sub)
 
                               ' Groups are filled in before the category is added at the end, so
                               ' the page first shows up complete.
@@ -154,6 +152,7 @@ Public Class frmMonthly_Report_xox
 
                               Invoke(Sub()
                                          Startup.RibbonControl1.PageCategories.Add(newCategory)
+                                         Startup.RibbonControl1.SelectedPage = newPage
                                      End Sub)
 
                           End Sub)
