@@ -63,10 +63,10 @@ Public Class frmNew_Category_xox
 
                 Me.TblExpensesCategoryxoxoTableAdapter.FillBy(Me.DatasetExtra.tblExpensesCategoryxoxo, EditRecordInvoiceID, _CompanyCode)
 
-                For i As Integer = 0 To (GridView1.DataRowCount - 1)
+                For i As Integer = (GridView1.DataRowCount - 1) To 0 Step -1
                     GridView1.DeleteRow(i)
-                    SimpleButton1.PerformClick()
                 Next
+                SimpleButton1.PerformClick()
 
 
             Case Mode.SearchMode
