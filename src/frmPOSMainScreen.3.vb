@@ -119,12 +119,12 @@ Partial Public Class frmPOSMainScreen
 
         Try
             'get decimal upto two places
-            Dim digi As String = LabelControl10.Text.Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
+            Dim digi As String = (LabelControl10.Text & "0").Substring(LabelControl10.Text.IndexOf(".") + 1, 2)
             SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "RoundUpValue", Convert.ToInt32(digi))
         Catch ex As Exception
         End Try
         Try
-            LabelControl10.Text = Convert.ToInt32(IIf((CGSTTotal - i3).ToString.Contains("."), (CGSTTotal - i3).ToString, (CGSTTotal - i3).ToString + ".00")).ToString()
+            LabelControl10.Text = Convert.ToInt32(Convert.ToDouble(IIf((CGSTTotal - i3).ToString.Contains("."), (CGSTTotal - i3).ToString, (CGSTTotal - i3).ToString + ".00"))).ToString()
 
         Catch ex As Exception
 
@@ -211,9 +211,8 @@ Partial Public Class frmPOSMainScreen
         SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "[Due Date]", Now)
         Dim _LinqDB As New DataClasses1DataContext
 
-        ' And binds tighter than Or here, so the company check applies only to the Business_Name
-        ' match.
-        Dim w As Integer = (From i In _LinqDB.linqBusinesses Where i.User_Name = "Visitor" Or i.Business_Name = "Visitor" And i.Company_Code = _CompanyCode Select i.id).FirstOrDefault
+        ' The company check applies to both the User_Name and the Business_Name match.
+        Dim w As Integer = (From i In _LinqDB.linqBusinesses Where (i.User_Name = "Visitor" Or i.Business_Name = "Visitor") And i.Company_Code = _CompanyCode Select i.id).FirstOrDefault
         ' FirstOrDefault gives 0 when no visitor business exists, and the lookup then keeps its
         ' current customer.
         If w <> 0 Then
@@ -254,7 +253,7 @@ Partial Public Class frmPOSMainScreen
 
     Private Sub GridLookUpEdit3_EditValueChanged(sender As Object, e As EventArgs) Handles GridLookUpEdit3.EditValueChanged
         Me.BrandTableAdapter.Fill(Me.MitaTixDataSet.Brand, GridView1.GetFocusedRowCellValue(colid2))
-        TextEdit1.Text = ""
+        If Not String.IsNullOrEmpty(Convert.ToString(GridLookUpEdit3.EditValue)) Then TextEdit1.Text = ""
         Try
             TileView1.Columns("Product Type").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] = " & GridView1.GetFocusedRowCellValue("id").ToString & "")
         Catch ex As Exception
@@ -393,7 +392,7 @@ Begin:
             Throw New Exception("No")
 
         Finally
-
+            If mySerialPort IsNot Nothing Then mySerialPort.Close()
         End Try
 
     End Function

@@ -93,6 +93,8 @@ Public Class PosTests
 
     <Fact>
     Public Sub A_counter_sale_writes_the_invoice_its_lines_the_stock_and_the_party_ledger_and_previews_its_bill()
+        ' Another company's customer whose user name is Visitor is not this company's Visitor.
+        db.Insert("INSERT INTO Business ([Business Name], [User Name], State, [Company Code]) VALUES ('Walk-in', 'Visitor', 'Gujarat', 0)")
         Dim code = NewCompany()
         Dim tea = NewItem(code, "Tea", 100, 18)
         Dim soap = NewItem(code, "Soap", 50, 12, cess:=1)
@@ -178,10 +180,10 @@ Public Class PosTests
                 DialogAnswers.Press(pos.SimpleButton5)
             End Sub,
             Sub(pos)
-                Assert.Equal("390.00", pos.LabelControl10.Text)
+                Assert.Equal("390", pos.LabelControl10.Text)
                 DialogAnswers.Press(pos.SimpleButton2)
             End Sub,
-            Sub(pos) Assert.Equal({"", "0.00"}, {pos.LabelControl12.Text, pos.LabelControl10.Text}),
+            Sub(pos) Assert.Equal({"", "0"}, {pos.LabelControl12.Text, pos.LabelControl10.Text}),
             Scan(code & "-Rice"),
             Sub(pos) DialogAnswers.Press(pos.SimpleButton2))
 
