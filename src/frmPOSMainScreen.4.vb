@@ -24,7 +24,7 @@ Partial Public Class frmPOSMainScreen
         If e.Button.Kind = ButtonPredefines.Glyph Then
             Try
                 CType(GridLookUpEdit2, TextEdit).Text = ""
-                TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Product Type] LIKE %''%")
+                TileView1.Columns("Brand").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Brand] LIKE %''%")
             Catch ex As Exception
 
             End Try
@@ -76,9 +76,9 @@ Partial Public Class frmPOSMainScreen
                 GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, tw)
                 GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colweightfrommachine, True)
 
-                ' Grams are shown as kilograms by placing a decimal point after the first digit:
+                ' Grams are shown as kilograms with three decimals:
                 ' 1250 becomes "1.250" and 250 becomes "0.250", followed by the row's unit.
-                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, IIf(tw.ToString.Length <= 3, "0." + tw.ToString + " " + GridView5.GetFocusedRowCellValue(colmesure), tw.ToString.Insert(1, ".") + " " + GridView5.GetFocusedRowCellValue(colmesure)))
+                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, (tw / 1000).ToString("0.000", System.Globalization.CultureInfo.InvariantCulture) + " " + GridView5.GetFocusedRowCellValue(colmesure))
             Else
                 Dim usercontrol = New ItemQuantity
                 ' The quantity starts at 0. The text is read back however the dialog is closed.
