@@ -35,7 +35,7 @@ Public Class frmProductType
             Product_TypeTableAdapter.Update(MitaTixDataSet.Product_Type)
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
     End Sub
 
@@ -46,7 +46,7 @@ Public Class frmProductType
             Product_TypeTableAdapter.Update(MitaTixDataSet.Product_Type)
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
     End Sub
 
