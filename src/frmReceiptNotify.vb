@@ -72,8 +72,8 @@ Public Class frmReceiptNotify
     End Sub
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Sending runs off the UI thread so the marquee keeps moving.
-        Dim sendTask = Task.Run(Sub() Senditnow(publicmode))
+        ' Sending is posted to the UI thread so it starts after the form is shown.
+        Me.BeginInvoke(New Action(Sub() Senditnow(publicmode)))
 
     End Sub
 
@@ -88,10 +88,11 @@ Public Class frmReceiptNotify
         Try
             ' Brackets and hyphens are removed from the number, so "(98) 765-4321" becomes "98
             ' 7654321".
-            Dim _APICommand As String = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            Dim _APICommand As String = _SMSAPI.Replace("<MOBNO>", System.Uri.EscapeDataString(GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", ""))).Replace("<MSG>", System.Uri.EscapeDataString(richcontrol.Document.Text))
             Dim request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create(_APICommand), System.Net.HttpWebRequest)
             ' GetResponse throws on a failed status, which sends control to the Catch below.
-            Dim response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+            Using response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+            End Using
         Catch ex As Exception
             Msg("We can't send message. Because may be.." + vbNewLine +
             "1. Mobile number not available" + vbNewLine +
@@ -109,7 +110,7 @@ Public Class frmReceiptNotify
         Try
             Dim FromAddress As New Net.Mail.MailAddress(_From, _EmailDisplayName)
             Dim ToAddress As New Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-            Dim MailMessage As New Net.Mail.MailMessage(FromAddress, ToAddress)
+            Using MailMessage As New Net.Mail.MailMessage(FromAddress, ToAddress)
             If _SendInvoiceCopyToMe Then MailMessage.[To].Add("sales@vendor.example")
             MailMessage.Subject = "Receipt: " + GetRowValue(GridView1, colBusinessName)
 
@@ -121,8 +122,7 @@ Public Class frmReceiptNotify
             Dim r As Send_Email.RichEditMailMessageExporter = New Send_Email.RichEditMailMessageExporter(richcontrol, MailMessage)
             r.Export()
 
-            Dim smtp As Net.Mail.SmtpClient
-            smtp = New Net.Mail.SmtpClient(_EmailHost)
+            Using smtp As New Net.Mail.SmtpClient(_EmailHost)
             smtp.Port = 587
 
             Dim EmailPassword As String = IIf(_EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", _EmailPassword)
@@ -131,6 +131,8 @@ Public Class frmReceiptNotify
             smtp.Send(MailMessage)
             ' The DialogResult tells the caller whether the mail was sent.
             Me.DialogResult = Windows.Forms.DialogResult.OK
+            End Using
+            End Using
         Catch ex As Exception
             Me.DialogResult = Windows.Forms.DialogResult.No
             ErrorMessage(ex)
@@ -143,4 +145,7 @@ Public Class frmReceiptNotify
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
+    Private Sub frmReceiptNotify_FormClosed(sender As Object, e As Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        richcontrol.Dispose()
+    End Sub
 End Class
