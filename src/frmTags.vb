@@ -26,7 +26,7 @@ Public Class frmTags
             Me.TagTableAdapter.Update(Me.MitaTixDataSet.Tag)
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
     End Sub
 
