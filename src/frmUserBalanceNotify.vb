@@ -65,8 +65,8 @@ Public Class frmUserBalanceNotify
 
         Dim LastDate As Date = Now
         Dim Status As String = ""
-        ' Any exception from these ledger queries leaves From and To as "Unknow" and also skips
-        ' the Current Balance replacement.
+        ' Any exception from these ledger queries leaves From and To as "Unknow" and the
+        ' Current Balance as "Unknown" when it was not yet filled.
         Try
             FirstDate = (From i In db.Business_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.Identy = globalid).Min(Function(i) i.Date)
             LastDate = (From i In db.Business_Balance_Ledgers Where i.Company_Code = _CompanyCode And i.Identy = globalid).Max(Function(i) i.Date)
@@ -87,6 +87,7 @@ Public Class frmUserBalanceNotify
         Catch ex As Exception
             Replace("From", "Unknow")
             Replace("To", "Unknow")
+            Replace("Current Balance", "Unknown")
         End Try
 
 
@@ -123,11 +124,9 @@ Public Class frmUserBalanceNotify
 
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
-        ' Sending runs on a pool thread so the marquee keeps moving; Senditnow closes the form
+        ' Sending runs on the UI thread once the form is shown; Senditnow closes the form
         ' when it finishes.
-        Dim sendTask = Task.Run(Sub()
-                                    Senditnow(publicmode)
-                                End Sub)
+        Me.BeginInvoke(New Action(Sub() Senditnow(publicmode)))
 
     End Sub
 
@@ -149,9 +148,10 @@ Public Class frmUserBalanceNotify
         Try
             ' Brackets and hyphens are removed from the number, so "(022) 555-1234" becomes
             ' "0225551234".
-            Dim Smsurls As String = _SMSAPI.Replace("<MOBNO>", GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            Dim Smsurls As String = _SMSAPI.Replace("<MOBNO>", Uri.EscapeDataString(GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", ""))).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))
             Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(Smsurls)
             Dim response As System.Net.HttpWebResponse = request.GetResponse()
+            response.Close()
         Catch ex As Exception
             Msg("We can't send message. Because may be.." + vbNewLine + "1. Mobile number not available" + vbNewLine + "2. SMS API not specified" + vbNewLine + "3. Internet is limited")
             ErrorMessage(ex)
@@ -176,13 +176,13 @@ Public Class frmUserBalanceNotify
 
             Dim fromAddress As New System.Net.Mail.MailAddress(_From, _EmailDisplayName)
             Dim toAddress As New System.Net.Mail.MailAddress(GetRowValue(GridView1, colEmailID), GetRowValue(GridView1, colBusinessName))
-            Dim m30 As New System.Net.Mail.MailMessage(fromAddress, toAddress)
+            Using m30 As New System.Net.Mail.MailMessage(fromAddress, toAddress)
 
             If _SendInvoiceCopyToMe Then
                 m30.To.Add("sales@company.example")
             End If
 
-            m30.Subject = "Expenses: " + GetRowValue(GridView1, colBusinessName)
+            m30.Subject = "Balance: " + GetRowValue(GridView1, colBusinessName)
 
 
             Dim pdfAttachment As New System.Net.Mail.Attachment(MEM, Date.Today.ToString("dd MMM yy") + ".pdf", "application/pdf")
@@ -191,7 +191,7 @@ Public Class frmUserBalanceNotify
 
             Dim rich As New Send_Email.RichEditMailMessageExporter(richcontrol, m30)
             rich.Export()
-            Dim mailSmtp As New System.Net.Mail.SmtpClient(_EmailHost)
+            Using mailSmtp As New System.Net.Mail.SmtpClient(_EmailHost)
 
 
             ' Port 587 is used together with EnableSsl below.
@@ -203,9 +203,11 @@ Public Class frmUserBalanceNotify
             mailSmtp.EnableSsl = True
 
             mailSmtp.Send(m30)
+            End Using
 
             ' OK tells the caller the mail went out; No means it failed.
             Me.DialogResult = Windows.Forms.DialogResult.OK
+            End Using
 
 
         Catch ex As Exception
@@ -223,5 +225,9 @@ Public Class frmUserBalanceNotify
         ' The editor is created on Load, which runs before Shown starts the send.
         richcontrol = New RichEditControl
         CheckForIllegalCrossThreadCalls = False
+    End Sub
+
+    Private Sub frmUserBalanceNotify_FormClosed(sender As Object, e As Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        richcontrol.Dispose()
     End Sub
 End Class
