@@ -15,7 +15,7 @@ Public Class frmVariant
             ' Reached only when Update does not throw, so a failed save leaves the window open.
             Me.Close()
         Catch ex As Exception
-
+            ErrorMessage(ex)
         End Try
     End Sub
 
