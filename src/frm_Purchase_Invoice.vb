@@ -1,12 +1,12 @@
 Public Class frm_Purchase_Invoice
     Private Sub ApplyingNavBars()
-        Dim CgrpGroup As DevExpress.XtraNavBar.NavBarGroup = Me.NavBarControl1.Groups.Add()
+        Dim CgrpGroup As New DevExpress.XtraNavBar.NavBarGroup()
         CgrpGroup.Caption = "Group"
         CgrpGroup.LargeImage = Me.ImageCollection1.Images("GroupLevel.png")
-        Dim CgrpSortAZ As DevExpress.XtraNavBar.NavBarGroup = Me.NavBarControl1.Groups.Add()
+        Dim CgrpSortAZ As New DevExpress.XtraNavBar.NavBarGroup()
         CgrpSortAZ.Caption = "Sort (A-Z)"
         CgrpSortAZ.LargeImage = Me.ImageCollection1.Images("SortUp.png")
-        Dim CgrpSortZA As DevExpress.XtraNavBar.NavBarGroup = Me.NavBarControl1.Groups.Add()
+        Dim CgrpSortZA As New DevExpress.XtraNavBar.NavBarGroup()
         CgrpSortZA.Caption = "Sort (Z-A)"
         CgrpSortZA.LargeImage = Me.ImageCollection1.Images("SortDown.png")
 
@@ -21,7 +21,7 @@ Public Class frm_Purchase_Invoice
             End If
 
             Select Case col.FieldName.ToLower
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     CgrpSortAZ.ItemLinks.Add(CgrpLink)
                     CgrpSortZA.ItemLinks.Add(CgrpLink)
@@ -50,7 +50,7 @@ Public Class frm_Purchase_Invoice
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color,
                                  ByVal PageCaptionAndName() As String)
         HideAllHeader()
-        Dim doOk = Task.Run(
+        Dim doOk As Action = (
                     Sub()
                         ' The ribbon is Startup's on the UI thread (a default form instance is per thread), as
                         ' the sibling screens reach it through Invoke.
@@ -89,6 +89,7 @@ Public Class frm_Purchase_Invoice
                         End With
                         End Sub)
                     End Sub)
+        doOk()
     End Sub
     ''' <summary>
     ''' The commands of the purchase page: a new invoice, the focused invoice removed or edited,
