@@ -34,7 +34,7 @@ Public Class frmdiscountbig
         Dim multitotal = (IIf(stotal.Text = "", 0, stotal.Text) * IIf(sdiscount.Text = "", 0, sdiscount.Text)) / 100
         Dim finaltotal = IIf(stotal.Text = "", 0, stotal.Text) - multitotal
         sresult.Text = finaltotal
-        LabelControl9.Text = IIf(stotal.Text = "", 0, stotal.Text) - IIf(sdiscount.Text = "", 0, sresult.Text)
+        LabelControl9.Text = IIf(stotal.Text = "", 0, stotal.Text) - IIf(sresult.Text = "", 0, sresult.Text)
     End Sub
     Private Sub TextEdit2_KeyUp(sender As Object, e As KeyEventArgs) Handles TextEdit2.KeyUp
         Dim newMrp = IIf(TextEdit2.Text = "", 0, TextEdit2.Text)
