@@ -37,9 +37,10 @@ Public Class frminventory
         OwnPage.Name = PageCaptionAndName(1)
         'Remove the "OwnCategory" if it is exist
         For Each obj As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If obj.Name Is ownCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(ownCategory)
+            If obj.Name = ownCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(obj)
                 Startup.RibbonControl1.Pages.Remove(OwnPage)
+                Exit For
             End If
         Next
         Startup.RibbonControl1.SelectedPage = OwnPage
@@ -247,6 +248,8 @@ Public Class frminventory
 
         attachButton.AddItem(attachAllandButton)
         attachButton.AddItem(attachReceiptButton)
+        emailGroup.ItemLinks.AddRange(New BarItem() {email_invoice, attachButton})
+        OwnPage.Groups.Add(emailGroup)
 #End Region
         Startup.RibbonControl1.PageCategories.Add(ownCategory)
     End Sub
@@ -257,7 +260,7 @@ Public Class frminventory
     Private Sub TileView1_ItemClick(sender As Object, e As TileViewItemClickEventArgs) Handles TileView1.ItemClick
         Try
             ' Task.Run returns at once, so this Catch only sees failures to start the task. Errors
-            ' from the fill stay inside the returned task.
+            ' from the fill are caught inside ShowGridOnThread1.
             Task.Run(AddressOf ShowGridOnThread1)
         Catch ex As Exception
             Msg("ERR")
@@ -270,7 +273,11 @@ Public Class frminventory
               Sub()
                   ' This is keyed by "Item ID" (Item.id), not by the inventory row id. The adapter
                   ' clears before filling, so the ledger holds only the focused tile's rows.
-                  TblinventoryledgerTableAdapter.Fill(MitaTixDataSet.tblinventoryledger, GetRowValue(TileView1, colItemID))
+                  Try
+                      TblinventoryledgerTableAdapter.Fill(MitaTixDataSet.tblinventoryledger, GetRowValue(TileView1, colItemID))
+                  Catch ex As Exception
+                      Msg("ERR")
+                  End Try
               End Sub))
     End Sub
     Private Sub TileView1_ItemCustomize(sender As Object, e As TileViewItemCustomizeEventArgs) Handles TileView1.ItemCustomize
@@ -430,8 +437,13 @@ Public Class frminventory
         ' This previews the ledger grid, which shows the last clicked tile's rows.
         GridView1.ShowPrintPreview()
     End Sub
+    Private emailPopup As PopupMenu
     Private Sub emailGroup_CaptionButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs)
-        ' A new popup and new items are built on every caption click.
+        ' The popup and its items are built on the first caption click and reused after.
+        If emailPopup IsNot Nothing Then
+            emailPopup.ShowPopup(MousePosition)
+            Return
+        End If
         Dim pmgeneral = New PopupMenu(Startup.RibbonControl1.Manager)
         ' Despite the names, this item is "Mail Setting" and opens Email_Manager.
         ' btnGeneralPrintPreview is "SMS Setting".
@@ -446,6 +458,7 @@ Public Class frminventory
         AddHandler btnGeneralQuickPrint.ItemClick, AddressOf BtngeneralQuickPrint_ItemClick
 
         ' MousePosition is in screen coordinates, which ShowPopup takes.
+        emailPopup = pmgeneral
         pmgeneral.ShowPopup(MousePosition)
     End Sub
     Private Shared Sub BtnGeneralPrintPreview_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
