@@ -64,9 +64,8 @@ Public Class frmsaleinvoicenotify
 
     End Sub
     Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        ' The task is not awaited, so Shown returns at once and the marquee keeps moving while
-        ' sending.
-        Dim tskSave As Task = Task.Run(Sub() Senditnow(publicmode))
+        ' Sending is posted to the UI thread so it starts after the form is shown.
+        Me.BeginInvoke(New Action(Sub() Senditnow(publicmode)))
     End Sub
     Public Sub FinalMAILSend()
 
@@ -85,9 +84,10 @@ Public Class frmsaleinvoicenotify
 
             ' <MOBNO> and <MSG> are placeholders in the configured gateway URL; brackets and
             ' hyphens are removed from the number.
-            Dim url As String = GlobalModule._SMSAPI.Replace("<MOBNO>", GlobalModule.GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", "")).Replace("<MSG>", richcontrol.Document.Text)
+            Dim url As String = GlobalModule._SMSAPI.Replace("<MOBNO>", Uri.EscapeDataString(GlobalModule.GetRowValue(GridView1, colMobile).ToString.Replace("(", "").Replace(")", "").Replace("-", ""))).Replace("<MSG>", Uri.EscapeDataString(richcontrol.Document.Text))
             Dim request As Net.HttpWebRequest = Net.HttpWebRequest.Create(url)
-            Dim response As Net.HttpWebResponse = request.GetResponse()
+            Using response As Net.HttpWebResponse = request.GetResponse()
+            End Using
         Catch ex As Exception
             GlobalModule.Msg("We can't send message. Because may be.." + vbNewLine +
                          "1. Mobile number not available" + vbNewLine +
@@ -111,7 +111,7 @@ Public Class frmsaleinvoicenotify
 
             Dim email_from As New System.Net.Mail.MailAddress(GlobalModule._From, GlobalModule._EmailDisplayName)
             Dim email_to As New System.Net.Mail.MailAddress(GlobalModule.GetRowValue(GridView1, colEmailID), GlobalModule.GetRowValue(GridView1, colBusinessName))
-            Dim message As New System.Net.Mail.MailMessage(email_from, email_to)
+            Using message As New System.Net.Mail.MailMessage(email_from, email_to)
             If GlobalModule._SendInvoiceCopyToMe = True Then
                 message.To.Add("sales@vendor.example")
 
@@ -125,7 +125,7 @@ Public Class frmsaleinvoicenotify
             Dim documentExporter As New Send_Email.RichEditMailMessageExporter(richcontrol, message)
             documentExporter.Export()
 
-            Dim client As New System.Net.Mail.SmtpClient(GlobalModule._EmailHost)
+            Using client As New System.Net.Mail.SmtpClient(GlobalModule._EmailHost)
             client.Port = 587
             Dim accountpassword As String
             accountpassword = IIf(GlobalModule._EmailPassword = "123%Hidden%123", "<EMAIL_PASSWORD>", GlobalModule._EmailPassword)
@@ -134,7 +134,9 @@ Public Class frmsaleinvoicenotify
             client.EnableSsl = True
 
             client.Send(message)
+            End Using
             Me.DialogResult = Windows.Forms.DialogResult.OK
+            End Using
 
         Catch ex As Exception
             Me.DialogResult = Windows.Forms.DialogResult.No
@@ -145,9 +147,12 @@ Public Class frmsaleinvoicenotify
     Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Senditnow uses this control, so Load must run before Shown starts the send.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Senditnow runs on a pool thread, where it reads the grid and closes the form; with this
-        ' check off, WinForms raises no exception for those cross-thread calls.
+        ' Senditnow reads the grid and closes the form; cross-thread checks are turned off
+        ' here.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
+    Private Sub frmsaleinvoicenotify_FormClosed(sender As Object, e As Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        richcontrol.Dispose()
+    End Sub
 End Class

@@ -155,14 +155,14 @@ Public Class SalesAndPurchasesTests
                                                                     Return t.Result.Request.QueryString
                                                                 End Function)
             _SMSAPI = url & "send?to=<MOBNO>&text=<MSG>"
-            _CompayName = "Shop"
+            _CompayName = "Shop & Co"
             ' As the sale invoice list's Send Message opens it.
             Run(Sub() Child(New frmsaleinvoicenotify(invoice, NotifyMode.SMS, Nothing), False))
 
             Assert.True(request.Wait(5000))
             Assert.Equal("9876543210", request.Result("to"))
             ' The dates as the notify form's grid shows them (the short date).
-            Assert.Equal($"Dear Gujarat Traders, invoice INV-5 of {#11/5/2017#:d} for 354 is due on {#11/20/2017#:d}. Shop", request.Result("text").Split(ControlChars.Lf)(0).TrimEnd())
+            Assert.Equal($"Dear Gujarat Traders, invoice INV-5 of {#11/5/2017#:d} for 354 is due on {#11/20/2017#:d}. Shop & Co", request.Result("text").Split(ControlChars.Lf)(0).TrimEnd())
         End Using
     End Sub
 
