@@ -91,21 +91,21 @@ Public Class Receipt
                                   Case Mode.SMS
                                       Child(New frmReceiptNotify(EditRecord, NotifyMode.SMS, Nothing), False)
                                   Case Mode.CSV
-                                      Dim B = SaveFile(Mode.CSV.ToString, Now.ToShortDateString & Mode.CSV.ToString)
+                                      Dim B = SaveFile(Mode.CSV.ToString, Now.ToString("yyyy-MM-dd") & Mode.CSV.ToString)
                                       Report.ExportToCsv(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                       If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                           Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
                                       End If
                                   Case Mode.IMAGE
-                                      Dim B = SaveFile(Mode.IMAGE.ToString, Now.ToShortDateString & Mode.IMAGE.ToString)
+                                      Dim B = SaveFile(Mode.IMAGE.ToString, Now.ToString("yyyy-MM-dd") & Mode.IMAGE.ToString)
                                       Report.ExportToImage(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                       If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then
                                           Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
                                       End If
                                   Case Mode.PDF
-                                      Dim B = SaveFile(Mode.PDF.ToString, Now.ToShortDateString & Mode.PDF.ToString)
+                                      Dim B = SaveFile(Mode.PDF.ToString, Now.ToString("yyyy-MM-dd") & Mode.PDF.ToString)
                                       Report.ExportToPdf(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
@@ -114,7 +114,7 @@ Public Class Receipt
                                       End If
 
                                   Case Mode.WEBPAGE
-                                      Dim B = SaveFile(Mode.WEBPAGE.ToString, Now.ToShortDateString & Mode.WEBPAGE.ToString)
+                                      Dim B = SaveFile(Mode.WEBPAGE.ToString, Now.ToString("yyyy-MM-dd") & Mode.WEBPAGE.ToString)
                                       Report.ExportToHtml(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                                       If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") Then

@@ -420,9 +420,9 @@ Public Class Sale_InvoiceWindow
                     Me.Reporting(MitaTix.Reporting.SMS)
                 Case MitaTix.Reporting.CSV
                     WaitStop()
-                    ' The file name is the short date followed by the format name. SaveFile gets
+                    ' The file name is the date (yyyy-MM-dd) followed by the format name. SaveFile gets
                     ' the format name as its first argument.
-                    Dim Path = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToShortDateString + MitaTix.Reporting.CSV.ToString)
+                    Dim Path = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToString("yyyy-MM-dd") + MitaTix.Reporting.CSV.ToString)
                     xrp.ExportToCsv(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") = True Then
@@ -431,7 +431,7 @@ Public Class Sale_InvoiceWindow
                     End If
                 Case MitaTix.Reporting.IMAGE
                     WaitStop()
-                    Dim Path = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToShortDateString + MitaTix.Reporting.IMAGE.ToString)
+                    Dim Path = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToString("yyyy-MM-dd") + MitaTix.Reporting.IMAGE.ToString)
                     xrp.ExportToImage(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") = True Then
@@ -440,7 +440,7 @@ Public Class Sale_InvoiceWindow
                 Case MitaTix.Reporting.PDF
                     WaitStop()
 
-                    Dim Path = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToShortDateString + MitaTix.Reporting.PDF.ToString)
+                    Dim Path = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToString("yyyy-MM-dd") + MitaTix.Reporting.PDF.ToString)
                     xrp.ExportToPdf(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") = True Then
@@ -448,7 +448,7 @@ Public Class Sale_InvoiceWindow
                     End If
                 Case MitaTix.Reporting.WEBPAGE
                     WaitStop()
-                    Dim Path = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToShortDateString + MitaTix.Reporting.WEBPAGE.ToString)
+                    Dim Path = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToString("yyyy-MM-dd") + MitaTix.Reporting.WEBPAGE.ToString)
                     xrp.ExportToHtml(Path)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " + Mode.ToString.ToUpper + "?") = True Then

@@ -238,7 +238,7 @@ Public Class frmBusiness_Balance
             Select Case Mode
                 Case 0
                     Dim Filename As String = (MitaTix.Reporting.PDF).ToString
-                    Dim savecurrentfile = SaveFile(Filename, Now.ToShortDateString & MitaTix.Reporting.PDF.ToString)
+                    Dim savecurrentfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.PDF.ToString)
                     my_Report.ExportToPdf(savecurrentfile)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
@@ -258,7 +258,7 @@ Public Class frmBusiness_Balance
 
                 Case 3
                     Dim Filename As String = (MitaTix.Reporting.CSV).ToString
-                    Dim savecsvfile = SaveFile(Filename, Now.ToShortDateString & MitaTix.Reporting.CSV.ToString)
+                    Dim savecsvfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.CSV.ToString)
 
                     my_Report.ExportToCsv(savecsvfile)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -267,7 +267,7 @@ Public Class frmBusiness_Balance
                     End If
                 Case 4
                     Dim Filename As String = (MitaTix.Reporting.IMAGE).ToString
-                    Dim saveimagefile = SaveFile(Filename, Now.ToShortDateString & MitaTix.Reporting.IMAGE.ToString)
+                    Dim saveimagefile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.IMAGE.ToString)
 
                     my_Report.ExportToImage(saveimagefile)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -293,7 +293,7 @@ Public Class frmBusiness_Balance
                 Case 8
 
                     Dim Filename As String = (MitaTix.Reporting.WEBPAGE).ToString
-                    Dim savecsvfile = SaveFile(Filename, Now.ToShortDateString & MitaTix.Reporting.WEBPAGE.ToString)
+                    Dim savecsvfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.WEBPAGE.ToString)
 
                     my_Report.ExportToHtml(savecsvfile)
                     alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")

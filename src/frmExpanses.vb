@@ -126,10 +126,10 @@ Public Class frmExpanses
 
                                            Case MitaTix.Reporting.CSV
 
-                                               ' The default file name is the short date followed
+                                               ' The default file name is the date (yyyy-MM-dd) followed
                                                ' by the mode name.
                                                WaitStop()
-                                               Dim savepath = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToShortDateString & MitaTix.Reporting.CSV.ToString)
+                                               Dim savepath = SaveFile(MitaTix.Reporting.CSV.ToString, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.CSV.ToString)
                                                report.ExportToCsv(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
@@ -139,7 +139,7 @@ Public Class frmExpanses
                                            Case MitaTix.Reporting.IMAGE
 
                                                WaitStop()
-                                               Dim savepath = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.IMAGE.ToString)
+                                               Dim savepath = SaveFile(MitaTix.Reporting.IMAGE.ToString, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.IMAGE.ToString)
                                                report.ExportToImage(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
@@ -150,7 +150,7 @@ Public Class frmExpanses
                                            Case MitaTix.Reporting.PDF
 
                                                WaitStop()
-                                               Dim savepath = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToShortDateString & MitaTix.Reporting.PDF.ToString)
+                                               Dim savepath = SaveFile(MitaTix.Reporting.PDF.ToString, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.PDF.ToString)
                                                report.ExportToPdf(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 
@@ -161,7 +161,7 @@ Public Class frmExpanses
                                            Case MitaTix.Reporting.WEBPAGE
 
                                                WaitStop()
-                                               Dim savepath = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToShortDateString & MitaTix.Reporting.WEBPAGE.ToString)
+                                               Dim savepath = SaveFile(MitaTix.Reporting.WEBPAGE.ToString, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.WEBPAGE.ToString)
                                                report.ExportToHtml(savepath)
                                                alert(Me.FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
 

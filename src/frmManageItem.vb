@@ -259,7 +259,7 @@ Public Class frmManageItem
                                                   ' The file name is built from the extension and the
                                                   ' current time by GlobalModule.SaveFile. Any
                                                   ' exception is caught and dropped without a message.
-                                                  GridView1.ExportToPdf(GlobalModule.SaveFile(".PDF", Now.ToString))
+                                                  GridView1.ExportToPdf(GlobalModule.SaveFile(".PDF", Now.ToString("yyyy-MM-dd HH-mm-ss")))
                                               Catch ex As Exception
 
                                               End Try
@@ -270,7 +270,7 @@ Public Class frmManageItem
 
         AddHandler ExportToCSV.ItemClick, Sub()
                                               Try
-                                                  GridView1.ExportToCsv(GlobalModule.SaveFile(".CSV", Now.ToString))
+                                                  GridView1.ExportToCsv(GlobalModule.SaveFile(".CSV", Now.ToString("yyyy-MM-dd HH-mm-ss")))
                                               Catch ex As Exception
 
                                               End Try
@@ -281,7 +281,7 @@ Public Class frmManageItem
 
         AddHandler ExportToHTML.ItemClick, Sub()
                                                Try
-                                                   GridView1.ExportToHtml(GlobalModule.SaveFile(".HTML", Now.ToString))
+                                                   GridView1.ExportToHtml(GlobalModule.SaveFile(".HTML", Now.ToString("yyyy-MM-dd HH-mm-ss")))
                                                Catch ex As Exception
 
                                                End Try
@@ -292,7 +292,7 @@ Public Class frmManageItem
 
         AddHandler ExportToTEXT.ItemClick, Sub()
                                                Try
-                                                   GridView1.ExportToText(GlobalModule.SaveFile(".TXT", Now.ToString))
+                                                   GridView1.ExportToText(GlobalModule.SaveFile(".TXT", Now.ToString("yyyy-MM-dd HH-mm-ss")))
                                                Catch ex As Exception
 
                                                End Try
