@@ -464,7 +464,7 @@ Public Class tblinventoryledger
             If (Me._Date.Equals(value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Date = value
-                Me.SendPropertyChanged("[Date]")
+                Me.SendPropertyChanged("Date")
             End If
         End Set
     End Property
