@@ -567,7 +567,7 @@ Partial Class frm_Purchase_Invoice
         SelectQuery5.Columns.Add(Column34)
         SelectQuery5.Columns.Add(Column35)
         SelectQuery5.Columns.Add(Column36)
-        SelectQuery5.FilterString = "StartsWith([Purchase Invoice Item List.Invoice Code], ?Parameter1)"
+        SelectQuery5.FilterString = "[Purchase Invoice Item List.Invoice Code] = ?Parameter1"
         SelectQuery5.GroupFilterString = ""
         SelectQuery5.Name = "Purchase Invoice Item List"
         QueryParameter4.Name = "Parameter1"
