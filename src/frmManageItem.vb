@@ -88,9 +88,10 @@ Public Class frmManageItem
         NewPage.Name() = PageCaptionAndName(1)
 
         For Each ctr As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
-            If ctr.Name Is NewCategory.Name Then
-                Startup.RibbonControl1.PageCategories.Remove(NewCategory)
+            If ctr.Name = NewCategory.Name Then
+                Startup.RibbonControl1.PageCategories.Remove(ctr)
                 Startup.RibbonControl1.Pages.Remove(NewPage)
+                Exit For
             End If
         Next
 
