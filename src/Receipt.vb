@@ -91,6 +91,7 @@ Public Class Receipt
                                   Case Mode.SMS
                                       Child(New frmReceiptNotify(EditRecord, NotifyMode.SMS, Nothing), False)
                                   Case Mode.CSV
+                                      WaitStop()
                                       Dim B = SaveFile(Mode.CSV.ToString, Now.ToString("yyyy-MM-dd") & Mode.CSV.ToString)
                                       Report.ExportToCsv(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -98,6 +99,7 @@ Public Class Receipt
                                           Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
                                       End If
                                   Case Mode.IMAGE
+                                      WaitStop()
                                       Dim B = SaveFile(Mode.IMAGE.ToString, Now.ToString("yyyy-MM-dd") & Mode.IMAGE.ToString)
                                       Report.ExportToImage(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -105,6 +107,7 @@ Public Class Receipt
                                           Process.Start(System.IO.Path.GetDirectoryName(B), System.IO.Path.GetFileName(B))
                                       End If
                                   Case Mode.PDF
+                                      WaitStop()
                                       Dim B = SaveFile(Mode.PDF.ToString, Now.ToString("yyyy-MM-dd") & Mode.PDF.ToString)
                                       Report.ExportToPdf(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -114,6 +117,7 @@ Public Class Receipt
                                       End If
 
                                   Case Mode.WEBPAGE
+                                      WaitStop()
                                       Dim B = SaveFile(Mode.WEBPAGE.ToString, Now.ToString("yyyy-MM-dd") & Mode.WEBPAGE.ToString)
                                       Report.ExportToHtml(B)
                                       alert(FindForm, Mode.ToString & " Exported !", Mode.ToString & " has been saved succesfully to the location.")
@@ -152,7 +156,7 @@ Public Class Receipt
 
             Select Case _Column.FieldName.ToLower
                 ' The id column gets no sort or group link.
-                Case "id", "Company Code"
+                Case "id", "company code"
                 Case Else
                     _GroupUP.ItemLinks.Add(_Item)
                     _GroupDown.ItemLinks.Add(_Item)
