@@ -352,6 +352,7 @@ Partial Class frmBusiness_Balance
         Me.colCreditDebit1.AppearanceCell.Options.UseForeColor = True
         Me.colCreditDebit1.AppearanceCell.Options.UseTextOptions = True
         Me.colCreditDebit1.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.colCreditDebit1.FieldName = "colCreditDebit1"
         Me.colCreditDebit1.Name = "colCreditDebit1"
         Me.colCreditDebit1.RowIndex = 2
         Me.colCreditDebit1.UnboundExpression = "Iif([Closing Balance] < 0, Replace([Closing Balance], '-', '') + ' Debit', [Clos" & _
