@@ -51,8 +51,8 @@ Public Class DataLayerTests
         Dim id As Integer = head("id")
         Assert.True(id > 0)
 
-        ' As new_purchase_invoice.2.vb does: the items carry the header id, and the Integer id is
-        ' the filter for the text column [Invoice Code].
+        ' As New_Purchase_Invoice.NewSaveAndSupplier.vb does: the items carry the header id, and the
+        ' Integer id is the filter for the text column [Invoice Code].
         Dim item = ds.Purchase_Invoice_Item_List.NewRow()
         item("Company Code") = 41 : item("Invoice Code") = id : item("Quantity") = 4
         ds.Purchase_Invoice_Item_List.Rows.Add(item)
