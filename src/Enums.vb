@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The mode a form is opened in. Add_New_Item switches on the numbers (4 new, 3 remove, 0 edit).
-''' New_Purchase_Invoice and frmNew_Category_xox test the same modes under the names at the end,
+''' New_Purchase_Invoice and frmNew_Category test the same modes under the names at the end,
 ''' so those are the same values.
 ''' </summary>
 Public Enum Mode As Integer

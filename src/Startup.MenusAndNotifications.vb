@@ -28,7 +28,7 @@ Partial Public Class Startup
         ' the panel.
         TransitionManager1.StartTransition(PanelControl1)
         PanelControl1.Controls.Clear()
-        PanelControl1.Controls.Add(New frmMonthly_Report_xox With {.Dock = DockStyle.Fill})
+        PanelControl1.Controls.Add(New frmMonthly_Report With {.Dock = DockStyle.Fill})
     End Sub
 
     Private Sub PanelControl2_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PanelControl2.Paint
@@ -76,7 +76,7 @@ Partial Public Class Startup
     Private Sub BarButtonItem61_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem61.ItemClick
         TransitionManager1.StartTransition(PanelControl1)
         PanelControl1.Controls.Clear()
-        PanelControl1.Controls.Add(New frmBank_Balance_xox With {.Dock = DockStyle.Fill})
+        PanelControl1.Controls.Add(New frmBank_Balance_List With {.Dock = DockStyle.Fill})
     End Sub
 
     Private Sub BarButtonItem84_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem84.ItemClick

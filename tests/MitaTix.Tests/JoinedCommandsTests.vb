@@ -221,7 +221,7 @@ Partial Public Class JoinedCommandsTests
     Public Sub Adjust_on_the_Bank_Balance_screen_posts_to_the_chosen_banks_ledger()
         Bank()
         Dim account = Bank()
-        Dim screen As New frmBank_Balance_xox
+        Dim screen As New frmBank_Balance_List
         Dim view = screen.AdvBandedGridView1
         Run(screen,
             Function() view.RowCount = 2,
@@ -253,7 +253,7 @@ Partial Public Class JoinedCommandsTests
                 Value("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [Taxable Values], [CGST Amt.], [SGST Amt.], [IGST Amt.], [CESS Amt.], [Total Amt.]) VALUES (@p0, @p1, @p2, @p3, @p3, @p4, 0, @p5); SELECT 0", id, _CompanyCode, sale(4), sale(4) * sale(5) / 100, sale(4) * sale(6) / 100, sale(4) * (100 + 2 * sale(5) + sale(6)) / 100)
             Next
         Next
-        Dim screen As New frmMonthly_Report_xox
+        Dim screen As New frmMonthly_Report
         Dim overview As DataTable = Nothing
         Run(screen,
             Function()

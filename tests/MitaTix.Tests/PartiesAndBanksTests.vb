@@ -274,7 +274,7 @@ Public Class PartiesAndBanksTests
     <Fact>
     Public Sub Bank_Balance_New_opens_a_bank_with_a_negative_opening_debit_and_Adjust_posts_on_its_last_balance()
         Dim opened = Account("State Bank", True), fresh = Account("Union Bank")
-        Dim screen As New frmBank_Balance_xox
+        Dim screen As New frmBank_Balance_List
         Drive(Docked(screen),
             Function(f) screen.AdvBandedGridView1.DataRowCount = 1 AndAlso Press("New"),
             Use(Of New_Bank_Ledger)(Function(f)

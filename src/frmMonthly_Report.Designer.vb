@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmMonthly_Report_xox
+Partial Class frmMonthly_Report
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -58,7 +58,7 @@ Partial Class frmMonthly_Report_xox
         Dim Join4 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
         Dim RelationColumnInfo1 As DevExpress.DataAccess.Sql.RelationColumnInfo = New DevExpress.DataAccess.Sql.RelationColumnInfo()
         Dim Table3 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMonthly_Report_xox))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMonthly_Report))
         Dim GridFormatRule1 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
         Dim FormatConditionRuleIconSet1 As DevExpress.XtraEditors.FormatConditionRuleIconSet = New DevExpress.XtraEditors.FormatConditionRuleIconSet()
         Dim PieSeries2D1 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series()
@@ -831,14 +831,14 @@ Partial Class frmMonthly_Report_xox
         Me.ImageCollection1.Images.SetKeyName(3, "FormExportToExcel.png")
         Me.ImageCollection1.Images.SetKeyName(4, "SubformMenu.png")
         '
-        'frmMonthly_Report_xox
+        'frmMonthly_Report
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.SplitContainerControl1)
         Me.Controls.Add(Me.NavBarControl1)
         Me.Controls.Add(Me.OfficeNavigationBar1)
-        Me.Name = "frmMonthly_Report_xox"
+        Me.Name = "frmMonthly_Report"
         Me.Size = New System.Drawing.Size(941, 573)
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.saleInvoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmNew_Category_xox
+Partial Class frmNew_Category
     Inherits DevExpress.XtraEditors.XtraForm
 
     'Form overrides dispose to clean up the component list.
@@ -21,7 +21,7 @@ Partial Class frmNew_Category_xox
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ConditionValidationRule1 As DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule = New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNew_Category_xox))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNew_Category))
         Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.TblExpensesCategoryxoxoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -306,15 +306,15 @@ Partial Class frmNew_Category_xox
         '
         Me.TblExpensesCategoryxoxoTableAdapter.ClearBeforeFill = True
         '
-        'frmNew_Category_xox
+        'frmNew_Category
         '
         Me.AcceptButton = Me.SimpleButton1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(310, 307)
         Me.Controls.Add(Me.LayoutControl1)
-        Me.Name = "frmNew_Category_xox"
-        Me.Text = "frmNew_Category_xox"
+        Me.Name = "frmNew_Category"
+        Me.Text = "frmNew_Category"
         CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.LayoutControl1.ResumeLayout(False)
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()

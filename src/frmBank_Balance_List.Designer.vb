@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmBank_Balance_xox
+Partial Class frmBank_Balance_List
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     'UserControl 重写 Dispose，以清理组件列表。
@@ -33,7 +33,7 @@ Partial Class frmBank_Balance_xox
     Dim Parameter1 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
     Dim Join2 As DevExpress.DataAccess.Sql.Join = New DevExpress.DataAccess.Sql.Join()
     Dim RelationColumnInfo2 As DevExpress.DataAccess.Sql.RelationColumnInfo = New DevExpress.DataAccess.Sql.RelationColumnInfo()
-    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBank_Balance_xox))
+    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBank_Balance_List))
     Dim SelectQuery3 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
     Dim Column4 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
     Dim ColumnExpression1 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
@@ -406,13 +406,13 @@ Partial Class frmBank_Balance_xox
     Me.AccordionControlElement2.Style = DevExpress.XtraBars.Navigation.ElementStyle.Item
     Me.AccordionControlElement2.Text = "Owner"
     '
-    'frmBank_Balance_xox
+    'frmBank_Balance_List
     '
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
     Me.Controls.Add(Me.AccordionControl1)
     Me.Controls.Add(Me.SplitContainerControl1)
-    Me.Name = "frmBank_Balance_xox"
+    Me.Name = "frmBank_Balance_List"
     Me.Size = New System.Drawing.Size(848, 476)
     CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).EndInit()
     Me.SplitContainerControl1.ResumeLayout(False)

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraGrid.Views.Grid
 
-Public Class frmCategory_List_xox
+Public Class frmCategory_List
     ''' <summary>
     ''' Reloads the company's categories, then rebuilds the grid so each name appears once.
     ''' </summary>
@@ -32,27 +32,27 @@ Public Class frmCategory_List_xox
         GridMajorProperty(GridView1, True, GridDesign.Simple, True)
         GlobalModule.WaitStop()
     End Sub
-    Private Sub frmCategory_List_xox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCategory_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category_xox(Mode.NewRow), False)
+        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category(Mode.NewRow), False)
         dublicate()
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         ' The name is the only value passed on, as rebuilt rows carry no id.
         MitaTix.GlobalModule.EditRecordInvoiceID = CStr(GridView1.GetFocusedRowCellValue(colCategoryName))
-        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category_xox(Mode.EditRow), False)
+        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category(Mode.EditRow), False)
         dublicate()
     End Sub
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         MitaTix.GlobalModule.EditRecordInvoiceID = CStr(GridView1.GetFocusedRowCellValue(colCategoryName))
-        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category_xox(Mode.DeleteRow), False)
+        MitaTix.GlobalModule.Child(New MitaTix.frmNew_Category(Mode.DeleteRow), False)
         dublicate()
     End Sub
-    Private Sub frmCategory_List_xox_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmCategory_List_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         dublicate()
     End Sub
 

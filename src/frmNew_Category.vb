@@ -1,6 +1,6 @@
-Public Class frmNew_Category_xox
+Public Class frmNew_Category
 
-    Private Sub frmNew_Category_xox_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmNew_Category_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call GridMajorProperty(GridView1, True, GridDesign.Simple, True)
 
 
@@ -75,7 +75,7 @@ Public Class frmNew_Category_xox
 
     End Sub
 
-    Private Sub frmNew_Category_xox_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmNew_Category_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' All rows share one category name, so the first row supplies it.
         TextEdit1.Text = CStr(GridView1.GetRowCellValue(0, colCategoryName))
     End Sub

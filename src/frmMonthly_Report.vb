@@ -8,7 +8,7 @@ Imports DevExpress.Utils.Drawing
 Imports DevExpress.Utils
 Imports DevExpress.XtraBars.Alerter
 Imports DevExpress.XtraBars.Ribbon
-Public Class frmMonthly_Report_xox
+Public Class frmMonthly_Report
     ''' <summary>
     ''' Reloads both grids for the company and the year picked on the bottom bar. Changing the data
     ''' fires RowCountChanged, which redraws the pies.
@@ -193,7 +193,7 @@ Public Class frmMonthly_Report_xox
 
     End Sub
 
-    Private Sub frmMonthly_Report_xox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMonthly_Report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' On first load the bottom bar's selected item is the one the designer set ("2017"), and
         ' FillSqlDataSource reads from it.
         CreateOwnPage({"Tax Return", "rctaxreturn"}, Color.FromArgb(113, 204, 205), {"GSTR", "page_gstr"})

@@ -2,7 +2,7 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Ribbon
 Imports MitaTix.GlobalModule
-Public Class frmBank_Balance_xox
+Public Class frmBank_Balance_List
     ''' <summary>
     ''' Builds this panel's ribbon category and page in a call queued on the UI thread, and returns before the page
     ''' exists. In both arrays, index 0 is the caption and index 1 is the name.
@@ -189,7 +189,7 @@ Public Class frmBank_Balance_xox
     ''' <summary>
     ''' The ribbon is only started here. The data fill below does not wait for the page.
     ''' </summary>
-    Private Sub frmBank_Balance_xox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBank_Balance_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GridMajorProperty(Me.GridView1, False, GridDesign.Advanced, True)
         CreateOwnPage(New String() {"Business Ledger", "ldguserbalance"}, Color.FromArgb(196, 101, 199), New String() {"Balance", "blanacepage"})
 

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmCategory_List_xox
+Partial Class frmCategory_List
     Inherits DevExpress.XtraEditors.XtraForm
 
     'Form overrides dispose to clean up the component list.
@@ -20,7 +20,7 @@ Partial Class frmCategory_List_xox
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCategory_List_xox))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCategory_List))
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.DatasetExtra = New MitaTix.DatasetExtra()
@@ -126,7 +126,7 @@ Partial Class frmCategory_List_xox
         Me.SeparatorControl1.Size = New System.Drawing.Size(531, 18)
         Me.SeparatorControl1.TabIndex = 4
         '
-        'frmCategory_List_xox
+        'frmCategory_List
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -136,8 +136,8 @@ Partial Class frmCategory_List_xox
         Me.Controls.Add(Me.SimpleButton2)
         Me.Controls.Add(Me.SimpleButton1)
         Me.Controls.Add(Me.GridControl1)
-        Me.Name = "frmCategory_List_xox"
-        Me.Text = "frmCategory_List_xox"
+        Me.Name = "frmCategory_List"
+        Me.Text = "frmCategory_List"
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DatasetExtra, System.ComponentModel.ISupportInitialize).EndInit()
