@@ -4,8 +4,8 @@ Imports MitaTix
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' The jobs of the screens of issue 14, each opened as its caller opens it (Child) and used as a user uses it, each
-''' test in a company of its own.
+''' The jobs of the screens the program called but lacked, each opened as its caller opens it (Child) and used as a user
+''' uses it, each test in a company of its own.
 ''' </summary>
 <Collection("Database")>
 Public Class MissingScreensTests
