@@ -16,7 +16,7 @@ Partial Public Class Add_New_Item
 
         ' Add any initialization after the InitializeComponent() call.
         Select Case (Mode)
-            Case 4
+            Case MitaTix.Mode.NewRow
                 ItemBindingSource.AddNew()
                 TypeTextEdit.SelectedIndex = What
                 SetCurrentRowValueViaBinding(ItemBindingSource, "AskWeight", True)
@@ -25,12 +25,12 @@ Partial Public Class Add_New_Item
                 ElseIf (What = 1) Then
                     SetCurrentRowValueViaBinding(ItemBindingSource, "Type", "Service")
                 End If
-            Case 3
+            Case MitaTix.Mode.DeleteRow
                 If ItemBindingSource.Count > 0 Then
                     ItemBindingSource.RemoveCurrent()
                 End If
 
-            Case 0
+            Case MitaTix.Mode.EditRow
                 ' Opening stock is switched off here, so on save this mode always closes after the
                 ' item update and never writes inventory rows.
                 CheckEdit3.Checked = False

@@ -234,9 +234,9 @@ Public Class frmBusiness_Balance
                 ' is needed.
                 my_Report.FilterString = "Business=" & Row_Id.ToString
             End If
-            If Mode <> 1 AndAlso Mode <> 2 Then WaitStop()
+            If Mode <> MitaTix.Reporting.PRINT AndAlso Mode <> MitaTix.Reporting.PRINTSHOW Then WaitStop()
             Select Case Mode
-                Case 0
+                Case MitaTix.Reporting.PDF
                     Dim Filename As String = (MitaTix.Reporting.PDF).ToString
                     Dim savecurrentfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.PDF.ToString)
                     my_Report.ExportToPdf(savecurrentfile)
@@ -244,19 +244,19 @@ Public Class frmBusiness_Balance
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                         System.Diagnostics.Process.Start(Path.GetDirectoryName(savecurrentfile), Path.GetFileName(savecurrentfile))
                     End If
-                Case 1
+                Case MitaTix.Reporting.PRINT
 
                     Dim printTool As New ReportPrintTool(my_Report)
                     ' WaitStop runs before the dialog opens so the wait indicator is gone while
                     ' the user works with print or preview.
                     WaitStop()
                     printTool.Print()
-                Case 2
+                Case MitaTix.Reporting.PRINTSHOW
                     Dim printTool As New ReportPrintTool(my_Report)
                     WaitStop()
                     printTool.ShowPreviewDialog()
 
-                Case 3
+                Case MitaTix.Reporting.CSV
                     Dim Filename As String = (MitaTix.Reporting.CSV).ToString
                     Dim savecsvfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.CSV.ToString)
 
@@ -265,7 +265,7 @@ Public Class frmBusiness_Balance
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                         System.Diagnostics.Process.Start(Path.GetDirectoryName(savecsvfile), Path.GetFileName(savecsvfile))
                     End If
-                Case 4
+                Case MitaTix.Reporting.IMAGE
                     Dim Filename As String = (MitaTix.Reporting.IMAGE).ToString
                     Dim saveimagefile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.IMAGE.ToString)
 
@@ -274,7 +274,7 @@ Public Class frmBusiness_Balance
                     If Question("Do you want to Open location of just now saved " & Mode.ToString.ToUpper & "?") = True Then
                         System.Diagnostics.Process.Start(Path.GetDirectoryName(saveimagefile), Path.GetFileName(saveimagefile))
                     End If
-                Case 5
+                Case MitaTix.Reporting.MAIL_RECEIPT
                     ''Export To PDF And SEND SENT EMAIL'
 
 
@@ -284,13 +284,13 @@ Public Class frmBusiness_Balance
                     ' It is handed over open and is not disposed here.
                     FileStream.Seek(0, SeekOrigin.Begin)
                     Child(New frmUserBalanceNotify(Row_Id, NotifyMode.Email, FileStream), False)
-                Case 6
-                    ' The ledger mailed as PDF, then the text message, through cases 5 and 7.
+                Case MitaTix.Reporting.MAIL_RECEIPT_ALSO_MESSAGE
+                    ' The ledger mailed as PDF, then the text message, through the MAIL_RECEIPT and SMS cases.
                     Me.Reporting(MitaTix.Reporting.MAIL_RECEIPT)
                     Me.Reporting(MitaTix.Reporting.SMS)
-                Case 7
+                Case MitaTix.Reporting.SMS
                     Child(New frmUserBalanceNotify(Row_Id, NotifyMode.SMS, Nothing), False)
-                Case 8
+                Case MitaTix.Reporting.WEBPAGE
 
                     Dim Filename As String = (MitaTix.Reporting.WEBPAGE).ToString
                     Dim savecsvfile = SaveFile(Filename, Now.ToString("yyyy-MM-dd") & MitaTix.Reporting.WEBPAGE.ToString)
