@@ -36,7 +36,7 @@ Public Class frmMonthly_Report
     ''' </summary>
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color, ByVal PageCaptionAndName() As String)
         HideAllHeader()
-        Dim cc = Invoke(Sub()
+        Invoke(Sub()
                               Dim newCategory As New RibbonPageCategory(CategoryCaptionAndName(0), CategoryColor, True)
                               newCategory.AutoStretchPageHeaders = True
                               newCategory.Name = CategoryCaptionAndName(1)
@@ -45,7 +45,7 @@ Public Class frmMonthly_Report
 
                               ' Matching is by category name, so calling this again for the same
                               ' name still finds the earlier category.
-                              For Each i As RibbonPageCategory In DirectCast(Startup.RibbonControl1.TotalPageCategory, RibbonPageCategory).Collection
+                              For Each i As RibbonPageCategory In Startup.RibbonControl1.TotalPageCategory.Collection
                                   If i.Name = newCategory.Name Then
                                       Startup.RibbonControl1.PageCategories.Remove(i)
                                       Startup.RibbonControl1.Pages.Remove(newPage)

@@ -50,11 +50,9 @@ Public Class frm_Purchase_Invoice
     Public Sub CreateOwnPage(ByVal CategoryCaptionAndName() As String, ByVal CategoryColor As Color,
                                  ByVal PageCaptionAndName() As String)
         HideAllHeader()
-        Dim doOk As Action = (
-                    Sub()
-                        ' The ribbon is Startup's on the UI thread (a default form instance is per thread), as
-                        ' the sibling screens reach it through Invoke.
-                        Me.Invoke(Sub()
+        ' The ribbon is Startup's on the UI thread (a default form instance is per thread), as
+        ' the sibling screens reach it through Invoke.
+        Me.Invoke(Sub()
                         Dim Groups = PageGroups()
                         With Startup.RibbonControl1
                             ' Categories are matched by Tag against element 1, the name, not the
@@ -88,8 +86,6 @@ Public Class frm_Purchase_Invoice
                             End If
                         End With
                         End Sub)
-                    End Sub)
-        doOk()
     End Sub
     ''' <summary>
     ''' The commands of the purchase page: a new invoice, the focused invoice removed or edited,
