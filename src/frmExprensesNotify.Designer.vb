@@ -362,7 +362,7 @@ Partial Class frmExprensesNotify
         Me.Controls.Add(Me.MarqueeProgressBarControl1)
         Me.Controls.Add(Me.LabelControl1)
         Me.Name = "frmExprensesNotify"
-        Me.Text = "frmExprenses Notifyxox"
+        Me.Text = "frmExprenses Notify"
         CType(Me.MarqueeProgressBarControl1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblExpensesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

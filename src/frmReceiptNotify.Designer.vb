@@ -321,7 +321,7 @@ Partial Class frmReceiptNotify
         Me.Controls.Add(Me.MarqueeProgressBarControl1)
         Me.Controls.Add(Me.LabelControl1)
         Me.Name = "frmReceiptNotify"
-        Me.Text = "frmreceiptNotifyxox"
+        Me.Text = "frmreceiptNotify"
         CType(Me.MarqueeProgressBarControl1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblExpensesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

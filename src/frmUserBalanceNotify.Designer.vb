@@ -270,7 +270,7 @@ Partial Class frmUserBalanceNotify
         Me.Controls.Add(Me.MarqueeProgressBarControl1)
         Me.Controls.Add(Me.LabelControl1)
         Me.Name = "frmUserBalanceNotify"
-        Me.Text = "frmUserBalanceNotifyxox"
+        Me.Text = "frmUserBalanceNotify"
         CType(Me.MarqueeProgressBarControl1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblExpensesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

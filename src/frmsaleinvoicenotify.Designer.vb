@@ -434,7 +434,7 @@ Partial Class frmsaleinvoicenotify
         Me.Controls.Add(Me.MarqueeProgressBarControl1)
         Me.Controls.Add(Me.LabelControl1)
         Me.Name = "frmsaleinvoicenotify"
-        Me.Text = "frmSale Invoice Notifyxox"
+        Me.Text = "frmSale Invoice Notify"
         CType(Me.MarqueeProgressBarControl1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblExpensesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
