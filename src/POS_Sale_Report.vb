@@ -142,7 +142,7 @@ Partial Public Class POS_Sale_Report
 
     End Sub
 
-    Private Sub Sale_Report_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+    Private Sub POS_Sale_Report_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
     End Sub
 
 

@@ -246,7 +246,7 @@ Public Class Receipt
         Child(New New_Receipt(Mode.NewRow), False)
         refresh()
     End Sub
-    Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Receipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
         CreateOwnPage(New String() {"Payment", "ctrpayment"}, Color.FromArgb(222, 178, 109), New String() {"Receipt", "pagereceipt"})
         refresh()

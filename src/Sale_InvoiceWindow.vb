@@ -344,7 +344,7 @@ Public Class Sale_InvoiceWindow
     ''' Task.Run returns at once and the body is marshalled back with Invoke. All grid, ribbon and
     ''' data work therefore runs on the UI thread, after Load has returned.
     ''' </summary>
-    Private Sub Sale_Invoice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Sale_InvoiceWindow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim t As Task = Task.Run(Sub()
                                      Me.Invoke(Sub()
                                                    GridMajorProperty(GridView1, False, GridDesign.Advanced, True)

@@ -224,7 +224,7 @@ Public Class frmExpanses
                  End Sub)
 
     End Sub
-    Private Sub Expanses_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmExpanses_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CreateOwnPage({"Payroll", "rcExprenses"}, Color.FromArgb(208, 120, 141), {"Expenses", "page_expenses"})
         StopAnimation()
     End Sub

@@ -71,7 +71,7 @@ Public Class frmReceiptNotify
         PublicMEM = MEM
     End Sub
 
-    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmReceiptNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Sending is posted to the UI thread so it starts after the form is shown.
         Me.BeginInvoke(New Action(Sub() Senditnow(publicmode)))
 
@@ -140,7 +140,7 @@ Public Class frmReceiptNotify
 
     End Sub
 
-    Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmReceiptNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl()
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub

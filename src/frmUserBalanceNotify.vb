@@ -122,7 +122,7 @@ Public Class frmUserBalanceNotify
 
     End Sub
 
-    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmUserBalanceNotify_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         ' Sending runs on the UI thread once the form is shown; Senditnow closes the form
         ' when it finishes.
@@ -221,7 +221,7 @@ Public Class frmUserBalanceNotify
     End Sub
 
 
-    Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUserBalanceNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The editor is created on Load, which runs before Shown starts the send.
         richcontrol = New RichEditControl
         CheckForIllegalCrossThreadCalls = False

@@ -144,7 +144,7 @@ Public Class frm_Purchase_Invoice
         GroupAdditional.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {btnClearGroup, btnClearSort, btnClearFilter})
         Return {GroupNew, GroupDelete, GroupAction, GroupRefresh, GroupAdditional}
     End Function
-    Private Sub Sale_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frm_Purchase_Invoice_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GridMajorProperty(GridView1, False, GridDesign.Advanced, True)
         CreateOwnPage({"Invoice", "ctrinvpurchase"}, Color.FromArgb(216, 110, 142), {"Purchase", "pagesforpurchase"})
         GridMajorProperty(GridView2, True, GridDesign.SimpleWithHeader, True)

@@ -63,7 +63,7 @@ Public Class frmsaleinvoicenotify
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private Sub frmExprensesNotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmsaleinvoicenotify_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' Sending is posted to the UI thread so it starts after the form is shown.
         Me.BeginInvoke(New Action(Sub() Senditnow(publicmode)))
     End Sub
@@ -144,7 +144,7 @@ Public Class frmsaleinvoicenotify
         End Try
     End Sub
 
-    Private Sub frmExprensesNotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmsaleinvoicenotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Senditnow uses this control, so Load must run before Shown starts the send.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
         ' Senditnow reads the grid and closes the form; cross-thread checks are turned off
