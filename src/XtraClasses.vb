@@ -25,9 +25,8 @@ Public Class XtraClasses
     Public Shared Function UpdateVerson()
         WaitStart()
         Try
-            If File.Exists(System.IO.Path.GetTempPath() & "/Framework.txt") Then
-                File.Delete(System.IO.Path.GetTempPath() & "/Framework.txt")
-            End If
+            ' File.Delete does nothing when the file is not there.
+            File.Delete(System.IO.Path.GetTempPath() & "/Framework.txt")
             My.Computer.Network.DownloadFile("ftp://ftp.drivehq.com/Update Manager/Pineapple Studio/Verson.txt", System.IO.Path.GetTempPath() & "/Framework.txt", "<FTP_USER>", "<FTP_PASSWORD>")
             Using sr As New StreamReader(System.IO.Path.GetTempPath() & "/Framework.txt")
                 Dim first As String = sr.ReadLine()
