@@ -142,8 +142,8 @@ Public Class frmExprensesNotify
         ' Created in Load, which runs before Shown, so the control exists by the time Senditnow
         ' starts.
         richcontrol = New RichEditControl()
-        ' Senditnow reads GridView1 and closes the form; cross-thread checks are turned off
-        ' here.
+        ' Senditnow runs on the UI thread (Shown posts it); the process-wide cross-thread check
+        ' is still turned off here, as before.
         Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 

@@ -147,8 +147,8 @@ Public Class frmsaleinvoicenotify
     Private Sub frmsaleinvoicenotify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Senditnow uses this control, so Load must run before Shown starts the send.
         richcontrol = New DevExpress.XtraRichEdit.RichEditControl
-        ' Senditnow reads the grid and closes the form; cross-thread checks are turned off
-        ' here.
+        ' Senditnow runs on the UI thread (Shown posts it); the process-wide cross-thread check
+        ' is still turned off here, as before.
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
