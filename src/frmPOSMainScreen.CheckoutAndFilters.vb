@@ -77,12 +77,14 @@ Partial Public Class frmPOSMainScreen
         itmqty.LabelControl3.Text = "Discount"
         Dim itemdetials1 As New FlyoutDialog(Me.FindForm, itmqty)
         itemdetials1.Properties.Style = FlyoutStyle.Popup
-        itemdetials1.ShowDialog()
-        SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", itmqty.TextEdit1.Text)
+        ' Only OK takes the typed discount; a cancelled dialog leaves the one there was.
+        If itemdetials1.ShowDialog() = DialogResult.OK Then
+            SetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount", itmqty.TextEdit1.Text)
 
-        ' Adds ".00" when the discount has no decimal point, e.g. 5 shows as "5.00" while 5.5
-        ' stays "5.5".
-        LabelControl12.Text = IIf(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString.Contains("."), GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString, GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString + ".00")
+            ' Adds ".00" when the discount has no decimal point, e.g. 5 shows as "5.00" while 5.5
+            ' stays "5.5".
+            LabelControl12.Text = IIf(GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString.Contains("."), GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString, GetCurrentRowValueViaBinding(SaleInvoiceBindingSource, "OverAllDiscount").ToString + ".00")
+        End If
 
 
     End Sub

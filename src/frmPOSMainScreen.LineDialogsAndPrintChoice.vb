@@ -81,15 +81,16 @@ Partial Public Class frmPOSMainScreen
                 GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, (tw / 1000).ToString("0.000", System.Globalization.CultureInfo.InvariantCulture) + " " + GridView5.GetFocusedRowCellValue(colmesure))
             Else
                 Dim usercontrol = New ItemQuantity
-                ' The quantity starts at 0. The text is read back however the dialog is closed.
+                ' The quantity starts at 0. The text is read back only when the dialog closes with OK.
                 usercontrol.TextEdit1.Text = 0
                 Dim flyoutDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm(), usercontrol)
                 flyoutDialog.Properties.Style = FlyoutStyle.MessageBox
-                flyoutDialog.ShowDialog()
-                Dim qtyText As String = usercontrol.TextEdit1.Text
-                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, qtyText)
-                ' A unit of "0" means the row has no unit, so only the number is shown.
-                GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, qtyText.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
+                If flyoutDialog.ShowDialog() = DialogResult.OK Then
+                    Dim qtyText As String = usercontrol.TextEdit1.Text
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colQuantity, qtyText)
+                    ' A unit of "0" means the row has no unit, so only the number is shown.
+                    GridView5.SetRowCellValue(GridView5.FocusedRowHandle, colposweight, qtyText.ToString + IIf(GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure).ToString <> "0", " " + GridView5.GetRowCellValue(GridView5.FocusedRowHandle, colmesure), ""))
+                End If
             End If
 
             ' VisibleColumns(2) needs at least three visible columns, or this throws. The editor

@@ -165,12 +165,16 @@ Public Class PosTests
     Public Sub The_item_discount_is_taken_per_unit_the_overall_discount_off_the_grand_total_and_the_next_sale_starts_afresh()
         Dim code = NewCompany()
         Dim rice = NewItem(code, "Rice", 200, 5, discount:=10)
+        Dim asked = 0
         Use(Function(f)
                 If f.Text.EndsWith("Print Preview") Then f.Close() : Return True
                 Dim amount = DialogAnswers.Find(Of ItemQuantity)(f)
                 If amount Is Nothing Then Return False
-                amount.TextEdit1.Text = "9"
-                DialogAnswers.Press(amount.SimpleButton1)
+                asked += 1
+                ' The discount of 9 is taken; then the line's quantity dialog and the discount asked again are
+                ' cancelled (Escape) with 5 typed.
+                amount.TextEdit1.Text = If(asked = 1, "9", "5")
+                If asked = 1 Then DialogAnswers.Press(amount.SimpleButton1) Else f.DialogResult = DialogResult.Cancel
                 Return True
             End Function, Scan(code & "-Rice"), Scan(code & "-Rice"),
             Sub(pos)
@@ -180,6 +184,13 @@ Public Class PosTests
                 DialogAnswers.Press(pos.SimpleButton5)
             End Sub,
             Sub(pos)
+                pos.GridView5.FocusedRowHandle = 0
+                Dim click = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetMethod("RaiseRowClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+                pos.BeginInvoke(New MethodInvoker(Sub() click.Invoke(pos.GridView5, {0, pos.colposweight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})))
+            End Sub,
+            Sub(pos) DialogAnswers.Press(pos.SimpleButton5),
+            Sub(pos)
+                Assert.Equal({2.0, "2 pc"}, Line(pos, rice, "Quantity", "posweight"))
                 Assert.Equal("390", pos.LabelControl10.Text)
                 DialogAnswers.Press(pos.SimpleButton2)
             End Sub,
