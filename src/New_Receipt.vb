@@ -64,13 +64,15 @@ Public Class New_Receipt
     End Function
 
     ''' <summary>
-    ''' The bank account can only be picked while the checkbox is ticked.
+    ''' The bank account can only be picked while the checkbox is ticked; unticking it clears the
+    ''' account, so no bank entry is posted.
     ''' </summary>
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged
         If CheckEdit1.Checked Then
             LayoutControlItem3.Enabled = True
         Else
             LayoutControlItem3.Enabled = False
+            LookUpEdit2.EditValue = DBNull.Value
         End If
     End Sub
 
@@ -189,7 +191,8 @@ Public Class New_Receipt
                 .identy = Val(LookUpEdit2.EditValue)
             End With
         End If
-        db1.Bank_Balance_Ledgers.InsertOnSubmit(m)
+        ' Only the three modes above fill an entry; the others post none.
+        If gmode = Mode.NewRow Or gmode = Mode.EditRow Or gmode = Mode.DeleteRow Then db1.Bank_Balance_Ledgers.InsertOnSubmit(m)
         db1.SubmitChanges()
     End Sub
 
@@ -248,7 +251,7 @@ Public Class New_Receipt
                 .Identy = Val(LookUpEdit1.EditValue)
             End With
         End If
-        db1.Business_Balance_Ledgers.InsertOnSubmit(m)
+        If gmode = Mode.NewRow Or gmode = Mode.EditRow Or gmode = Mode.DeleteRow Then db1.Business_Balance_Ledgers.InsertOnSubmit(m)
         db1.SubmitChanges()
     End Sub
 

@@ -135,11 +135,22 @@ Partial Public Class JoinedCommandsTests
                                      f.CheckEdit1.Checked = True
                                      f.LookUpEdit2.EditValue = account
                                  End Sub, Function(f) f.SimpleButton1),
+            Closed(Of New_Receipt)(),
+            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168),
+            Fill(Of New_Receipt)(Sub(f)
+                                     f.LookUpEdit1.EditValue = business
+                                     f.AmountSpinEdit.EditValue = 100D
+                                     f.CheckEdit1.Checked = True
+                                     f.LookUpEdit2.EditValue = account
+                                     f.CheckEdit1.Checked = False
+                                 End Sub, Function(f) f.SimpleButton1),
             Closed(Of New_Receipt)())
 
-        Assert.Equal({"Payment", "RC005", 300.0, DBNull.Value, 1300.0}, Ledger("Business Balance Ledger", "Identy", business))
+        ' The second receipt's bank was picked and then its box unticked: it goes to the customer's ledger only.
+        Assert.Equal({"Payment", "RC006", 100.0, DBNull.Value, 1400.0}, Ledger("Business Balance Ledger", "Identy", business))
         Assert.Equal({"Payment", "RC005", 300.0, DBNull.Value, 5300.0}, Ledger("Bank Balance Ledger", "identy", account))
-        Assert.Equal(5, Value("SELECT [New Receipt Last] FROM Company WHERE id = @p0", _CompanyCode))
+        Assert.Equal(DBNull.Value, Value("SELECT [Account Name] FROM Receipt WHERE [Receipt Number] = 'RC006' AND [Company Code] = @p0", _CompanyCode))
+        Assert.Equal(6, Value("SELECT [New Receipt Last] FROM Company WHERE id = @p0", _CompanyCode))
     End Sub
 
     <Fact>
