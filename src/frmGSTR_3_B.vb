@@ -70,9 +70,9 @@ Public Class frmGSTR_3_B
         End If
         ' Relative image and sound paths resolve against the current working directory.
         PictureEdit1.Image = Image.FromFile("Images/GSTR_3_B/" & Report & ".gif")
-        ' Each inner task only posts work with BeginInvoke, so Wait returns once the work is
-        ' queued, not once it has run. The UI thread runs posted delegates in order, so the
-        ' progress steps and both Fill calls still happen one after another, on the UI thread.
+        ' The progress steps only post work with BeginInvoke, so Wait returns once it is queued;
+        ' both Fill calls go through Invoke, so an error of theirs reaches the Catch below. The UI
+        ' thread runs them one after another, in order.
         Dim task As Task = Task.Run(Sub()
                                         Try
                                             Dim tasks As Task = Task.Run(Sub()
@@ -88,7 +88,7 @@ Public Class frmGSTR_3_B
                                                                          End Sub)
                                             taskp.Wait()
                                             Dim tasksi As Task = Task.Run(Sub()
-                                                                              Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                              Me.Invoke(New MethodInvoker(Sub()
                                                                                                                    ' The "XpoProvider=MSSqlServer;" prefix tells the
                                                                                                                    ' DevExpress data source which provider to use with
                                                                                                                    ' the plain SQL Server string from settings.
@@ -111,7 +111,7 @@ Public Class frmGSTR_3_B
                                             otherTasks.Wait()
 
                                             Dim otherTask As Task = Task.Run(Sub()
-                                                                                 Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 Me.Invoke(New MethodInvoker(Sub()
 
                                                                                                                       DB_Purchase()
                                                                                                                       ProgressBarControl1.EditValue = 80
