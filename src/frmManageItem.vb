@@ -436,9 +436,10 @@ Public Class frmManageItem
     Private Sub DeleteItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         If CheckRow(GridView1) Then
             If Question("Are you sure to delete this record?") = True Then
+                Dim id = Val(GetRowValue(GridView1, colid))
                 GridView1.DeleteSelectedRows()
                 Using wd As NewsDBMLDataContext = New NewsDBMLDataContext
-                    Dim item = (From i In wd.Itemslinqtables Where i.id = Val(GetRowValue(GridView1, colid)) Select i).FirstOrDefault
+                    Dim item = (From i In wd.Itemslinqtables Where i.id = id Select i).FirstOrDefault
                     wd.Itemslinqtables.DeleteOnSubmit(item)
                     wd.SubmitChanges()
                 End Using
