@@ -10,7 +10,7 @@ Public Class frmBank_Balance
     Sub Export(ByVal format As String)
         If CheckRow(TileView1) = True Then
             format = format.ToUpper()
-            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colid)
+            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colbank)
             Dim file As Object = SaveFile(format, GetRowValue(TileView1, colid))
             ' An empty path from SaveFile skips the export.
             If file <> "" Then
@@ -41,7 +41,7 @@ Public Class frmBank_Balance
 
     Sub QuickPrint()
         If CheckRow(TileView1) = True Then
-            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colid)
+            Report.SqlDataSource1.Queries(0).Parameters(0).Value = GetRowValue(TileView1, colbank)
             Using pt As New DevExpress.XtraReports.UI.ReportPrintTool(Report)
                 WaitStop() : pt.Print()
             End Using
