@@ -766,7 +766,7 @@ Namespace DevExpress.XtraEditors
     Partial Public Class RadioGroup
         Inherits BaseEdit
 
-        Private lastIndex As Integer = -1
+        Private lastIndex As Integer = -1, chosen As Integer = -1
 
         Public Shadows ReadOnly Property Properties As Repository.RepositoryItemRadioGroup
             Get
@@ -774,15 +774,23 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' Items may share a value (Nothing): the item chosen stays selected while EditValue is its value.
         Public Property SelectedIndex As Integer
             Get
+                If chosen >= 0 AndAlso chosen < Properties.Items.Count AndAlso SameValue(Properties.Items(chosen).Value, EditValue) Then Return chosen
                 For i = 0 To Properties.Items.Count - 1
                     If SameValue(Properties.Items(i).Value, EditValue) Then Return i
                 Next
                 Return -1
             End Get
             Set(value As Integer)
+                chosen = value
                 EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
+                If SelectedIndex <> lastIndex Then
+                    lastIndex = SelectedIndex
+                    ShowValue()
+                    RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+                End If
             End Set
         End Property
 
@@ -803,9 +811,9 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreateInner() As Control
             Dim panel As New FlowLayoutPanel With {.WrapContents = True}
             For Each item In Properties.Items
-                Dim choice = item
+                Dim choice = Properties.Items.IndexOf(item)
                 Dim radio As New RadioButton With {.Text = item.Description, .AutoSize = True}
-                AddHandler radio.CheckedChanged, Sub() If radio.Checked AndAlso Not Showing Then EditValue = choice.Value
+                AddHandler radio.CheckedChanged, Sub() If radio.Checked AndAlso Not Showing Then SelectedIndex = choice
                 Forward(radio)
                 panel.Controls.Add(radio)
             Next
