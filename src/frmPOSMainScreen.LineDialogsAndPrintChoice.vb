@@ -61,7 +61,8 @@ Partial Public Class frmPOSMainScreen
                     Dim usercontrol = New frmCustomWeightAsk()
                     Dim flyoutDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm(), usercontrol)
                     flyoutDialog.Properties.Style = FlyoutStyle.MessageBox
-                    flyoutDialog.ShowDialog()
+                    ' A cancelled dialog leaves the line as it was.
+                    If flyoutDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
                     Dim tw2 As Integer
                     If usercontrol.ComboBoxEdit1.Text > 0 Then
                         ' Kilograms are multiplied by 1000 and the grams added, so 2 and 350 give
@@ -116,12 +117,13 @@ Partial Public Class frmPOSMainScreen
     End Sub
 
     Private Sub RepositoryItemButtonEdit3_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemButtonEdit3.ButtonClick
-        ' All three total fields in the discount dialog start from the row's total before GST.
+        ' The flat and percent totals in the discount dialog start from the row's total before GST;
+        ' the current MRP is the rate of one unit, as the dialog multiplies its change by the quantity.
         Dim usercontrol = New frmdiscountbig()
         EditRecordInvoiceID = GetRowValue(GridView5, colQuantity)
         usercontrol.ftotal.Text = GetRowValue(GridView5, colwithoutGSTTotal)
         usercontrol.stotal.Text = GetRowValue(GridView5, colwithoutGSTTotal)
-        usercontrol.TextEdit3.Text = GetRowValue(GridView5, colwithoutGSTTotal)
+        usercontrol.TextEdit3.Text = GetRowValue(GridView5, GridColumn2)
         Dim flyoutDialog = New DevExpress.XtraBars.Docking2010.Customization.FlyoutDialog(FindForm(), usercontrol)
         flyoutDialog.Properties.Style = FlyoutStyle.MessageBox
         ' GridColumn3 is updated only on OK, so cancelling leaves the row as it was.

@@ -168,6 +168,15 @@ Public Class PosTests
         Dim asked = 0
         Use(Function(f)
                 If f.Text.EndsWith("Print Preview") Then f.Close() : Return True
+                ' The line discount's MRP choice: the MRP of each unit lowered from 200 to 180.
+                Dim mrp = DialogAnswers.Find(Of frmdiscountbig)(f)
+                If mrp IsNot Nothing Then
+                    mrp.RadioGroup1.SelectedIndex = 2
+                    mrp.TextEdit2.Text = "180"
+                    GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mrp.TextEdit2, {New KeyEventArgs(Keys.D0)})
+                    DialogAnswers.Press(mrp.SimpleButton3)
+                    Return True
+                End If
                 Dim amount = DialogAnswers.Find(Of ItemQuantity)(f)
                 If amount Is Nothing Then Return False
                 asked += 1
@@ -195,8 +204,18 @@ Public Class PosTests
                 DialogAnswers.Press(pos.SimpleButton2)
             End Sub,
             Sub(pos) Assert.Equal({"", "0"}, {pos.LabelControl12.Text, pos.LabelControl10.Text}),
-            Scan(code & "-Rice"),
-            Sub(pos) DialogAnswers.Press(pos.SimpleButton2))
+            Scan(code & "-Rice"), Scan(code & "-Rice"),
+            Sub(pos)
+                pos.GridView5.FocusedRowHandle = 0
+                pos.GridView5.FocusedColumn = pos.perdiscount
+                pos.GridView5.ShowEditor()
+                DialogAnswers.Press(pos.GridView5.ActiveEditor.Controls.OfType(Of Button)().First())
+            End Sub,
+            Sub(pos)
+                ' 20 off each of the 2: 40 in all, taxable 360.
+                Assert.Equal({40.0, 360.0}, Line(pos, rice, "Total Discount", "Taxable Values"))
+                DialogAnswers.Press(pos.SimpleButton2)
+            End Sub)
 
         ' Each sale is an invoice of its own; the bill shows the screen's discount and grand total.
         Dim invoices = db.Query("SELECT id, [Invoice ID], OverAllDiscount FROM [Sale Invoice] WHERE [Company Code] = @p0 ORDER BY id", code).Rows
@@ -212,14 +231,21 @@ Public Class PosTests
     Public Sub An_item_that_asks_for_weight_is_sold_by_the_grams_typed_when_no_scale_answers()
         Dim code = NewCompany()
         Dim sugar = NewItem(code, "Sugar", 0.5, 0, weighed:=True)
+        Dim asked = 0
         Use(Function(f)
                 Dim weight = DialogAnswers.Find(Of frmCustomWeightAsk)(f)
                 If weight Is Nothing Then Return False
+                asked += 1
                 weight.ComboBoxEdit1.EditValue = "1"
                 weight.ComboBoxEdit2.EditValue = "250"
-                DialogAnswers.Press(weight.SimpleButton1)
+                ' The weight asked again from the line's Qty cell is cancelled (Escape) with 2 kg typed.
+                If asked = 1 Then DialogAnswers.Press(weight.SimpleButton1) Else weight.ComboBoxEdit1.EditValue = "2" : f.DialogResult = DialogResult.Cancel
                 Return True
             End Function, Scan(code & "-Sugar"),
+            Sub(pos)
+                Dim click = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetMethod("RaiseRowClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+                pos.BeginInvoke(New MethodInvoker(Sub() click.Invoke(pos.GridView5, {0, pos.colposweight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})))
+            End Sub,
             Sub(pos) Assert.Equal({1250.0, "1.250 kg", True, 625.0}, Line(pos, sugar, "Quantity", "posweight", "weightfrommachine", "Total Amt_")))
     End Sub
 End Class
