@@ -84,8 +84,8 @@ Public Class New_Business
                         .Debit = Val(SpinEdit1.EditValue)
                     End If
                     ' A credit opens positive and a debit opens negative. For example, 500 CR
-                    ' gives 500 and 500 DR gives -500.
-                    .Closing_Balance = IIf(ComboBoxEdit1.SelectedIndex = 0, Val(SpinEdit1.Text), Val(-SpinEdit1.Text))
+                    ' gives 500 and 500 DR gives -500 (If takes one branch, so an emptied box is 0 CR).
+                    .Closing_Balance = If(ComboBoxEdit1.SelectedIndex = 0, Val(SpinEdit1.Text), Val(-SpinEdit1.Text))
                 End With
                 dc.Business_Balance_Ledgers.InsertOnSubmit(Ledger)
                 dc.SubmitChanges()

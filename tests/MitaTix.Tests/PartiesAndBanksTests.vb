@@ -191,9 +191,18 @@ Public Class PartiesAndBanksTests
                                        Return Press(f.SimpleButton1)
                                    End Function))
 
-        Dim party = db.Query("SELECT id, Role, [GST Tin] FROM Business WHERE [Company Code] = @p0", _CompanyCode).Rows.Cast(Of DataRow).Single()
+        ' A second one whose amount box was emptied opens at 0.
+        Drive(Sub() Child(New New_Business(Mode.NewRow, 1), False),
+              Use(Of New_Business)(Function(f)
+                                       f.TextEdit1.EditValue = "Mohan" : f.TextEdit3.EditValue = "Mohan" : f.StateComboBoxEdit.EditValue = "Goa"
+                                       f.CheckEdit1.Checked = True : f.SpinEdit1.Text = ""
+                                       Return Press(f.SimpleButton1)
+                                   End Function))
+
+        Dim party = db.Query("SELECT id, Role, [GST Tin] FROM Business WHERE [Company Code] = @p0 AND [Business Name] = 'Ravi'", _CompanyCode).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Individual", ""}, party.ItemArray.Skip(1))
         Assert.Equal({"Opening 300  300"}, Ledger("Business Balance Ledger", "Identy", party("id")))
+        Assert.Equal({"Opening 0  0"}, Ledger("Business Balance Ledger", "Identy", Value("SELECT id FROM Business WHERE [Company Code] = @p0 AND [Business Name] = 'Mohan'", _CompanyCode)))
     End Sub
 
     <Fact>
