@@ -122,6 +122,7 @@ Public Class New_Receipt
                 ErrorMessage(ex)
             End Try
 
+            WaitStop()
             Close()
         End If
 

@@ -171,7 +171,7 @@ Public Class frmMonthly_Report
         End Try
     End Function
     ''' <summary>
-    ''' This fires after every Fill and every month filter. The footer sums count only the rows left
+    ''' This runs after every Fill and every month filter. The footer sums count only the rows left
     ''' visible, so the pie follows the chosen month.
     ''' </summary>
     Private Sub GridView1_RowCountChanged(sender As Object, e As EventArgs) Handles GridView1.RowCountChanged
@@ -252,6 +252,10 @@ Public Class frmMonthly_Report
             GridView1.ActiveFilterString = "Months='" & e.Link.Caption & "'"
             GridView2.ActiveFilterString = "Months='" & e.Link.Caption & "'"
         End If
+        ' One month to another leaves one row in each grid, so the row count need not change: the pies
+        ' are drawn again here.
+        GridView1_RowCountChanged(GridView1, EventArgs.Empty)
+        GridView2_RowCountChanged(GridView2, EventArgs.Empty)
     End Sub
 
     Private Sub GridControl1_Click(sender As Object, e As EventArgs) Handles GridControl1.Click

@@ -126,7 +126,7 @@ Partial Public Class JoinedCommandsTests
 
     <Fact>
     Public Sub The_radial_menus_New_Receipt_takes_a_payment_into_the_customers_and_the_banks_ledgers()
-        Dim business = Customer(), account = Bank()
+        Dim business = Customer(), account = Bank(), waiting = True
         Run(New Control,
             Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168),
             Fill(Of New_Receipt)(Sub(f)
@@ -144,13 +144,19 @@ Partial Public Class JoinedCommandsTests
                                      f.LookUpEdit2.EditValue = account
                                      f.CheckEdit1.Checked = False
                                  End Sub, Function(f) f.SimpleButton1),
-            Closed(Of New_Receipt)())
+            Closed(Of New_Receipt)(),
+            Function()
+                waiting = Application.OpenForms.OfType(Of WaitForm1)().Any()
+                Return True
+            End Function)
 
         ' The second receipt's bank was picked and then its box unticked: it goes to the customer's ledger only.
         Assert.Equal({"Payment", "RC006", 100.0, DBNull.Value, 1400.0}, Ledger("Business Balance Ledger", "Identy", business))
         Assert.Equal({"Payment", "RC005", 300.0, DBNull.Value, 5300.0}, Ledger("Bank Balance Ledger", "identy", account))
         Assert.Equal(DBNull.Value, Value("SELECT [Account Name] FROM Receipt WHERE [Receipt Number] = 'RC006' AND [Company Code] = @p0", _CompanyCode))
         Assert.Equal(6, Value("SELECT [New Receipt Last] FROM Company WHERE id = @p0", _CompanyCode))
+        ' The save's wait indicator is gone once the form has closed.
+        Assert.False(waiting)
     End Sub
 
     <Fact>
@@ -259,13 +265,13 @@ Partial Public Class JoinedCommandsTests
         For Each sale In {({"S-0", buyer, Now.AddMonths(1).ToString("MMMM", Globalization.CultureInfo.InvariantCulture), 1, 50.0, 9, 0}), ({"S-1", buyer, month, 2, 100.0, 9, 0}),
                           ({"S-2", Customer(), month, 1, 1000.0, 9, 0}), ({"S-3", Customer(, "Delhi"), month, 1, 300000.0, 0, 18})}
             Dim taxable = sale(3) * sale(4), tax = taxable * (2 * sale(5) + sale(6)) / 100
-            Dim id = Value("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Company Code], Month, Year, [Total Tax], [Grand Total]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6); SELECT SCOPE_IDENTITY()", sale(0), sale(1), _CompanyCode, sale(2), Now.Year, tax, taxable + tax)
+            Dim id = Value("INSERT INTO [Sale Invoice] ([Invoice ID], [Business Name], [Company Code], Month, Year, [Total Tax], [Grand Total], [Total CGST], [Total SGST], [Total IGST]) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p7, @p8); SELECT SCOPE_IDENTITY()", sale(0), sale(1), _CompanyCode, sale(2), Now.Year, tax, taxable + tax, taxable * sale(5) / 100, taxable * sale(6) / 100)
             For line = 1 To sale(3)
                 Value("INSERT INTO [Sale Invoice Item List] ([Invoice Code], [Company Code], [Taxable Values], [CGST Amt.], [SGST Amt.], [IGST Amt.], [CESS Amt.], [Total Amt.]) VALUES (@p0, @p1, @p2, @p3, @p3, @p4, 0, @p5); SELECT 0", id, _CompanyCode, sale(4), sale(4) * sale(5) / 100, sale(4) * sale(6) / 100, sale(4) * (100 + 2 * sale(5) + sale(6)) / 100)
             Next
         Next
         Dim screen As New frmMonthly_Report
-        Dim overview As DataTable = Nothing
+        Dim overview As DataTable = Nothing, pie As String() = Nothing
         Run(screen,
             Function()
                 ' The greeting on the screen's first show.
@@ -276,8 +282,12 @@ Partial Public Class JoinedCommandsTests
             End Function,
             Function()
                 DialogAnswers.AllControls(screen.OfficeNavigationBar1).OfType(Of Button)().First(Function(b) b.Text = Now.Year.ToString).PerformClick()
-                Dim link = DialogAnswers.AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = month)
-                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                ' Next month's sale first, then this month's: the sale pie follows the month picked.
+                For Each picked In {Now.AddMonths(1).ToString("MMMM", Globalization.CultureInfo.InvariantCulture), month}
+                    Dim link = DialogAnswers.AllControls(screen.NavBarControl1).OfType(Of LinkLabel)().First(Function(l) l.Text = picked)
+                    GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                Next
+                pie = screen.ChartControl1.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Select(Function(p) p.Argument.ToString & " " & p.Values(0).ToString).ToArray()
                 Return True
             End Function,
             Press("Summary"),
@@ -295,5 +305,6 @@ Partial Public Class JoinedCommandsTests
         Assert.Equal({"1", "0", "54000", "300000", "54000", "354000"}, row("B2C Large"))
         Assert.Equal({"1", "90", "0", "1000", "180", "1180"}, row("B2C Small"))
         Assert.Equal("54216", row("HSN Wise")(4))
+        Assert.Equal({"IGST 54000", "CGST 108", "SGST 108", "CESS 0"}, pie)
     End Sub
 End Class
