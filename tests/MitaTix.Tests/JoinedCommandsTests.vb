@@ -127,23 +127,17 @@ Partial Public Class JoinedCommandsTests
     <Fact>
     Public Sub The_radial_menus_New_Receipt_takes_a_payment_into_the_customers_and_the_banks_ledgers()
         Dim business = Customer(), account = Bank(), waiting = True
+        ' A receipt of the customer into the bank; the second one's box is unticked again before Save.
+        Dim receipt = Function(amount As Decimal, untick As Boolean) Fill(Of New_Receipt)(Sub(f)
+                                                                                               f.LookUpEdit1.EditValue = business
+                                                                                               f.AmountSpinEdit.EditValue = amount
+                                                                                               f.CheckEdit1.Checked = True
+                                                                                               f.LookUpEdit2.EditValue = account
+                                                                                               f.CheckEdit1.Checked = Not untick
+                                                                                           End Sub, Function(f) f.SimpleButton1)
         Run(New Control,
-            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168),
-            Fill(Of New_Receipt)(Sub(f)
-                                     f.LookUpEdit1.EditValue = business
-                                     f.AmountSpinEdit.EditValue = 300D
-                                     f.CheckEdit1.Checked = True
-                                     f.LookUpEdit2.EditValue = account
-                                 End Sub, Function(f) f.SimpleButton1),
-            Closed(Of New_Receipt)(),
-            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168),
-            Fill(Of New_Receipt)(Sub(f)
-                                     f.LookUpEdit1.EditValue = business
-                                     f.AmountSpinEdit.EditValue = 100D
-                                     f.CheckEdit1.Checked = True
-                                     f.LookUpEdit2.EditValue = account
-                                     f.CheckEdit1.Checked = False
-                                 End Sub, Function(f) f.SimpleButton1),
+            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168), receipt(300D, False), Closed(Of New_Receipt)(),
+            Click(MitaTix.My.MyProject.Forms.Startup.BarButtonItem168), receipt(100D, True),
             Closed(Of New_Receipt)(),
             Function()
                 waiting = Application.OpenForms.OfType(Of WaitForm1)().Any()
