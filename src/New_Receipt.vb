@@ -88,10 +88,12 @@ Public Class New_Receipt
             ' POST SAVE PROCESSING
             WaitStart()
             ' Each ledger uses its own DataContext and commits at once, before the receipt row
-            ' itself is saved.
-            BusinessLedger()
+            ' itself is saved. Only the new, edit and delete modes fill an entry; the others post none.
+            If gmode = Mode.NewRow Or gmode = Mode.EditRow Or gmode = Mode.DeleteRow Then
+                BusinessLedger()
 
-            BankLedger()
+                BankLedger()
+            End If
 
             SetCurrentRowValueViaBinding(ReceiptBindingSource, "Company Code", _CompanyCode)
 
@@ -192,8 +194,7 @@ Public Class New_Receipt
                 .identy = Val(LookUpEdit2.EditValue)
             End With
         End If
-        ' Only the three modes above fill an entry; the others post none.
-        If gmode = Mode.NewRow Or gmode = Mode.EditRow Or gmode = Mode.DeleteRow Then db1.Bank_Balance_Ledgers.InsertOnSubmit(m)
+        db1.Bank_Balance_Ledgers.InsertOnSubmit(m)
         db1.SubmitChanges()
     End Sub
 
@@ -252,7 +253,7 @@ Public Class New_Receipt
                 .Identy = Val(LookUpEdit1.EditValue)
             End With
         End If
-        If gmode = Mode.NewRow Or gmode = Mode.EditRow Or gmode = Mode.DeleteRow Then db1.Business_Balance_Ledgers.InsertOnSubmit(m)
+        db1.Business_Balance_Ledgers.InsertOnSubmit(m)
         db1.SubmitChanges()
     End Sub
 
