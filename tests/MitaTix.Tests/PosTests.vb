@@ -86,6 +86,15 @@ Public Class PosTests
             End Sub))
     End Function
 
+    ''' <summary>A step: a click on the first line's Qty cell; posted, as a click is, so the dialog it opens is answered.</summary>
+    Private Shared Function QtyClick() As Action(Of frmPOSMainScreen)
+        Dim click = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetMethod("RaiseRowClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return Sub(pos)
+                   pos.GridView5.FocusedRowHandle = 0
+                   pos.BeginInvoke(New MethodInvoker(Sub() click.Invoke(pos.GridView5, {0, pos.colposweight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})))
+               End Sub
+    End Function
+
     Private Shared Function Line(pos As frmPOSMainScreen, item As Integer, ParamArray columns As String()) As Object()
         Dim row = pos.MitaTixDataSet.Sale_Invoice_Item_List.Select("Item = '" & item & "'").Single()
         Return columns.Select(Function(c) row(c)).ToArray()
@@ -192,11 +201,7 @@ Public Class PosTests
                 Assert.Equal("20", pos.LabelControl6.Text)
                 DialogAnswers.Press(pos.SimpleButton5)
             End Sub,
-            Sub(pos)
-                pos.GridView5.FocusedRowHandle = 0
-                Dim click = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetMethod("RaiseRowClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-                pos.BeginInvoke(New MethodInvoker(Sub() click.Invoke(pos.GridView5, {0, pos.colposweight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})))
-            End Sub,
+            QtyClick(),
             Sub(pos) DialogAnswers.Press(pos.SimpleButton5),
             Sub(pos)
                 Assert.Equal({2.0, "2 pc"}, Line(pos, rice, "Quantity", "posweight"))
@@ -242,10 +247,7 @@ Public Class PosTests
                 If asked = 1 Then DialogAnswers.Press(weight.SimpleButton1) Else weight.ComboBoxEdit1.EditValue = "2" : f.DialogResult = DialogResult.Cancel
                 Return True
             End Function, Scan(code & "-Sugar"),
-            Sub(pos)
-                Dim click = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetMethod("RaiseRowClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-                pos.BeginInvoke(New MethodInvoker(Sub() click.Invoke(pos.GridView5, {0, pos.colposweight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})))
-            End Sub,
+            QtyClick(),
             Sub(pos) Assert.Equal({1250.0, "1.250 kg", True, 625.0}, Line(pos, sugar, "Quantity", "posweight", "weightfrommachine", "Total Amt_")))
     End Sub
 End Class
